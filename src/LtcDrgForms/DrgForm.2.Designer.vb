@@ -1,0 +1,74 @@
+Namespace LtcDrgForms
+Partial Class DrgForm
+    Inherits DevComponents.DotNetBar.OfficeForm
+
+    Friend WithEvents GroupPanel7 As DevComponents.DotNetBar.Controls.GroupPanel
+    Friend WithEvents opt23_1 As System.Windows.Forms.RadioButton
+    Friend WithEvents opt23_0 As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelX21 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents GroupPanel6 As DevComponents.DotNetBar.Controls.GroupPanel
+    Friend WithEvents opt22_1 As System.Windows.Forms.RadioButton
+    Friend WithEvents opt22_0 As System.Windows.Forms.RadioButton
+    Friend WithEvents cmb214_2 As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents cmb214_1 As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents LabelX20 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents GroupPanel5 As DevComponents.DotNetBar.Controls.GroupPanel
+    Friend WithEvents opt214_1 As System.Windows.Forms.RadioButton
+    Friend WithEvents opt214_0 As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelX19 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents GroupPanel4 As DevComponents.DotNetBar.Controls.GroupPanel
+    Friend WithEvents opt213_1 As System.Windows.Forms.RadioButton
+    Friend WithEvents opt213_0 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupPanel3 As DevComponents.DotNetBar.Controls.GroupPanel
+    Friend WithEvents opt212_1 As System.Windows.Forms.RadioButton
+    Friend WithEvents opt212_0 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupPanel2 As DevComponents.DotNetBar.Controls.GroupPanel
+    Friend WithEvents opt211_1 As System.Windows.Forms.RadioButton
+    Friend WithEvents opt211_0 As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelX18 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX17 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX15 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX14 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX13 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents GroupPanel1 As DevComponents.DotNetBar.Controls.GroupPanel
+    Friend WithEvents opt111_3 As System.Windows.Forms.RadioButton
+    Friend WithEvents opt111_2 As System.Windows.Forms.RadioButton
+    Friend WithEvents opt111_1 As System.Windows.Forms.RadioButton
+    Friend WithEvents pnlB1 As DevComponents.DotNetBar.Controls.GroupPanel
+    Friend WithEvents opt11_1 As System.Windows.Forms.RadioButton
+    Friend WithEvents opt11_0 As System.Windows.Forms.RadioButton
+    Friend WithEvents pnl31 As DevComponents.DotNetBar.Controls.GroupPanel
+    Friend WithEvents opt311_4 As System.Windows.Forms.RadioButton
+    Friend WithEvents opt311_3 As System.Windows.Forms.RadioButton
+    Friend WithEvents opt311_2 As System.Windows.Forms.RadioButton
+    Friend WithEvents opt311_1 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupPanel9 As DevComponents.DotNetBar.Controls.GroupPanel
+    Friend WithEvents opt31_1 As System.Windows.Forms.RadioButton
+    Friend WithEvents opt31_0 As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelX25 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX24 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents GroupPanel8 As DevComponents.DotNetBar.Controls.GroupPanel
+    Friend WithEvents opt24_1 As System.Windows.Forms.RadioButton
+    Friend WithEvents opt24_0 As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelX23 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents cmb23_2 As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents cmb23_1 As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents GroupPanel16 As DevComponents.DotNetBar.Controls.GroupPanel
+    Friend WithEvents opt326_1 As System.Windows.Forms.RadioButton
+    Friend WithEvents opt326_0 As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelX32 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents GroupPanel15 As DevComponents.DotNetBar.Controls.GroupPanel
+    Friend WithEvents opt325_1 As System.Windows.Forms.RadioButton
+    Friend WithEvents opt325_0 As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelX31 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents GroupPanel14 As DevComponents.DotNetBar.Controls.GroupPanel
+    Friend WithEvents opt324_1 As System.Windows.Forms.RadioButton
+    Friend WithEvents opt324_0 As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelX30 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents GroupPanel13 As DevComponents.DotNetBar.Controls.GroupPanel
+    Friend WithEvents opt323_1 As System.Windows.Forms.RadioButton
+    Friend WithEvents opt323_0 As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelX29 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents GroupPanel12 As DevComponents.DotNetBar.Controls.GroupPanel
+End Class
+End Namespace

@@ -1,0 +1,47 @@
+Namespace LtcDrgForms
+Partial Class 환자평가표090
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents SectionF1CheckG As System.Windows.Forms.CheckBox
+    Friend WithEvents SectionF1CheckF As System.Windows.Forms.CheckBox
+    Friend WithEvents SectionF1CheckE As System.Windows.Forms.CheckBox
+    Friend WithEvents SectionF1CheckD As System.Windows.Forms.CheckBox
+    Friend WithEvents SectionF1CheckC As System.Windows.Forms.CheckBox
+    Friend WithEvents SectionF1CheckB As System.Windows.Forms.CheckBox
+    Friend WithEvents SectionF1DateInput2 As DevComponents.Editors.DateTimeAdv.DateTimeInput
+    Friend WithEvents optF1a2a_1 As System.Windows.Forms.RadioButton
+    Friend WithEvents optF1a2a_0 As System.Windows.Forms.RadioButton
+    Friend WithEvents optF1a1a_1 As System.Windows.Forms.RadioButton
+    Friend WithEvents optF1a1a_0 As System.Windows.Forms.RadioButton
+    Friend WithEvents tabiFG As DevComponents.DotNetBar.TabItem
+    Friend WithEvents pnlMain_DE As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents SectionE3CheckH As System.Windows.Forms.CheckBox
+    Friend WithEvents E3gCheckBoxControl As System.Windows.Forms.CheckBox
+    Friend WithEvents SectionE3CheckF As System.Windows.Forms.CheckBox
+    Friend WithEvents SectionE3CheckE As System.Windows.Forms.CheckBox
+    Friend WithEvents SectionE3CheckD As System.Windows.Forms.CheckBox
+    Friend WithEvents SectionE3CheckC As System.Windows.Forms.CheckBox
+    Friend WithEvents SectionE3CheckB As System.Windows.Forms.CheckBox
+    Friend WithEvents SectionE3CheckA As System.Windows.Forms.CheckBox
+    Friend WithEvents optE2_3 As System.Windows.Forms.RadioButton
+    Friend WithEvents optE2_2 As System.Windows.Forms.RadioButton
+    Friend WithEvents optE2_1 As System.Windows.Forms.RadioButton
+    Friend WithEvents optE2_0 As System.Windows.Forms.RadioButton
+    Friend WithEvents optE1_3 As System.Windows.Forms.RadioButton
+    Friend WithEvents optE1_2 As System.Windows.Forms.RadioButton
+    Friend WithEvents optE1_1 As System.Windows.Forms.RadioButton
+    Friend WithEvents optE1_0 As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelX67 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX66 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX65 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents optD11_1 As System.Windows.Forms.RadioButton
+    Friend WithEvents optD11_0 As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelX60 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents AssessmentSpread As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprD_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents LabelX58 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX57 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX26 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents tabiDE As DevComponents.DotNetBar.TabItem
+End Class
+End Namespace

@@ -1,0 +1,52 @@
+Namespace dalnoRen
+Partial Class 환자평가표090
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents LabelX108 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX107 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX31 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents tabiJK As DevComponents.DotNetBar.TabItem
+    Friend WithEvents pnlMain_HI As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents LabelX106 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX105 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents chkI5_g As CheckBox
+    Friend WithEvents chkI5_f As CheckBox
+    Friend WithEvents pnlI5e As DevComponents.DotNetBar.Controls.GroupPanel
+    Friend WithEvents chkI5e_2 As CheckBox
+    Friend WithEvents chkI5e_1 As CheckBox
+    Friend WithEvents chkI5_e As CheckBox
+    Friend WithEvents pnlI5d As DevComponents.DotNetBar.Controls.GroupPanel
+    Friend WithEvents chkI5d_2 As CheckBox
+    Friend WithEvents chkI5d_1 As CheckBox
+    Friend WithEvents chkI5_d As CheckBox
+    Friend WithEvents chkI5_c As CheckBox
+    Friend WithEvents chkI5_b As CheckBox
+    Friend WithEvents chkI5_a As CheckBox
+    Friend WithEvents LabelX104 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents chkI4_e As CheckBox
+    Friend WithEvents chkI4_d As CheckBox
+    Friend WithEvents chkI4_c As CheckBox
+    Friend WithEvents chkI4_b As CheckBox
+    Friend WithEvents chkI4_a As CheckBox
+    Friend WithEvents LabelX102 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents optI3_2 As RadioButton
+    Friend WithEvents optI3_1 As RadioButton
+    Friend WithEvents optI3_0 As RadioButton
+    Friend WithEvents LabelX101 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents dtiI2b As DevComponents.Editors.DateTimeAdv.DateTimeInput
+    Friend WithEvents optI2a_1 As RadioButton
+    Friend WithEvents optI2a_0 As RadioButton
+    Friend WithEvents LabelX98 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents sprI1 As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprI1_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents LabelX97 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents tabiHI As DevComponents.DotNetBar.TabItem
+    Friend WithEvents pnlMain_FG As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents chkF1_a As CheckBox
+    Friend WithEvents optG4_1 As RadioButton
+    Friend WithEvents optG4_0 As RadioButton
+    Friend WithEvents LabelX83 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents optG3b_2 As RadioButton
+    Friend WithEvents optG3b_1 As RadioButton
+End Class
+End Namespace

@@ -1,0 +1,496 @@
+Imports FarPoint.Win.Spread.CellType
+
+Namespace dalnoRen
+Partial Public Class 환자평가표092
+    Inherits System.Windows.Forms.UserControl
+    Implements ILtcDRGControls, ILtcDrgFuns
+
+    ''' <summary>
+    ''' Checks the form and fills ldlR in the order the form is laid out. The first failed check
+    ''' shows a message, focuses its control through ErrCheck and returns False. ldlR is then left
+    ''' partly filled, so callers must check the result before using it. True means every check
+    ''' passed or the user confirmed every warning.
+    ''' </summary>
+    Public Function patRecordSetting(ByRef ldlR As Structures.emrLtcDrgListRecord) As Boolean Implements ILtcDrgFuns.patRecordSetting
+        ' Copies cells sCol..eCol of one sheet row into slots 1..n of an array sized arrLength+1,
+        ' leaving slot 0 at 0. For example, cols 1 to 4 with arrLength 4 fill slots 1 to 4. More
+        ' columns than arrLength would overrun the array. Val turns empty or non-numeric cells
+        ' into 0.
+        Dim sheetRowValues = Function(Sv As FarPoint.Win.Spread.SheetView, Row As Integer, sCol As Integer, eCol As Integer, arrLength As Integer)
+                                 Dim V As Integer : Dim ary(arrLength) As Integer
+                                 With Sv
+                                     For I As Integer = sCol To eCol
+                                         V = V + 1
+                                         ary(V) = Val(.Cells(Row, I).Value)
+                                     Next
+                                 End With
+                                 Return ary
+                             End Function
+        ' Clears ldlR so no value from an earlier call survives into this one.
+        ldlR = Nothing
+        With ldlR
+            .init()
+
+            .Saup = ADKey.Saup
+            .YoyangKiho = WKSREC(Val(ADKey.Saup)).Yoyangno
+            ' Type "08" replaces the code read just above with SYoyangNo plus a trailing "0". The
+            ' result must still pass the 7 to 8 digit check further down.
+            If Trim(ADKey.Yuhyung) = "08" Then .YoyangKiho = WKSREC(ADKey.Saup).SYoyangNo & "0"
+
+            .Chart = ADKey.Chart
+            .Yuhyung = ADKey.Yuhyung
+            .Fibymd = ADKey.Fibymd
+            .Ibymd = ADKey.Ibymd
+            .Startymd = ADKey.Startymd
+
+            .Jinchal = ADKey.Jinchal
+            .Suname = ADKey.Suname
+            .Sex = ADKey.Sex
+            .Nai = ADKey.Nai
+            .Jumin = ADKey.Jumin
+            .Byungsil = ADKey.Byungsil
+
+            .doctorName = Trim(txtDoctor.Text)
+            .prevMonthStart = ADKey.prevMonthStart
+            .Tester = Trim(txtNurse.Text)
+
+            ' Doctor name and evaluator are required before anything else is read.
+            If Trim(.doctorName) = "" Then
+                _mainForm.ErrCheck("환자평가표의 의사명을 입력하세요.!!", txtDoctor, 0)
+                Return False
+            ElseIf Trim(.Tester) = "" Then
+                _mainForm.ErrCheck("환자평가표의 평가자를 입력하세요.!!", txtNurse, 0)
+                Return False
+            End If
+
+            ' Only one of docUser and nurUser is set, depending on the user's Bu.
+            If LusrR.Bu = "06" Then
+                .docUser = LusrR.ID
+            Else
+                .nurUser = LusrR.ID
+            End If
+
+            If Not IsNumeric(.YoyangKiho) Or Len(.YoyangKiho) < 7 Or Len(.YoyangKiho) > 8 Then Msg("요양기호 입력이 잘 못 되었습니다.!!" & vbCrLf & "환경설정(사업자)를 확인하세요.!!", MessageBoxButtons.OK, 1, "") : Return False
+
+            If Not IsNumeric(.Jumin) Or Len(.Jumin) <> 13 Then MsgBox("주민번호 입력이 잘 못 되었습니다.!!" & vbCrLf & "인적사항을 확인하세요.!!", MsgBoxStyle.Information, "누 리 시 스 템") : Return False
+
+            ' Every date in this record is an 8-digit yyyyMMdd string without separators. The
+            ' later < and > tests compare these strings, which orders them by date only because
+            ' the width is fixed.
+            .Ymd = Format(_mainForm.dtpYmd.Value, "yyyyMMdd")
+
+            ' Val plus the "0000-00-00" mask puts the dashes back into the yyyyMMdd number so it
+            ' can convert to a Date.
+            Dim lsD1 As Date = Format(Val(.Ymd), "0000-00-00")
+            ' The cut-offs are 12 months back for CDR and GDS, 6 months for K-MMSE and 3 months
+            ' for HbA1c. AddMonths clamps to the last valid day of the target month.
+            Dim lsD12 As String = Format(lsD1.AddMonths(-12), "yyyyMMdd")
+
+            .Pymd6 = Format(lsD1.AddMonths(-6), "yyyyMMdd")
+            .Pymd3 = Format(lsD1.AddMonths(-3), "yyyyMMdd")
+
+            .Gubun = RValue(optA5)
+            ' Gubun "1" is the only case that reads Stay, Career and the A10 to A14 answers.
+            ' Otherwise those fields keep their init values.
+            If Trim(.Gubun) = "1" Then
+                .Stay = RValue(optA7)
+                .Career = RValue(optA8)
+            End If
+
+            ' IsNumeric runs first because Val would quietly turn bad text into 0.
+            If Not IsNumeric(txtA9H.Text) Then _mainForm.ErrCheck("혈압(수축기)이 입력되지 않았습니다.!!", txtA9H, 0) : Return False
+            If Not IsNumeric(txtA9L.Text) Then _mainForm.ErrCheck("혈압(이완기)이 입력되지 않았습니다.!!", txtA9L, 0) : Return False
+            .BPHigh = Val(txtA9H.Text) : .BPLow = Val(txtA9L.Text)
+            If .BPHigh < 1 Or .BPHigh > 999 Then _mainForm.ErrCheck("혈압(수축기)이 유효값(1~999)을 벗어났습니다.!!", txtA9H, 0) : Return False
+            If .BPLow < 1 Or .BPLow > 999 Then _mainForm.ErrCheck("혈압(이완기)이 유효값(1~999)을 벗어났습니다.!!", txtA9L, 0) : Return False
+
+
+            If Trim(.Gubun) = "1" Then
+                .ConsciousnessScores(1) = IIf(optA10a_1.Checked = True, 1, 0)
+                .ConsciousnessScores(2) = IIf(optA10b_1.Checked = True, 1, 0)
+                .ConsciousnessScores(3) = IIf(optA10c_1.Checked = True, 1, 0)
+                .ConsciousnessScores(4) = IIf(optA10d_1.Checked = True, 1, 0)
+
+                .OrientationCode = RValue(optA11)
+                ' Respiration answers are read only for orientation code "5", and swallowing only
+                ' for "2" or "4".
+                If Trim(.OrientationCode) = "5" Then
+                    .RespirationCode = RValue(optA12a)
+                    For I = 1 To 8
+                        .RespirationScores(I) = IIf(chkA12b(I).Checked = True, 1, 0)
+                    Next
+                End If
+                Select Case Trim(.OrientationCode)
+                    Case "2", "4"
+                        If optA13_1.Checked = True Then .SwallowingCode = 1
+                End Select
+                .FeedingScores(1) = IIf(SectionA14Check.Checked = True, 1, 0)
+                .FeedingScores(2) = IIf(optA14b_1.Checked = True, 1, 0)
+                .FeedingScores(3) = IIf(optA14c_1.Checked = True, 1, 0)
+                .FeedingScores(4) = IIf(optA14d_1.Checked = True, 1, 0)
+                .FeedingScores(5) = IIf(optA14e_1.Checked = True, 1, 0)
+                .FeedingScores(6) = IIf(optA14f_1.Checked = True, 1, 0)
+                .FeedingScores(7) = IIf(optA14g_1.Checked = True, 1, 0)
+            End If
+
+            ' DietCode 1 skips the whole B2 to C7 block, including the cognition test scores and
+            ' dates.
+            If optB1_1.Checked = True Then .DietCode = 1
+            If .DietCode = 0 Then
+                .DietNote = RValue(optB2)
+                .ComplaintCode = RValue(optC1)
+                .ComplaintNote = RValue(optC2)
+                .ComplaintDetail = RValue(optC3)
+                .ComplaintSummary = IIf(optC4_1.Checked = True, "1", "0")
+
+                For I = 1 To 14
+                    .ComplaintItems(I) = SpreadValue(SpreadC5, I - 1, 1, 4)
+                Next
+
+                .SkinCode = IIf(optC6a_1.Checked = True, "1", "0")
+                If Trim(.SkinCode) = "1" Then
+                    If Not IsNumeric(txtC6b_1.Text) Then _mainForm.ErrCheck("K-MMSE점수가 입력되지 않았습니다.!!", txtC6b_1, 1) : Return False
+                    .SkinScore = txtC6b_1.Text
+                    If .SkinScore < 0 Or .SkinScore > 99 Then _mainForm.ErrCheck("K-MMSE점수가 유효값(0~99)을 벗어났습니다.!!", txtC6b_1, 1) : Return False
+                    If Not IsDate(dtiC6b_2.Text) Then _mainForm.ErrCheck("K-MMSE검사일자가 잘 못 입력되었습니다.!!", dtiC6b_2, 1) : Return False
+                    .SkinNote = Replace(dtiC6b_2.Text, "-", "")
+                    ' A test older than the cut-off, or dated after the form date, only asks for
+                    ' confirmation. Answering No focuses the date field and stops. Answering Yes
+                    ' keeps the date.
+                    If .SkinNote < .Pymd6 Then
+                        If Msg("K-MMSE검사일자가 6개월 이전으로 입력되었습니다.!!" & vbCrLf & vbCrLf & "계속 진행하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = DialogResult.No Then _mainForm.ErrCheck("", dtiC6b_2, 1) : Return False
+                    End If
+                    If .SkinNote > .Ymd Then
+                        If Msg("K-MMSE검사일자가 작성일자 이후로 입력되었습니다.!!" & vbCrLf & vbCrLf & "계속 진행하시겠습니까?", MessageBoxButtons.YesNo, 2, "") = DialogResult.No Then _mainForm.ErrCheck("", dtiC6b_2, 1) : Return False
+                    End If
+                End If
+
+                .ExcretionCode = IIf(optC7a_1.Checked = True, 1, 0)
+                If Trim(.ExcretionCode) = "1" Then
+                    If Not IsNumeric(txtC7b_1.Text) Then _mainForm.ErrCheck("CDR점수가 입력되지 않았습니다.!!", txtC7b_1, 1) : Return False
+                    .ExcretionRate = txtC7b_1.Text
+                    If .ExcretionRate < 0 Or .ExcretionRate > 9.9 Then _mainForm.ErrCheck("CDR점수가 유효값(0~9.9)을 벗어났습니다.!!", txtC7b_1, 1) : Return False
+                    If Not IsDate(dtiC7b_2.Text) Then _mainForm.ErrCheck("CDR검사일자가 잘 못 입력되었습니다.!!", dtiC7b_2, 1) : Return False
+                    .ExcretionNote = Replace(dtiC7b_2.Text, "-", "")
+                    If .ExcretionNote < lsD12 Then
+                        If Msg("CDR검사일자가 12개월 이전으로 입력되었습니다.!!" & vbCrLf & vbCrLf & "계속 진행하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = DialogResult.No Then _mainForm.ErrCheck("", dtiC7b_2, 1) : Return False
+                    End If
+                    If .ExcretionNote > .Ymd Then
+                        If Msg("CDR검사일자가 작성일자 이후로 입력되었습니다.!!" & vbCrLf & vbCrLf & "계속 진행하시겠습니까?", MessageBoxButtons.YesNo, 2, "") = DialogResult.No Then _mainForm.ErrCheck("", dtiC7b_2, 1) : Return False
+                    End If
+                End If
+
+                .ExcretionFrequency = IIf(optC7c_1.Checked = True, 1, 0)
+                If Trim(.ExcretionFrequency) = "1" Then
+                    If Not IsNumeric(txtC7d_1.Text) Then _mainForm.ErrCheck("GDS점수가 입력되지 않았습니다.!!", txtC7d_1, 1) : Return False
+                    .ExcretionAid = CSng(txtC7d_1.Text)
+                    If .ExcretionAid < 0 Or .ExcretionAid > 9 Then _mainForm.ErrCheck("GDS점수가 유효값(0~9)을 벗어났습니다.!!", txtC7d_1, 1) : Return False
+                    If Not IsDate(dtiC7d_2.Text) Then _mainForm.ErrCheck("GDS검사일자가 잘 못 입력되었습니다.!!", dtiC7d_2, 1) : Return False
+                    .ExcretionAidNote = Replace(dtiC7d_2.Text, "-", "")
+                    If .ExcretionAidNote < lsD12 Then
+                        If Msg("GDS검사일자가 12개월 이전으로 입력되었습니다.!!" & vbCrLf & vbCrLf & "계속 진행하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = DialogResult.No Then _mainForm.ErrCheck("", dtiC7d_2, 1) : Return False
+                    End If
+                    If .ExcretionAidNote > .Ymd Then
+                        If Msg("GDS검사일자가 작성일자 이후로 입력되었습니다.!!" & vbCrLf & vbCrLf & "계속 진행하시겠습니까?", MessageBoxButtons.YesNo, 2, "") = DialogResult.No Then _mainForm.ErrCheck("", dtiC7d_2, 1) : Return False
+                    End If
+                End If
+            End If
+
+            For I = 1 To 10
+                .ActivityScores(I) = SpreadValue(SpreadD, I - 1, 1, 6)
+            Next
+            .ActivityCode = IIf(optD11_1.Checked = True, 1, 0)
+
+            ' ADL is set only when the text is numeric; otherwise it and Etc11 keep their init
+            ' values.
+            If IsNumeric(txtADL.Text) Then .ADL = txtADL.Text : .Etc11 = .ADL
+
+            .CognitionCode = RValue(optE1) : .CognitionLevel = RValue(optE2)
+
+            ' lsE3ku_1 is reused below as the "any box checked" flag for each checkbox group, so
+            ' each section resets it first.
+            Dim lsE3ku_1 As Boolean = False
+            For I = 1 To 7
+                .BehaviorScores(I) = IIf(chkE3(I).Checked = True, 1, 0)
+                If .BehaviorScores(I) = 1 Then lsE3ku_1 = True
+            Next
+            ' Etc12 stays "0" unless item 7 is checked and is14DayOver returns True.
+            .Etc12 = "0"
+            If lsE3ku_1 = True Then
+                ' Item 7 needs up to ten date pairs. Text that is not a date is stored as "".
+                If .BehaviorScores(7) = 1 Then
+                    lsE3ku_1 = False
+                    For I = 1 To 10
+                        .BehaviorGroupNotes1(I) = If(IsDate(SectionE3DateInput1(I).Text) = True, Replace(SectionE3DateInput1(I).Text, "-", ""), "")
+                        .BehaviorGroupNotes2(I) = If(IsDate(dtiE3g_2(I).Text) = True, Replace(dtiE3g_2(I).Text, "-", ""), "")
+
+                        Dim lsEk As Boolean = False
+
+
+                        If E3GCheck(.BehaviorGroupNotes1(I), .BehaviorGroupNotes2(I), .Ibymd, .Ymd, .prevMonthStart, lsEk, False, I) = False Then _mainForm.ErrCheck("", SectionE3DateInput1(I), 2) : Return False
+
+                        ' After the loop, lsE3ku_1 is False only if E3GCheck left lsEk True for
+                        ' all ten rows. That case asks the user to confirm before going on.
+                        If lsEk = False Then lsE3ku_1 = True
+                    Next
+                    If lsE3ku_1 = False Then
+                        If MsgBox("유치도뇨관 삽입/제거일자가 입력되지 않았습니다.!!" & vbCrLf & vbCrLf & "그래도, 계속하시겠습니까?", MsgBoxStyle.YesNo, "누 리 시 스 템") = MsgBoxResult.No Then _mainForm.ErrCheck("", SectionE3DateInput1(1), 2) : Return False
+                    End If
+                    .BehaviorGroupCode = Val(txtE3g_11.Text)
+
+                    Dim ldE As Boolean
+                    ldE = is14DayOver(.BehaviorGroupNotes1, .BehaviorGroupNotes2, .Ibymd, .Ymd, .prevMonthStart)
+                    .Etc12 = If(ldE = True, "1", "0")
+
+                End If
+                ' Slot 8 is the "none checked" flag. It is 1 only when none of items 1 to 7 are
+                ' checked.
+                .BehaviorScores(8) = 0
+            Else
+                .BehaviorScores(8) = 1
+            End If
+
+
+            .MoodScore = If(optE4a_1.Checked = True, 1, 0)
+            If .MoodScore = 1 Then
+                .MoodFrequency = E4bIntegerInput.Value
+                ' When MoodScore is 1, the day count must be positive.
+                If .MoodFrequency <= 0 Then _mainForm.ErrCheck("배뇨일지 작성일수를 입력하세요.!!", E4bIntegerInput, 2) : Return False
+            End If
+
+            lsE3ku_1 = False
+            For I = 1 To 27
+                .MedicationScores(I) = IIf(chkF1(I).Checked = True, 1, 0)
+                If .MedicationScores(I) = 1 Then lsE3ku_1 = True
+            Next
+            ' The last slot is 1 only when no box in the group is checked. The F2, G1, I4, I5 and
+            ' K1 groups below follow the same rule.
+            .MedicationScores(28) = IIf(lsE3ku_1 = True, 0, 1)
+            If .MedicationScores(1) = 1 Then
+                .MedicationNameA = IIf(optF1a1a_1.Checked = True, "1", "0")
+                If .MedicationNameA = 1 Then
+                    ' A non-numeric entry is not stored, so the range check tests the init value.
+                    ' At least one of the two glucose values must be non-zero.
+                    If IsNumeric(txtF1a1b_1.Text) Then .MedicationDoseA = txtF1a1b_1.Text
+                    If .MedicationDoseA < 0 Or .MedicationDoseA > 999 Then _mainForm.ErrCheck("당뇨(공복시혈당)검사 결과값이 유효값(0~999)을 벗어났습니다.!!", txtF1a1b_1, 3) : Return False
+                    If IsNumeric(txtF1a1b_2.Text) Then .MedicationUnitA = txtF1a1b_2.Text
+                    If .MedicationUnitA < 0 Or .MedicationUnitA > 999 Then _mainForm.ErrCheck("당뇨(식후2시간혈당)검사 결과값이 유효값(0~999)을 벗어났습니다.!!", txtF1a1b_2, 3) : Return False
+                    If .MedicationDoseA = 0 And .MedicationUnitA = 0 Then _mainForm.ErrCheck("당뇨 `공복시혈당`이나 `식후2시간혈당`중 하나는 입력해야 합니다.!!", txtF1a1b_1, 3) : Return False
+                End If
+
+                .MedicationNameB = IIf(optF1a2a_1.Checked = True, "1", "0")
+                If .MedicationNameB = 1 Then
+                    If Not IsNumeric(txtF1a2b_1.Text) Then _mainForm.ErrCheck("당뇨(당화혈색소)검사 결과값이 잘못 되었습니다.!!", txtF1a2b_1, 3) : Return False
+                    .MedicationDoseB = txtF1a2b_1.Text
+                    ' The strict bounds accept 0.1 to 99.8 for one-decimal input.
+                    If Not (.MedicationDoseB > 0 And .MedicationDoseB < 99.9) Then _mainForm.ErrCheck("당뇨(당화혈색소)검사 결과값이 유효값(0.1~99.8)을 벗어났습니다.!!", txtF1a2b_1, 3) : Return False
+                    .MedicationUnitB = Replace(SectionF1DateInput2.Text, "-", "")
+                    ' Empty text becomes Val 0 and then "0000-00-00", which fails IsDate and is
+                    ' reported as a bad date.
+                    If Not IsDate(Format(Val(.MedicationUnitB), "0000-00-00")) Then _mainForm.ErrCheck("당뇨(당화혈색소)검사 검사일자가 잘못 입력되었습니다.!!", SectionF1DateInput2, 3) : Return False
+                    If .MedicationUnitB < .Pymd3 Then
+                        If Msg("당뇨(당화혈색소)검사 검사일자가 3개월 이전으로 입력되었습니다.!!" & vbCrLf & "계속 진행하시겠습니까?", MessageBoxButtons.YesNo, 2, "") = DialogResult.No Then _mainForm.ErrCheck("", SectionF1DateInput2, 3) : Return False
+                    End If
+                    If .MedicationUnitB > .Ymd Then
+                        If Msg("당뇨(당화혈색소)검사 검사일자가 작성일자 이후로 입력되었습니다.!!" & vbCrLf & "계속 진행하시겠습니까?", MessageBoxButtons.YesNo, 2, "") = DialogResult.No Then _mainForm.ErrCheck("", SectionF1DateInput2, 3) : Return False
+                    End If
+                End If
+            End If
+
+            lsE3ku_1 = False
+            For I = 1 To 7
+                .MedicationFrequencies(I) = IIf(chkF2(I).Checked = True, 1, 0)
+                If .MedicationFrequencies(I) = 1 Then lsE3ku_1 = True
+            Next
+            .MedicationFrequencies(8) = IIf(lsE3ku_1 = True, 0, 1)
+
+            lsE3ku_1 = False
+            For I = 1 To 5
+                .NutritionScores(I) = IIf(chkG1(I).Checked = True, 1, 0)
+                If .NutritionScores(I) = 1 Then lsE3ku_1 = True
+            Next
+            .NutritionScores(6) = IIf(lsE3ku_1 = True, 0, 1)
+
+            If .NutritionScores(1) = 1 Then
+                If Not IsNumeric(txtG1a_1.Text) Then _mainForm.ErrCheck("체온 정보가 입력되지 않았습니다.!!", txtG1a_1, 3) : Return False
+                .NutritionRate = txtG1a_1.Text
+                ' The soft warnings for values under 30 or at 45 and above come before the hard 0
+                ' to 99.8 limit. A value of 120 therefore warns first and is then rejected even if
+                ' the user answers Yes.
+                If .NutritionRate < 30 Then
+                    If Msg("체온입력값이 30미만으로 입력되었습니다." & vbCrLf & vbCrLf & " 계속 진행하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = DialogResult.No Then _mainForm.ErrCheck("", txtG1a_1, 3) : Return False
+                End If
+                If .NutritionRate >= 45 Then
+                    If Msg("체온입력값이 45이상으로 입력되었습니다." & vbCrLf & vbCrLf & " 계속 진행하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = DialogResult.No Then _mainForm.ErrCheck("", txtG1a_1, 3) : Return False
+                End If
+                If Not (.NutritionRate >= 0 And .NutritionRate < 99.9) Then _mainForm.ErrCheck("체온 유효값(0~99.8)이 벗어났습니다.!!", txtG1a_1, 3) : Return False
+                .NutritionCode = If(optG1a2_1.Checked = True, 1, 0)
+                .NutritionCount = G1aIntegerInput.Value
+                If .NutritionCount <= 0 Then _mainForm.ErrCheck("발열 일수를 입력하세요.!!", G1aIntegerInput, 3) : Return False
+            End If
+
+            .PainFrequencyCode = RValue(optG2a)
+            ' Pain intensity is read only for frequency codes "1" and "2". Empty boxes become 0
+            ' and count as not entered.
+            Select Case Trim(.PainFrequencyCode)
+                Case "1", "2"
+                    .VasCode = Val(txtG2b_1.Text)
+                    If .VasCode < 0 Or .VasCode > 10 Then _mainForm.ErrCheck("시각통증등급(VAS) 점수가 유효값(0~10)을 벗어났습니다.!!", txtG2b_1, 3) : Return False
+                    .NrsCode = Val(txtG2b_2.Text)
+                    If .NrsCode < 0 Or .NrsCode > 10 Then _mainForm.ErrCheck("숫자통증등급(NRS) 점수가 유효값(0~10)을 벗어났습니다.!!", txtG2b_2, 3) : Return False
+                    .FpsCode = Val(txtG2b_3.Text)
+                    If .FpsCode < 0 Or .FpsCode > 5 Then _mainForm.ErrCheck("얼굴통증등급(FPS) 점수가 유효값(1, 2, 3, 4, 5)을 벗어났습니다.!!", txtG2b_3, 3) : Return False
+                    If .VasCode <= 0 And .NrsCode <= 0 And .FpsCode <= 0 Then Msg("통증 등급을 입력하셔야 합니다.!!", MessageBoxButtons.OK, 1, "") : Return False
+                    ' Exactly one scale may be above 0. For example, VAS 3 with NRS 0 and FPS 0
+                    ' passes, but VAS 3 with NRS 4 gives V = 2 and is rejected.
+                    Dim V As Integer = 0
+                    If .VasCode > 0 Then V = V + 1
+                    If .NrsCode > 0 Then V = V + 1
+                    If .FpsCode > 0 Then V = V + 1
+                    If V > 1 Then _mainForm.ErrCheck("통증 강도는 셋중 하나만 입력해야합니다.!!", txtG2b_1, 3) : Return False
+                    .PainReliefScore = If(optG2c1_1.Checked = True, 1, 0)
+                    .PainReliefNote = If(optG2c2_1.Checked = True, 1, 0)
+
+            End Select
+
+            .SkinRiskScore = RValue(optG3a)
+            .SkinRiskCode = RValue(optG3b)
+            .WoundCode = IIf(optG4_1.Checked = True, 1, 0)
+
+            .FallCode = IIf(optH1_1.Checked = True, 1, 0)
+
+            .FallHistoryCode = IIf(optH21a_1.Checked = True, 1, 0)
+            If .FallHistoryCode = 1 Then
+                If Not IsNumeric(txtH21b_1.Text) Then _mainForm.ErrCheck("체중 입력이 잘 못되었습니다.!!", txtH21b_1, 4) : Return False
+                .FallHistoryRate = txtH21b_1.Text
+                If Not (.FallHistoryRate > 0 And .FallHistoryRate <= 999.8) Then _mainForm.ErrCheck("체중이 유효값(0.1~999.8)을 벗어났습니다.!!", txtH21b_1, 4) : Return False
+                .FallHistoryNote = Replace(H21bDateTimeInput.Text, "-", "")
+                If Not IsDate(Format(Val(.FallHistoryNote), "0000-00-00")) Then _mainForm.ErrCheck("체중측정일자가 잘 못 입력되었습니다.!!", H21bDateTimeInput, 4) : Return False
+                ' A weight date before Startymd, or a height date before Fibymd, only asks for
+                ' confirmation. A date after the form date does the same.
+                If .FallHistoryNote < .Startymd Then
+                    If Msg("체중측정일자가 시작일자 이전으로 입력되었습니다.!!" & vbCrLf & vbCrLf & "계속 진행하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = DialogResult.No Then _mainForm.ErrCheck("", H21bDateTimeInput, 4) : Return False
+                End If
+                If .FallHistoryNote > .Ymd Then
+                    If Msg("체중측정일자가 작성일자 이후로 입력되었습니다.!!" & vbCrLf & vbCrLf & "계속 진행하시겠습니까?", MessageBoxButtons.YesNo, 2, "") = DialogResult.No Then _mainForm.ErrCheck("", H21bDateTimeInput, 4) : Return False
+                End If
+            End If
+
+            .FallRiskCode = RValue(optH22)
+
+            .FallEnvironmentCode = IIf(optH23a_1.Checked = True, 1, 0)
+            If .FallEnvironmentCode = 1 Then
+
+                If Not IsNumeric(txtH23b_1.Text) Then _mainForm.ErrCheck("키 입력이 잘 못되었습니다.!!", txtH23b_1, 4) : Return False
+                .FallEnvironmentRate = txtH23b_1.Text
+                If .FallEnvironmentRate < 20 Or .FallEnvironmentRate > 250 Then _mainForm.ErrCheck("키 유효값(20~250)을 벗어났습니다.!!", txtH23b_1, 4) : Return False
+                .FallEnvironmentNote = Replace(H23bDateTimeInput.Text, "-", "")
+                If Not IsDate(Format(Val(.FallEnvironmentNote), "0000-00-00")) Then _mainForm.ErrCheck("키 측정일자가 잘 못 입력되었습니다.!!", H23bDateTimeInput, 4) : Return False
+                If Trim(.FallEnvironmentNote) < Trim(.Fibymd) Then
+                    If Msg("키 측정일자가 최초입원일자 이전으로 입력되었습니다.!!" & vbCrLf & "계속 진행하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = DialogResult.No Then _mainForm.ErrCheck("", H23bDateTimeInput, 4) : Return False
+                End If
+                If Trim(.FallEnvironmentNote) > Trim(.Ymd) Then
+                    If Msg("키 측정일자가 작성일자 이후로 입력되었습니다.!!" & vbCrLf & "계속 진행하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = DialogResult.No Then _mainForm.ErrCheck("", H23bDateTimeInput, 4) : Return False
+                End If
+            End If
+
+            .RestraintCode = IIf(optH3a_1.Checked = True, 1, 0)
+            .RestraintDetail = If(optH3b1_1.Checked = True, 1, 0)
+            If .RestraintDetail = 1 Then
+                .RestraintNote = H3bInput.Value
+                If .RestraintNote <= 0 Then _mainForm.ErrCheck("경관영양 실시일수를 입력하세요.!!", H3bInput, 4) : Return False
+            End If
+            ' The H4 answers are read when either H3 answer is 1.
+            If .RestraintCode = 1 Or .RestraintDetail = 1 Then
+                .SafetyNoteA = RValue(optH4a)
+                .SafetyNoteB = RValue(optH4b)
+            End If
+
+            ' Sheet rows 0 and 1, columns 1 to 4, land in slots 1 to 4. Slot 0 stays 0.
+            .NeedsScores = sheetRowValues(SpreadI1.Sheets(0), 0, 1, 4, 4)
+            .NeedsDetails = sheetRowValues(SpreadI1.Sheets(0), 1, 1, 4, 4)
+
+            .CarerCode = IIf(optI2a_1.Checked = True, 1, 0)
+            If .CarerCode = 1 Then
+                .CarerNote = Replace(dtiI2b.Text, "-", "")
+                If Not IsDate(Format(Val(.CarerNote), "0000-00-00")) Then _mainForm.ErrCheck("욕창 발생일자가 잘 못 입력되었습니다.!!", dtiI2b, 4) : Return False
+                ' This date is checked only against the form date; there is no lower bound.
+                If Trim(.CarerNote) > Trim(.Ymd) Then
+                    If Msg("욕창 발생일자가 작성일자 이후로 입력되었습니다.!!" & vbCrLf & vbCrLf & "계속 진행하시겠습니까?", MessageBoxButtons.YesNo, 2, "") = DialogResult.No Then _mainForm.ErrCheck("", dtiI2b, 4) : Return False
+                End If
+            End If
+
+            .FamilyCode = RValue(optI3)
+
+            lsE3ku_1 = False
+            For I = 1 To 4
+                .SupportScores(I) = IIf(chkI4(I).Checked = True, 1, 0)
+                If .SupportScores(I) = 1 Then lsE3ku_1 = True
+            Next
+            .SupportScores(5) = IIf(lsE3ku_1 = True, 0, 1)
+
+            lsE3ku_1 = False
+            For I = 1 To 7
+                .ServiceScores(I) = IIf(chkI5(I).Checked = True, 1, 0)
+                If .ServiceScores(I) = 1 Then lsE3ku_1 = True
+            Next
+            .ServiceScores(8) = IIf(lsE3ku_1 = True, 0, 1)
+
+            ' Items 4 and 5 each require at least one of their two site checkboxes.
+            If .ServiceScores(4) = 1 Then
+                .ServiceDayCode = IIf(chkI5d_1.Checked = True, 1, 0)
+                .ServiceDayNote = IIf(chkI5d_2.Checked = True, 1, 0)
+                If .ServiceDayCode = 0 And .ServiceDayNote = 0 Then _mainForm.ErrCheck("피부궤양(욕창및울혈성궤양)이 체크되었을때는 드레싱부위 1.발 2.발이외중 하나는 선택하여야 합니다.!!", chkI5d_1, 4) : Return False
+            End If
+            If .ServiceScores(5) = 1 Then
+                .ServiceEndCode = IIf(chkI5e_1.Checked = True, 1, 0)
+                .ServiceEndNote = IIf(chkI5e_2.Checked = True, 1, 0)
+                If .ServiceEndCode = 0 And .ServiceEndNote = 0 Then _mainForm.ErrCheck("피부궤양(욕창및울혈성궤양)이외가 체크되었을때는 드레싱부위 1.발 2.발이외중 하나는 선택하여야 합니다.!!", chkI5e_1, 4) : Return False
+            End If
+
+            .DischargePlanCode = RValue(optJ1)
+            .DischargeReadiness = IIf(optJ2_1.Checked = True, 1, 0)
+            .DischargeTarget = IIf(optJ3_1.Checked = True, 1, 0)
+            .DischargeNotes = RValue(optJ4)
+
+            lsE3ku_1 = False
+            For I = 1 To 10
+                .ScoreRecords(I) = IIf(chkK1(I).Checked = True, 1, 0)
+                If .ScoreRecords(I) = 1 Then lsE3ku_1 = True
+            Next
+            .ScoreRecords(11) = IIf(lsE3ku_1 = True, 0, 1)
+            If .ScoreRecords(1) = 1 Then
+                .ScoreRecordCode = K1aIntegerInput.Value
+                If .ScoreRecordCode <= 0 Then _mainForm.ErrCheck("정맥주사 투여일수를 입력하세요.!!", K1aIntegerInput, 5) : Return False
+            End If
+            If .ScoreRecords(5) = 1 Then
+                If Not IsNumeric(txtK1e_1.Text) Then _mainForm.ErrCheck("산소포화도 입력이 잘 못되었습니다.!!", txtK1e_1, 5) : Return False
+                .ScoreRecordRate = txtK1e_1.Text
+                If .ScoreRecordRate < 0 Or .ScoreRecordRate > 999.9 Then _mainForm.ErrCheck("산소포화도 유효값을 벗어났습니다.!!", txtK1e_1, 5) : Return False
+                If Not IsNumeric(txtK1e_2.Text) Then _mainForm.ErrCheck("산소투여일수 입력이 잘 못되었습니다.!!", txtK1e_2, 5) : Return False
+                .ScoreRecordNote = CSng(txtK1e_2.Text)
+                If .ScoreRecordNote < 0 Or .ScoreRecordNote > 99 Then _mainForm.ErrCheck("산소투여일수 유효값을 벗어났습니다.!!", txtK1e_2, 5) : Return False
+            End If
+            If .ScoreRecords(9) = 1 Then
+                .ScoreRecordFlag1 = IIf(optK1i1_1.Checked = True, 1, 0)
+                .ScoreRecordFlag2 = IIf(optK1i2_1.Checked = True, 1, 0)
+                ' With item 9, at least one of the two options must be chosen.
+                If .ScoreRecordFlag1 = 0 And .ScoreRecordFlag2 = 0 Then _mainForm.ErrCheck("인공호흡기를 사용시 적어도 1개이상 부위값에 체크해야합니다.!!", K1iSub1Panel, 5) : Return False
+            End If
+            ' Val makes an empty box 0, which passes the 0 to 7 range.
+            .SummaryCode = Val(txtK2.Text)
+            If .SummaryCode < 0 Or .SummaryCode > 7 Then _mainForm.ErrCheck("전문재활치료를 실시일수가 유효값(0~7)을 벗어났습니다.!!", txtK2, 5) : Return False
+
+            .Etc8 = GetStr(Trim(txtChamgo.Text), 0)
+            .inSign = Trim(picNurseSign.Tag)
+            .nurSign = Trim(txtNurse.Tag)
+            .docSign = Trim(picDoctorSign.Tag)
+
+            Return True
+        End With
+    End Function
+
+End Class
+
+
+End Namespace

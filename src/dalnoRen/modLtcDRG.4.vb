@@ -1,0 +1,235 @@
+Imports VB = Microsoft.VisualBasic
+Imports FarPoint.Win.Spread
+Imports FarPoint.Win.Spread.CellType
+
+Imports cspModCommon
+
+Namespace dalnoRen
+Partial Module modLtcDRG
+    Function LtcDRGMakingString(ldlR As Structures.emrLtcDrgListRecord, YoyangKiho As String, LDRGCode As String) As String
+        Dim rtnVal As String
+        rtnVal = ""
+        Dim Cnt2 As Integer
+        Dim isOldVer As Boolean
+        Dim wYoyangKiho2 As String
+
+        ' Dates are compared as text, which orders correctly only for 8-digit yyyyMMdd values.
+        ' Assessments starting on or after 20191101 are built entirely by the newer builders and
+        ' return here, so everything below applies only to older starts.
+        If Trim(ldlR.Startymd) >= "20191101" Then
+            If Trim(ldlR.Startymd) >= "20240701" Then
+                ' Care type 07 keeps the 090 layout until its start reaches 20250101. Other types
+                ' starting on or after 20240701 use 092.
+                If Trim(ldlR.Yuhyung) = "07" AndAlso Trim(ldlR.Startymd) < "20250101" Then
+                    rtnVal = LtcDRGMakingString090(ldlR)
+                Else
+                    rtnVal = LtcDRGMakingString092(ldlR)
+                End If
+            Else
+                rtnVal = LtcDRGMakingString090(ldlR)
+            End If
+            Return rtnVal
+        End If
+
+        wYoyangKiho2 = ""
+        isOldVer = False
+        Select Case Trim(ldlR.Yuhyung)
+            Case "07"
+                ldlR.version = Mid(WSREC.Setup127, 1, 3)
+                ' Care type 07 always ends up with version "010", whatever the setup value holds.
+                If Trim(ldlR.version) <> "010" Then ldlR.version = "010"
+            Case "08"
+                ' Care type 08 assessed before 20150301 uses the old layout. It has no version
+                ' prefix, keeps the DRG code as passed, and omits medication item 22.
+                If Trim(ldlR.Ymd) < "20150301" Then
+                    isOldVer = True
+                Else
+                    ldlR.version = Mid(WSREC.Setup113, 1, 3)
+                    ' This is a text comparison, so an empty value or anything sorting at or above
+                    ' "089" (for example "100") becomes "089".
+                    If Trim(ldlR.version) = "" Or Trim(ldlR.version) >= "089" Then
+                        ldlR.version = "089"
+                    End If
+                End If
+            Case Else
+                ldlR.version = Mid(WSREC.Setup113, 1, 3)
+                If Trim(ldlR.version) = "" Or Trim(ldlR.version) >= "089" Then
+                    ldlR.version = "089"
+                End If
+        End Select
+
+        If Not isOldVer Then
+            LDRGCode = ""
+            If Trim(ldlR.Yuhyung) = "08" Then
+                LDRGCode = Left(LDRGCode, 3)
+            End If
+
+            wYoyangKiho2 = hLeft(ldlR.version, 3)
+        End If
+
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(YoyangKiho, 8)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.Suname, 12)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.Jumin, 13)
+        ' Care type 08 places Etc3 in this slot instead of Fibymd.
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.Yuhyung = "08", ldlR.Etc3, ldlR.Fibymd), 8)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.Startymd, 8)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.Gubun, 1)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.Ymd, 8)
+        ' Stay and Career are sent only when Gubun is "1"; otherwise the slot gets an empty value.
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.Gubun = "1", ldlR.Stay, ""), 1)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.Gubun = "1", ldlR.Career, ""), 1)
+        ' Val makes non-numeric input 0, so "85" becomes "085" and "abc" becomes "000".
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(Format(Val(ldlR.BPHigh), "000"), 3)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(Format(Val(ldlR.BPLow), "000"), 3)
+
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.DietCode, 1)
+
+        ' The diet, complaint and skin items that follow are only filled when DietCode is "0".
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.DietCode = "0", ldlR.DietNote, ""), 1)
+
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.DietCode = "0", ldlR.ComplaintCode, ""), 1)
+
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.DietCode = "0", ldlR.ComplaintNote, ""), 1)
+
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.DietCode = "0", ldlR.ComplaintDetail, ""), 1)
+
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.DietCode = "0", ldlR.ComplaintSummary, ""), 1)
+
+        For Cnt2 = 1 To 14
+            wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.DietCode = "0", ldlR.ComplaintItems(Cnt2), ""), 1)
+        Next
+
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.DietCode = "0", ldlR.SkinCode, ""), 1)
+
+        ' If not applicable, zeros are written; a score of 7 becomes "07".
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.DietCode = "0" And ldlR.SkinCode = "1", Format(Val(ldlR.SkinScore), "00"), "00"), 2)
+
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.DietCode = "0" And ldlR.SkinCode = "1", ldlR.SkinNote, "00000000"), 8)
+
+        For Cnt2 = 1 To 10
+            wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.ActivityScores(Cnt2), 1)
+        Next
+
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.ActivityCode, 1)
+
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.TransferCode, 1)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.TransferScore, 1)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.TransferAid, 1)
+
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.CognitionCode, 1)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.CognitionLevel, 1)
+
+        For Cnt2 = 1 To 8
+            wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.BehaviorScores(Cnt2), 1)
+        Next
+
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.MedicationScores(1), 1)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.MedicationScores(1) = "1", ldlR.MedicationNameA, ""), 1)
+
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.MedicationScores(1) = "1" And ldlR.MedicationNameA = "1", Format(Val(ldlR.MedicationDoseA), "000"), "000"), 3)
+
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.MedicationScores(1) = "1" And ldlR.MedicationNameA = "1", Format(Val(ldlR.MedicationUnitA), "000"), "000"), 3)
+
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.MedicationScores(1) = "1", ldlR.MedicationNameB, ""), 1)
+
+        ' One decimal place is kept and the point removed, so 2.5 becomes "02.5" and then "025".
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.MedicationScores(1) = "1" And ldlR.MedicationNameB = "1", Replace(Format(Val(ldlR.MedicationDoseB), "00.0"), ".", ""), "000"), 3)
+
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.MedicationScores(1) = "1" And ldlR.MedicationNameB = "1", ldlR.MedicationUnitB, "00000000"), 8)
+
+        For Cnt2 = 2 To 23
+            ' The old layout skips item 22, which makes its record one character shorter than the
+            ' newer one.
+            If Not isOldVer OrElse Cnt2 <> 22 Then
+                wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.MedicationScores(Cnt2), 1)
+            End If
+        Next
+
+        For Cnt2 = 1 To 8
+            wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.MedicationFrequencies(Cnt2), 1)
+        Next
+
+        For Cnt2 = 1 To 5
+            wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.NutritionScores(Cnt2), 1)
+        Next
+
+        For Cnt2 = 1 To 3
+            wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.PainScores(Cnt2), 1)
+        Next
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.SkinRiskScore, 1)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.SkinRiskCode, 1)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.WoundCode, 1)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.FallCode, 1)
+
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.FallHistoryCode, 1)
+
+        ' 12.3 becomes "012.3" and then "0123", four characters.
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.FallHistoryCode = "1", Replace(Format(Val(ldlR.FallHistoryRate), "000.0"), ".", ""), "0000"), 4)
+
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.FallHistoryCode = "1", ldlR.FallHistoryNote, "00000000"), 8)
+
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.FallRiskCode, 1)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.RestraintCode, 1)
+
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.RestraintScore, 1)
+
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.RestraintCode = "1" Or ldlR.RestraintScore = "1", ldlR.SafetyNoteA, ""), 1)
+
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.RestraintCode = "1" Or ldlR.RestraintScore = "1", ldlR.SafetyNoteB, ""), 1)
+
+        For Cnt2 = 1 To 4
+            ' Each needs value takes two digits, so 5 becomes "05".
+            wYoyangKiho2 = wYoyangKiho2 + hLeft(Format(Val(ldlR.NeedsScores(Cnt2)), "00"), 2)
+        Next
+        For Cnt2 = 1 To 4
+            wYoyangKiho2 = wYoyangKiho2 + hLeft(Format(Val(ldlR.NeedsDetails(Cnt2)), "00"), 2)
+        Next
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.CarerCode, 1)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.CarerCode = "1", ldlR.CarerNote, "00000000"), 8)
+
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.FamilyCode, 1)
+
+        For Cnt2 = 1 To 5
+            wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.SupportScores(Cnt2), 1)
+            ' Support item 2 is followed by its rate and note, or "0" for each when the item is
+            ' not "1".
+            If Cnt2 = 2 Then
+                wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.SupportScores(2) = "1", ldlR.SupportRate, "0"), 1)
+                wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.SupportScores(2) = "1", ldlR.SupportNote, "0"), 1)
+            End If
+        Next
+
+        For Cnt2 = 1 To 7
+            wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.ServiceScores(Cnt2), 1)
+            ' Service items 4 and 5 are each followed by two extra fields, with "0" written when
+            ' the item is not "1".
+            Select Case Cnt2
+                Case 4
+                    wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.ServiceScores(4) = "1", ldlR.ServiceDayCode, "0"), 1)
+                    wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.ServiceScores(4) = "1", ldlR.ServiceDayNote, "0"), 1)
+                Case 5
+                    wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.ServiceScores(5) = "1", ldlR.ServiceEndCode, "0"), 1)
+                    wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.ServiceScores(5) = "1", ldlR.ServiceEndNote, "0"), 1)
+            End Select
+        Next
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.DischargePlanCode, 1)
+        For Cnt2 = 1 To 12
+            wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.ScoreRecords(Cnt2), 1)
+        Next
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.SummaryCode, 1)
+
+        '공란
+        wYoyangKiho2 = wYoyangKiho2 + hLeft("", 32)
+        'DRG코드
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(LDRGCode, 3)
+        '공란
+        wYoyangKiho2 = wYoyangKiho2 + hLeft("", 5)
+
+        ' The trailing blank filler, the DRG code and a final blank have been appended by this
+        ' point. For the newer layout the DRG code is empty because it was cleared earlier.
+        rtnVal = wYoyangKiho2
+
+        LtcDRGMakingString = rtnVal
+    End Function
+End Module
+End Namespace

@@ -1,0 +1,535 @@
+Imports cspModCommon
+Imports cspVarSetup
+
+Namespace dalnoRen
+Module modLtcDRGSeek
+    Friend LusrR As clsVarSetup.userRecord
+
+    Private Declare Function jf_cf_getcode12 Lib "jf_patgrouper.dll" (ByVal a_str As String, ByVal a_code As String, ByVal a_err As String) As Integer
+
+    Friend Sub DongComboSet(cmb As DevComponents.DotNetBar.Controls.ComboBoxEx)
+        Dim SQL As String = ""
+        Dim DR As DataTable = Nothing
+        Dim nowVal As String = ""
+
+        With cmb
+            nowVal = .Text
+            .Items.Clear()
+            .Items.Add("  전체")
+            .Text = nowVal
+
+            SQL = " SELECT bsb_station, bsb_stationname FROM bsbase "
+            SQL = SQL & " WHERE bsb_index = '1' "
+            SQL = SQL & " ORDER BY bsb_station ASC "
+            DR = My_SELECT(myCon, SQL, WSREC.DBDir)
+            If DR.Rows.Count > 0 Then
+                For Each DROW As DataRow In DR.Rows
+                    cmb.Items.Add(Trim(DROW("bsb_station") & "") & " " & Trim(DROW("bsb_stationname") & ""))
+                Next
+            End If
+            DR = Nothing
+        End With
+    End Sub
+
+    Private Function LtcDRGDllCall(LineR As String, ByRef LDRGCode As String, ByRef wError As String) As Boolean
+        ChDir(Application.StartupPath)
+        Dim aStr As String = LSet(LineR, 1024)
+        Dim aCode As String = LSet("", 4)
+        Dim aErr As String = LSet("", 1024)
+
+        Dim ErrorReturn As Long
+        ErrorReturn = jf_cf_getcode12(aStr, aCode, aErr)
+
+        wError = aErr
+
+        If ErrorReturn > 0 Then
+            LtcDRGDllCall = True
+            LDRGCode = aCode
+        Else
+            LtcDRGDllCall = False
+            LDRGCode = ""
+        End If
+
+    End Function
+
+    Friend Sub SetColor_CompareData(ByVal Parent As Control)
+        Dim oCtl As Control
+        For Each oCtl In Parent.Controls
+            Select Case True
+                Case TypeOf oCtl Is CheckBox
+                    With DirectCast(oCtl, CheckBox)
+                        If .Checked = True Then .BackColor = Color.SkyBlue
+                    End With
+                Case TypeOf oCtl Is RadioButton
+                    With DirectCast(oCtl, RadioButton)
+                        If .Checked = True Then .BackColor = Color.SkyBlue
+                    End With
+                Case TypeOf oCtl Is DevComponents.DotNetBar.Controls.TextBoxX
+                    With DirectCast(oCtl, DevComponents.DotNetBar.Controls.TextBoxX)
+                        If Val(.Text) <> 0 Then .BackColor = Color.SkyBlue
+                    End With
+                Case TypeOf oCtl Is DevComponents.Editors.DateTimeAdv.DateTimeInput
+                    With DirectCast(oCtl, DevComponents.Editors.DateTimeAdv.DateTimeInput)
+                        If IsDate(.Text) = True Then .BackColor = Color.SkyBlue
+                    End With
+                Case TypeOf oCtl Is FarPoint.Win.Spread.FpSpread
+                    With DirectCast(oCtl, FarPoint.Win.Spread.FpSpread)
+                        Dim TrySheet As FarPoint.Win.Spread.SheetView = .ActiveSheet
+                        For TrR As Integer = 0 To TrySheet.RowCount - 1
+                            For TrC As Integer = 0 To TrySheet.ColumnCount - 1
+                                Dim cText As String = TrySheet.Cells(TrR, TrC).Text
+                                If IsNumeric(cText) = True Or UCase(cText) = "TRUE" Then
+                                    TrySheet.Cells(TrR, TrC).BackColor = Color.SkyBlue
+                                End If
+                            Next
+                        Next
+                    End With
+            End Select
+
+            If oCtl.HasChildren Then SetColor_CompareData(oCtl)
+        Next
+    End Sub
+
+    Friend Function LtcDrgData(Auto As Integer, Index As Integer, Ymd As String, Chart As String, Yuhyung As String, Ibymd As String, Startymd As String, Optional Version As String = "") As Structures.emrLtcDrgListRecord
+        Dim SQL As String = ""
+        Dim DR As DataTable = Nothing
+        Dim ldlR As New Structures.emrLtcDrgListRecord
+
+        ldlR.init()
+
+        SQL = " SELECT *, " & Decryptsql("ldl_jumin", "ldljumin") & " FROM ltcdrglist "
+        If Auto > 0 Then
+            SQL = SQL & " WHERE ldl_auto = " & Auto
+        Else
+            SQL = SQL & " WHERE ldl_index = '" & Index & "' "
+            SQL = SQL & " AND ldl_ymd = '" & SqlString(Ymd) & "' "
+            SQL = SQL & " AND ldl_chart = '" & SqlString(Chart) & "' "
+            SQL = SQL & " AND ldl_yuhyung = '" & SqlString(Yuhyung) & "' "
+            SQL = SQL & " AND ldl_ibymd = '" & SqlString(Ibymd) & "' "
+            SQL = SQL & " AND ldl_startymd = '" & SqlString(Startymd) & "' "
+            If Index = 0 AndAlso Version <> "" Then
+                SQL = SQL & " AND ldl_version = '" & SqlString(Version) & "' "
+            End If
+        End If
+
+        SQL = SQL & " AND ldl_dc <> '1' "
+        DR = My_SELECT(myCon, SQL, WSREC.DBDir)
+        If DR.Rows.Count > 0 Then
+            ldlR = ldlReadFromRs(DR.Rows(0))
+        End If
+        DR.Dispose()
+        DR = Nothing
+
+        LtcDrgData = ldlR
+    End Function
+
+    Friend Sub LtcDRGDataSet(ldlR As Structures.emrLtcDrgListRecord, Insert_or_Update As String, Optional Convert As Boolean = False)
+        Dim sb As New System.Text.StringBuilder
+        Dim ResultAuto As Integer
+
+        Select Case Insert_or_Update
+            Case "insert"
+                sb.AppendLine(" REPLACE ltcdrglist SET ")
+            Case "update"
+                sb.AppendLine(" UPDATE ltcdrglist SET ")
+        End Select
+
+        sb.AppendLine(" ldl_version = '" & SqlString(ldlR.Version) & "', ")
+        sb.AppendLine(" ldl_enctype = '" & WSREC.Setup237 & "', ")
+        sb.AppendLine(" ldl_jumin = " & Encryptsql(ldlR.Jumin) & ", ")
+        sb.AppendLine(" ldl_ymd = '" & SqlString(ldlR.Ymd) & "', ")
+        sb.AppendLine(" ldl_startymd = '" & SqlString(ldlR.Startymd) & "', ")
+        sb.AppendLine(" ldl_jinchal = '" & SqlString(ldlR.Jinchal) & "', ")
+        sb.AppendLine(" ldl_change = '" & SqlString(ldlR.Change) & "', ")
+        sb.AppendLine(" ldl_beginymd = '" & SqlString(ldlR.Beginymd) & "', ")
+        sb.AppendLine(" ldl_yoyangkiho = '" & SqlString(ldlR.YoyangKiho) & "', ")
+        sb.AppendLine(" ldl_suname = '" & SqlString(ldlR.Suname) & "', ")
+        sb.AppendLine(" ldl_sex = '" & SqlString(ldlR.Sex) & "', ")
+        sb.AppendLine(" ldl_nai = '" & SqlString(ldlR.Nai) & "', ")
+        sb.AppendLine(" ldl_byungsil = '" & SqlString(ldlR.Byungsil) & "', ")
+        sb.AppendLine(" ldl_gubun = '" & SqlString(ldlR.Gubun) & "', ")
+        sb.AppendLine(" ldl_stay = '" & SqlString(ldlR.Stay) & "', ")
+        sb.AppendLine(" ldl_career = '" & SqlString(ldlR.Career) & "', ")
+        sb.AppendLine(" ldl_bphigh = " & ldlR.BPHigh & ", ")
+        sb.AppendLine(" ldl_bplow = " & ldlR.BPLow & ", ")
+        sb.AppendLine(" ldl_a10_a = " & ldlR.ConsciousnessScores(1) & ", ")
+        sb.AppendLine(" ldl_a10_b = " & ldlR.ConsciousnessScores(2) & ", ")
+        sb.AppendLine(" ldl_a10_c = " & ldlR.ConsciousnessScores(3) & ", ")
+        sb.AppendLine(" ldl_a10_d = " & ldlR.ConsciousnessScores(4) & ", ")
+        sb.AppendLine(" ldl_a11 = " & ldlR.OrientationCode & ", ")
+        sb.AppendLine(" ldl_a12_a = " & ldlR.RespirationCode & ", ")
+        sb.AppendLine(" ldl_a12_b1 = " & ldlR.RespirationScores(1) & ", ")
+        sb.AppendLine(" ldl_a12_b2 = " & ldlR.RespirationScores(2) & ", ")
+        sb.AppendLine(" ldl_a12_b3 = " & ldlR.RespirationScores(3) & ", ")
+        sb.AppendLine(" ldl_a12_b4 = " & ldlR.RespirationScores(4) & ", ")
+        sb.AppendLine(" ldl_a12_b5 = " & ldlR.RespirationScores(5) & ", ")
+        sb.AppendLine(" ldl_a12_b6 = " & ldlR.RespirationScores(6) & ", ")
+        sb.AppendLine(" ldl_a12_b7 = " & ldlR.RespirationScores(7) & ", ")
+        sb.AppendLine(" ldl_a12_b8 = " & ldlR.RespirationScores(8) & ", ")
+        sb.AppendLine(" ldl_a13 = " & ldlR.SwallowingCode & ", ")
+        sb.AppendLine(" ldl_a14_a = " & ldlR.FeedingScores(1) & ", ")
+        sb.AppendLine(" ldl_a14_b = " & ldlR.FeedingScores(2) & ", ")
+        sb.AppendLine(" ldl_a14_c = " & ldlR.FeedingScores(3) & ", ")
+        sb.AppendLine(" ldl_a14_d = " & ldlR.FeedingScores(4) & ", ")
+        sb.AppendLine(" ldl_a14_e = " & ldlR.FeedingScores(5) & ", ")
+        sb.AppendLine(" ldl_a14_f = " & ldlR.FeedingScores(6) & ", ")
+        sb.AppendLine(" ldl_a14_g = " & ldlR.FeedingScores(7) & ", ")
+        sb.AppendLine(" ldl_b1 = " & ldlR.DietCode & ", ")
+        sb.AppendLine(" ldl_b2 = '" & SqlString(ldlR.DietNote) & "', ")
+        sb.AppendLine(" ldl_c1 = '" & SqlString(ldlR.ComplaintCode) & "', ")
+        sb.AppendLine(" ldl_c2 = '" & SqlString(ldlR.ComplaintNote) & "', ")
+        sb.AppendLine(" ldl_c3 = '" & SqlString(ldlR.ComplaintDetail) & "', ")
+        sb.AppendLine(" ldl_c4 = '" & SqlString(ldlR.ComplaintSummary) & "', ")
+        sb.AppendLine(" ldl_c5_a = '" & SqlString(ldlR.ComplaintItems(1)) & "', ")
+        sb.AppendLine(" ldl_c5_b = '" & SqlString(ldlR.ComplaintItems(2)) & "', ")
+        sb.AppendLine(" ldl_c5_c = '" & SqlString(ldlR.ComplaintItems(3)) & "', ")
+        sb.AppendLine(" ldl_c5_d = '" & SqlString(ldlR.ComplaintItems(4)) & "', ")
+        sb.AppendLine(" ldl_c5_e = '" & SqlString(ldlR.ComplaintItems(5)) & "', ")
+        sb.AppendLine(" ldl_c5_f = '" & SqlString(ldlR.ComplaintItems(6)) & "', ")
+        sb.AppendLine(" ldl_c5_g = '" & SqlString(ldlR.ComplaintItems(7)) & "', ")
+        sb.AppendLine(" ldl_c5_h = '" & SqlString(ldlR.ComplaintItems(8)) & "', ")
+        sb.AppendLine(" ldl_c5_i = '" & SqlString(ldlR.ComplaintItems(9)) & "', ")
+        sb.AppendLine(" ldl_c5_j = '" & SqlString(ldlR.ComplaintItems(10)) & "', ")
+        sb.AppendLine(" ldl_c5_k = '" & SqlString(ldlR.ComplaintItems(11)) & "', ")
+        sb.AppendLine(" ldl_c5_l = '" & SqlString(ldlR.ComplaintItems(12)) & "', ")
+        sb.AppendLine(" ldl_c5_m = '" & SqlString(ldlR.ComplaintItems(13)) & "', ")
+        sb.AppendLine(" ldl_c5_n = '" & SqlString(ldlR.ComplaintItems(14)) & "', ")
+        sb.AppendLine(" ldl_c6_a = '" & SqlString(ldlR.SkinCode) & "', ")
+        sb.AppendLine(" ldl_c6_b1 = " & ldlR.SkinScore & ", ")
+        sb.AppendLine(" ldl_c6_b2 = '" & SqlString(ldlR.SkinNote) & "', ")
+        sb.AppendLine(" ldl_c7_a = " & ldlR.ExcretionCode & ", ")
+        sb.AppendLine(" ldl_c7_b1 = '" & SqlString(ldlR.ExcretionRate) & "', ")
+        sb.AppendLine(" ldl_c7_b2 = '" & SqlString(ldlR.ExcretionNote) & "', ")
+        sb.AppendLine(" ldl_c7_c = " & ldlR.ExcretionFrequency & ", ")
+        sb.AppendLine(" ldl_c7_d1 = " & ldlR.ExcretionAid & ", ")
+        sb.AppendLine(" ldl_c7_d2 = '" & SqlString(ldlR.ExcretionAidNote) & "', ")
+        sb.AppendLine(" ldl_d1 = " & ldlR.ActivityScores(1) & ", ")
+        sb.AppendLine(" ldl_d2 = " & ldlR.ActivityScores(2) & ", ")
+        sb.AppendLine(" ldl_d3 = " & ldlR.ActivityScores(3) & ", ")
+        sb.AppendLine(" ldl_d4 = " & ldlR.ActivityScores(4) & ", ")
+        sb.AppendLine(" ldl_d5 = " & ldlR.ActivityScores(5) & ", ")
+        sb.AppendLine(" ldl_d6 = " & ldlR.ActivityScores(6) & ", ")
+        sb.AppendLine(" ldl_d7 = " & ldlR.ActivityScores(7) & ", ")
+        sb.AppendLine(" ldl_d8 = " & ldlR.ActivityScores(8) & ",  ")
+        sb.AppendLine(" ldl_d9 = " & ldlR.ActivityScores(9) & ", ")
+        sb.AppendLine(" ldl_d10 = " & ldlR.ActivityScores(10) & ", ")
+        sb.AppendLine(" ldl_d11 = " & ldlR.ActivityCode & ", ")
+        sb.AppendLine(" ldl_d12_a = " & ldlR.TransferCode & ", ")
+        sb.AppendLine(" ldl_d12_b = " & ldlR.TransferScore & ", ")
+        sb.AppendLine(" ldl_d12_c = " & ldlR.TransferAid & ", ")
+        sb.AppendLine(" ldl_e1 = " & ldlR.CognitionCode & ", ")
+        sb.AppendLine(" ldl_e2 = " & ldlR.CognitionLevel & ", ")
+        sb.AppendLine(" ldl_e3_a = " & ldlR.BehaviorScores(1) & ", ")
+        sb.AppendLine(" ldl_e3_b = " & ldlR.BehaviorScores(2) & ", ")
+        sb.AppendLine(" ldl_e3_c = " & ldlR.BehaviorScores(3) & ", ")
+        sb.AppendLine(" ldl_e3_d = " & ldlR.BehaviorScores(4) & ", ")
+        sb.AppendLine(" ldl_e3_e = " & ldlR.BehaviorScores(5) & ", ")
+        sb.AppendLine(" ldl_e3_f = " & ldlR.BehaviorScores(6) & ", ")
+        sb.AppendLine(" ldl_e3_g = " & ldlR.BehaviorScores(7) & ", ")
+        sb.AppendLine(" ldl_e3_g1 = '" & SqlString(ldlR.BehaviorGroupNote) & "', ")
+        sb.AppendLine(" ldl_e3_g1_1 = '" & SqlString(ldlR.BehaviorGroupNotes1(1)) & "', ")
+        sb.AppendLine(" ldl_e3_g1_2 = '" & SqlString(ldlR.BehaviorGroupNotes2(1)) & "', ")
+        sb.AppendLine(" ldl_e3_g2_1 = '" & SqlString(ldlR.BehaviorGroupNotes1(2)) & "', ")
+        sb.AppendLine(" ldl_e3_g2_2 = '" & SqlString(ldlR.BehaviorGroupNotes2(2)) & "', ")
+        sb.AppendLine(" ldl_e3_g3_1 = '" & SqlString(ldlR.BehaviorGroupNotes1(3)) & "', ")
+        sb.AppendLine(" ldl_e3_g3_2 = '" & SqlString(ldlR.BehaviorGroupNotes2(3)) & "', ")
+        sb.AppendLine(" ldl_e3_g4_1 = '" & SqlString(ldlR.BehaviorGroupNotes1(4)) & "', ")
+        sb.AppendLine(" ldl_e3_g4_2 = '" & SqlString(ldlR.BehaviorGroupNotes2(4)) & "', ")
+        sb.AppendLine(" ldl_e3_g5_1 = '" & SqlString(ldlR.BehaviorGroupNotes1(5)) & "', ")
+        sb.AppendLine(" ldl_e3_g5_2 = '" & SqlString(ldlR.BehaviorGroupNotes2(5)) & "', ")
+        sb.AppendLine(" ldl_e3_g6_1 = '" & SqlString(ldlR.BehaviorGroupNotes1(6)) & "', ")
+        sb.AppendLine(" ldl_e3_g6_2 = '" & SqlString(ldlR.BehaviorGroupNotes2(6)) & "', ")
+        sb.AppendLine(" ldl_e3_g7_1 = '" & SqlString(ldlR.BehaviorGroupNotes1(7)) & "', ")
+        sb.AppendLine(" ldl_e3_g7_2 = '" & SqlString(ldlR.BehaviorGroupNotes2(7)) & "', ")
+        sb.AppendLine(" ldl_e3_g8_1 = '" & SqlString(ldlR.BehaviorGroupNotes1(8)) & "', ")
+        sb.AppendLine(" ldl_e3_g8_2 = '" & SqlString(ldlR.BehaviorGroupNotes2(8)) & "', ")
+        sb.AppendLine(" ldl_e3_g9_1 = '" & SqlString(ldlR.BehaviorGroupNotes1(9)) & "', ")
+        sb.AppendLine(" ldl_e3_g9_2 = '" & SqlString(ldlR.BehaviorGroupNotes2(9)) & "', ")
+        sb.AppendLine(" ldl_e3_g10_1 = '" & SqlString(ldlR.BehaviorGroupNotes1(10)) & "', ")
+        sb.AppendLine(" ldl_e3_g10_2 = '" & SqlString(ldlR.BehaviorGroupNotes2(10)) & "', ")
+        sb.AppendLine(" ldl_e3_g11 = " & ldlR.BehaviorGroupCode & ", ")
+        sb.AppendLine(" ldl_e3_h = " & ldlR.BehaviorScores(8) & ", ")
+        sb.AppendLine(" ldl_e4 = " & ldlR.MoodCode & ", ")
+        sb.AppendLine(" ldl_e4_a = " & ldlR.MoodScore & ", ")
+        sb.AppendLine(" ldl_e4_b = " & ldlR.MoodFrequency & ", ")
+        sb.AppendLine(" ldl_f1_a = " & ldlR.MedicationScores(1) & ", ")
+        sb.AppendLine(" ldl_f1_a1_a = '" & SqlString(ldlR.MedicationNameA) & "',")
+        sb.AppendLine(" ldl_f1_a1_b1 = " & ldlR.MedicationDoseA & ", ")
+        sb.AppendLine(" ldl_f1_a1_b2 = " & ldlR.MedicationUnitA & ", ")
+        sb.AppendLine(" ldl_f1_a2_a = '" & SqlString(ldlR.MedicationNameB) & "', ")
+        sb.AppendLine(" ldl_f1_a2_b1 = " & ldlR.MedicationDoseB & ", ")
+        sb.AppendLine(" ldl_f1_a2_b2 = '" & SqlString(ldlR.MedicationUnitB) & "', ")
+        sb.AppendLine(" ldl_f1_b = " & ldlR.MedicationScores(2) & ", ")
+        sb.AppendLine(" ldl_f1_c = " & ldlR.MedicationScores(3) & ", ")
+        sb.AppendLine(" ldl_f1_d = " & ldlR.MedicationScores(4) & ", ")
+        sb.AppendLine(" ldl_f1_e = " & ldlR.MedicationScores(5) & ", ")
+        sb.AppendLine(" ldl_f1_f = " & ldlR.MedicationScores(6) & ", ")
+        sb.AppendLine(" ldl_f1_g = " & ldlR.MedicationScores(7) & ", ")
+        sb.AppendLine(" ldl_f1_h = " & ldlR.MedicationScores(8) & ", ")
+        sb.AppendLine(" ldl_f1_i = " & ldlR.MedicationScores(9) & ", ")
+        sb.AppendLine(" ldl_f1_j = " & ldlR.MedicationScores(10) & ", ")
+        sb.AppendLine(" ldl_f1_k = " & ldlR.MedicationScores(11) & ", ")
+        sb.AppendLine(" ldl_f1_l = " & ldlR.MedicationScores(12) & ", ")
+        sb.AppendLine(" ldl_f1_m = " & ldlR.MedicationScores(13) & ", ")
+        sb.AppendLine(" ldl_f1_n = " & ldlR.MedicationScores(14) & ", ")
+        sb.AppendLine(" ldl_f1_o = " & ldlR.MedicationScores(15) & ", ")
+        sb.AppendLine(" ldl_f1_p = " & ldlR.MedicationScores(16) & ", ")
+        sb.AppendLine(" ldl_f1_q = " & ldlR.MedicationScores(17) & ", ")
+        sb.AppendLine(" ldl_f1_r = " & ldlR.MedicationScores(18) & ", ")
+        sb.AppendLine(" ldl_f1_s = " & ldlR.MedicationScores(19) & ", ")
+        sb.AppendLine(" ldl_f1_t = " & ldlR.MedicationScores(20) & ", ")
+        sb.AppendLine(" ldl_f1_u = " & ldlR.MedicationScores(21) & ", ")
+        sb.AppendLine(" ldl_f1_v = " & ldlR.MedicationScores(22) & ", ")
+        sb.AppendLine(" ldl_f1_w = " & ldlR.MedicationScores(23) & ", ")
+        sb.AppendLine(" ldl_f1_x = " & ldlR.MedicationScores(24) & ", ")
+        sb.AppendLine(" ldl_f1_y = " & ldlR.MedicationScores(25) & ", ")
+        sb.AppendLine(" ldl_f1_z = " & ldlR.MedicationScores(26) & ", ")
+        sb.AppendLine(" ldl_f1_aa = " & ldlR.MedicationScores(27) & ", ")
+        sb.AppendLine(" ldl_f1_ab = " & ldlR.MedicationScores(28) & ", ")
+        sb.AppendLine(" ldl_f2_a = " & ldlR.MedicationFrequencies(1) & ", ")
+        sb.AppendLine(" ldl_f2_b = " & ldlR.MedicationFrequencies(2) & ", ")
+        sb.AppendLine(" ldl_f2_c = " & ldlR.MedicationFrequencies(3) & ", ")
+        sb.AppendLine(" ldl_f2_d = " & ldlR.MedicationFrequencies(4) & ", ")
+        sb.AppendLine(" ldl_f2_e = " & ldlR.MedicationFrequencies(5) & ", ")
+        sb.AppendLine(" ldl_f2_f = " & ldlR.MedicationFrequencies(6) & ", ")
+        sb.AppendLine(" ldl_f2_g = " & ldlR.MedicationFrequencies(7) & ", ")
+        sb.AppendLine(" ldl_f2_h = " & ldlR.MedicationFrequencies(8) & ", ")
+        sb.AppendLine(" ldl_g1_a = " & ldlR.NutritionScores(1) & ", ")
+        sb.AppendLine(" ldl_g1_a1 = " & ldlR.NutritionRate & ", ")
+        sb.AppendLine(" ldl_g1_a2 = " & ldlR.NutritionCode & ", ")
+        sb.AppendLine(" ldl_g1_a3 = " & ldlR.NutritionCount & ", ")
+        sb.AppendLine(" ldl_g1_b = " & ldlR.NutritionScores(2) & ", ")
+        sb.AppendLine(" ldl_g1_c = " & ldlR.NutritionScores(3) & ", ")
+        sb.AppendLine(" ldl_g1_d = " & ldlR.NutritionScores(4) & ", ")
+        sb.AppendLine(" ldl_g1_e = " & ldlR.NutritionScores(5) & ", ")
+        sb.AppendLine(" ldl_g1_f = " & ldlR.NutritionScores(6) & ", ")
+        sb.AppendLine(" ldl_g1_g = " & ldlR.NutritionScores(7) & ", ")
+        sb.AppendLine(" ldl_g2_a = " & ldlR.PainFrequencyCode & ", ")
+        sb.AppendLine(" ldl_g2_b = " & ldlR.G2_b & ", ")
+        sb.AppendLine(" ldl_g2_b1 = " & ldlR.VasCode & ", ")
+        sb.AppendLine(" ldl_g2_b2 = " & ldlR.NrsCode & ", ")
+        sb.AppendLine(" ldl_g2_b3 = " & ldlR.FpsCode & ", ")
+        sb.AppendLine(" ldl_g2_c = " & ldlR.PainReliefCode & ", ")
+        sb.AppendLine(" ldl_g2_c1 = " & ldlR.PainReliefScore & ", ")
+        sb.AppendLine(" ldl_g2_c2 = " & ldlR.PainReliefNote & ", ")
+        sb.AppendLine(" ldl_g3_a = " & ldlR.SkinRiskScore & ", ")
+        sb.AppendLine(" ldl_g3_b = " & ldlR.SkinRiskCode & ", ")
+        sb.AppendLine(" ldl_g4 = " & ldlR.WoundCode & ", ")
+        sb.AppendLine(" ldl_h1 = " & ldlR.FallCode & ", ")
+        sb.AppendLine(" ldl_h21_a = " & ldlR.FallHistoryCode & ", ")
+        sb.AppendLine(" ldl_h21_b1 = " & ldlR.FallHistoryRate & ", ")
+        sb.AppendLine(" ldl_h21_b2 = '" & SqlString(ldlR.FallHistoryNote) & "', ")
+        sb.AppendLine(" ldl_h22 = " & ldlR.FallRiskCode & ", ")
+        sb.AppendLine(" ldl_h23_a = " & ldlR.FallEnvironmentCode & ", ")
+        sb.AppendLine(" ldl_h23_b1 = " & ldlR.FallEnvironmentRate & ", ")
+        sb.AppendLine(" ldl_h23_b2 = '" & SqlString(ldlR.FallEnvironmentNote) & "', ")
+        sb.AppendLine(" ldl_h3_a = " & ldlR.RestraintCode & ", ")
+        sb.AppendLine(" ldl_h3_b = " & ldlR.RestraintScore & ", ")
+        sb.AppendLine(" ldl_h3_b1 = " & ldlR.RestraintDetail & ", ")
+        sb.AppendLine(" ldl_h3_b2 = " & ldlR.RestraintNote & ", ")
+        sb.AppendLine(" ldl_h4_a = '" & SqlString(ldlR.SafetyNoteA) & "', ")
+        sb.AppendLine(" ldl_h4_b = '" & SqlString(ldlR.SafetyNoteB) & "', ")
+        sb.AppendLine(" ldl_i1_a1 = " & ldlR.NeedsScores(1) & ", ")
+        sb.AppendLine(" ldl_i1_a2 = " & ldlR.NeedsScores(2) & ", ")
+        sb.AppendLine(" ldl_i1_a3 = " & ldlR.NeedsScores(3) & ", ")
+        sb.AppendLine(" ldl_i1_a4 = " & ldlR.NeedsScores(4) & ", ")
+        sb.AppendLine(" ldl_i1_b1 = " & ldlR.NeedsDetails(1) & ", ")
+        sb.AppendLine(" ldl_i1_b2 = " & ldlR.NeedsDetails(2) & ", ")
+        sb.AppendLine(" ldl_i1_b3 = " & ldlR.NeedsDetails(3) & ", ")
+        sb.AppendLine(" ldl_i1_b4 = " & ldlR.NeedsDetails(4) & ", ")
+        sb.AppendLine(" ldl_i2_a = " & ldlR.CarerCode & ", ")
+        sb.AppendLine(" ldl_i2_b = '" & SqlString(ldlR.CarerNote) & "', ")
+        sb.AppendLine(" ldl_i3 = " & ldlR.FamilyCode & ", ")
+        sb.AppendLine(" ldl_i4_a = " & ldlR.SupportScores(1) & ", ")
+        sb.AppendLine(" ldl_i4_b = " & ldlR.SupportScores(2) & ", ")
+        sb.AppendLine(" ldl_i4_b1 = " & ldlR.SupportRate & ", ")
+        sb.AppendLine(" ldl_i4_b2 = " & ldlR.SupportNote & ", ")
+        sb.AppendLine(" ldl_i4_c = " & ldlR.SupportScores(3) & ", ")
+        sb.AppendLine(" ldl_i4_d = " & ldlR.SupportScores(4) & ", ")
+        sb.AppendLine(" ldl_i4_e = " & ldlR.SupportScores(5) & ", ")
+        sb.AppendLine(" ldl_i5_a = " & ldlR.ServiceScores(1) & ", ")
+        sb.AppendLine(" ldl_i5_b = " & ldlR.ServiceScores(2) & ", ")
+        sb.AppendLine(" ldl_i5_c = " & ldlR.ServiceScores(3) & ", ")
+        sb.AppendLine(" ldl_i5_d = " & ldlR.ServiceScores(4) & ", ")
+        sb.AppendLine(" ldl_i5_d1 = " & ldlR.ServiceDayCode & ", ")
+        sb.AppendLine(" ldl_i5_d2 = " & ldlR.ServiceDayNote & ", ")
+        sb.AppendLine(" ldl_i5_e = " & ldlR.ServiceScores(5) & ", ")
+        sb.AppendLine(" ldl_i5_e1 = " & ldlR.ServiceEndCode & ", ")
+        sb.AppendLine(" ldl_i5_e2 = " & ldlR.ServiceEndNote & ", ")
+        sb.AppendLine(" ldl_i5_f = " & ldlR.ServiceScores(6) & ", ")
+        sb.AppendLine(" ldl_i5_g = " & ldlR.ServiceScores(7) & ", ")
+        sb.AppendLine(" ldl_i5_h = " & [get](Of Integer)(ldlR.ServiceScores, 8) & ", ")
+        sb.AppendLine(" ldl_j1 = " & ldlR.DischargePlanCode & ", ")
+        sb.AppendLine(" ldl_j2 = " & ldlR.DischargeReadiness & ", ")
+        sb.AppendLine(" ldl_j3 = " & ldlR.DischargeTarget & ", ")
+        sb.AppendLine(" ldl_j4 = " & ldlR.DischargeNotes & ", ")
+        sb.AppendLine(" ldl_k1_a = " & ldlR.ScoreRecords(1) & ", ")
+        sb.AppendLine(" ldl_k1_a1 = " & ldlR.ScoreRecordCode & ", ")
+        sb.AppendLine(" ldl_k1_b = " & ldlR.ScoreRecords(2) & ", ")
+        sb.AppendLine(" ldl_k1_c = " & ldlR.ScoreRecords(3) & ", ")
+        sb.AppendLine(" ldl_k1_d = " & ldlR.ScoreRecords(4) & ", ")
+        sb.AppendLine(" ldl_k1_e = " & ldlR.ScoreRecords(5) & ", ")
+        sb.AppendLine(" ldl_k1_e1 = " & ldlR.ScoreRecordRate & ", ")
+        sb.AppendLine(" ldl_k1_e2 = " & ldlR.ScoreRecordNote & ", ")
+        sb.AppendLine(" ldl_k1_f = " & ldlR.ScoreRecords(6) & ", ")
+        sb.AppendLine(" ldl_k1_g = " & ldlR.ScoreRecords(7) & ", ")
+        sb.AppendLine(" ldl_k1_h = " & ldlR.ScoreRecords(8) & ", ")
+        sb.AppendLine(" ldl_k1_i = " & ldlR.ScoreRecords(9) & ", ")
+        sb.AppendLine(" ldl_k1_i1 = " & ldlR.ScoreRecordFlag1 & ", ")
+        sb.AppendLine(" ldl_k1_i2 = " & ldlR.ScoreRecordFlag2 & ", ")
+        sb.AppendLine(" ldl_k1_j = " & ldlR.ScoreRecords(10) & ", ")
+        sb.AppendLine(" ldl_k1_j1 = " & ldlR.ScoreRecordMark1 & ", ")
+        sb.AppendLine(" ldl_k1_j2 = " & ldlR.ScoreRecordMark2 & ", ")
+        sb.AppendLine(" ldl_k1_k = " & ldlR.ScoreRecords(11) & ", ")
+        sb.AppendLine(" ldl_k1_l = " & ldlR.ScoreRecords(12) & ", ")
+        sb.AppendLine(" ldl_k2 = " & ldlR.SummaryCode & ", ")
+        sb.AppendLine(" ldl_adl = " & ldlR.ADL & ", ")
+        sb.AppendLine(" ldl_linetext = '" & SqlString(ldlR.lineText) & "', ")
+        sb.AppendLine(" ldl_etc4 = '" & SqlString(ldlR.Etc4) & "', ")
+        sb.AppendLine(" ldl_etc5 = '" & SqlString(ldlR.Etc5) & "', ")
+        sb.AppendLine(" ldl_etc1 = '" & SqlString(ldlR.Etc1) & "', ")
+        sb.AppendLine(" ldl_etc2 = '" & SqlString(ldlR.Etc2) & "', ")
+        sb.AppendLine(" ldl_etc3 = '" & SqlString(ldlR.Etc3) & "', ")
+        sb.AppendLine(" ldl_etc6 = '" & SqlString(IIf(LusrR.Part = "9", ldlR.Etc6, "")) & "', ")
+        sb.AppendLine(" ldl_etc8 = '" & SqlString(ldlR.Etc8) & "', ")
+        sb.AppendLine(" ldl_etc9  = '" & SqlString(ldlR.Etc9) & "', ")
+        sb.AppendLine(" ldl_etc11  = '" & SqlString(ldlR.Etc11) & "', ")
+        sb.AppendLine(" ldl_etc12  = '" & SqlString(ldlR.Etc12) & "', ")
+        If Convert = True Then
+            sb.AppendLine(" ldl_insign  = '" & SqlString(ldlR.inSign) & "', ")
+            sb.AppendLine(" ldl_upsign  = '" & SqlString(ldlR.upSign) & "', ")
+            sb.AppendLine(" ldl_docsign  = '" & SqlString(ldlR.docSign) & "', ")
+            sb.AppendLine(" ldl_doctor  = '" & SqlString(ldlR.Doctor) & "', ")
+            sb.AppendLine(" ldl_doctorname = '" & SqlString(ldlR.doctorName) & "', ")
+            sb.AppendLine(" ldl_docuser = '" & SqlString(ldlR.docUser) & "', ")
+            sb.AppendLine(" ldl_docdate = DATE_FORMAT(now(),'%Y%m%d%H%i%s'), ")
+            sb.AppendLine(" ldl_tester = '" & SqlString(ldlR.Tester) & "', ")
+            sb.AppendLine(" ldl_nursign = '" & SqlString(ldlR.nurSign) & "', ")
+            sb.AppendLine(" ldl_nuruser = '" & SqlString(ldlR.nurUser) & "', ")
+            sb.AppendLine(" ldl_nurdate = DATE_FORMAT(now(),'%Y%m%d%H%i%s'), ")
+        Else
+            sb.AppendLine(" ldl_doctor  = '" & SqlString(ldlR.Doctor) & "', ")
+            sb.AppendLine(" ldl_doctorname = '" & SqlString(ldlR.doctorName) & "', ")
+            sb.AppendLine(" ldl_tester = '" & SqlString(ldlR.Tester) & "', ")
+
+            If ldlR.Index = 0 Then
+                If LusrR.Bu = "06" Then
+                    If Val(ldlR.docSign) = 0 Then
+                        sb.AppendLine(" ldl_docsign = '" & EMRSignAuto & "', ")
+                    End If
+                    sb.AppendLine(" ldl_docuser = '" & SqlString(ldlR.docUser) & "', ")
+                    sb.AppendLine(" ldl_docdate = DATE_FORMAT(now(),'%Y%m%d%H%i%s'), ")
+                ElseIf LusrR.Bu = "11" Then
+                    If Val(ldlR.nurSign) = 0 Then
+                        sb.AppendLine(" ldl_nursign = '" & EMRSignAuto & "', ")
+                    End If
+                    sb.AppendLine(" ldl_nuruser = '" & SqlString(ldlR.nurUser) & "', ")
+                    sb.AppendLine(" ldl_nurdate = DATE_FORMAT(now(),'%Y%m%d%H%i%s'), ")
+                    If Val(ldlR.inSign) = 0 Then
+                        sb.AppendLine(" ldl_insign  = '" & EMRSignAuto & "', ")
+                    End If
+                Else
+                    If Val(ldlR.inSign) = 0 Then
+                        sb.AppendLine(" ldl_insign  = '" & EMRSignAuto & "', ")
+                    End If
+                End If
+            Else
+                If Val(ldlR.inSign) = 0 Then
+                    sb.AppendLine(" ldl_insign  = '" & EMRSignAuto & "', ")
+                End If
+            End If
+        End If
+
+        Select Case Insert_or_Update
+            Case "insert"
+                sb.AppendLine(" ldl_saup  = '" & SqlString(ldlR.Saup) & "', ")
+                sb.AppendLine(" ldl_chart  = '" & SqlString(ldlR.Chart) & "', ")
+                sb.AppendLine(" ldl_yuhyung  = '" & SqlString(ldlR.Yuhyung) & "', ")
+                sb.AppendLine(" ldl_ibymd  = '" & SqlString(ldlR.Ibymd) & "', ")
+                sb.AppendLine(" ldl_index  = '" & ldlR.Index & "', ")
+                sb.AppendLine(" ldl_username  = '" & LusrR.ID & "', ")
+                sb.AppendLine(" ldl_insertdate  = DATE_FORMAT(now(),'%Y%m%d%H%i%s'), ")
+                sb.AppendLine(" ldl_updateuser  = '', ")
+                sb.AppendLine(" ldl_updatedate  = '', ")
+                sb.AppendLine(" ldl_etc7  = '" & SqlString(ldlR.Etc7) & "', ")
+                sb.AppendLine(" ldl_etc10  = '" & SqlString(ldlR.Etc10) & "', ")
+                sb.AppendLine(" ldl_dc  = '0', ")
+                sb.AppendLine(" ldl_dcdate  = '', ")
+                sb.AppendLine(" ldl_incert  = '" & SqlString(ldlR.inCert) & "', ")
+                sb.AppendLine(" ldl_upcert  = '', ")
+                sb.AppendLine(" ldl_dccert  = '', ")
+                sb.AppendLine(" ldl_doccert  = '', ")
+                sb.AppendLine(" ldl_nurcert  = '', ")
+                sb.AppendLine(" ldl_etc13  = '" & SqlString(ldlR.Etc13) & "', ")
+                sb.AppendLine(" ldl_etc14  = '" & SqlString(ldlR.Etc14) & "', ")
+                sb.AppendLine(" ldl_etc15  = '" & SqlString(ldlR.Etc15) & "', ")
+                sb.AppendLine(" ldl_etc16  = '" & SqlString(ldlR.Etc16) & "', ")
+                sb.AppendLine(" ldl_etc17  = '" & SqlString(ldlR.Etc17) & "', ")
+                sb.AppendLine(" ldl_etc18  = '" & SqlString(ldlR.Etc18) & "', ")
+                sb.AppendLine(" ldl_etc19  = '" & SqlString(ldlR.Etc19) & "', ")
+                sb.AppendLine(" ldl_etc20  = '" & SqlString(ldlR.Etc20) & "' ")
+            Case "update"
+                sb.AppendLine(" ldl_updateuser = '" & LusrR.ID & "', ")
+                sb.AppendLine(" ldl_upsign = '" & EMRSignAuto & "', ")
+                sb.AppendLine(" ldl_upcert = '" & SqlString(ldlR.upCert) & "', ")
+                sb.AppendLine(" ldl_updatedate = DATE_FORMAT(now(),'%Y%m%d%H%i%s') ")
+                sb.AppendLine(" WHERE ldl_auto = " & ldlR.Auto & " ")
+        End Select
+
+        Call My_EXECUTE(myCon, sb.ToString, WSREC.DBDir, ResultAuto)
+
+        If ldlR.Auto > 0 Then ResultAuto = ldlR.Auto
+        LogSave_ltcdrglist(If(Insert_or_Update = "update", "U", "A"), ResultAuto, LusrR.ID, EMRSignAuto)
+
+    End Sub
+
+    Friend Sub LogSave_ltcdrglist(logGubun As String, ldlAuto As Integer, ID As String, SignAuto As String)
+        Dim SQL As String = ""
+        Dim fields As String = Nothing
+        Dim DR As DataTable = Nothing
+
+        SQL = " SELECT GROUP_CONCAT(DISTINCT COLUMN_NAME) fields FROM information_schema.COLUMNS "
+        SQL = SQL & " WHERE `TABLE_SCHEMA` = '" & WSREC.DBDir & "'"
+        SQL = SQL & " AND `TABLE_NAME` = 'ltcdrglist'"
+
+        DR = My_SELECT(myCon, SQL, WSREC.DBDir)
+        If DR.Rows.Count > 0 Then
+            fields = Trim(DR.Rows(0)("fields") & "")
+        End If
+        DR.Dispose()
+        DR = Nothing
+
+        SQL = "INSERT INTO ltcdrglistlog(ldl_loggubun, ldl_loguser, ldl_logcomputer, ldl_logsign, " & fields & ") "
+        SQL = SQL & " SELECT '" & logGubun & "', '" & ID & "', '" _
+            & SqlString(My.Computer.Name) & "', '" & SignAuto & "', " & fields & " FROM ltcdrglist WHERE ldl_auto = " & ldlAuto
+
+        Call My_EXECUTE(myCon, SQL, WSREC.DBDir)
+    End Sub
+
+    Friend Function Get_Saup(Chart As String, Ym As String) As String
+        Dim SQL As String = ""
+        Dim DR As DataTable = Nothing
+        Dim saup As String = ""
+        SQL = " SELECT ch_saup FROM it, ich "
+        SQL = SQL & " WHERE it_chart = ch_chart "
+        SQL = SQL & " AND it_ibymd = ch_ibymd "
+        SQL = SQL & " AND it_chart = '" & SqlString(Chart) & "' "
+        SQL = SQL & " AND LEFT(ch_startymd, 6) = '" & SqlString(Left(Ym, 6)) & "'"
+        SQL = SQL & " AND ch_jabo < '2' "
+        SQL = SQL & " AND it_etc2 = '1' "
+        SQL = SQL & " AND ch_etc4 = '3' "
+        SQL = SQL & " AND ch_kwamok < '80' "
+        SQL = SQL & " ORDER BY it_chart ASC, ch_startymd ASC "
+
+        DR = My_SELECT(myCon, SQL, WSREC.DBDir)
+        If DR.Rows.Count > 0 Then
+            saup = DR.Rows(0)("ch_saup")
+        End If
+        DR.Dispose()
+        DR = Nothing
+
+        Get_Saup = saup
+    End Function
+
+End Module
+End Namespace
