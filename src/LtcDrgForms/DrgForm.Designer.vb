@@ -1,4 +1,4 @@
-Namespace LtcDrgForms
+Namespace dalnoRen
 Partial Class DrgForm
     Inherits DevComponents.DotNetBar.OfficeForm
 

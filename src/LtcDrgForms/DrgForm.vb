@@ -1,12 +1,12 @@
 Imports System.Data.OleDb
 Imports cspModCommon.modCommon
 Imports cspModComSpread.modCspComSpread
-Imports LtcDrgForms.modDRG
+Imports dalnoRen.modDRG
 Imports FarPoint.Win.Spread
 Imports FarPoint.Win.Spread.CellType
 Imports DevComponents.DotNetBar
 
-Namespace LtcDrgForms
+Namespace dalnoRen
 Partial Public Class DrgForm
     Inherits OfficeForm
 
@@ -326,25 +326,25 @@ Partial Public Class DrgForm
             ' An opTime that does not form a valid hh:mm clears the time.
             dtpOpTime.Text = IIf(IsDate(vbFormat(.opTime, "00:00")) = True, vbFormat(.opTime, "00:00"), Nothing)
 
-            Opt("11").Item(.dr1_1).Checked = True
+            Opt("11")(.dr1_1).Checked = True
 
             ' Only values 1 to 3 select an option here. Other values leave the group as it is.
             If .dr1_1_1 > 0 And .dr1_1_1 < 4 Then
-                Opt("111").Item(.dr1_1_1).Checked = True
+                Opt("111")(.dr1_1_1).Checked = True
             End If
 
-            Opt("211").Item(.dr2_1_1).Checked = True
-            Opt("212").Item(.dr2_1_2).Checked = True
-            Opt("213").Item(.dr2_1_3).Checked = True
-            Opt("214").Item(.dr2_1_4).Checked = True
+            Opt("211")(.dr2_1_1).Checked = True
+            Opt("212")(.dr2_1_2).Checked = True
+            Opt("213")(.dr2_1_3).Checked = True
+            Opt("214")(.dr2_1_4).Checked = True
 
             If .dr2_1_4 = 1 Then
                 cmb214_1.Text = .dr2_1_4_1 & " " & drNameSeek("2_1_4_1", .dr2_1_4_1)
                 cmb214_2.Text = .dr2_1_4_2 & " " & drNameSeek("2_1_4_2", .dr2_1_4_2)
             End If
 
-            Opt("22").Item(.dr2_2).Checked = True
-            Opt("23").Item(.dr2_3).Checked = True
+            Opt("22")(.dr2_2).Checked = True
+            Opt("23")(.dr2_3).Checked = True
 
             If .dr2_3 = 1 Then
                 cmb23_1.Text = .dr2_3_1 & " " & drNameSeek("2_3_1", .dr2_3_1)
@@ -353,17 +353,17 @@ Partial Public Class DrgForm
                 cmb23_2.Text = .dr2_3_2 & " " & drNameSeek("2_3_2", .dr2_3_1 & .dr2_3_2)
             End If
 
-            Opt("24").Item(.dr2_4).Checked = True
+            Opt("24")(.dr2_4).Checked = True
 
-            Opt("31").Item(.dr3_1).Checked = True
-            If .dr3_1 = 1 Then Opt("311").Item(.dr3_1_1).Checked = True
+            Opt("31")(.dr3_1).Checked = True
+            If .dr3_1 = 1 Then Opt("311")(.dr3_1_1).Checked = True
 
-            Opt("321").Item(.dr3_2_1).Checked = True
-            Opt("322").Item(.dr3_2_2).Checked = True
-            Opt("323").Item(.dr3_2_3).Checked = True
-            Opt("324").Item(.dr3_2_4).Checked = True
-            Opt("325").Item(.dr3_2_5).Checked = True
-            Opt("326").Item(.dr3_2_6).Checked = True
+            Opt("321")(.dr3_2_1).Checked = True
+            Opt("322")(.dr3_2_2).Checked = True
+            Opt("323")(.dr3_2_3).Checked = True
+            Opt("324")(.dr3_2_4).Checked = True
+            Opt("325")(.dr3_2_5).Checked = True
+            Opt("326")(.dr3_2_6).Checked = True
 
             If Trim(.addCode1) <> "" Then AddCodeCombo1.Text = .addCode1 & " " & addNameSeek(.addCode1)
             If Trim(.addCode2) <> "" Then AddCodeCombo2.Text = .addCode2 & " " & addNameSeek(.addCode2)
@@ -426,12 +426,6 @@ Partial Public Class DrgForm
             Case Else
                 exceptNameSeek = "해당사항없음"
         End Select
-    End Function
-
-    Private Shared Function SqlText(ByVal value As String) As String
-        ' Backslashes are doubled for MySQL string literals, where they act as escapes, and quotes
-        ' are doubled. O'Neil becomes O''Neil.
-        Return Replace(Replace(value & "", "\", "\\"), "'", "''")
     End Function
 End Class
 End Namespace

@@ -1,4 +1,4 @@
-Namespace LtcDrgForms
+Namespace dalnoRen
 Partial Public Class 환자평가표
     Inherits System.Windows.Forms.UserControl
 

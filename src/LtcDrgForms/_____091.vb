@@ -1,7 +1,7 @@
 Imports System.Data.SqlClient
 Imports DevComponents.DotNetBar
 Imports DbCon = ComPublic.clsMySql
-Namespace LtcDrgForms
+Namespace dalnoRen
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class 환자평가표091
     Inherits UserControl
@@ -413,7 +413,7 @@ Partial Public Class 환자평가표091
     Friend WithEvents txtK2 As DevComponents.DotNetBar.Controls.TextBoxX
     Friend WithEvents txtK1e_2 As DevComponents.DotNetBar.Controls.TextBoxX
     Friend WithEvents txtK1e_1 As DevComponents.DotNetBar.Controls.TextBoxX
-    Friend WithEvents tabPatient As DevComponents.DotNetBar.TabControl
+    Public WithEvents tabPatient As DevComponents.DotNetBar.TabControl
     Friend WithEvents btnK1_a As DevComponents.DotNetBar.ButtonX
     Friend WithEvents BtnJ1 As DevComponents.DotNetBar.ButtonX
     Friend WithEvents BtnJ3 As DevComponents.DotNetBar.ButtonX

@@ -1,4 +1,4 @@
-Namespace LtcDrgForms
+Namespace dalnoRen
 Partial Class 환자평가표092
     Inherits System.Windows.Forms.UserControl
 

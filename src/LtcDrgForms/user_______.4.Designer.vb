@@ -1,4 +1,4 @@
-Namespace LtcDrgForms
+Namespace dalnoRen
 Partial Public Class user평가표정보조회
     Inherits System.Windows.Forms.UserControl
 

@@ -2,7 +2,7 @@ Imports FarPoint.Win.Spread
 Imports pelnodexModComSpread.modComSpread
 Imports FarPoint.Win
 
-Namespace LtcDrgForms
+Namespace dalnoRen
 Partial Public Class user평가표정보조회
     Inherits System.Windows.Forms.UserControl
 

@@ -120,7 +120,7 @@ Partial Public Class 환자평가표
         End If
     End Sub
 
-    Private Sub sprI1_DialogKey(sender As Object, e As FarPoint.Win.Spread.DialogKeyEventArgs) Handles sprI1.DialogKey
+    Private Sub sprI1_DialogKey(sender As Object, e As FarPoint.Win.Spread.DialogKeyEventArgs) Handles Item1Spread.DialogKey
         ' Enter is sent on as Tab, so in this grid it moves on the same way Tab does.
         If e.KeyCode = Keys.Return Then ''엔터 --> 탭
             SendKeys.Send("{tab}")

@@ -8,7 +8,7 @@ Imports VB = Microsoft.VisualBasic
 Imports cspControls
 Imports cspModCommon.modCommon
 Imports cspModComSpread.modComSpread
-Imports Structures
+Imports dalnoRen.Structures
 
 Namespace dalnoRen
 Partial Public Class DrgForm

@@ -11,15 +11,6 @@ Partial Public Class DrgForm
     Inherits DevComponents.DotNetBar.OfficeForm
 
     ''' <summary>
-    ''' Every string value is placed inside single quotes in the SQL below, so it must pass through
-    ''' here. Nothing becomes an empty string rather than the text NULL.
-    ''' </summary>
-    Private Shared Function SqlText(ByVal value As String) As String
-        If value Is Nothing Then Return ""
-        Return MySqlHelper.EscapeString(value)
-    End Function
-
-    ''' <summary>
     ''' Validates the form, asks for a signature, then inserts or updates the drgreport row and
     ''' stores its group code. It returns False only on a failed check or a refused signature, and
     ''' all of those happen before any database write. Once a row has been written it always returns

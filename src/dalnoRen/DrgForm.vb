@@ -154,7 +154,7 @@ Partial Public Class DrgForm
     ''' Friend makes this field settable by other code in the same assembly, before or after the
     ''' form is shown. Its type is declared in pelnodexVarSetup.clsVarSetup, not in this class.
     ''' </summary>
-    Friend DusrR As pelnodexVarSetup.clsVarSetup.userRecord
+    Friend DusrR As cspVarSetup.clsVarSetup.userRecord
     ''' <summary>
     ''' This field starts as False. Because it is Friend, code elsewhere in the assembly can change
     ''' it at any time, so readers should not assume it was set by this form.

@@ -1,7 +1,7 @@
-Imports pelnodexModCommon.modCommon
+Imports cspModCommon.modCommon
 Imports dalnoRen.Structures
 Imports pelnodexModComSpread.modComSpread
-Imports pelnodexModCommon
+Imports cspModCommon
 
 Imports dalnoRen.modLtcDRG
 Imports dalnoRen.modLtcDRGSeek

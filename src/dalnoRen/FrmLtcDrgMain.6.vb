@@ -1,7 +1,7 @@
-Imports pelnodexCommon.Structures
-Imports pelnodexModCommon
+Imports cspCommon.Structures
+Imports cspModCommon
 Imports pelnodexModComSpread
-Imports pelnodexVarSetup
+Imports cspVarSetup
 Imports MySql.Data.MySqlClient
 Imports FarPoint.Win.Spread
 Imports FarPoint.Win

@@ -11,7 +11,7 @@ Partial Public Class FrmLtcDrgMain
     Const LAYOUT_KEY As String = "LtcDrgMain_layout"
     Friend ADKey As Structures.ADRGKey
     Friend FormLoadChk As Boolean
-    Friend NOSIGN As String
+    Friend NOSIGN As Boolean
     Friend LpInsRun As Boolean
     Const NewLine As String = vbCrLf
 
@@ -132,7 +132,7 @@ Partial Public Class FrmLtcDrgMain
             End Select
 
             myCtrl.Dock = DockStyle.Fill
-            myCtrl.frmLtcDRG = Me
+            If version = "092" Then myCtrl._mainForm = Me Else myCtrl.frmLtcDRG = Me
             pnl환자평가표.Controls.Add(myCtrl)
             With CType(myCtrl.tabPatient, DevComponents.DotNetBar.TabControl)
                 ' Removing the handler before adding it keeps exactly one subscription, so the
@@ -173,7 +173,7 @@ Partial Public Class FrmLtcDrgMain
 
         If user패혈증점검표 Is Nothing Then
             user패혈증점검표 = New 패혈증점검표
-            user패혈증점검표.frmLtcDRG = Me
+            user패혈증점검표._mainForm = Me
             user패혈증점검표.Dock = DockStyle.Fill
             user패혈증점검표.ADKey = ADKey
             pnl패혈증점검표.Controls.Add(user패혈증점검표)

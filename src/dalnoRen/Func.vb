@@ -43,7 +43,7 @@ Public Class Func
     ''' The last box acts as the "none" choice. Checking it clears all the others. Any other change
     ''' leaves it checked exactly when no other box is checked. Chk must hold at least one box.
     ''' </summary>
-    Public Shared Sub ChkBoxEvent(ByVal sender As CheckBox, ByVal Chk() As CheckBox)
+    Public Shared Sub ChkBoxEvent(ByVal sender As CheckBox, ByVal ParamArray Chk() As CheckBox)
         If bolControlLock = True Then Return
         bolControlLock = True
 

@@ -4,13 +4,6 @@ Namespace dalnoRen
 Partial Public Class user평가표정보조회
     Inherits UserControl
 
-    Private _controls As ILtcDRGControls
-    Private LoadChk As Boolean
-    Friend WithEvents dtiInfoEymd As DateTimePicker
-    Friend WithEvents dtiInfoSymd As DateTimePicker
-    Friend WithEvents lblinfoTitle As DevComponents.DotNetBar.LabelX
-    Friend WithEvents chkEtcCc As DevComponents.DotNetBar.Controls.CheckBoxX
-    Friend WithEvents chkCheck1 As DevComponents.DotNetBar.Controls.CheckBoxX
 
     ''' <summary>
     ''' Only the first ten entries of ctlL are shown, one insertion/removal pair per row; any
@@ -248,8 +241,6 @@ Partial Public Class user평가표정보조회
             dragStartPoint = e.Location
         End If
     End Sub
-    Private isDragging As Boolean
-    Private dragStartPoint As Point
     Private Sub Handle_MouseMove(sender As Object, e As MouseEventArgs) Handles Me.MouseMove, lblinfoTitle.MouseMove
         If isDragging Then
             ' Location = cursor in parent coordinates − (grab offset + label position). For

@@ -130,10 +130,13 @@ Namespace dalnoRen
         ReadOnly Property BtnJ4() As ButtonX
         ReadOnly Property btnK1_a() As ButtonX
         ''' <summary>
-        ''' This is the one numeric entry. As an IntegerInput it gives callers a whole number rather
-        ''' than text to parse.
+        ''' The numeric entries. As IntegerInputs they give callers a whole number rather than text
+        ''' to parse.
         ''' </summary>
         ReadOnly Property H3bInput() As DevComponents.Editors.IntegerInput
+        ReadOnly Property iiK1a_1() As DevComponents.Editors.IntegerInput
+        ReadOnly Property iiE4_b() As DevComponents.Editors.IntegerInput
+        ReadOnly Property optE4a_1() As System.Windows.Forms.RadioButton
 
     End Interface
 End Namespace

@@ -107,7 +107,7 @@ Public Class Structures
         Dim NutritionCode As Integer
         Dim NutritionCount As Integer
         Dim PainScores() As Integer
-        Dim G2_a As Integer
+        Dim PainFrequencyCode As Integer
         Dim G2_b As Integer
         Dim VasCode As Integer ' Pain Scale: VAS
         Dim NrsCode As Integer ' Pain Scale: NRS
@@ -236,11 +236,11 @@ Public Class Structures
         Dim prevMonthStart As String
 
         ''' <summary>
-        ''' G2_a is returned unchanged. BindoText only gives text for 0, 1 and 2.
+        ''' PainFrequencyCode is returned unchanged. BindoText only gives text for 0, 1 and 2.
         ''' </summary>
         Friend ReadOnly Property Bindo() As Integer
             Get
-                Return G2_a
+                Return PainFrequencyCode
             End Get
         End Property
 

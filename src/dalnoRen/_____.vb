@@ -1,10 +1,10 @@
 Option Strict Off
 Option Explicit On
 
-Imports pelnodexModCommon.modCommon
-Imports pelnodexModCommon.GstrCommonModule
-Imports pelnodexControls
-Imports pelnodexVarSetup.clsVarSetup
+Imports cspModCommon.modCommon
+Imports cspModCommon.GstrCommonModule
+Imports cspControls
+Imports cspVarSetup.clsVarSetup
 Imports dalnoRen.modLtcDRG
 Imports MySql.Data.MySqlClient
 

@@ -31,7 +31,7 @@ Namespace dalnoRen
         Private Sub optD11_0_KeyDown(sender As Object, e As KeyEventArgs) Handles optD11_0.KeyDown, optD11_1.KeyDown,
         SectionE3CheckA.KeyDown, SectionE3CheckB.KeyDown, SectionE3CheckC.KeyDown, SectionE3CheckD.KeyDown, SectionE3CheckE.KeyDown, SectionE3CheckF.KeyDown, E3gCheckBoxControl.KeyDown, SectionE3CheckH.KeyDown,
         optE1_0.KeyDown, optE1_1.KeyDown, optE1_2.KeyDown, optE1_3.KeyDown, optE2_0.KeyDown, optE2_1.KeyDown, optE2_2.KeyDown, optE2_3.KeyDown,
-        dtiE3g_1.KeyDown
+        SectionE3DateInput1.KeyDown
             If e.KeyCode = Keys.Enter Then
                 SendKeys.Send("{tab}")
             End If
@@ -47,7 +47,7 @@ Namespace dalnoRen
         Private Sub chkF1_a_KeyDown(sender As Object, e As KeyEventArgs) _
         Handles chkF1_a.KeyDown, SectionF1CheckB.KeyDown, SectionF1CheckC.KeyDown, SectionF1CheckD.KeyDown, SectionF1CheckE.KeyDown, SectionF1CheckF.KeyDown, SectionF1CheckG.KeyDown, CheckF1H.KeyDown, CheckF1I.KeyDown, CheckF1J.KeyDown, CheckF1K.KeyDown, CheckF1L.KeyDown, CheckF1M.KeyDown, CheckF1N.KeyDown, CheckF1O.KeyDown, CheckF1P.KeyDown, CheckF1Q.KeyDown, CheckF1R.KeyDown, CheckF1S.KeyDown, CheckF1T.KeyDown, CheckF1U.KeyDown, CheckF1V.KeyDown, CheckF1W.KeyDown, Section1CheckX.KeyDown, Section1CheckY.KeyDown, Section1CheckZ.KeyDown, Section1CheckAa.KeyDown, Section1CheckAb.KeyDown,
         optF1a1a_0.KeyDown, optF1a1a_1.KeyDown,
-        optF1a2a_0.KeyDown, optF1a2a_1.KeyDown, dtiF1a2b_2.KeyDown,
+        optF1a2a_0.KeyDown, optF1a2a_1.KeyDown, SectionF1DateInput2.KeyDown,
         txtF1a1b_1.KeyDown, txtF1a1b_2.KeyDown, txtF1a2b_1.KeyDown,
         txtG1a_1.KeyDown,
         optG1a2_0.KeyDown, optG1a2_1.KeyDown,
@@ -74,10 +74,10 @@ Namespace dalnoRen
         End Sub
         Private Sub optH1_0_KeyDown(sender As Object, e As KeyEventArgs) Handles optH1_0.KeyDown, optH1_1.KeyDown,
         optH21a_0.KeyDown, optH21a_1.KeyDown,
-        txtH21b_1.KeyDown, dtiH21b_2.KeyDown,
+        txtH21b_1.KeyDown, H21bDateTimeInput.KeyDown,
         optH22_0.KeyDown, optH22_1.KeyDown, optH22_2.KeyDown,
         optH23a_0.KeyDown, optH23a_1.KeyDown,
-        txtH23b_1.KeyDown, dtiH23b_2.KeyDown,
+        txtH23b_1.KeyDown, H23bDateTimeInput.KeyDown,
         optH3a_0.KeyDown, optH3a_1.KeyDown,
         optH3b_0.KeyDown, optH3b_1.KeyDown,
         optH4a_0.KeyDown, optH4a_1.KeyDown, optH4a_2.KeyDown, optH4a_3.KeyDown, optH4a_4.KeyDown,
@@ -778,7 +778,7 @@ Namespace dalnoRen
             End Get
         End Property
 
-        Public ReadOnly Property optE4a_1 As RadioButton
+        Public ReadOnly Property optE4a_1 As RadioButton Implements ILtcDRGControls.optE4a_1
 
         Private ReadOnly Property F1a1aRadioButton1 As RadioButton Implements ILtcDRGControls.optF1a1a_1
             Get

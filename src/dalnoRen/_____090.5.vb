@@ -487,17 +487,15 @@ Partial Public Class 환자평가표090
 
 
     ''' <summary>
-    ''' Unlike H3bInput, this property has no Implements clause, so code holding only an
-    ''' ILtcDRGControls cannot see it and needs a reference typed as this class. The same holds for
-    ''' iiE4_b.
+    ''' 090 has no K1a or E4b input, so this and iiE4_b return Nothing.
     ''' </summary>
-    Public ReadOnly Property iiK1a_1 As IntegerInput
+    Public ReadOnly Property iiK1a_1 As IntegerInput Implements ILtcDRGControls.iiK1a_1
         Get
             Return Me._k1aIntegerInput
         End Get
     End Property
 
-    Public ReadOnly Property iiE4_b As IntegerInput
+    Public ReadOnly Property iiE4_b As IntegerInput Implements ILtcDRGControls.iiE4_b
         Get
             Return Me._e4bIntegerInput
         End Get

@@ -451,12 +451,6 @@ Partial Public Class 환자평가표090
 
 #End Region
 
-    Private Sub btnH22_Click(sender As Object, e As EventArgs) Handles btnH22.Click
-        Call AskFrmLtcDRGHelp(Me)
-    End Sub
-    Private Sub btnH4_Click(sender As Object, e As EventArgs) Handles btnH4.Click
-        Call AskFrmLtcDRGHelp(Me)
-    End Sub
 
 End Class
 End Namespace

@@ -7,7 +7,6 @@ Partial Public Class 환자평가표091
     Inherits System.Windows.Forms.UserControl
     Implements ILtcDRGControls, ILtcDrgFuns
 
-    Public frmLtcDRG As FrmLtcDrgMain
 
     ''' <summary>
     ''' Always returns True. The option arrays are indexed directly by stored codes, so every code

@@ -1,6 +1,6 @@
 Imports ComPublic.Func
 Imports FarPoint.Win.Spread
-Imports pelnodexModCommon
+Imports cspModCommon
 
 Namespace dalnoRen
 Partial Public Class 환자평가표091

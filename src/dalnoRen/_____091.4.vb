@@ -1,4 +1,4 @@
-Imports pelnodexModCommon
+Imports cspModCommon
 
 Namespace dalnoRen
 Partial Public Class 환자평가표091
@@ -37,7 +37,7 @@ Partial Public Class 환자평가표091
 
             ' Split returns at least one item even for an empty reading, so UBound below is 0 or
             ' more.
-            Temp = Split(pelnodexModCommon.modCommon.ServerSetupRead("00", "111"), ",")
+            Temp = Split(cspModCommon.modCommon.ServerSetupRead("00", "111"), ",")
             Dim jinryo As Boolean = True
 
             ' The setting is read as a comma list. Only a third item equal to "Y", in any case,
@@ -206,7 +206,7 @@ Partial Public Class 환자평가표091
         End If
     End Sub
 
-    Private Sub chkI5_h_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles chkI5_h.KeyDown
+    Private Sub chkI5_h_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles I5hCheckBox.KeyDown
         If e.KeyCode = Keys.Enter Then
             tabPatient.SelectedTab = tabiJK
             pnlJ1.Focus()
@@ -241,7 +241,7 @@ Partial Public Class 환자평가표091
         End If
     End Sub
 
-    Private Sub optJ1_0_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles chkK1_k.KeyDown, chkK1_j.KeyDown, chkK1_i.KeyDown, chkK1_h.KeyDown, chkK1_g.KeyDown, chkK1_f.KeyDown, chkK1_e.KeyDown, chkK1_d.KeyDown, chkK1_c.KeyDown, chkK1_b.KeyDown, chkK1_a.KeyDown, optK1i2_1.KeyDown, optK1i2_0.KeyDown, optK1i1_1.KeyDown, optK1i1_0.KeyDown, optJ4_4.KeyDown, optJ4_3.KeyDown, optJ4_2.KeyDown, optJ4_1.KeyDown, optJ4_0.KeyDown, optJ3_1.KeyDown, optJ3_0.KeyDown, optJ2_1.KeyDown, optJ2_0.KeyDown, optJ1_2.KeyDown, optJ1_1.KeyDown, optJ1_0.KeyDown, txtK1e_2.KeyDown, txtK1e_1.KeyDown, iiK1a_1.KeyDown
+    Private Sub optJ1_0_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles chkK1_k.KeyDown, chkK1_j.KeyDown, chkK1_i.KeyDown, chkK1_h.KeyDown, chkK1_g.KeyDown, chkK1_f.KeyDown, ChecklistK1ItemE.KeyDown, chkK1_d.KeyDown, chkK1_c.KeyDown, chkK1_b.KeyDown, ChecklistK1ItemA.KeyDown, optK1i2_1.KeyDown, optK1i2_0.KeyDown, optK1i1_1.KeyDown, optK1i1_0.KeyDown, optJ4_4.KeyDown, optJ4_3.KeyDown, optJ4_2.KeyDown, optJ4_1.KeyDown, optJ4_0.KeyDown, optJ3_1.KeyDown, optJ3_0.KeyDown, optJ2_1.KeyDown, optJ2_0.KeyDown, optJ1_2.KeyDown, optJ1_1.KeyDown, optJ1_0.KeyDown, txtK1e_2.KeyDown, txtK1e_1.KeyDown, K1aIntegerInput.KeyDown
         If e.KeyCode = Keys.Enter Then
             System.Windows.Forms.SendKeys.Send("{tab}")
         End If

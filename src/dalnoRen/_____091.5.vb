@@ -599,7 +599,7 @@ Partial Public Class 환자평가표091
         End Get
     End Property
 
-    Private ReadOnly Property ILtcDRGControls_optE4a_1 As RadioButton
+    Private ReadOnly Property ILtcDRGControls_optE4a_1 As RadioButton Implements ILtcDRGControls.optE4a_1
         Get
             Return optE4a_1
         End Get

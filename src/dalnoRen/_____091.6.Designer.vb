@@ -2,36 +2,6 @@ Namespace dalnoRen
 Partial Class 환자평가표091
     Inherits System.Windows.Forms.UserControl
 
-    Friend WithEvents Label10 As System.Windows.Forms.Label
-    Friend WithEvents LabelX52 As DevComponents.DotNetBar.LabelX
-    Friend WithEvents Label11 As System.Windows.Forms.Label
-    Friend WithEvents pnlC1 As System.Windows.Forms.Panel
-    Friend WithEvents optC1_2 As RadioButton
-    Friend WithEvents optC1_0 As RadioButton
-    Friend WithEvents optC1_1 As RadioButton
-    Friend WithEvents Label12 As System.Windows.Forms.Label
-    Friend WithEvents pnlC7c As System.Windows.Forms.Panel
-    Friend WithEvents optC7c_1 As RadioButton
-    Friend WithEvents optC7c_0 As RadioButton
-    Friend WithEvents Label6 As System.Windows.Forms.Label
-    Friend WithEvents pnlC4 As System.Windows.Forms.Panel
-    Friend WithEvents optC4_1 As RadioButton
-    Friend WithEvents optC4_0 As RadioButton
-    Friend WithEvents Label7 As System.Windows.Forms.Label
-    Friend WithEvents pnlC6 As System.Windows.Forms.Panel
-    Friend WithEvents optC6a_1 As RadioButton
-    Friend WithEvents optC6a_0 As RadioButton
-    Friend WithEvents Label8 As System.Windows.Forms.Label
-    Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents pnlC7a As System.Windows.Forms.Panel
-    Friend WithEvents optC7a_1 As RadioButton
-    Friend WithEvents optC7a_0 As RadioButton
-    Friend WithEvents Label4 As System.Windows.Forms.Label
-    Friend WithEvents LabelX9 As DevComponents.DotNetBar.LabelX
-    Friend WithEvents Label5 As System.Windows.Forms.Label
-    Friend WithEvents tabiBC As DevComponents.DotNetBar.TabItem
-    Friend WithEvents Flyout1 As DevComponents.DotNetBar.Controls.Flyout
-    Friend WithEvents btnG2 As DevComponents.DotNetBar.ButtonX
 
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponentPart9()

@@ -1,7 +1,7 @@
-Imports pelnodexModCommon.VB.Util
-Imports pelnodexControls.Util
-Imports pelnodexModCommon
-Imports pelnodexModCommon.Util
+Imports cspModCommon.VB.Util
+Imports cspControls.Util
+Imports cspModCommon
+Imports cspModCommon.Util
 Imports dalnoRen.ModPublic
 Imports FarPoint.Win.Spread.CellType
 Imports ComPublic.Glob
@@ -361,12 +361,22 @@ Partial Public Class 환자평가표091
     End Property
 
     ''' <summary>
-    ''' This is the only member that exposes an IntegerInput. The others expose radio buttons, check
-    ''' boxes, buttons or date inputs.
+    ''' These three expose IntegerInputs. The others expose radio buttons, check boxes, buttons or
+    ''' date inputs.
     ''' </summary>
     Private ReadOnly Property ILtcDRGControls_H3bInput As DevComponents.Editors.IntegerInput Implements ILtcDRGControls.H3bInput
         Get
             Return H3bInput
+        End Get
+    End Property
+    Private ReadOnly Property ILtcDRGControls_iiK1a_1 As DevComponents.Editors.IntegerInput Implements ILtcDRGControls.iiK1a_1
+        Get
+            Return K1aIntegerInput
+        End Get
+    End Property
+    Private ReadOnly Property ILtcDRGControls_iiE4_b As DevComponents.Editors.IntegerInput Implements ILtcDRGControls.iiE4_b
+        Get
+            Return E4bIntegerInput
         End Get
     End Property
 End Class

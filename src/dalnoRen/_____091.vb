@@ -1,6 +1,6 @@
 Imports ComPublic.cBas
-Imports pelnodexControls
-Imports pelnodexModCommon
+Imports cspControls
+Imports cspModCommon
 Imports pelnodexModComSpread
 Imports FarPoint.Win
 Imports System.ComponentModel
@@ -12,35 +12,6 @@ Partial Public Class 환자평가표091
     Inherits System.Windows.Forms.UserControl
     Implements ILtcDRGControls, ILtcDrgFuns
 
-    Friend WithEvents optE4a_1 As RadioButton
-    Friend WithEvents optE4a_0 As RadioButton
-    Friend WithEvents Label65 As Label
-    Friend WithEvents K1aIntegerInput As DevComponents.Editors.IntegerInput
-    Friend WithEvents Label72 As Label
-    Friend WithEvents I5hCheckBox As CheckBox
-    Friend WithEvents H3bInput As DevComponents.Editors.IntegerInput
-    Friend WithEvents Label71 As Label
-    Friend WithEvents Label70 As Label
-    Friend WithEvents G2c2Panel As Panel
-    Friend WithEvents optG2c2_1 As RadioButton
-    Friend WithEvents optG2c2_0 As RadioButton
-    Friend WithEvents G2c1Panel As Panel
-    Friend WithEvents optG2c1_1 As RadioButton
-    Friend WithEvents optG2c1_0 As RadioButton
-    Friend WithEvents Label69 As Label
-    Friend WithEvents Label68 As Label
-    Friend WithEvents E4bIntegerInput As DevComponents.Editors.IntegerInput
-    Friend WithEvents G1aIntegerInput As DevComponents.Editors.IntegerInput
-    Public WithEvents A5Panel As Panel
-    Friend WithEvents btnE41_배뇨일지 As DevComponents.DotNetBar.ButtonX
-    Friend WithEvents ltxtNextYmd_GDS As pelnodexControls.LabeldTextBox
-    Friend WithEvents ltxtNextYmd_CDR As pelnodexControls.LabeldTextBox
-    Friend WithEvents ltxtNextYmd_MMSE As pelnodexControls.LabeldTextBox
-    Friend WithEvents ltxtNextYmd_HbA1c As pelnodexControls.LabeldTextBox
-    Friend WithEvents btnH4 As DevComponents.DotNetBar.ButtonX
-    Friend WithEvents StackPanel1 As DevExpress.Utils.Layout.StackPanel
-    Friend WithEvents LabelX13 As DevComponents.DotNetBar.LabelX
-    Friend WithEvents txtADLSum As DevComponents.DotNetBar.Controls.TextBoxX
 
 #Region "인터페이스관련"
     Public Sub New(Optional ByVal SetFocusColor As Boolean = True)
@@ -98,7 +69,6 @@ Partial Public Class 환자평가표091
 
 #Region "InterfaceDeclare"
 
-    Dim _ADKey As ADRGKey
 
 
     Public Property ADKey() As ADRGKey Implements ILtcDrgFuns.ADKey

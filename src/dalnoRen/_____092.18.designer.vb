@@ -22,10 +22,10 @@ Partial Class 환자평가표092
     Friend WithEvents G1aIntegerInput As DevComponents.Editors.IntegerInput
     Public WithEvents A5Panel As System.Windows.Forms.Panel
     Friend WithEvents btnE41_배뇨일지 As DevComponents.DotNetBar.ButtonX
-    Friend WithEvents ltxtNextYmd_GDS As pelnodexControls.LabeldTextBox
-    Friend WithEvents ltxtNextYmd_CDR As pelnodexControls.LabeldTextBox
-    Friend WithEvents ltxtNextYmd_MMSE As pelnodexControls.LabeldTextBox
-    Friend WithEvents ltxtNextYmd_HbA1c As pelnodexControls.LabeldTextBox
+    Friend WithEvents ltxtNextYmd_GDS As cspControls.LabeldTextBox
+    Friend WithEvents ltxtNextYmd_CDR As cspControls.LabeldTextBox
+    Friend WithEvents ltxtNextYmd_MMSE As cspControls.LabeldTextBox
+    Friend WithEvents ltxtNextYmd_HbA1c As cspControls.LabeldTextBox
     Friend WithEvents btnH4 As DevComponents.DotNetBar.ButtonX
     Friend WithEvents StackPanel1 As DevExpress.Utils.Layout.StackPanel
     Friend WithEvents LabelX13 As DevComponents.DotNetBar.LabelX

@@ -1,6 +1,6 @@
 Option Explicit On
 
-Imports pelnodexModCommon
+Imports cspModCommon
 
 Namespace dalnoRen
 Partial Public Class 환자평가표092

@@ -1,4 +1,4 @@
-Imports pelnodexModCommon
+Imports cspModCommon
 Imports FarPoint.Win.Spread
 Namespace dalnoRen
 Partial Public Class 환자평가표092
@@ -102,7 +102,7 @@ Partial Public Class 환자평가표092
     Private Sub optA5_1_KeyDown(sender As Object, e As KeyEventArgs) Handles optA8_6.KeyDown, optA8_5.KeyDown, optA8_4.KeyDown, optA8_3.KeyDown, optA8_2.KeyDown, optA8_1.KeyDown,
         optA7_7.KeyDown, optA7_6.KeyDown, optA7_5.KeyDown, optA7_4.KeyDown, optA7_3.KeyDown, optA7_2.KeyDown, optA7_1.KeyDown,
         optA5_3.KeyDown, optA5_2.KeyDown, optA5_1.KeyDown,
-        chkA12b_8.KeyDown, chkA12b_7.KeyDown, chkA12b_6.KeyDown, chkA12b_5.KeyDown, chkA12b_4.KeyDown, chkA12b_3.KeyDown, chkA12b_2.KeyDown, chkA12b_1.KeyDown,
+        SectionA12bCheck8.KeyDown, SectionA12bCheck7.KeyDown, SectionA12bCheck6.KeyDown, SectionA12bCheck5.KeyDown, SectionA12bCheck4.KeyDown, SectionA12bCheck3.KeyDown, SectionA12bCheck2.KeyDown, SectionA12bCheck1.KeyDown,
         optA12a_1.KeyDown, optA12a_2.KeyDown, optA12a_6.KeyDown, optA12a_3.KeyDown, optA12a_5.KeyDown, optA12a_4.KeyDown,
         SectionA14Check.KeyDown, optA13_1.KeyDown, optA13_0.KeyDown,
         optA11_1.KeyDown, optA11_2.KeyDown, optA11_6.KeyDown, optA11_3.KeyDown, optA11_5.KeyDown, optA11_4.KeyDown,
@@ -208,20 +208,20 @@ Partial Public Class 환자평가표092
         End If
     End Sub
 
-    Private Sub optH1_0_KeyDown(sender As Object, e As KeyEventArgs) Handles chkI5_g.KeyDown, chkI5_f.KeyDown, chkI5e_2.KeyDown, chkI5e_1.KeyDown, chkI5_e.KeyDown, chkI5d_2.KeyDown, chkI5d_1.KeyDown,
+    Private Sub optH1_0_KeyDown(sender As Object, e As KeyEventArgs) Handles CheckI5_g.KeyDown, chkI5_f.KeyDown, chkI5e_2.KeyDown, chkI5e_1.KeyDown, chkI5_e.KeyDown, chkI5d_2.KeyDown, chkI5d_1.KeyDown,
         chkI5_d.KeyDown, chkI5_c.KeyDown, chkI5_b.KeyDown, chkI5_a.KeyDown,
-        chkI4_e.KeyDown, chkI4_d.KeyDown, chkI4_c.KeyDown, chkI4_b.KeyDown, chkI4_a.KeyDown,
+        CheckI4_e.KeyDown, chkI4_d.KeyDown, chkI4_c.KeyDown, chkI4_b.KeyDown, chkI4_a.KeyDown,
         optI3_2.KeyDown, optI3_1.KeyDown, optI3_0.KeyDown, dtiI2b.KeyDown, optI2a_1.KeyDown, optI2a_0.KeyDown,
         optH4b_5.KeyDown, optH4b_0.KeyDown, optH4b_4.KeyDown, optH4b_1.KeyDown, optH4b_3.KeyDown, optH4b_2.KeyDown,
         optH4a_4.KeyDown, optH4a_0.KeyDown, optH4a_3.KeyDown, optH4a_1.KeyDown, optH4a_2.KeyDown,
         optH3b1_1.KeyDown, optH3b1_0.KeyDown, optH3a_1.KeyDown, optH3a_0.KeyDown,
         H23bDateTimeInput.KeyDown, optH23a_1.KeyDown, optH23a_0.KeyDown, optH22_2.KeyDown, optH22_0.KeyDown, optH22_1.KeyDown,
         optH21a_1.KeyDown, optH21a_0.KeyDown, optH1_1.KeyDown, optH1_0.KeyDown,
-        H21bDateTimeInput.KeyDown, txtH23b_1.KeyDown, txtH21b_1.KeyDown, iiH3b_2.KeyDown
+        H21bDateTimeInput.KeyDown, txtH23b_1.KeyDown, txtH21b_1.KeyDown, H3bInput.KeyDown
         If e.KeyCode = Keys.Enter Then SendKeys.Send("{tab}")
     End Sub
 
-    Private Sub chkI5_h_KeyDown(sender As Object, e As KeyEventArgs) Handles chkI5_h.KeyDown
+    Private Sub chkI5_h_KeyDown(sender As Object, e As KeyEventArgs) Handles CheckI5_h.KeyDown
         If e.KeyCode = Keys.Enter Then
             tabPatient.SelectedTab = tabiJK
             ' After the tab changes, the panel takes focus and the Tab moves into its first
@@ -252,12 +252,12 @@ Partial Public Class 환자평가표092
         End If
     End Sub
 
-    Private Sub optJ1_0_KeyDown(sender As Object, e As KeyEventArgs) Handles chkK1_k.KeyDown, chkK1_j.KeyDown, chkK1_i.KeyDown, chkK1_h.KeyDown, chkK1_g.KeyDown, chkK1_f.KeyDown,
-        chkK1_e.KeyDown, chkK1_d.KeyDown, chkK1_c.KeyDown, chkK1_b.KeyDown, chkK1_a.KeyDown,
+    Private Sub optJ1_0_KeyDown(sender As Object, e As KeyEventArgs) Handles CheckK1_k.KeyDown, ChecklistK1ItemJ.KeyDown, ChecklistK1ItemI.KeyDown, ChecklistK1ItemH.KeyDown, ChecklistK1ItemG.KeyDown, ChecklistK1ItemF.KeyDown,
+        ChecklistK1ItemE.KeyDown, ChecklistK1ItemD.KeyDown, ChecklistK1ItemC.KeyDown, ChecklistK1ItemB.KeyDown, ChecklistK1ItemA.KeyDown,
         optK1i2_1.KeyDown, optK1i2_0.KeyDown, optK1i1_1.KeyDown, optK1i1_0.KeyDown,
         optJ4_4.KeyDown, optJ4_3.KeyDown, optJ4_2.KeyDown, optJ4_1.KeyDown, optJ4_0.KeyDown,
         optJ3_1.KeyDown, optJ3_0.KeyDown, optJ2_1.KeyDown, optJ2_0.KeyDown, optJ1_2.KeyDown, optJ1_1.KeyDown, optJ1_0.KeyDown,
-        txtK1e_2.KeyDown, txtK1e_1.KeyDown, iiK1a_1.KeyDown
+        txtK1e_2.KeyDown, txtK1e_1.KeyDown, K1aIntegerInput.KeyDown
         If e.KeyCode = Keys.Enter Then SendKeys.Send("{tab}")
     End Sub
 

@@ -147,7 +147,7 @@ Partial Public Class 환자평가표092
     Friend WithEvents optJ4_2 As System.Windows.Forms.RadioButton
     Friend WithEvents optJ4_1 As System.Windows.Forms.RadioButton
     Friend WithEvents txtK1e_1 As DevComponents.DotNetBar.Controls.TextBoxX
-    Friend WithEvents tabPatient As DevComponents.DotNetBar.TabControl
+    Public WithEvents tabPatient As DevComponents.DotNetBar.TabControl
     Friend WithEvents btnK1_a As DevComponents.DotNetBar.ButtonX
     Friend WithEvents BtnJ1 As DevComponents.DotNetBar.ButtonX
     Friend WithEvents BtnJ3 As DevComponents.DotNetBar.ButtonX

@@ -17,7 +17,7 @@ Partial Public Class 환자평가표092
         End Get
     End Property
 
-    Private ReadOnly Property ILtcDRGControls_optE4a_1 As RadioButton
+    Private ReadOnly Property ILtcDRGControls_optE4a_1 As RadioButton Implements ILtcDRGControls.optE4a_1
         Get
             Return optE4a_1
         End Get
@@ -467,13 +467,13 @@ Partial Public Class 환자평가표092
         End Get
     End Property
 
-    Private ReadOnly Property ILtcDRGControls_K1aIntegerInput As DevComponents.Editors.IntegerInput
+    Private ReadOnly Property ILtcDRGControls_K1aIntegerInput As DevComponents.Editors.IntegerInput Implements ILtcDRGControls.iiK1a_1
         Get
             Return K1aIntegerInput
         End Get
     End Property
 
-    Private ReadOnly Property ILtcDRGControls_E4bIntegerInput As DevComponents.Editors.IntegerInput
+    Private ReadOnly Property ILtcDRGControls_E4bIntegerInput As DevComponents.Editors.IntegerInput Implements ILtcDRGControls.iiE4_b
         Get
             Return E4bIntegerInput
         End Get

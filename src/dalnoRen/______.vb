@@ -1,4 +1,4 @@
-Imports pelnodexModCommon
+Imports cspModCommon
 
 Namespace dalnoRen
 Public Class 패혈증점검표

@@ -54,9 +54,9 @@ Namespace dalnoRen
             chkF1_l.KeyDown, chkF1_k.KeyDown, chkF1_j.KeyDown, chkF1_i.KeyDown, chkF1_h.KeyDown, chkF1_g.KeyDown, chkF1_f.KeyDown, _
             chkF1_e.KeyDown, chkF1_d.KeyDown, chkF1_c.KeyDown, chkF1_b.KeyDown, dtiF1a2b_2.KeyDown, txtF1a2b_1.KeyDown, optF1a2a_1.KeyDown, _
             optF1a2a_0.KeyDown, txtF1a1b_2.KeyDown, txtF1a1b_1.KeyDown, optF1a1a_1.KeyDown, optF1a1a_0.KeyDown, chkI5_f.KeyDown, _
-            chkI5e_2.KeyDown, chkI5e_1.KeyDown, chkI5_e.KeyDown, chkI5d_2.KeyDown, chkI5d_1.KeyDown, chkI5_d.KeyDown, chkI5_c.KeyDown, _
-            chkI5_b.KeyDown, chkI5_a.KeyDown, chkI4_e.KeyDown, chkI4_d.KeyDown, chkI4_c.KeyDown, chkI4b_2.KeyDown, chkI4b_1.KeyDown, _
-            chkI4_b.KeyDown, chkI4_a.KeyDown, optI3_2.KeyDown, optI3_1.KeyDown, optI3_0.KeyDown, dtiI2b.KeyDown, optI2a_1.KeyDown, _
+            chkI5e_2.KeyDown, chkI5e_1.KeyDown, chkI5_e.KeyDown, chkI5d_2.KeyDown, Item5dCheck1.KeyDown, Item5CheckD.KeyDown, Item5CheckC.KeyDown, _
+            Item5CheckB.KeyDown, Item5CheckA.KeyDown, Item4CheckE.KeyDown, Item4CheckD.KeyDown, Item4CheckC.KeyDown, Item4bCheck2.KeyDown, Item4bCheck1.KeyDown, _
+            Item4CheckB.KeyDown, Item4CheckA.KeyDown, optI3_2.KeyDown, optI3_1.KeyDown, optI3_0.KeyDown, Item2bDateTime.KeyDown, optI2a_1.KeyDown, _
             optI2a_0.KeyDown, optH4b_5.KeyDown, optH4b_4.KeyDown, optH4b_3.KeyDown, optH4b_2.KeyDown, optH4b_1.KeyDown, optH4b_0.KeyDown, _
             optH4a_4.KeyDown, optH4a_3.KeyDown, optH4a_2.KeyDown, optH4a_1.KeyDown, optH4a_0.KeyDown, optH3b_1.KeyDown, optH3b_0.KeyDown, _
             optH3a_1.KeyDown, optH3a_0.KeyDown, optH22_2.KeyDown, optH22_1.KeyDown, optH22_0.KeyDown, dtiH21b_2.KeyDown, txtH21b_1.KeyDown, _

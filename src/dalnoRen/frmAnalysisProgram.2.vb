@@ -64,7 +64,7 @@ Partial Public Class frmAnalysisProgram
 
     Friend Function AnalysisCheck() As Boolean
 
-        Dim ExceptList As List(Of String) = GET_list_ExceptCode()
+        Dim ExceptList As List(Of String) = GetList_ExceptCode()
         ' Rebuilt on every run. Each key is a check code that is also the tag of a worksheet cell.
         ' Dictionary.Add throws on a duplicate key, so each code may be added only once per run.
         DicCode = New Dictionary(Of String, String)

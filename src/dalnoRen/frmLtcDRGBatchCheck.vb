@@ -1,7 +1,7 @@
 Imports FarPoint.Win.Spread
 Imports FarPoint.Win.Spread.CellType
 Imports MySql.Data.MySqlClient
-Imports pelnodexModCommon
+Imports cspModCommon
 Imports pelnodexModComSpread
 
 Namespace dalnoRen
@@ -11,7 +11,7 @@ Public Class frmLtcDRGBatchCheck
     Friend EMRSIGN As Integer
     Friend EMRSignAuto As String
     Friend EMRSignFile As String
-    Friend mUsrR As pelnodexVarSetup.clsVarSetup.userRecord
+    Friend mUsrR As cspVarSetup.clsVarSetup.userRecord
     Public Sub New()
 
         ' Windows Form 디자이너에 필요합니다.

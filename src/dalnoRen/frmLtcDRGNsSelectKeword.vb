@@ -1,6 +1,6 @@
 Imports FarPoint.Win
 Imports MySql.Data.MySqlClient
-Imports pelnodexModCommon
+Imports cspModCommon
 Imports pelnodexModComSpread
 
 Namespace dalnoRen

@@ -1,4 +1,4 @@
-Imports pelnodexModCommon
+Imports cspModCommon
 Imports pelnodexModComSpread
 
 Namespace dalnoRen
@@ -89,7 +89,7 @@ Partial Public Class frmLtcEvaluation
             Case "지표17", "지표18"
                 sprList.ActiveSheet = sprList.Sheets("항정신성의약품")
                 ' 지표17 maps to 항정신성 and 지표18 to 최면진정.
-                Call ListLoad_항정신성_최면진정의약품(Ym, If(mCmb = "지표17", clsEvaluation.SungbunOfMedicine.항정신성, clsEvaluation.SungbunOfMedicine.최면진정))
+                Call ListLoad_항정신성_최면진정의약품(Ym, If(mCmb = "지표17", clsEvaluation.SungbunOfMedicine.항정신성의약품, clsEvaluation.SungbunOfMedicine.최면진정의약품))
             Case "지표19"
                 sprList.ActiveSheet = sprList.Sheets("지역사회복귀율")
                 Call ListLoad_지역사회복귀율(Ym)

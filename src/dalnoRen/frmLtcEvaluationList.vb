@@ -1,4 +1,4 @@
-Imports pelnodexModCommon.modCommon
+Imports cspModCommon.modCommon
 Imports pelnodexModComSpread
 Imports pelnodexModComSpread.modComSpread
 Imports DevExpressLib.ComboBoxEditL.Extensions

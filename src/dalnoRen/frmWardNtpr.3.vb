@@ -1,6 +1,6 @@
 Option Strict Off
 Option Explicit On
-Imports pelnodexModCommon
+Imports cspModCommon
 Namespace dalnoRen
 Partial Public Class frmWardNtpr
 	Inherits System.Windows.Forms.Form

@@ -1,5 +1,5 @@
 Imports System.Windows.Forms
-Imports pelnodexModCommon
+Imports cspModCommon
 Imports dalnoRen.Structures
 Namespace dalnoRen
 Partial Module modLtcDRG

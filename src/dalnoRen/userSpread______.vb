@@ -1,4 +1,4 @@
-Imports pelnodexModCommon
+Imports cspModCommon
 
 Namespace dalnoRen
 Partial Public Class userSpread_환자평가표

@@ -1,4 +1,4 @@
-Imports pelnodexModCommon
+Imports cspModCommon
 Imports FarPoint.Win.Spread
 
 Namespace dalnoRen

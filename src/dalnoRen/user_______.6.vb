@@ -1,5 +1,5 @@
 Option Strict Off
-Imports pelnodexModCommon
+Imports cspModCommon
 Imports pelnodexModComSpread
 
 Namespace dalnoRen

@@ -1,16 +1,11 @@
 Imports System.Windows.Forms
 Imports FarPoint.Win.Spread
-Imports pelnodexModCommon
+Imports cspModCommon
 
 Namespace dalnoRen
 Partial Public Class user평가표정보조회
     Inherits System.Windows.Forms.UserControl
 
-    Friend WithEvents sprInfo As FarPoint.Win.Spread.FpSpread
-    Friend WithEvents chkPrev6Month As DevComponents.DotNetBar.Controls.CheckBoxX
-
-    Friend drgForm As IDRGForm
-    Dim ADKey As Structures.ADRGKey
 
 
     Public Function ShowData(ADKey As Structures.ADRGKey, ltcGubun As String, pnl As Control, Optional Ymd As String = "") As Boolean

@@ -1,0 +1,53 @@
+Imports MySql.Data.MySqlClient
+Imports cspModCommon.modCommon
+Imports cspVarSetup.clsVarSetup
+
+Namespace dalnoRen
+''' <summary>
+''' The start. In a hospital the EMR launcher logs the user in, fills the shared globals and calls ClsDRG;
+''' with no launcher here, this does that part from the program's settings and the database.
+''' Arguments: none (the evaluation program), "DRG [chart]" (the acute-care DRG checklist) or "BATCH" (the doctors' batch confirmation).
+''' </summary>
+Public Module Program
+    Sub Main(args As String())
+        Application.EnableVisualStyles()
+        Connect()
+        Dim drg As New ClsDRG
+        Select Case If(args.Length > 0, args(0).ToUpper(), "")
+            Case "DRG"
+                drg.DRGReportLoad(myCon, WSREC, WKSREC, "", LusrR, "1", If(args.Length > 1, args(1), ""))
+            Case "BATCH"
+                drg.batchLDRGChecking(LusrR.Jinchal, LusrR, 0, "", "")
+            Case Else
+                drg.LtcDrgLoad(myCon, WSREC, WKSREC, LusrR)
+        End Select
+        If Application.OpenForms.Count > 0 Then Application.Run(Application.OpenForms(0))
+        myCon.Close()
+    End Sub
+
+    ''' <summary>Opens the connection and fills WSREC, WKSREC and the login user as the launcher would.</summary>
+    Public Sub Connect()
+        Dim s = My.Settings
+        myCon = New MySqlConnection($"server={s.DbServer};port={s.DbPort};database={s.DbName};uid={s.DbUser};pwd={s.DbPassword};charset=utf8mb4;SslMode=None;AllowPublicKeyRetrieval=true")
+        myCon.Open()
+        Dim ws As Object = WSREC
+        ws.DBDir = s.DbName
+        ws.JinryoDir = s.DbName
+        For Each r As DataRow In My_SELECT(myCon, "SELECT ws_field, ws_value FROM wssetup", s.DbName).Rows
+            Dim f = GetType(SuRec).GetField(r("ws_field").ToString())
+            If f IsNot Nothing Then f.SetValue(ws, Convert.ChangeType(r("ws_value"), f.FieldType))
+        Next
+        WSREC = ws
+        Dim saups = My_SELECT(myCon, "SELECT ws_saup, ws_yoyangno, ws_syoyangno, ws_ksetup11 FROM wksetup", s.DbName)
+        ReDim WKSREC(10)
+        For Each r As DataRow In saups.Rows
+            With WKSREC(CInt(r("ws_saup")))
+                .Yoyangno = r("ws_yoyangno").ToString()
+                .SYoyangNo = r("ws_syoyangno").ToString()
+                .kSetup11 = r("ws_ksetup11").ToString()
+            End With
+        Next
+        LusrR.ID = s.LoginUser
+    End Sub
+End Module
+End Namespace
