@@ -23,16 +23,16 @@ db_start() {  # $1: data folder
   DBDIR=$1; DBSOCK=$DBDIR/sock
   if [ ! -d "$DBDIR/data" ]; then
     mkdir -p "$DBDIR"
-    mariadb-install-db --user=root --datadir="$DBDIR/data" --auth-root-authentication-method=socket >/dev/null
+    mariadb-install-db --user=root --datadir="$DBDIR/data" --auth-root-authentication-method=socket >/dev/null 2>&1
     FRESH=1
   else
     FRESH=0
   fi
   mariadbd --user=root --datadir="$DBDIR/data" --socket="$DBSOCK" --port=$DBPORT --bind-address=127.0.0.1 \
-    --pid-file="$DBDIR/pid" --log-error="$DBDIR/err.log" --character-set-server=utf8mb4 --collation-server=utf8mb4_general_ci &
+    --pid-file="$DBDIR/pid" --log-error="$DBDIR/err.log" --character-set-server=utf8mb4 --collation-server=utf8mb4_general_ci 2>/dev/null &
   for _ in $(seq 60); do mariadb -S "$DBSOCK" -e 'select 1' >/dev/null 2>&1 && break; sleep 1; done
   if [ "$FRESH" = 1 ]; then
-    mariadb -S "$DBSOCK" -e "CREATE USER 'ltc'@'%' IDENTIFIED BY 'ltc'; GRANT ALL ON *.* TO 'ltc'@'%';"
+    mariadb -S "$DBSOCK" -e "CREATE USER 'ltc'@'%' IDENTIFIED BY 'ltc'; CREATE USER 'ltc'@'localhost' IDENTIFIED BY 'ltc'; GRANT ALL ON *.* TO 'ltc'@'%'; GRANT ALL ON *.* TO 'ltc'@'localhost';"
     mariadb -S "$DBSOCK" --default-character-set=utf8mb4 < "$ROOT/src/db/schema.sql"
     mariadb -S "$DBSOCK" --default-character-set=utf8mb4 < "$ROOT/stubs/db/sample.sql"
   fi

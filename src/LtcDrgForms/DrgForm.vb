@@ -113,7 +113,7 @@ Partial Public Class DrgForm
         ds = Nothing
 
         YmComboSet(cmbYy, cmbMm, DrgRecord.Startymd)
-        cmbYy.Text = Left(DrgRecord.Startymd, 4)
+        cmbYy.Text = Strings.Left(DrgRecord.Startymd, 4)
         cmbMm.Text = Mid(DrgRecord.Startymd, 5, 2)
         dtpYmd.Value = vbFormat(DrgRecord.Startymd, "0000-00-00")
     End Sub
@@ -270,7 +270,7 @@ Partial Public Class DrgForm
                             ' dot.
                             Dim jsSkCode As String = Replace(Trim(dr.Item("js_skcode") & ""), ".", "")
                             If Len(jsSkCode) > 3 Then
-                                jsSkCode = Left(jsSkCode, 3) & "." & Mid(jsSkCode, 4)
+                                jsSkCode = Strings.Left(jsSkCode, 3) & "." & Mid(jsSkCode, 4)
                             End If
                             Dim jsEtc4 = Trim(dr.Item("js_etc4") & "")
 

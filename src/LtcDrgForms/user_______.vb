@@ -1,5 +1,5 @@
 Imports FarPoint.Win.Spread
-Imports pelnodexModComSpread.modComSpread
+Imports cspModComSpread.modComSpread
 Imports FarPoint.Win
 
 Namespace dalnoRen

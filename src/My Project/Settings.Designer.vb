@@ -52,7 +52,7 @@ Namespace My
             End Get
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSetting(), Global.System.Configuration.DefaultSettingValue("")>
+        <Global.System.Configuration.ApplicationScopedSetting(), Global.System.Configuration.DefaultSettingValue("doc1")>
         Public ReadOnly Property LoginUser() As String
             Get
                 Return CType(Me("LoginUser"), String)

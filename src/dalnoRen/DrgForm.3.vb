@@ -398,7 +398,7 @@ Partial Public Class DrgForm
     Private Shared Function SqlText(ByVal value As String) As String
         ' Escapes the text for use inside a single-quoted SQL literal. Nothing is treated as an
         ' empty string.
-        Return MySql.Data.MySqlClient.MySqlHelper.EscapeString(If(value, ""))
+        Return MySqlConnector.MySqlHelper.EscapeString(If(value, ""))
     End Function
 
     Private Sub cmbYyMm_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbMm.SelectedIndexChanged, cmbYy.SelectedIndexChanged

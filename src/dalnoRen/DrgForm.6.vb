@@ -42,10 +42,10 @@ Partial Public Class DrgForm
         ' cancelling user, signature and time.
         UpdSql = " UPDATE drgreport SET "
         UpdSql = UpdSql & " drr_dc = '1', "
-        UpdSql = UpdSql & " drr_dcuser = '" & MySql.Data.MySqlClient.MySqlHelper.EscapeString(If(DusrR.ID, "")) & "', "
+        UpdSql = UpdSql & " drr_dcuser = '" & MySqlConnector.MySqlHelper.EscapeString(If(DusrR.ID, "")) & "', "
         ' This method does not set EMRSignAuto. When the signature step is skipped, the column
         ' gets whatever value it already held, or an empty string if that is Nothing.
-        UpdSql = UpdSql & " drr_dcsign = '" & MySql.Data.MySqlClient.MySqlHelper.EscapeString(If(EMRSignAuto, "")) & "', "
+        UpdSql = UpdSql & " drr_dcsign = '" & MySqlConnector.MySqlHelper.EscapeString(If(EMRSignAuto, "")) & "', "
         ' The time comes from the database server's clock, as 14 digits in
         ' year-month-day-hour-minute-second order.
         UpdSql = UpdSql & " drr_dcdate = DATE_FORMAT(now(), '%Y%m%d%H%i%s') "

@@ -34,7 +34,7 @@ Partial Public Class DrgForm
                 ' DISTINCT removing repeats.
                 If Trim(DusrR.ID) <> "" Then
                     ' The ID is escaped because it is concatenated into the SQL text.
-                    strSQL = strSQL & " AND euf_user = '" & MySql.Data.MySqlClient.MySqlHelper.EscapeString(DusrR.ID) & "' "
+                    strSQL = strSQL & " AND euf_user = '" & MySqlConnector.MySqlHelper.EscapeString(DusrR.ID) & "' "
                 End If
                 strSQL = strSQL & " AND NOT( mrf_kind IN ( 'SCAN', '차트서식' )) "
                 strSQL = strSQL & " ORDER BY euf_seq ASC "

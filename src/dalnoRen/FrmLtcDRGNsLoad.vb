@@ -9,7 +9,7 @@ Namespace dalnoRen
         Private frmWardNtpr As frmWardNtpr
         Private frmWardVital As frmWardVital
         Private frmWardIOSheet As frmWardIOSheet
-        Private frmWardIOSheetNew As frmWardIOSheetNew
+        Private frmWardIOSheetNew As frmWardIOSheet
         Private frmWardProgress As frmWardProgress
         Private frmMedication As ComPublic.frmMedication
 
@@ -169,7 +169,7 @@ Namespace dalnoRen
                     fType = (Me.frmWardNtpr)
 
                 Case "I/O SHEET"
-                    frmWardIOSheetNew = New frmWardIOSheetNew
+                    frmWardIOSheetNew = New frmWardIOSheet
                     fType = (Me.frmWardIOSheetNew)
 
                 Case "경과기록"
@@ -220,7 +220,7 @@ Namespace dalnoRen
                 Case "임상관찰"
                     Me.frmWardNtpr.ntprList(aKeyR.Chart, strS, strE)
                 Case "I/O SHEET"
-                    Me.frmWardIOSheetNew.mSearch(aKeyR.Chart, strS, strE)
+                    Me.frmWardIOSheetNew.IOSheetLoad(aKeyR.Chart, strS, strE)
                 Case "경과기록"
                     Me.frmWardProgress.ProgressRead(aKeyR.Saup, aKeyR.Chart, strS, strE)
                 Case "투약주사기록"

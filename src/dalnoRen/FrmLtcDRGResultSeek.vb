@@ -470,7 +470,7 @@ Public Class FrmLtcDRGResultSeek
     Private Function SqlEsc(ByVal Value As String) As String
         If Value Is Nothing Then Return ""
 
-        Return MySql.Data.MySqlClient.MySqlHelper.EscapeString(Value)
+        Return MySqlConnector.MySqlHelper.EscapeString(Value)
     End Function
 
     Private Sub btnSearch_Click(sender As Object, e As EventArgs) Handles btnSearch.Click

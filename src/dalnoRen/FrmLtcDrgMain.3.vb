@@ -1,6 +1,6 @@
 Imports cspModCommon.modCommon
 Imports dalnoRen.Structures
-Imports pelnodexModComSpread.modComSpread
+Imports cspModComSpread.modComSpread
 Imports cspModCommon
 
 Imports dalnoRen.modLtcDRG

@@ -1,6 +1,6 @@
 Imports cspCommon.Structures
 Imports cspModCommon
-Imports pelnodexModComSpread
+Imports cspModComSpread
 Imports cspVarSetup
 Imports MySql.Data.MySqlClient
 Imports FarPoint.Win.Spread

@@ -28,7 +28,7 @@ Public Module Program
     ''' <summary>Opens the connection and fills WSREC, WKSREC and the login user as the launcher would.</summary>
     Public Sub Connect()
         Dim s = My.Settings
-        myCon = New MySqlConnection($"server={s.DbServer};port={s.DbPort};database={s.DbName};uid={s.DbUser};pwd={s.DbPassword};charset=utf8mb4;SslMode=None;AllowPublicKeyRetrieval=true")
+        myCon = New MySqlConnection($"server={s.DbServer};port={s.DbPort};database={s.DbName};uid={s.DbUser};pwd={s.DbPassword};charset=utf8mb4;SslMode=None;AllowUserVariables=true")
         myCon.Open()
         Dim ws As Object = WSREC
         ws.DBDir = s.DbName

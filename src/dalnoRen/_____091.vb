@@ -1,7 +1,7 @@
 Imports ComPublic.cBas
 Imports cspControls
 Imports cspModCommon
-Imports pelnodexModComSpread
+Imports cspModComSpread
 Imports FarPoint.Win
 Imports System.ComponentModel
 Imports dalnoRen.Structures

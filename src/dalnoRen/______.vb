@@ -83,7 +83,7 @@ Public Class 패혈증점검표
     ''' Escapes quotes for the inline SQL text. Nothing becomes an empty string.
     ''' </summary>
     Private Shared Function SqlText(ByVal value As String) As String
-        Return MySql.Data.MySqlClient.MySqlHelper.EscapeString(If(value, ""))
+        Return MySqlConnector.MySqlHelper.EscapeString(If(value, ""))
     End Function
 
     ''' <summary>

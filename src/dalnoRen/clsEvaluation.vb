@@ -95,7 +95,7 @@ Public Class clsEvaluation
         result.Columns.Add("척수손상", GetType(String))
         result.Columns.Add("ldl", GetType(emrLtcDrgListRecord))
 
-        Dim sql As String = " SELECT * FROM ltcdrglist "
+        Dim sql As String = " SELECT *, " & Decryptsql("ldl_jumin", "ldljumin") & " FROM ltcdrglist "
         sql &= " WHERE ldl_index = '0' "
         sql &= " AND ldl_yuhyung IN ('04', '05') "
         sql &= $" AND ldl_startymd LIKE '{Ym}%' "
@@ -236,7 +236,7 @@ Public Class clsEvaluation
         result.Columns.Add("체중감소여부", GetType(Single))
         result.Columns.Add("ldl", GetType(emrLtcDrgListRecord))
 
-        Dim sql = " SELECT now.ldl_chart chart, now.ldl_suname suname, now.ldl_etc2 fymd, now.ldl_g4, now.ldl_ibymd, now.ldl_byungsil, now.ldl_yuhyung, now.ldl_jinchal, now.ldl_etc4, "
+        Dim sql = " SELECT now.*, " & Decryptsql("now.ldl_jumin", "ldljumin") & ", now.ldl_chart chart, now.ldl_suname suname, now.ldl_etc2 fymd, now.ldl_g4, now.ldl_ibymd, now.ldl_byungsil, now.ldl_yuhyung, now.ldl_jinchal, now.ldl_etc4, "
         sql &= "       now.ldl_ymd ymd_now, prev.ldl_ymd ymd_prev, "
         sql &= "       now.ldl_h21_b2 weightymd_now, prev.ldl_h21_b2 weightymd_prev, "
         sql &= "       now.ldl_startymd startymd_now, prev.ldl_startymd startymd_prev, "
@@ -356,7 +356,7 @@ Public Class clsEvaluation
         result.Columns.Add("이전방밖으로나오기", GetType(String))
         result.Columns.Add("ldl", GetType(emrLtcDrgListRecord))
 
-        Dim sql = " SELECT ldl_saup, ldl_ymd, ldl_chart, ldl_suname, ldl_byungsil, ldl_yuhyung, ldl_jinchal, ldl_etc4, "
+        Dim sql = " SELECT *, " & Decryptsql("ldl_jumin", "ldljumin") & ", ldl_saup, ldl_ymd, ldl_chart, ldl_suname, ldl_byungsil, ldl_yuhyung, ldl_jinchal, ldl_etc4, "
         sql &= "  ldl_ibymd, ldl_startymd, ldl_d6, ldl_d7, ldl_d8, ldl_d9, "
         sql &= "  ldl_i1_a1, ldl_i1_a2, ldl_i1_a3, ldl_i1_a4 "
         sql &= " FROM ltcdrglist "
@@ -428,7 +428,7 @@ Public Class clsEvaluation
     End Function
 
     Private Shared Function GetDataTable_욕창개선(dte As Date) As DataTable
-        Dim sql = " SELECT ldl_saup, ldl_ymd, ldl_chart, ldl_suname, ldl_ibymd, ldl_byungsil, ldl_yuhyung, ldl_jinchal, ldl_etc4, "
+        Dim sql = " SELECT *, " & Decryptsql("ldl_jumin", "ldljumin") & ", ldl_saup, ldl_ymd, ldl_chart, ldl_suname, ldl_ibymd, ldl_byungsil, ldl_yuhyung, ldl_jinchal, ldl_etc4, "
         sql &= "  ldl_startymd, ldl_i1_a1, ldl_i1_a2, ldl_i1_a3, ldl_i1_a4 "
         If dte.Year >= 2022 Then
             sql &= ", ldl_i5_a, ldl_i5_b, ldl_i5_c, ldl_i5_d "
@@ -575,7 +575,7 @@ Public Class clsEvaluation
         result.Columns.Add("이전통증강도", GetType(String))
         result.Columns.Add("ldl", GetType(emrLtcDrgListRecord))
 
-        Dim sql = " SELECT ldl_saup, ldl_ymd, ldl_chart, ldl_suname, ldl_ibymd, ldl_byungsil, ldl_yuhyung, ldl_jinchal, ldl_etc4, "
+        Dim sql = " SELECT *, " & Decryptsql("ldl_jumin", "ldljumin") & ", ldl_saup, ldl_ymd, ldl_chart, ldl_suname, ldl_ibymd, ldl_byungsil, ldl_yuhyung, ldl_jinchal, ldl_etc4, "
         sql &= "  ldl_startymd, ldl_g2_a, ldl_g2_b1, ldl_g2_b2, ldl_g2_b3 "
         sql &= " FROM ltcdrglist"
         sql &= " WHERE ldl_yuhyung IN ('04', '05') "
@@ -767,7 +767,7 @@ ORDER BY ldl_startymd DESC "
         result.Columns.Add("ldl", GetType(emrLtcDrgListRecord))
 
         Dim sql = $" 
-SELECT ldl_saup, ldl_chart, ldl_suname, ldl_ymd, ldl_ibymd, ldl_byungsil, ldl_yuhyung, ldl_jinchal, ldl_etc4, 
+SELECT *, {Decryptsql("ldl_jumin", "ldljumin")}, ldl_saup, ldl_chart, ldl_suname, ldl_ymd, ldl_ibymd, ldl_byungsil, ldl_yuhyung, ldl_jinchal, ldl_etc4, 
 ldl_startymd, ldl_d1, ldl_d2, ldl_d3, ldl_d4, ldl_d5, ldl_d6, ldl_d7, ldl_d8, ldl_d9, ldl_d10, ldl_etc4
 FROM ltcdrglist 
 WHERE ldl_yuhyung IN ('04', '05') 
@@ -849,7 +849,7 @@ GROUP BY ldl_saup, ldl_chart, ldl_yuhyung, ldl_ibymd "
         result.Columns.Add("요로감염", GetType(String))
         result.Columns.Add("ldl", GetType(emrLtcDrgListRecord))
 
-        Dim sql = " SELECT ldl_startymd, ldl_saup, ldl_chart, ldl_yuhyung, ldl_jinchal, ldl_suname, ldl_ibymd, ldl_byungsil, ldl_f1_c, ldl_etc4 FROM ltcdrglist "
+        Dim sql = " SELECT *, " & Decryptsql("ldl_jumin", "ldljumin") & ", ldl_startymd, ldl_saup, ldl_chart, ldl_yuhyung, ldl_jinchal, ldl_suname, ldl_ibymd, ldl_byungsil, ldl_f1_c, ldl_etc4 FROM ltcdrglist "
         sql &= " WHERE ldl_index = '0' "
         sql &= " AND ldl_yuhyung IN ('04', '05') "
         sql &= $" AND ldl_startymd LIKE '{Ym}%' "
@@ -1356,7 +1356,7 @@ GROUP BY ldl_saup, ldl_chart, ldl_yuhyung, ldl_ibymd "
         result.Columns.Add("ldl", GetType(emrLtcDrgListRecord))
 
         Dim sql As String = $"
-        SELECT ldl_saup, ldl_startymd, ldl_chart, ldl_yuhyung, ldl_jinchal, ldl_suname, ldl_ibymd, ldl_byungsil, ldl_etc4, it_teymd FROM ltcdrglist 
+        SELECT *, {Decryptsql("ldl_jumin", "ldljumin")}, ldl_saup, ldl_startymd, ldl_chart, ldl_yuhyung, ldl_jinchal, ldl_suname, ldl_ibymd, ldl_byungsil, ldl_etc4, it_teymd FROM ltcdrglist 
         LEFT JOIN it 
         ON ldl_chart = it_chart AND ldl_ibymd = it_ibymd 
         WHERE ldl_index = '0' 
@@ -1696,7 +1696,7 @@ GROUP BY jy_yscode, jy_myung "
     End Function
 
     Private Shared Function GetDataTable_욕창처치(dte As Date) As DataTable
-        Dim sql = " SELECT ldl_saup, ldl_ymd, ldl_chart, ldl_suname, ldl_ibymd, ldl_byungsil, ldl_yuhyung, ldl_jinchal, ldl_etc4, "
+        Dim sql = " SELECT *, " & Decryptsql("ldl_jumin", "ldljumin") & ", ldl_saup, ldl_ymd, ldl_chart, ldl_suname, ldl_ibymd, ldl_byungsil, ldl_yuhyung, ldl_jinchal, ldl_etc4, "
         sql &= "  ldl_startymd, ldl_i1_a1, ldl_i1_a2, ldl_i1_a3, ldl_i1_a4 "
         sql &= ", ldl_i5_a, ldl_i5_b, ldl_i5_c, ldl_i5_d "
         sql &= " FROM ltcdrglist "

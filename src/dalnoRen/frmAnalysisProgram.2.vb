@@ -191,13 +191,13 @@ Partial Public Class frmAnalysisProgram
         If DrgListRecord.Version >= "091" Then
             If DrgListRecord.ScoreRecords(9) = 1 Then
                 If ExceptList.Contains("K1_0001") = False Then
-                    If CDbl(DrgListRecord.ComplaintNote) <> 3 Then
+                    If Val(DrgListRecord.ComplaintNote) <> 3 Then
                         DicCode.Add("K1_0001", "선택")
                     End If
                 End If
 
                 If ExceptList.Contains("K1_0002") = False Then
-                    If CDbl(DrgListRecord.ComplaintDetail) <> 3 Then
+                    If Val(DrgListRecord.ComplaintDetail) <> 3 Then
                         DicCode.Add("K1_0002", "선택")
                     End If
                 End If
@@ -205,13 +205,13 @@ Partial Public Class frmAnalysisProgram
         Else
             If DrgListRecord.ScoreRecords(10) = 1 Then
                 If ExceptList.Contains("K1_0001") = False Then
-                    If CDbl(DrgListRecord.ComplaintNote) <> 3 Then
+                    If Val(DrgListRecord.ComplaintNote) <> 3 Then
                         DicCode.Add("K1_0001", "선택")
                     End If
                 End If
 
                 If ExceptList.Contains("K1_0002") = False Then
-                    If CDbl(DrgListRecord.ComplaintDetail) <> 3 Then
+                    If Val(DrgListRecord.ComplaintDetail) <> 3 Then
                         DicCode.Add("K1_0002", "선택")
                     End If
                 End If
@@ -437,7 +437,7 @@ Partial Public Class frmAnalysisProgram
         If DrgListRecord.Byungsil <> "" Then
             ' The ward/room/bed text is split 3/4/2 characters. For example, "ABC1234XY" becomes
             ' "ABC/1234/XY".
-            fstDate("병동", Left(DrgListRecord.Byungsil, 3) & "/" & Mid(DrgListRecord.Byungsil, 4, 4) & "/" & Mid(DrgListRecord.Byungsil, 8, 2))
+            fstDate("병동", Strings.Left(DrgListRecord.Byungsil, 3) & "/" & Mid(DrgListRecord.Byungsil, 4, 4) & "/" & Mid(DrgListRecord.Byungsil, 8, 2))
         End If
         fstDate("ADL점수", DrgListRecord.ADL)
 

@@ -50,7 +50,7 @@ Partial Public Class frmAnalysisProgramList
             Loop While i <= k
         End With
 
-        SQL = " SELECT * FROM ltcdrglist "
+        SQL = " SELECT *, " & modCommon.Decryptsql("ldl_jumin", "ldljumin") & " FROM ltcdrglist "
         SQL += " WHERE ldl_index = '0' "
         SQL += " AND ldl_dc <> '1' "
         ' The start date is stored as text beginning with year and month, so a prefix match on

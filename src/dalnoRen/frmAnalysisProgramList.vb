@@ -156,7 +156,7 @@ Partial Public Class frmAnalysisProgramList
         Dim ver As String = GetVersionFromYm(ym)
         Dim b6 = If(ver >= "091", "ldl_h3_b1", "ldl_h3_b")
 
-        Dim strSQL = " SELECT * "
+        Dim strSQL = " SELECT *, " & Decryptsql("ldl_jumin", "ldljumin")
         ' BscodeJinchal is the latest room record of the same admission dated on or before the
         ' assessment start. The room code is space-padded to 9 characters and followed by the
         ' jinchal value.

@@ -2,7 +2,7 @@ Imports FarPoint.Win.Spread
 Imports FarPoint.Win.Spread.CellType
 Imports MySql.Data.MySqlClient
 Imports cspModCommon
-Imports pelnodexModComSpread
+Imports cspModComSpread
 
 Namespace dalnoRen
 Public Class frmLtcDRGBatchCheck

@@ -1,7 +1,7 @@
 Imports FarPoint.Win
 Imports MySql.Data.MySqlClient
 Imports cspModCommon
-Imports pelnodexModComSpread
+Imports cspModComSpread
 
 Namespace dalnoRen
 Public Class frmLtcDRGNsSelectKeword

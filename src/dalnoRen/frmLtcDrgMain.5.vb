@@ -50,15 +50,13 @@ Partial Public Class FrmLtcDrgMain
         ' deleted records never appear. Newest admission and start date come first.
         strQuery = String.Format(
             " 
-SELECT 
-ldl_version, ldl_index, ldl_yuhyung, ldl_auto, ldl_ymd, ldl_ibymd, ldl_startymd, ldl_tester, 
-ldl_d1, ldl_d2, ldl_d3, ldl_d4, ldl_d5, ldl_d6, ldl_d7, ldl_d8, ldl_d9, ldl_d10, 
-ldl_etc4 AS yscode, ldl_etc5 AS ysmyung, ldl_etc11 ADL, ldl_doctor 
+SELECT *, {2}, 
+ldl_etc4 AS yscode, ldl_etc5 AS ysmyung, ldl_etc11 ADL 
 FROM ltcdrglist 
 WHERE ldl_chart = '{0}' 
 AND ldl_index = '{1}' 
 AND ldl_dc <> '1' 
-ORDER BY ldl_ibymd DESC, ldl_startymd DESC ", MySqlHelper.EscapeString(ADKey.Chart), myTabIndex)
+ORDER BY ldl_ibymd DESC, ldl_startymd DESC ", MySqlHelper.EscapeString(ADKey.Chart), myTabIndex, Decryptsql("ldl_jumin", "ldljumin"))
         myData = My_SELECT(myCon, strQuery, WSREC.DBDir)
         If myData.Rows.Count > 0 Then
             Dim resolver As New ColumnIndexResolver(Nothing)
@@ -109,7 +107,7 @@ ORDER BY ldl_ibymd DESC, ldl_startymd DESC ", MySqlHelper.EscapeString(ADKey.Cha
                     End If
                     ldlR.Tester = Trim(myRow("ldl_tester") & "")
                     .Cells(i, 0).Tag = ldlR
-                    .Cells(i, hd("작성일자")).Value = vbFormat(ldlR.Ymd, "0000-00-00")
+                    .Cells(i, .Columns("작성일자").Index).Value = vbFormat(ldlR.Ymd, "0000-00-00")
                     .Cells(i, hd("입원일자")).Value = vbFormat(ldlR.Ibymd, "0000-00-00")
                     .Cells(i, hd("시작일자")).Value = vbFormat(ldlR.Startymd, "0000-00-00")
                     .Cells(i, hd("유형")).Value = vbFormat(ldlR.Yuhyung, "00")

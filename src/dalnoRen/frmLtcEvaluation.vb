@@ -1,5 +1,5 @@
 Imports cspModCommon
-Imports pelnodexModComSpread
+Imports cspModComSpread
 
 Namespace dalnoRen
 Partial Public Class frmLtcEvaluation

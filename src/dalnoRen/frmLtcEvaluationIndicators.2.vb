@@ -1,4 +1,4 @@
-Imports pelnodexModComSpread
+Imports cspModComSpread
 
 Namespace dalnoRen
 Partial Public Class frmLtcEvaluationIndicators

@@ -1,6 +1,6 @@
 Imports cspModCommon.modCommon
-Imports pelnodexModComSpread
-Imports pelnodexModComSpread.modComSpread
+Imports cspModComSpread
+Imports cspModComSpread.modComSpread
 Imports DevExpressLib.ComboBoxEditL.Extensions
 Imports FarPoint.Win
 Imports FarPoint.Win.Spread
@@ -436,13 +436,13 @@ Public Class frmLtcEvaluationList
 
             If year >= 2022 Then
                 Dim jijukBokgwi = {1, 7}
-                For Each month In jijukBokgwi
+                For Each month As Integer In jijukBokgwi
                     .AddSpanCell(.Rows("지역사회복귀율").Index, .Columns($"{month}월").Index, 1, 6)
                 Next
             End If
 
             Dim 항정신성의약품 = {1, 7}
-            For Each month In 항정신성의약품
+            For Each month As Integer In 항정신성의약품
                 .AddSpanCell(.Rows("항정신성의약품").Index, .Columns($"{month}월").Index, 1, 6)
             Next
 

@@ -21,7 +21,7 @@ Public Class frmWardProgress
     ''' Nothing becomes an empty string before escaping for the quoted literals.
     ''' </summary>
     Private Function EscapeSql(ByVal value As String) As String
-        Return MySql.Data.MySqlClient.MySqlHelper.EscapeString(If(value, ""))
+        Return MySqlConnector.MySqlHelper.EscapeString(If(value, ""))
     End Function
 
     Public Sub ProgressRead(ByVal Saup As String, ByVal Chart As String, ByVal Symd As String, ByVal Eymd As String)

@@ -11,7 +11,7 @@ Module modDRG
     ''' </summary>
     Private Function EscapeLiteral(value As String) As String
         If value Is Nothing Then Return ""
-        Return MySql.Data.MySqlClient.MySqlHelper.EscapeString(value)
+        Return MySqlConnector.MySqlHelper.EscapeString(value)
     End Function
 
     ''' <summary>

@@ -59,7 +59,6 @@ Partial Module modLtcDRG
         End Select
 
         If Not isOldVer Then
-            LDRGCode = ""
             If Trim(ldlR.Yuhyung) = "08" Then
                 LDRGCode = Left(LDRGCode, 3)
             End If
@@ -225,8 +224,8 @@ Partial Module modLtcDRG
         '공란
         wYoyangKiho2 = wYoyangKiho2 + hLeft("", 5)
 
-        ' The trailing blank filler, the DRG code and a final blank have been appended by this
-        ' point. For the newer layout the DRG code is empty because it was cleared earlier.
+        ' The trailing blank filler, the DRG code (its first three characters) and a final blank
+        ' have been appended by this point.
         rtnVal = wYoyangKiho2
 
         LtcDRGMakingString = rtnVal

@@ -46,11 +46,11 @@ Partial Public Class userSpread_환자평가표
                 oSet("차트번호", .Chart & "-" & .Yuhyung)
                 ' Splits the value into characters 1-3, 4-7 and 8-9. "ABCDEFGHI" gives
                 ' "ABC/DEFG/HI". Shorter values give empty parts instead of an error.
-                oSet("병실", Left(.Byungsil, 3) & "/" & Mid(.Byungsil, 4, 4) & "/" & Mid(.Byungsil, 8, 2))
+                oSet("병실", Strings.Left(.Byungsil, 3) & "/" & Mid(.Byungsil, 4, 4) & "/" & Mid(.Byungsil, 8, 2))
                 oSet("환자성명", .Suname)
                 ' Only the first seven characters are passed, so the rest of the number never
                 ' reaches the form.
-                oSet("주민등록번호", CStr(modCommon.sFormat(Left(.Jumin, 7), "000000-0******")))
+                oSet("주민등록번호", CStr(modCommon.sFormat(Strings.Left(.Jumin, 7), "000000-0******")))
                 ' Val turns an eight-digit yyyymmdd string into a number, and the placeholders
                 ' split it 4-2-2. An empty value gives 0 and prints as all zeros.
                 oSet("입원일", Format(Val(.Ibymd), "0000년 00월 00일"))

@@ -50,7 +50,7 @@ Partial Public Class user평가표정보조회
 
     Private Function MinusWeight(ByVal Symd As String, ByVal Eymd As String) As Boolean
         sprInfo.ActiveSheet.RowCount = 0
-        Dim strSql As String = " SELECT ldl_startymd, ldl_h21_b1 FROM ltcdrglist "
+        Dim strSql As String = " SELECT *, " & Decryptsql("ldl_jumin", "ldljumin") & " FROM ltcdrglist "
         strSql &= " WHERE ldl_index = '0' "
         strSql &= " AND ldl_chart = '" & ADKey.Chart & "' "
         strSql &= " AND ldl_yuhyung = '" & ADKey.Yuhyung & "' "

@@ -226,7 +226,7 @@ Partial Public Class user평가표정보조회
                          LEFT(bl_k_gubun, 2) = '04'
                         )"
 
-            Dim dr As MySql.Data.MySqlClient.MySqlDataReader = MyReader(myCon, sSql, WSREC.DBDir)
+            Dim dr As MySqlConnector.MySqlDataReader = MyReader(myCon, sSql, WSREC.DBDir)
             If dr.HasRows Then
                 Dim bCnt As Integer = -1
                 Dim lstBesik As New List(Of BesikData)

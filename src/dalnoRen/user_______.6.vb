@@ -1,6 +1,6 @@
 Option Strict Off
 Imports cspModCommon
-Imports pelnodexModComSpread
+Imports cspModComSpread
 
 Namespace dalnoRen
 Partial Public Class user평가표정보조회

@@ -24,6 +24,14 @@ CREATE TABLE IF NOT EXISTS bsbase (bsb_index VARCHAR(64) DEFAULT '', bsb_station
   bsb_stationname VARCHAR(64) DEFAULT '', bsb_ward VARCHAR(64) DEFAULT '');
 CREATE TABLE IF NOT EXISTS baselist (bl_gubun VARCHAR(64) DEFAULT '', bl_code VARCHAR(64) DEFAULT '',
   bl_myung VARCHAR(255) DEFAULT '');
+CREATE TABLE IF NOT EXISTS serversetup (ss_section VARCHAR(64) DEFAULT '', ss_key VARCHAR(64) DEFAULT '',
+  ss_value VARCHAR(255) DEFAULT '', PRIMARY KEY (ss_section, ss_key));
+CREATE TABLE IF NOT EXISTS loginlog (ll_auto INT AUTO_INCREMENT PRIMARY KEY, ll_user VARCHAR(64) DEFAULT '',
+  ll_program VARCHAR(64) DEFAULT '', ll_computer VARCHAR(64) DEFAULT '', ll_indate VARCHAR(64) DEFAULT '',
+  ll_outdate VARCHAR(64) DEFAULT '');
+CREATE TABLE IF NOT EXISTS userauth (ua_id VARCHAR(64) DEFAULT '', ua_program VARCHAR(64) DEFAULT '');
+CREATE TABLE IF NOT EXISTS jumdanga (jd_saup VARCHAR(64) DEFAULT '', jd_kind VARCHAR(64) DEFAULT '',
+  jd_ymd VARCHAR(64) DEFAULT '', jd_danga DOUBLE DEFAULT 0);
 
 CREATE TABLE IF NOT EXISTS it (it_auto INT AUTO_INCREMENT PRIMARY KEY, it_chart VARCHAR(64) DEFAULT '',
   it_ibymd VARCHAR(64) DEFAULT '', it_fymd VARCHAR(64) DEFAULT '', it_teymd VARCHAR(64) DEFAULT '',

@@ -128,7 +128,14 @@ Namespace DevComponents.DotNetBar
             MyBase.OnPaint(e)
             If SubItems.Count = 0 Then Return
             Dim x = Width - SubItemsExpandWidth \ 2 - 1, y = Height \ 2
-            e.Graphics.FillPolygon(New SolidBrush(ForeColor), {New Point(x - 3, y - 1), New Point(x + 4, y - 1), New Point(x, y + 3)})
+            Using b As New SolidBrush(ForeColor)
+                e.Graphics.FillPolygon(b, {New Point(x - 3, y - 1), New Point(x + 4, y - 1), New Point(x, y + 3)})
+            End Using
+        End Sub
+
+        Protected Overrides Sub Dispose(disposing As Boolean)
+            If disposing Then _menu.Dispose()
+            MyBase.Dispose(disposing)
         End Sub
 
         Protected Overrides Sub OnHandleCreated(e As EventArgs)
@@ -156,7 +163,7 @@ Namespace DevComponents.DotNetBar
                 If m.Msg <> &H100 AndAlso m.Msg <> &H104 Then Return False
                 Dim keys = CType(CInt(m.WParam.ToInt64() And &HFFFF), Keys) Or Control.ModifierKeys
                 For Each b In Buttons.ToArray()
-                    If b.Shortcuts.Contains(CType(keys, eShortcut)) AndAlso b.Enabled AndAlso b.Visible AndAlso b.FindForm() Is Form.ActiveForm Then
+                    If b.Shortcuts.Contains(CType(keys, eShortcut)) AndAlso b.Enabled AndAlso b.Visible AndAlso b.FindForm()?.ContainsFocus Then
                         b.PerformClick()
                         Return True
                     End If

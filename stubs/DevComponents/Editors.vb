@@ -113,13 +113,14 @@ Namespace DevComponents.Editors.DateTimeAdv
         Public Property TodayButtonVisible As Boolean
     End Class
 
-    ' A date picker that can be empty: Value = Nothing (Date.MinValue), Text = "" or text that is no
-    ' date empties it; then Value gives Date.MinValue, Text gives "" and the box shows blank. Text of
-    ' a date follows Format: yyyy-MM-dd, or CustomFormat when Format is Custom.
+    ' A date picker that can be empty, as it is until a value is set: Value = Nothing (Date.MinValue),
+    ' Text = "" or text that is no date empties it; then Value gives Date.MinValue, Text gives "" and
+    ' the box shows blank. Text of a date follows Format: yyyy-MM-dd, or CustomFormat when Custom.
     Public Class DateTimeInput
         Inherits DateTimePicker
         Implements System.ComponentModel.ISupportInitialize
-        Private _empty, _setting, _raised As Boolean
+        Private _empty As Boolean = True
+        Private _setting, _raised As Boolean
         Private _format As eDateTimePickerFormat
         Private _customFormat As String = ""
 
@@ -179,10 +180,10 @@ Namespace DevComponents.Editors.DateTimeAdv
                     _empty = value < MinimumDateTime OrElse value > MaximumDateTime
                     If Not _empty Then MyBase.Value = value
                     ApplyFormat()
+                    If wasEmpty <> _empty AndAlso Not _raised Then OnValueChanged(EventArgs.Empty)
                 Finally
                     _setting = False
                 End Try
-                If wasEmpty <> _empty AndAlso Not _raised Then OnValueChanged(EventArgs.Empty)
             End Set
         End Property
 

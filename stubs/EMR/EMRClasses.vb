@@ -10,7 +10,7 @@ Namespace cspEMRAuth
     Public Class clsEMRAuth
         ' Writes the captured signature to signFile, as the pad does after a signature.
         Public Function EMRSignRequest(signFile As String, basePath As String) As Boolean
-            IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(signFile))
+            IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(signFile.Replace("\", IO.Path.DirectorySeparatorChar)))
             IO.File.WriteAllBytes(signFile, cspModCommon.SignImage(Environment.UserName))
             Return True
         End Function

@@ -266,7 +266,7 @@ Namespace FarPoint.Win.Spread.CellType
         Inherits HeaderRenderer
     End Class
     Public Class EnhancedRowHeaderRenderer
-        Inherits HeaderRenderer
+        Inherits ColumnHeaderRenderer
     End Class
     Public Class FlatColumnHeaderRenderer
         Inherits HeaderRenderer

@@ -5,10 +5,6 @@ Imports System.Drawing.Drawing2D
 
 Namespace FarPoint.Win.Spread
     Public Class SpreadView
-        Public ReadOnly Property Owner As FpSpread
-        Friend Sub New(owner As FpSpread)
-            Me.Owner = owner
-        End Sub
     End Class
 
     Public Class CellClickEventArgs
@@ -58,11 +54,10 @@ Namespace FarPoint.Win.Spread
         Never
         Always
     End Enum
-    Public Enum TabStripPolicy
-        AsNeeded
-        Never
-        Always
-    End Enum
+    ' A class rather than an enum, so that a file importing it gets only these three names.
+    Public NotInheritable Class TabStripPolicy
+        Public Shared ReadOnly AsNeeded As New TabStripPolicy, Never As New TabStripPolicy, Always As New TabStripPolicy
+    End Class
     Public Enum TabStripButtonPolicy
         AsNeeded
         Never
@@ -239,11 +234,11 @@ Namespace FarPoint.Win.Spread
     End Class
     Public Class FlatFocusIndicatorRenderer
         Public Property Color As Color
+        Public Sub New(ParamArray settings As Object())
+        End Sub
     End Class
     Public Class EnhancedFocusIndicatorRenderer
         Inherits FlatFocusIndicatorRenderer
-        Public Sub New(ParamArray settings As Object())
-        End Sub
     End Class
     Public Class FlatInterfaceRenderer
         Public Property ArrowColorDisabled As Color
@@ -382,15 +377,10 @@ Namespace FarPoint.Win.Spread
         Public Property Margin As New PrintMargin
         Public Property Header As String = ""
         Public Property Footer As String = ""
-        Public Property JobName As String = ""
-        Public Property Printer As String
         Public Property UseMax As Boolean = True
         Public Property UseSmartPrint As Boolean
         Public Property SmartPrintPagesWide As Integer = 1
         Public Property SmartPrintPagesTall As Integer = 1
         Public Property SmartPrintRules As New SmartPrintRulesCollection
-        Public Property ZoomFactor As Single = 1
-        Public Property RepeatRowStart As Integer = -1
-        Public Property RepeatRowEnd As Integer = -1
     End Class
 End Namespace

@@ -22,7 +22,7 @@ Namespace FarPoint.Win.Spread
 
         Public Shared Sub Print(spread As FpSpread, sheet As SheetView)
             Dim p As New SheetPrinter(sheet)
-            Dim doc As New PrintDocument With {.DocumentName = If(sheet.PrintInfo.JobName = "", sheet.SheetName, sheet.PrintInfo.JobName)}
+            Dim doc As New PrintDocument With {.DocumentName = sheet.SheetName}
             Dim land = sheet.PrintInfo.Orientation = PrintOrientation.Landscape
             Dim dir = Environment.GetEnvironmentVariable("LTCDRG_PRINT_DIR")
             Dim toFiles = Not String.IsNullOrEmpty(dir)
@@ -51,7 +51,6 @@ Namespace FarPoint.Win.Spread
                 Return
             End If
             doc.DefaultPageSettings.Landscape = land
-            If Not String.IsNullOrEmpty(sheet.PrintInfo.Printer) Then doc.PrinterSettings.PrinterName = sheet.PrintInfo.Printer
             If sheet.PrintInfo.ShowPrintDialog Then
                 Using dlg As New PrintDialog With {.Document = doc, .UseEXDialog = True}
                     If dlg.ShowDialog(spread) <> DialogResult.OK Then Return
@@ -86,7 +85,7 @@ Namespace FarPoint.Win.Spread
             Dim body = Me.Body(page)
             Dim full = GridLayout.Build(s, 0, 0, 0, 0, Integer.MaxValue \ 4, Integer.MaxValue \ 4, colHdr, rowHdr)
             Dim w = Math.Max(1, full.Right()), h = Math.Max(1, full.Bottom())
-            scale = If(pi.ZoomFactor > 0, pi.ZoomFactor, 1)
+            scale = 1
             Dim rule = pi.SmartPrintRules?.OfType(Of ScaleRule)().FirstOrDefault()
             If rule IsNot Nothing Then
                 Dim f = rule.StartFactor, stepF = Math.Max(0.001F, Math.Abs(rule.Interval))

@@ -1,7 +1,7 @@
 ' Stand-in for FarPoint.Win.Spread's sheet model (SheetView, Cell, Row, Column, headers, styles).
-' A SheetView keeps its own cell store: a list of rowList, each with a dictionary of cells (values, tags, notes, colours,
+' A SheetView keeps its own cell store: a list of rows, each with a dictionary of cells (values, tags, notes, colours,
 ' fonts, locks, cell types, spans, borders); row-header cells sit in the same row under negative keys, so adding,
-' removing and sorting rowList carries them along. Cell, Row and Column are views on that store by index.
+' removing and sorting rows carries them along. Cell, Row and Column are views on that store by index.
 Imports System.ComponentModel
 Imports FarPoint.Win.Spread.CellType
 
@@ -81,8 +81,8 @@ Namespace FarPoint.Win.Spread
     Public Class NamedStyle
         Inherits StyleInfo
         Public Property Name As String
-        Public Sub New(Optional name As String = "")
-            Me.Name = name
+        Public Sub New(Optional name As String = "", Optional parent As String = Nothing)
+            Me.Name = name : Me.Parent = parent
         End Sub
     End Class
 
@@ -351,7 +351,8 @@ Namespace FarPoint.Win.Spread
             If e.V = CellVerticalAlignment.General Then e.V = CellVerticalAlignment.Center
             If e.H = CellHorizontalAlignment.General Then
                 Dim v = cd?.Value
-                e.H = If(hdr, CellHorizontalAlignment.Center, If(v IsNot Nothing AndAlso Not TypeOf v Is String AndAlso IsNumeric(v), CellHorizontalAlignment.Right, CellHorizontalAlignment.Left))
+                Dim num = v IsNot Nothing AndAlso Not TypeOf v Is String AndAlso Not TypeOf v Is Boolean AndAlso IsNumeric(v)
+                e.H = If(hdr OrElse TypeOf e.Type Is CheckBoxCellType, CellHorizontalAlignment.Center, If(num, CellHorizontalAlignment.Right, CellHorizontalAlignment.Left))
             End If
             e.Locked = If(chain.Select(Function(x) x.Locked).FirstOrDefault(Function(x) x.HasValue), False)
             e.Border = cd?.Border
@@ -457,11 +458,12 @@ Namespace FarPoint.Win.Spread
         Public Function GetCellFromTag(start As Cell, tag As String) As Cell
             Dim r0 = If(start Is Nothing, 0, start.Row.Index), c0 = If(start Is Nothing, -1, start.Column.Index)
             For r = r0 To rowList.Count - 1
-                For Each k In rowList(r).Cells.Keys.Where(Function(x) x >= 0 AndAlso x < colList.Count).OrderBy(Function(x) x)
-                    If r = r0 AndAlso k <= c0 Then Continue For
-                    Dim t = rowList(r).Cells(k).Tag
-                    If t IsNot Nothing AndAlso t.ToString() = tag Then Return New Cell(Me, Area.Data, r, k, r, k)
+                Dim best = Integer.MaxValue
+                For Each kv In rowList(r).Cells
+                    If kv.Key < 0 OrElse kv.Key >= best OrElse kv.Key >= colList.Count OrElse (r = r0 AndAlso kv.Key <= c0) Then Continue For
+                    If kv.Value.Tag IsNot Nothing AndAlso kv.Value.Tag.ToString() = tag Then best = kv.Key
                 Next
+                If best < Integer.MaxValue Then Return New Cell(Me, Area.Data, r, best, r, best)
             Next
             Return Nothing
         End Function
@@ -490,7 +492,7 @@ Namespace FarPoint.Win.Spread
             End Using
             Return h
         End Function
-        ' Reorders the rowList by the values in one column (numbers as numbers, otherwise as text).
+        ' Reorders the rows by the values in one column (numbers as numbers, otherwise as text).
         Public Sub SortRows(column As Integer, ascending As Boolean, showIndicator As Boolean)
             Dim keyOf = Function(ln As LineData) As Object
                             Dim cd As CellData = Nothing
@@ -704,7 +706,7 @@ Namespace FarPoint.Win.Spread
         End Function
     End Class
 
-    ' A row (or a block of rowList) of the data area or of a header; index -1 is the collection's Default.
+    ' A row (or a block of rows) of the data area or of a header; index -1 is the collection's Default.
     Public Class Row
         Private ReadOnly s As SheetView, a As Area, i1, i2 As Integer
         Friend Sub New(sheet As SheetView, area As Area, index As Integer, index2 As Integer)
@@ -756,6 +758,7 @@ Namespace FarPoint.Win.Spread
             End Get
             Set(v As String)
                 SetAll(Sub(l) l.Label = v)
+                If i1 >= 0 AndAlso s.RowHeader.ColumnCount > 0 Then s.RowHeader.Cells(i1, s.RowHeader.ColumnCount - 1, i2, s.RowHeader.ColumnCount - 1).Value = v
             End Set
         End Property
         Public Property Tag As Object
@@ -903,6 +906,7 @@ Namespace FarPoint.Win.Spread
             End Get
             Set(v As String)
                 SetAll(Sub(l) l.Label = v)
+                If i1 >= 0 AndAlso s.ColumnHeader.RowCount > 0 Then s.ColumnHeader.Cells(s.ColumnHeader.RowCount - 1, i1, s.ColumnHeader.RowCount - 1, i2).Value = v
             End Set
         End Property
         Public Property Tag As Object

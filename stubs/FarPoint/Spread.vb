@@ -175,7 +175,7 @@ Namespace FarPoint.Win.Spread
         Private tabs As New List(Of Tuple(Of Integer, Rectangle))
         Private lay As GridLayout
         Private anchorRow, anchorCol As Integer, dragging As Boolean
-        Private ReadOnly maps As New Dictionary(Of InputMapMode, InputMap)
+        Private ReadOnly maps As New Dictionary(Of String, InputMap)
 
         Public Sub New()
             _sheets = New SheetViewCollection(Me)
@@ -211,7 +211,7 @@ Namespace FarPoint.Win.Spread
         Public ReadOnly Property VerticalScrollBar As New FpScrollBar
         Public Property HorizontalScrollBarPolicy As ScrollBarPolicy
         Public Property VerticalScrollBarPolicy As ScrollBarPolicy
-        Private _tabPolicy As TabStripPolicy
+        Private _tabPolicy As TabStripPolicy = TabStripPolicy.AsNeeded
         Public Property TabStripPolicy As TabStripPolicy
             Get
                 Return _tabPolicy
@@ -255,15 +255,22 @@ Namespace FarPoint.Win.Spread
         End Sub
 
         Public Function GetRootWorkbook() As SpreadView
-            Return New SpreadView(Me)
+            Return New SpreadView()
         End Function
         Public Sub SetInputMap(mode As InputMapMode, map As InputMap)
-            maps(mode) = map
+            maps(mode.ToString()) = map
         End Sub
-        Public Function GetInputMap(mode As InputMapMode) As InputMap
-            Dim m As InputMap = Nothing
-            If Not maps.TryGetValue(mode, m) Then m = New InputMap : maps(mode) = m
-            Return m
+        Public Sub SetInputMap(mode As InputMapMode, operation As OperationMode, map As InputMap)
+            maps(mode.ToString() & "/" & operation.ToString()) = map
+        End Sub
+        ' The action bound to a key: the focused maps first (for the sheet's operation mode, then any), then the ancestor maps.
+        Private Function KeyAction(key As Keys) As SpreadActions
+            Dim op = If(ActiveSheet?.OperationMode, OperationMode.Normal).ToString()
+            For Each k In {"WhenFocused/" & op, "WhenFocused", "WhenAncestorOfFocused/" & op, "WhenAncestorOfFocused"}
+                Dim m As InputMap = Nothing
+                If maps.TryGetValue(k, m) AndAlso m.Has(key) Then Return m.Get(New Keystroke(key, Keys.None))
+            Next
+            Return SpreadActions.None
         End Function
         Public Sub SetViewportTopRow(viewport As Integer, row As Integer)
             If ActiveSheet IsNot Nothing Then ActiveSheet.TopRow = Math.Max(0, row) : Invalidate()
@@ -271,7 +278,7 @@ Namespace FarPoint.Win.Spread
         Public Sub SetViewportTopRow(rowViewport As Integer, columnViewport As Integer, row As Integer)
             SetViewportTopRow(rowViewport, row)
         End Sub
-        Public Sub SetActiveViewport(rowViewport As Integer, columnViewport As Integer)
+        Public Sub SetActiveViewport(sheet As Integer, rowViewport As Integer, columnViewport As Integer)
         End Sub
         Public Sub PrintSheet(sheet As Integer)
             EndEdit(True)
@@ -297,7 +304,7 @@ Namespace FarPoint.Win.Spread
 
         ' --- layout and painting ---
         Private Function TabsShown() As Boolean
-            Return _tabPolicy = TabStripPolicy.Always OrElse (_tabPolicy = TabStripPolicy.AsNeeded AndAlso _sheets.Where(Function(s) s.Visible).Count() > 1)
+            Return _tabPolicy Is TabStripPolicy.Always OrElse (_tabPolicy Is TabStripPolicy.AsNeeded AndAlso _sheets.Where(Function(s) s.Visible).Count() > 1)
         End Function
         Private Function Viewport() As Rectangle
             Dim b = If(BorderStyle = BorderStyle.None, 0, 1)
@@ -506,7 +513,7 @@ Namespace FarPoint.Win.Spread
                 Case Keys.End : MoveActive(s, 0, s.ColumnCount)
                 Case Keys.Tab : MoveActive(s, 0, If(shift, -1, 1), True)
                 Case Keys.Enter
-                    Dim act = GetInputMap(InputMapMode.WhenAncestorOfFocused).Get(New Keystroke(Keys.Return, keyData And Keys.Modifiers))
+                    Dim act = KeyAction(keyData)
                     If act = SpreadActions.MoveToNextColumn OrElse act = SpreadActions.MoveToNextColumnWrap Then MoveActive(s, 0, 1, True) Else MoveActive(s, If(shift, -1, 1), 0)
                 Case Keys.Space
                     ActivateCell(s, s.ActiveRowIndex, s.ActiveColumnIndex)

@@ -8,6 +8,7 @@ Namespace FarPoint.Win
         Auto
         [On]
         Off
+        [False]
     End Enum
     Public Enum RenderStyle
         Normal

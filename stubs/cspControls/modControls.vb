@@ -7,7 +7,7 @@ Namespace cspControls
         Public Sub ComboSet_Saup(cmb As ComboBox, ymd As String, Optional addAll As Boolean = False, Optional b2 As Boolean = False, Optional b3 As Boolean = False)
             cmb.Items.Clear()
             If addAll Then cmb.Items.Add("00 전체")
-            For Each r As DataRow In Lookup("SELECT DISTINCT doctor_saup FROM doctor WHERE doctor_kwamok < '80' AND doctor_symd <= @p0 ORDER BY doctor_saup", ymd).Rows
+            For Each r As DataRow In Lookup("SELECT DISTINCT doctor_saup FROM doctor WHERE doctor_kwamok < '80' AND doctor_symd <= @p0 AND doctor_eymd >= @p0 ORDER BY doctor_saup", ymd).Rows
                 cmb.Items.Add(r(0) & " 사업자")
             Next
         End Sub

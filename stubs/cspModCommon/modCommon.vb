@@ -8,9 +8,6 @@ Imports MySql.Data.MySqlClient
 Imports cspVarSetup.clsVarSetup
 
 Namespace cspModCommon
-    Public Delegate Function IntPairFunc(Of T1, T2, TR)(a As T1, b As T2) As TR
-    Public Delegate Sub CellValueSetter(Of T1, T2)(a As T1, b As T2)
-
     Public Class clsBaseListR
         Public 공통항목 As New C공통항목, 점검표작성기준 As New C점검표작성기준, 기간 As New C기간
         Public 전송간호기록 As Boolean
@@ -26,6 +23,9 @@ Namespace cspModCommon
     End Class
 
     Public Module modCommon
+        Public Delegate Function IntPairFunc(Of T1, T2, TR)(a As T1, b As T2) As TR
+        Public Delegate Sub CellValueSetter(Of T1, T2)(a As T1, b As T2)
+
         Public myCon As MySqlConnection
         Public WSREC As SuRec
         Public WKSREC() As KwaSuRec
@@ -153,7 +153,7 @@ Namespace cspModCommon
         End Function
 
         Public Function doctorNameSeek(jinchal As String, ymd As String) As String
-            Return Q1("SELECT doctor_name FROM doctor WHERE doctor_jinchal = @p0 AND doctor_symd <= @p1 ORDER BY doctor_symd DESC LIMIT 1", jinchal, ymd)
+            Return Q1("SELECT doctor_name FROM doctor WHERE doctor_jinchal = @p0 AND doctor_symd <= @p1 AND doctor_eymd >= @p1 ORDER BY doctor_symd DESC LIMIT 1", jinchal, ymd)
         End Function
 
         Public Function userNameSeek(id As String) As String
@@ -175,9 +175,9 @@ Namespace cspModCommon
             Return Trim(dt.Rows(0)(0) & "")
         End Function
 
-        ' Diagnosis history (dd_*) lives in dd, or in hdd for oriental medicine.
+        ' Diagnosis history (dd_*) is kept per 1000 charts: d<next multiple of 1000, 8 digits> (h… for oriental medicine).
         Public Function HistoryTableNameSeek(chart As String, hanbang As Boolean) As String
-            Return If(hanbang, "hdd", "dd")
+            Return If(hanbang, "h", "") & "d" & Format((CLng(Val(chart)) \ 1000 + 1) * 1000, "00000000")
         End Function
 
         Public Function authReadFromID(usr As userRecord, code As String, Optional showMsg As Boolean = False) As Boolean
@@ -272,6 +272,12 @@ Namespace cspModCommon
         Public Function [Get](Of T)(arr As IList, index As Integer) As T
             If arr Is Nothing OrElse index < 0 OrElse index >= arr.Count Then Return Nothing
             Return CType(arr(index), T)
+        End Function
+
+        ' yyyyMMdd → yyyy-MM-dd (for date inputs).
+        <Runtime.CompilerServices.Extension>
+        Public Function Dtrim(ymd As String) As String
+            Return sFormat(ymd, "0000-00-00")
         End Function
 
         ' Text kept as typed; a positive length cuts it to that many characters.

@@ -20,7 +20,7 @@ EXECUTE IMMEDIATE CONCAT('TRUNCATE ltc1.jr', @cur); EXECUTE IMMEDIATE CONCAT('TR
 EXECUTE IMMEDIATE CONCAT('TRUNCATE ltc1.jy', @cur); EXECUTE IMMEDIATE CONCAT('TRUNCATE ltc1.jy', @prev);
 EXECUTE IMMEDIATE CONCAT('TRUNCATE ltc1.cjy', @cur); EXECUTE IMMEDIATE CONCAT('TRUNCATE ltc1.cjy', @prev);
 
-INSERT INTO wssetup VALUES ('Setup240', 'N'), ('Setup237', ''), ('Setup75', 'Y'), ('Setup4', 'N');
+INSERT INTO wssetup VALUES ('Setup240', 'N'), ('Setup237', ''), ('Setup75', 'Y'), ('Setup4', 'N'), ('Setup153', 'Y');
 INSERT INTO wksetup VALUES ('1', '12345678', '12345679', 'N');
 INSERT INTO member (user_id, user_name, user_bu, user_jinchal, user_part) VALUES
   ('doc1', '김의사', '06', '01', '1'), ('nurse1', '이간호', '11', '', '2'), ('admin', '관리자', '01', '', '9');

@@ -9,8 +9,9 @@
  * among the 10 one-digit items right after the ADL block (activity, cognition and behaviour items in
  * every layout). Group: M >= 5 -> 1 (의료최고도), M >= 3 -> 2 (고도), M = 2 -> 3 (중도),
  * M = 1 or ADL sum >= 30 -> 6 (경도), else 7 (선택입원군).
- * ADL level: sum >= 40 -> 1, >= 25 -> 2, else 3. Code (a_code) = "A" + group + level.
- * Returns 1 with the code, or 0 with a message in a_err when the line is too short. */
+ * ADL level: sum >= 40 -> 1, >= 25 -> 2, else 3. Code (a_code, 4 chars) = "A" + group + level + M.
+ * Returns 1 with the code, or 0 with a message in a_err when the line is too short. The caller's
+ * buffers are space-filled strings copied back whole, so nothing is NUL-terminated. */
 #include <string.h>
 #include <stdio.h>
 
@@ -23,7 +24,9 @@ int jf_cf_getcode12(char *a_str, char *a_code, char *a_err)
     for (i = 0; i < 18; i += 3)
         if (strncmp(newer + i, ver, 3) == 0) at = 143;
     if (len < at + 20) {
-        sprintf(a_err, "record too short (%d bytes)", len);
+        char msg[64];
+        int n = sprintf(msg, "record too short (%d bytes)", len);
+        memcpy(a_err, msg, (size_t)n);
         return 0;
     }
     for (i = 0; i < 10; i++) {
@@ -35,7 +38,6 @@ int jf_cf_getcode12(char *a_str, char *a_code, char *a_err)
     a_code[0] = 'A';
     a_code[1] = m >= 5 ? '1' : m >= 3 ? '2' : m == 2 ? '3' : (m == 1 || sum >= 30) ? '6' : '7';
     a_code[2] = sum >= 40 ? '1' : sum >= 25 ? '2' : '3';
-    a_code[3] = 0;
-    a_err[0] = 0;
+    a_code[3] = (char)('0' + m);
     return 1;
 }
