@@ -308,7 +308,7 @@ Public Class 폐렴점검표
 		If UCase(WSREC.Setup240) = "Y" And Not CBool(frmLtcDRG.NOSIGN) And Val(EMRSignAuto) <= 0 Then
 			' Signatures go in a table per year, named "emrsign" plus the first four characters of
 			' ADKey.Ymd.
-			dbName = "emrsign" & Left(ADKey.Ymd, 4)
+			dbName = "emrsign" & Strings.Left(ADKey.Ymd, 4)
 			TableExist(myCon, "emrsign", WSREC.DBDir, dbName, True)
 
 			If EMRSignRequest(signKey, dbName, "장기요양점검표", ADKey.Ymd, LusrR, "pne", Nothing) = False Then

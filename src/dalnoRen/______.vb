@@ -335,7 +335,7 @@ Public Class 패혈증점검표
             ' automatic signature number is set. Refusing returns False with the row untouched.
             If UCase(WSREC.Setup240) = "Y" And Not CBool(_mainForm.NOSIGN) And Val(EMRSignAuto) <= 0 Then
                 ' Signatures go to a per-year table named from the first four characters of Ymd.
-                Dim tableName As String = "emrsign" & Left(ADKey.Ymd, 4)
+                Dim tableName As String = "emrsign" & Strings.Left(ADKey.Ymd, 4)
                 TableExist(myCon, "emrsign", WSREC.DBDir, tableName, True)
 
                 If Not EMRSignRequest(inSign, tableName, "장기요양점검표", ADKey.Ymd, LusrR, "sep", Nothing) Then

@@ -16,7 +16,7 @@ Public Class frmLtcDRGBatchCheckLoad
             DisplayCell("입원일자", Format(Val(ldlR.Ibymd), "0000-00-00"))
             DisplayCell("시작일자", Format(Val(ldlR.Startymd), "0000-00-00"))
             ' "1011234567" shows as "101/1234/56"; an empty value leaves the ward cell blank.
-            If ldlR.Byungsil <> "" Then DisplayCell("병동", Left(ldlR.Byungsil, 3) & "/" & Mid(ldlR.Byungsil, 4, 4) & "/" & Mid(ldlR.Byungsil, 8, 2))
+            If ldlR.Byungsil <> "" Then DisplayCell("병동", Strings.Left(ldlR.Byungsil, 3) & "/" & Mid(ldlR.Byungsil, 4, 4) & "/" & Mid(ldlR.Byungsil, 8, 2))
             DisplayCell("ADL점수", ldlR.ADL)
 
         End With

@@ -889,7 +889,7 @@ Partial Public Class frmLtcDRGCheck
         ' Splits the ward code into 3, 4 and 2 characters, for example "ABC1234XY" becomes
         ' "ABC/1234/XY". A shorter code gives shorter or empty parts.
         If _listRecord.Byungsil <> "" Then
-            SetSheetData("병동", Left(_listRecord.Byungsil, 3) & "/" & Mid(_listRecord.Byungsil, 4, 4) & "/" & Mid(_listRecord.Byungsil, 8, 2))
+            SetSheetData("병동", Strings.Left(_listRecord.Byungsil, 3) & "/" & Mid(_listRecord.Byungsil, 4, 4) & "/" & Mid(_listRecord.Byungsil, 8, 2))
         End If
         ' The ADL cell comes from _listRecord, not from the mapped ctx.Record.
         SetSheetData("ADL점수", _listRecord.ADL)
