@@ -1629,6 +1629,7 @@ WHERE LEFT(ys_sungbun, 4) IN ('{Join(성분, "','")}')"
         '기존 josik조건 추가
         Dim dbName = WSREC.JinryoDir & Saup
         Dim sql As String = jyUnion성분처방(dbName, Saup, Chart, Yuhyung, Startymd, Teymd, ysCodeList)
+        If sql = "" Then Return False
 
         Dim dt = My_SELECT(myCon, sql, dbName)
         Dim result As Boolean = dt.Rows.Count > 0

@@ -1,5 +1,4 @@
 Imports cspModCommon
-Imports MySql.Data.MySqlClient
 
 Namespace dalnoRen
 Partial Module modLtcDRGSeek

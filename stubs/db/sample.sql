@@ -248,3 +248,7 @@ INSERT INTO emr.emrusersform VALUES ('nurse1', 'URIN01', '배뇨일지', 1), ('n
   ('doc1', 'NSR01', '간호정보조사지', 1), ('nurse1', 'SCAN01', '외부검사지', 3);
 INSERT INTO emr.emrchartforms (ecf_chart, ecf_ymd, ecf_mrfcode, ecf_mrfname, ecf_username) VALUES
   ('00000103', @p15, 'URIN01', '배뇨일지', '이간호'), ('00000103', @today, 'URIN01', '배뇨일지', '이간호');
+
+-- 103 is diabetic (F1 a) with an HbA1c result (7.2%) on its last two evaluations: rows for the HbA1c indicator (지표12).
+UPDATE ltcdrglist SET ldl_f1_a = 1, ldl_f1_a2_a = '1', ldl_f1_a2_b1 = 7.2, ldl_f1_a2_b2 = @p15
+  WHERE ldl_chart = '00000103' AND ldl_index = '0' AND ldl_startymd IN (@p01, @c01);
