@@ -5,11 +5,23 @@ Imports dalnoRen
 ' against the sample database that ./test loads.
 Public Module Hospital
     Private connected As Boolean
+    Private WithEvents boxTimer As New Timer With {.Interval = 100}
+    ' How the next message boxes are answered (Mono shows them as forms), and the texts they showed.
+    Public Answer As DialogResult = DialogResult.Yes
+    Public ReadOnly Shown As New List(Of String)
 
     Public Sub Open()
         If connected Then Return
         Program.Connect()
+        boxTimer.Start()
         connected = True
+    End Sub
+
+    Private Sub AnswerBoxes() Handles boxTimer.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
+            Shown.Add(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(f))
+            f.DialogResult = Answer
+        Next
     End Sub
 
     Public Sub CloseForms()

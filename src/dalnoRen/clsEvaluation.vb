@@ -819,7 +819,7 @@ GROUP BY ldl_saup, ldl_chart, ldl_yuhyung, ldl_ibymd "
                     ldlR.Ibymd,
                     ldlR.Byungsil,
                     ldlR.Startymd, cSum, curEtc4,
-                    pldlR.Startymd, pSum, pldlR.ysCode, ldlR
+                    pldlR.Startymd, pSum, pldlR.Etc4, ldlR
                 )
 
                 If clsCell Is Nothing = False Then

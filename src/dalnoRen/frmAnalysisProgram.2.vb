@@ -218,7 +218,7 @@ Partial Public Class frmAnalysisProgram
             End If
         End If
 
-        If CDbl(DrgListRecord.SkinCode) = 1 Then
+        If Val(DrgListRecord.SkinCode) = 1 Then
             If DrgListRecord.SkinScore <= 25 And (Val(DrgListRecord.ComplaintCode) <> 1) Then
                 If ExceptList.Contains("C6a_0001") = False Then
                     DicCode.Add("C6a_0001", "선택")
