@@ -1,5 +1,5 @@
 # Shared by ./test and ./start: installs what is missing, starts a private MariaDB on 127.0.0.1:3399
-# (the port the program's settings name) with the schema and sample loaded, builds the native stand-in.
+# (the port the program's settings name) with the schema and sample loaded, builds the stand-ins of the payer's groupers.
 set -euo pipefail
 ROOT=$(cd "$(dirname "${BASH_SOURCE[0]}")/.." && pwd)
 export MONO_IOMAP=all
@@ -43,7 +43,9 @@ db_stop() {
   for _ in $(seq 30); do [ -f "$DBDIR/pid" ] || break; sleep 1; done
 }
 
-native_build() {  # $1: output folder
-  mkdir -p "$1"
+outside_build() {  # $1: output folder. The payer's groupers' stand-ins: the native LTC grouper and kdrg33.exe
+  mkdir -p "$1/KDRG"
   gcc -shared -fPIC -O2 -o "$1/libjf_patgrouper.so" "$ROOT/stubs/native/jf_patgrouper.c"
+  dotnet build "$ROOT/stubs/kdrg33/kdrg33.vbproj" -v q -nologo -clp:ErrorsOnly -o "$1/KDRG" >/dev/null
+  chmod +x "$1/KDRG/kdrg33.exe"
 }

@@ -141,9 +141,9 @@ Partial Public Class frmAnalysisProgram
                         If sView.GetCellFromTag(Nothing, "E4_0001_규칙적도뇨").Value = True Then
                             .BehaviorScores(3) = 1
                         End If
-                        ' Computed by ChkK1 over the whole array with index 8 included, so a 1
-                        ' already in BehaviorScores(8) counts as a set flag and yields 0 here.
-                        .BehaviorScores(8) = CInt(IIf(ChkK1(.BehaviorScores), 0, 1))
+                        ' 1 (none of the above) only when none of items 1 to 7 is set; item 8
+                        ' itself is left out of the scan.
+                        .BehaviorScores(8) = CInt(IIf(ChkK1(.BehaviorScores.Take(8).ToArray()), 0, 1))
                     Case "C6a_0001"
                         If sView.GetCellFromTag(Nothing, "C6a_0001_단기기억력이상").Text = "예" Then
                             .ComplaintCode = CStr(1)
