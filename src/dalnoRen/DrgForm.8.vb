@@ -35,14 +35,17 @@ Partial Public Class DrgForm
         drrAuto
     End Enum
 
-    ' The main diagnosis (first row of sprSK) and the next three.
+    ' The main diagnosis (first row of sprSK) and the next three other codes; a code repeated in a
+    ' later month counts once.
     Private Sub CopySkCodes(ByRef r As DRGReportRecord)
-        Dim sk() As String = {"", "", "", ""}
+        Dim sk As New List(Of String)
         With sprSK.Sheets(0)
-            For i As Integer = 0 To Math.Min(3, .RowCount - 1)
-                sk(i) = Trim(.Cells(i, 0).Value & "")
+            For i As Integer = 0 To .RowCount - 1
+                Dim code As String = Trim(.Cells(i, 0).Value & "")
+                If code <> "" AndAlso Not sk.Contains(code) Then sk.Add(code)
             Next
         End With
+        sk.AddRange({"", "", "", ""})
         r.skCode = sk(0) : r.skCode1 = sk(1) : r.skCode2 = sk(2) : r.skCode3 = sk(3)
     End Sub
 

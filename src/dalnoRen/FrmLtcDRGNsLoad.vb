@@ -30,6 +30,7 @@ Namespace dalnoRen
 			If Trim(aKeyR.Chart) = "" Then
 				aKeyR.Saup = drgR.Saup
 				aKeyR.Chart = drgR.Chart 
+				aKeyR.Yuhyung = drgR.Yuhyung
 				aKeyR.Startymd = drgR.Startymd
 				aKeyR.Endymd = drgR.Teymd
 				

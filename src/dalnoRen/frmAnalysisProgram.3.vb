@@ -79,10 +79,8 @@ Partial Public Class frmAnalysisProgram
                             SetK1(0)
                         End If
 
-                        ' In non-090 versions the tube-feeding branch sets RestraintDetail, not
-                        ' RestraintScore, so there calorie and water are copied only when this
-                        ' record's RestraintCode or RestraintScore is 1.
-                        If .RestraintCode = 1 Or .RestraintScore = 1 Then     '//정맥영양 또는 경관영양
+                        ' Tube feeding is RestraintScore in 090 and RestraintDetail in later versions.
+                        If .RestraintCode = 1 Or .RestraintScore = 1 Or .RestraintDetail = 1 Then     '//정맥영양 또는 경관영양
                             .SafetyNoteA = CStr(sView.GetCellFromTag(Nothing, "B1_0003_칼로리").Value)
                             .SafetyNoteB = CStr(sView.GetCellFromTag(Nothing, "B1_0003_수분량").Value)
 

@@ -96,7 +96,7 @@ Namespace dalnoRen
             Dim strHeaderFont As String = clsSpreadPrint.HeaderFont
             Dim strTitle As String = ""
 
-            strTitle = "/c" & strTitleFont & "요양병원 입원급여 적정성 평가 - " & "2020년[2주기 2차]/n /n "
+            strTitle = "/c" & strTitleFont & clsEvaluation.GetTitle(YearMonthInput.Value.Year) & "/n /n "
 
             '출력물 Title + 우측정렬된 날짜 나오게끔
             sLine = "/l" & strHeaderFont & "출력일자 : " & sPrintDate & "/c" & strHeaderFont & "지표: " & Me.cmbGubun.Text & "/r#Page : /p/n "

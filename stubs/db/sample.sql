@@ -252,3 +252,6 @@ INSERT INTO emr.emrchartforms (ecf_chart, ecf_ymd, ecf_mrfcode, ecf_mrfname, ecf
 -- 103 is diabetic (F1 a) with an HbA1c result (7.2%) on its last two evaluations: rows for the HbA1c indicator (지표12).
 UPDATE ltcdrglist SET ldl_f1_a = 1, ldl_f1_a2_a = '1', ldl_f1_a2_b1 = 7.2, ldl_f1_a2_b2 = @p15
   WHERE ldl_chart = '00000103' AND ldl_index = '0' AND ldl_startymd IN (@p01, @c01);
+
+-- Evaluations are 평가구분 (A5) 2 = 계속입원중; the forms have no code 0.
+UPDATE ltcdrglist SET ldl_gubun = '2' WHERE ldl_index = '0';
