@@ -1,21 +1,20 @@
-Imports MySql.Data.MySqlClient
 Imports cspModCommon.modCommon
 Imports cspVarSetup.clsVarSetup
 
 Namespace dalnoRen
-''' <summary>
-''' The start. In a hospital the EMR launcher logs the user in, fills the shared globals and calls ClsDRG;
-''' with no launcher here, this does that part from the program's settings and the database.
-''' Arguments: none (the evaluation program), "DRG [chart]" (the acute-care DRG checklist) or "BATCH" (the doctors' batch confirmation).
-''' </summary>
+' The start. In a hospital the EMR launcher logs the user in, fills the shared globals and calls ClsDRG;
+' with no launcher here, this does that part from the program's settings and the database.
+' Arguments: none (the evaluation program), "DRG [chart yuhyung ibymd startymd]" (the acute-care DRG
+' checklist) or "BATCH" (the doctors' batch confirmation).
 Public Module Program
     Sub Main(args As String())
         Application.EnableVisualStyles()
         Connect()
         Dim drg As New ClsDRG
-        Select Case If(args.Length > 0, args(0).ToUpper(), "")
+        Dim arg = Function(i As Integer) If(args.Length > i, args(i), "")
+        Select Case arg(0).ToUpper()
             Case "DRG"
-                drg.DRGReportLoad(myCon, WSREC, WKSREC, "", LusrR, "1", If(args.Length > 1, args(1), ""))
+                drg.DRGReportLoad(myCon, WSREC, WKSREC, "", LusrR, "1", arg(1), arg(2), arg(3), arg(4))
             Case "BATCH"
                 drg.batchLDRGChecking(LusrR.Jinchal, LusrR, 0, "", "")
             Case Else
@@ -25,7 +24,7 @@ Public Module Program
         myCon.Close()
     End Sub
 
-    ''' <summary>Opens the connection and fills WSREC, WKSREC and the login user as the launcher would.</summary>
+    ' Opens the connection and fills WSREC, WKSREC and the login user's ID as the launcher would.
     Public Sub Connect()
         Dim s = My.Settings
         myCon = New MySqlConnection($"server={s.DbServer};port={s.DbPort};database={s.DbName};uid={s.DbUser};pwd={s.DbPassword};charset=utf8mb4;SslMode=None;AllowUserVariables=true")
@@ -38,9 +37,8 @@ Public Module Program
             If f IsNot Nothing Then f.SetValue(ws, Convert.ChangeType(r("ws_value"), f.FieldType))
         Next
         WSREC = ws
-        Dim saups = My_SELECT(myCon, "SELECT ws_saup, ws_yoyangno, ws_syoyangno, ws_ksetup11 FROM wksetup", s.DbName)
         ReDim WKSREC(10)
-        For Each r As DataRow In saups.Rows
+        For Each r As DataRow In My_SELECT(myCon, "SELECT ws_saup, ws_yoyangno, ws_syoyangno, ws_ksetup11 FROM wksetup", s.DbName).Rows
             With WKSREC(CInt(r("ws_saup")))
                 .Yoyangno = r("ws_yoyangno").ToString()
                 .SYoyangNo = r("ws_syoyangno").ToString()

@@ -362,8 +362,21 @@ Namespace FarPoint.Win.Spread
         Friend Function CellTypeOf(a As Area, r As Integer, c As Integer) As BaseCellType
             Return If(a = Area.Data, Eff(a, r, c).Type, Nothing)
         End Function
+        ' A cell's value, with a SUM(A1:B2) formula worked out over the cells it names.
+        Friend Function ValueOf(cd As CellData) As Object
+            Dim m = System.Text.RegularExpressions.Regex.Match(If(cd?.Formula, ""), "^SUM\(([A-Z]+)(\d+):([A-Z]+)(\d+)\)$", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
+            If Not m.Success Then Return cd?.Value
+            Dim col = Function(t As String) t.ToUpper().Aggregate(0, Function(n, ch) n * 26 + AscW(ch) - 64) - 1
+            Dim sum As Double = 0
+            For r = CInt(m.Groups(2).Value) - 1 To CInt(m.Groups(4).Value) - 1
+                For c = col(m.Groups(1).Value) To col(m.Groups(3).Value)
+                    sum += Val(If(Data(Area.Data, r, c, False)?.Value, "").ToString())
+                Next
+            Next
+            Return sum
+        End Function
         Friend Function TextOf(a As Area, r As Integer, c As Integer) As String
-            Dim v = Data(a, r, c, False)?.Value
+            Dim v = ValueOf(Data(a, r, c, False))
             Dim ct = CellTypeOf(a, r, c)
             Return If(ct, New GeneralCellType).Format(v)
         End Function
@@ -542,7 +555,7 @@ Namespace FarPoint.Win.Spread
 
         Public Property Value As Object
             Get
-                Return Get1()?.Value
+                Return s.ValueOf(Get1())
             End Get
             Set(v As Object)
                 SetAll(Sub(cd) cd.Value = v)

@@ -79,10 +79,12 @@ INSERT INTO ys (ys_code, ys_sungbun, ys_hmcode, ys_hcode, ys_mcode, ys_yakgu, ys
   ('PT001', '', '0614', '06', '10', '', '', '', ''), ('O2001', '', '0700', '07', '10', '', '', '', ''),
   ('FOL01', '', '0700', '07', '10', '', '', '', ''), ('HBA1C', '', '0800', '08', '10', '', '', '', ''),
   ('ASA01', '1016', '0311', '03', '10', '3', '', '', '');
-INSERT INTO sk VALUES ('J18.9', '20080101', '상세불명의 폐렴', 'Pneumonia, unspecified'),
-  ('F00.1', '20080101', '알츠하이머병에서의 치매', 'Dementia in Alzheimer disease'),
-  ('N39.0', '20080101', '요로감염', 'Urinary tract infection');
-INSERT INTO sdr VALUES ('MM102', '20080101', '단순운동치료'), ('D1010', '20080101', '폐렴');
+INSERT INTO sk VALUES ('J189', '20080101', '상세불명의 폐렴', 'Pneumonia, unspecified'),
+  ('F001', '20080101', '알츠하이머병에서의 치매', 'Dementia in Alzheimer disease'),
+  ('N390', '20080101', '요로감염', 'Urinary tract infection'),
+  ('K358', '20080101', '기타 및 상세불명의 급성 충수염', 'Other and unspecified acute appendicitis');
+INSERT INTO sdr VALUES ('MM102', '20080101', '단순운동치료'), ('D1010', '20080101', '폐렴'),
+  ('G08101', '20080101', '충수절제술'), ('G08111', '20080101', '충수절제술');
 INSERT INTO gh VALUES ('00', @c01);
 
 -- Saved evaluations (index 0) in each form version, last month and this month; checklists (1 pneumonia, 2 sepsis, 3 bleeding).
@@ -145,8 +147,8 @@ INSERT INTO seplist (sep_chart, sep_yuhyung, sep_ibymd, sep_startymd, sep_ymd, s
 INSERT INTO drgreport (drr_saup, drr_chart, drr_yuhyung, drr_ibymd, drr_startymd, drr_ymd, drr_fibymd, drr_teymd,
   drr_yoyangkiho, drr_suname, drr_sex, drr_nai, drr_byungsil, drr_skcode, drr_1_1, drr_2_1_1, drr_nurse, drr_weight,
   drr_respiration, drr_dc, drr_indate, drr_inuser, drr_drgcode, drr_drgname) VALUES
-  ('1', '00000106', '04', @p15, @c01, @today, @p15, @today, '12345678', '한철민', 'M', '76', '2010203', 'J18.9', 1, 1,
-   '이간호', '62', '18', '0', CONCAT(@today, '110000'), 'nurse1', 'D1010', '폐렴');
+  ('1', '00000106', '04', @p15, @c01, @today, @p15, @today, '12345678', '한철민', 'M', '76', '2010203', 'K35.8', 1, 1,
+   '이간호', '62', '18', '0', CONCAT(@today, '110000'), 'nurse1', 'G08111', '충수절제술');
 
 -- Nursing records for this month and last month.
 INSERT INTO vs (vs_chart, vs_ymd, vs_time, vs_nurse, vs_hulap1, vs_hulap2, vs_maekbak, vs_hohup, vs_cheon, vs_weight,
@@ -208,8 +210,8 @@ INSERT INTO ch (ch_auto, ch_gdauto, ch_jyauto, ch_saup, ch_weibgu, ch_chart, ch_
 INSERT INTO la (la_chauto, la_gdauto, la_jyauto, la_yscode, la_values, la_jungsang, la_finishymd, la_acdate, la_opdate, la_dc) VALUES
   (2, 2, 12, 'HBA1C', '6.8', '4.0~6.0', @today, CONCAT(@today, '0800'), CONCAT(@today, '1500'), '0');
 INSERT INTO ltc1.js (js_saup, js_weibgu, js_chart, js_yuhyung, js_ymd, js_dup, js_symd, js_skcode, js_kwamok, js_result, js_etc1, js_etc4) VALUES
-  ('1', '1', '00000106', '04', @p15, 1, @p15, 'J18.9', '01', '', '1', ''),
-  ('1', '1', '00000106', '04', @c01, 1, @p15, 'J18.9', '01', '1', '1', ''),
+  ('1', '1', '00000106', '04', @p15, 1, @p15, 'K35.8', '01', '', '1', ''),
+  ('1', '1', '00000106', '04', @c01, 1, @p15, 'K35.8', '01', '1', '1', ''),
   ('1', '1', '00000106', '04', @c01, 2, @p15, 'N39.0', '01', '', '2', ''),
   ('1', '1', '00000101', '04', @p15, 1, '20190510', 'F00.1', '01', '', '1', ''),
   ('1', '1', '00000101', '04', @c01, 1, '20190510', 'F00.1', '01', '', '1', ''),
@@ -255,3 +257,13 @@ UPDATE ltcdrglist SET ldl_f1_a = 1, ldl_f1_a2_a = '1', ldl_f1_a2_b1 = 7.2, ldl_f
 
 -- Evaluations are 평가구분 (A5) 2 = 계속입원중; the forms have no code 0.
 UPDATE ltcdrglist SET ldl_gubun = '2' WHERE ldl_index = '0';
+
+-- 101's sepsis checklist of last month (Q24 only), aspirin's newer fee version and the won per point (issue 12).
+INSERT INTO seplist (sep_chart, sep_yuhyung, sep_ibymd, sep_startymd, sep_ymd, sep_byungsil, sep_dc, sep_enctype, sep_etc1,
+  sep_jumin, sep_nai, sep_sex, sep_suname, sep_q1, sep_q21, sep_q22, sep_q23, sep_q24, sep_doctor, sep_tester, sep_inuser,
+  sep_indate) VALUES ('00000101', '04', '20190510', @p01, @p15, '1010101', '0', '', '0', '4005151234567', '86', 'M',
+  '김영수', 1, 0, 0, 0, 1, 0, '이간호', 'nurse1', CONCAT(@p15, '090000'));
+INSERT INTO jk (jk_code, jk_ymd, jk_kormyung, jk_bodanga, jk_ycode, jk_bogasan) VALUES
+  ('ASA01', @p01, '아스피린정100mg', 60, '641200020', '1');
+INSERT INTO jumdanga VALUES ('00', '04', '20080101', 80);
+UPDATE ltcdrglist SET ldl_b2 = '0', ldl_c1 = '0', ldl_c2 = '0', ldl_c3 = '0', ldl_c4 = '0', ldl_c6_a = '0' WHERE ldl_version = '' AND ldl_index = '0';

@@ -7,7 +7,7 @@
 Module Program
     Sub Main()
         Dim rec = IO.File.ReadAllLines("kdrg33.in")(0).PadRight(305).Substring(0, 305)
-        Dim main = Trim(Mid(rec, 34, 6)), mdc = "000", adrg = "    ", msg = "정상 분류"
+        Dim main = Trim(Mid(rec, 34, 6)), mdc = "000", adrg = "    ", msg = ""
         For Each g In {"H25 H26 H28=02C051", "J35=03D111", "K35 K36 K37=06G081", "K40 K41 K42=06G091",
                        "K60 K61 K62 K64=06G101", "O=14O011", "D25 D26 N80 N81 N83 N84 N85=13N041"}
             If Split(g, "=")(0).Split(" "c).Any(Function(p) main <> "" AndAlso main.StartsWith(p)) Then
