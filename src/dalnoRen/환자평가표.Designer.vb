@@ -309,7 +309,6 @@ Partial Class 환자평가표
         Me.LabelX97 = New DevComponents.DotNetBar.LabelX()
         Me.Item1Spread = New FarPoint.Win.Spread.FpSpread()
         Me.sprI1_Sheet1 = New FarPoint.Win.Spread.SheetView()
-        Me.sprI1 = New FarPoint.Win.Spread.FpSpread()
         Me.LabelX98 = New DevComponents.DotNetBar.LabelX()
         Me.LabelX99 = New DevComponents.DotNetBar.LabelX()
         Me.GroupPanel29 = New DevComponents.DotNetBar.Controls.GroupPanel()
@@ -1836,11 +1835,6 @@ Partial Class 환자평가표
         Me.sprI1_Sheet1.Columns.Get(3).Width = 79.0!
         Me.sprI1_Sheet1.Columns.Get(4).Label = "4단계"
         Me.sprI1_Sheet1.Columns.Get(4).Width = 79.0!
-        Me.sprI1.Location = New System.Drawing.Point(158, 256)
-        Me.sprI1.Name = "sprI1"
-        Me.sprI1.Size = New System.Drawing.Size(520, 62)
-        Me.sprI1.Visible = False
-        Me.TabControlPanel5.Controls.Add(Me.sprI1)
         Me.LabelX98.Location = New System.Drawing.Point(8, 324)
         Me.LabelX98.Name = "LabelX98"
         Me.LabelX98.Size = New System.Drawing.Size(40, 22)
@@ -2141,19 +2135,6 @@ Partial Class 환자평가표
         Me.LabelX110.Size = New System.Drawing.Size(60, 22)
         Me.LabelX110.Text = "일/주"
         Me.TabControlPanel6.Controls.Add(Me.LabelX110)
-        Me.chkI4_a = Me.Item4CheckA
-        Me.chkI4_b = Me.Item4CheckB
-        Me.chkI4_c = Me.Item4CheckC
-        Me.chkI4_d = Me.Item4CheckD
-        Me.chkI4_e = Me.Item4CheckE
-        Me.chkI4b_1 = Me.Item4bCheck1
-        Me.chkI4b_2 = Me.Item4bCheck2
-        Me.chkI5_a = Me.Item5CheckA
-        Me.chkI5_b = Me.Item5CheckB
-        Me.chkI5_c = Me.Item5CheckC
-        Me.chkI5_d = Me.Item5CheckD
-        Me.chkI5d_1 = Me.Item5dCheck1
-        Me.dtiI2b = Me.Item2bDateTime
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.Controls.Add(Me.tabPatient)
@@ -2162,19 +2143,5 @@ Partial Class 환자평가표
         Me.ResumeLayout(False)
     End Sub
 
-    Friend WithEvents sprI1 As FarPoint.Win.Spread.FpSpread
-    Friend WithEvents chkI4_a As System.Windows.Forms.CheckBox
-    Friend WithEvents chkI4_b As System.Windows.Forms.CheckBox
-    Friend WithEvents chkI4_c As System.Windows.Forms.CheckBox
-    Friend WithEvents chkI4_d As System.Windows.Forms.CheckBox
-    Friend WithEvents chkI4_e As System.Windows.Forms.CheckBox
-    Friend WithEvents chkI4b_1 As System.Windows.Forms.CheckBox
-    Friend WithEvents chkI4b_2 As System.Windows.Forms.CheckBox
-    Friend WithEvents chkI5_a As System.Windows.Forms.CheckBox
-    Friend WithEvents chkI5_b As System.Windows.Forms.CheckBox
-    Friend WithEvents chkI5_c As System.Windows.Forms.CheckBox
-    Friend WithEvents chkI5_d As System.Windows.Forms.CheckBox
-    Friend WithEvents chkI5d_1 As System.Windows.Forms.CheckBox
-    Friend WithEvents dtiI2b As DevComponents.Editors.DateTimeAdv.DateTimeInput
 End Class
 End Namespace
