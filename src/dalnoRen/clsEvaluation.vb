@@ -1065,7 +1065,7 @@ GROUP BY ldl_saup, ldl_chart, ldl_yuhyung, ldl_ibymd "
 
             Dim c = 0
             Dim cntT = dt.Rows.Count
-            Dim searchMonths = GetSearchMonths(eYear, Val(eMonth))
+            Dim searchMonths = {CInt(Mid(sYm, 5, 2))} ' the half's first month (GetSearchMonths gives October on for all of 2020)
 
             For Each dr As DataRow In dt.Rows
                 Dim lastLdlR As New emrLtcDrgListRecord

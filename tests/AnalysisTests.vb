@@ -1,0 +1,102 @@
+Imports cspModCommon.modCommon
+Imports dalnoRen
+Imports FarPoint.Win.Spread
+
+' Job 9: 기타 → 장기요양점검표 분석 (frmAnalysisProgramList); job 11: the pre-save analysis check of 090+
+' evaluations (frmAnalysisProgram as LtcDRG090_AnalysisProgram opens it); the rules under them.
+Public Class AnalysisTests
+    Private Const Cur As String = " ldl_index = '0' AND ldl_dc <> '1' AND ldl_startymd LIKE CONCAT(DATE_FORMAT(CURDATE(), '%Y%m'), '%') "
+
+    Private Shared Function OpenList() As frmAnalysisProgramList
+        ScreenActs.Menu(MainForm(), "장기요양점검표 분석")
+        Return Application.OpenForms("frmAnalysisProgramList")
+    End Function
+
+    Private Shared Function Charts(s As SheetView, col As String, Optional r0 As Integer = 0, Optional r1 As Integer = Integer.MaxValue) As String
+        Dim c = If(s.Columns(col), s.GetCellFromTag(Nothing, col).Column).Index
+        Return String.Join(",", Enumerable.Range(r0, Math.Min(r1, s.RowCount - 1) - r0 + 1).Where(Function(r) s.Rows(r).Visible AndAlso s.Cells(r, c).Text Like "0*").Select(Function(r) s.Cells(r, c).Text))
+    End Function
+
+    Private Shared Function Record(chart As String) As Structures.emrLtcDrgListRecord
+        Open()
+        Return modLtcDRG.ldlReadFromRs(My_SELECT(myCon, "SELECT *, " & Decryptsql("ldl_jumin", "ldljumin") & " FROM ltcdrglist WHERE ldl_chart = '" & chart & "' AND" & Cur, WSREC.DBDir).Rows(0))
+    End Function
+
+    <Fact>
+    Public Sub ListsTheMonthByCategoryAndUpgradesSavesAndPrints()
+        Dim l = OpenList()
+        l.btnSearch.PerformClick()
+        Assert.Equal(Scalar("SELECT GROUP_CONCAT(ldl_chart ORDER BY ldl_chart) FROM ltcdrglist WHERE ldl_saup = '1' AND" & Cur), Charts(l.sprList.ActiveSheet, "차트번호"))
+        l.cmbHang.SelectedItem = "통증 환자 리스트"
+        Assert.Equal(Scalar("SELECT GROUP_CONCAT(ldl_chart ORDER BY ldl_chart) FROM ltcdrglist WHERE ldl_g2_a > 0 AND" & Cur), Charts(l.sprList.ActiveSheet, "차트번호"))
+        l.cmbHang.SelectedItem = "환자 분류군 상향조정이 가능한 환자 리스트"
+        Assert.Equal("00000101,00000103", Charts(l.sprList.Sheets("환자분류군"), "차트"))
+        Dim out = IO.Path.Combine(IO.Path.GetTempPath(), "ltc-analysis-" & Guid.NewGuid().ToString("N"))
+        Environment.SetEnvironmentVariable("LTCDRG_OUT", out)
+        Environment.SetEnvironmentVariable("LTCDRG_PRINT_DIR", out)
+        l.btnExcel.PerformClick()
+        Assert.Contains("00000103", IO.File.ReadAllText(IO.Path.Combine(out, "장기요양분석(환자 분류군 상향조정이 가능한 환자 리스트).csv")))
+        l.btnPrint.PerformClick()
+        Assert.NotEmpty(IO.Directory.GetFiles(out, "*.png"))
+    End Sub
+
+    ' 의료고도 → 최고도: listed when exactly one of ADL >= 11 and (coma ...) holds, the met one marked pink.
+    <Fact>
+    Public Sub UpgradeCandidatesAreOneCriterionShort()
+        Dim l = OpenList()
+        l.cmbHang.SelectedItem = "환자 분류군 상향조정이 가능한 환자 리스트"
+        Dim s = l.sprList.ActiveSheet
+        Dim was = Scalar("SELECT ldl_b1 FROM ltcdrglist WHERE ldl_chart = '00000103' AND" & Cur)
+        Try
+            For Each coma In {"0", "1"}
+                My_EXECUTE(myCon, "UPDATE ltcdrglist SET ldl_b1 = " & coma & " WHERE ldl_chart = '00000103' AND" & Cur, WSREC.DBDir)
+                l.btnSearch.PerformClick()
+                Dim r0 = s.Rows("최고도_ADL_H2").Index + 1, r1 = s.Rows("최고도_ADL").Index - 1
+                Assert.Equal(Scalar("SELECT IFNULL(GROUP_CONCAT(ldl_chart), '') FROM ltcdrglist WHERE ldl_etc4 LIKE 'A2%' AND (ldl_adl >= 11) + (ldl_b1 = 1) = 1 AND" & Cur), Charts(s, "차트", r0, r1))
+                If r1 = r0 Then Assert.Equal({Drawing.Color.FromArgb(255, 170, 170), Drawing.Color.FromArgb(230, 230, 230)}, {s.Cells(r0, s.GetCellFromTag(Nothing, "최고도_ADL").Column.Index).BackColor, s.Cells(r0, s.GetCellFromTag(Nothing, "최고도_혼수").Column.Index).BackColor})
+            Next
+        Finally
+            My_EXECUTE(myCon, "UPDATE ltcdrglist SET ldl_b1 = " & Val(was) & " WHERE ldl_chart = '00000103' AND" & Cur, WSREC.DBDir)
+        End Try
+    End Sub
+
+    ' Job 11: a 092 evaluation of 101 (ADL 10 below 6, 7, 9; weight 6 % down on last month) shows those sections; the
+    ' user ticks 전적도움 for all ADL items, answers 체중감소 예 and presses 수정: the check passes and the record takes it.
+    <Fact>
+    Public Sub PreSaveCheckShowsFlagsAndTakesTheAnswers()
+        Dim f = MainForm("00000101", "04", "20190510", ThisMonth() & "01", "0")
+        Dim ldlR = Record("00000101")
+        Dim seen As New List(Of String)
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   Dim a As frmAnalysisProgram = Application.OpenForms("frmAnalysisProgram")
+                                   If a Is Nothing OrElse Not a.Visible Then Return
+                                   t.Stop()
+                                   Dim s = a.Spread.Sheets(0)
+                                   seen.AddRange(Enumerable.Range(0, s.RowCount).Where(Function(r) s.Rows(r).Visible AndAlso CStr(s.Rows(r).Tag) Like "S_*").Select(Function(r) CStr(s.Rows(r).Tag)))
+                                   Dim h = s.GetCellFromTag(Nothing, "D4_Header")
+                                   ScreenActs.Raise(a.Spread, "CellClick", New CellClickEventArgs(a.Spread.GetRootWorkbook(), h.Row.Index, h.Column.Index, 0, 0, MouseButtons.Left, False, False))
+                                   s.GetCellFromTag(Nothing, "M_H22_0001_체중감소여부").Value = "1"
+                                   a.btnUpdate.PerformClick()
+                                   If a.Visible Then a.btnExit.PerformClick()
+                               End Sub
+            t.Start()
+            Assert.True(f.LtcDRG090_AnalysisProgram(ldlR))
+        End Using
+        Assert.Equal({"S_D1_11_0001", "S_D1_11_0002", "S_D1_11_0003", "S_D", "S_M_H22_0001"}, seen)
+        Assert.Equal({4, 4, 4, 4, 4, 4, 4, 4, 4, 4, 1}, ldlR.ActivityScores.Skip(1).Append(ldlR.FallRiskCode))
+    End Sub
+
+    ' The K1 checks read answers left empty (CDbl("") threw): they flag in both record layouts.
+    <Theory, InlineData("092", 9), InlineData("090", 10)>
+    Public Sub EmptyAnswersFlagTheK1Checks(version As String, k1 As Integer)
+        Dim rec = Record("00000103")
+        rec.Version = version
+        rec.ScoreRecords(k1) = 1
+        rec.ComplaintNote = "" : rec.ComplaintDetail = "" : rec.SkinCode = ""
+        Using a As New frmAnalysisProgram
+            Assert.True(a.BaseSetting(rec))
+            Assert.True(a.Spread.Sheets(0).Rows("S_K1_0001").Visible AndAlso a.Spread.Sheets(0).Rows("S_K1_0002").Visible)
+        End Using
+    End Sub
+End Class
