@@ -67,7 +67,7 @@ Partial Public Class FrmLtcDrgMain
         Dim mySql As String = ""
         Dim myDt As DataTable
 
-        mySql = " SELECT ch_saup, it_chart, it_ibymd, ch_startymd, ch_yuhyung, " & Decryptsql("it_jumin", "it_jumin") & ", it_suname, it_bscode, it_enctype FROM it, ich "
+        mySql = " SELECT ch_saup, it_chart, it_ibymd, ch_startymd, ch_yuhyung, " & Decryptsql("it_jumin", "it_jumin") & ", it_suname, it_bscode, it_enctype, it_fymd FROM it, ich "
         mySql = mySql & " WHERE it_chart = ch_chart "
         mySql = mySql & " AND it_ibymd = ch_ibymd "
         mySql = mySql & " AND it_chart = '" & MySqlHelper.EscapeString(Chart & "") & "' "
@@ -97,6 +97,7 @@ Partial Public Class FrmLtcDrgMain
                 .Yuhyung = Trim(Yuhyung)
                 .Ibymd = Trim(Ibymd)
                 .Startymd = Trim(Startymd)
+                .Fibymd = Trim(Row.Item("it_fymd") & "")
                 .Suname = Trim(Row.Item("it_suname") & "")
                 .Jumin = DecryptValue(Trim(Row.Item("it_jumin") & ""), Trim(Row.Item("it_enctype") & ""))
                 ' Only the first 3 characters of the computed age are kept.
@@ -124,6 +125,8 @@ Partial Public Class FrmLtcDrgMain
         tabDRG.SelectedTabIndex = Index
         FormLoadChk = True
         Call UserControlAdd("")
+        ' Forms made at Load, before the patient was known, are reused: they take its key here.
+        환자평가표ADKeySet(ADKey) : user폐렴점검표.ADKey = ADKey : user패혈증점검표.ADKey = ADKey : user체내출혈점검표.ADKey = ADKey
         Call DataLoad("", "", "", False)
 
     End Sub

@@ -24,7 +24,7 @@ Public Module Program
         myCon.Close()
     End Sub
 
-    ' Opens the connection and fills WSREC, WKSREC and the login user's ID as the launcher would.
+    ' Opens the connection and fills WSREC, WKSREC and the login user's record as the launcher would.
     Public Sub Connect()
         Dim s = My.Settings
         myCon = New MySqlConnection($"server={s.DbServer};port={s.DbPort};database={s.DbName};uid={s.DbUser};pwd={s.DbPassword};charset=utf8mb4;SslMode=None;AllowUserVariables=true")
@@ -46,6 +46,7 @@ Public Module Program
             End With
         Next
         LusrR.ID = s.LoginUser
+        userCheck(LusrR)
     End Sub
 End Module
 End Namespace

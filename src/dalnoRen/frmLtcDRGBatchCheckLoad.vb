@@ -1,6 +1,5 @@
 Namespace dalnoRen
 Public Class frmLtcDRGBatchCheckLoad
-    Private user환자평가표090 As 환자평가표090
     Friend Sub FirstSetting(ByVal ldlR As Structures.emrLtcDrgListRecord)
         ' Each tag must match a cell Tag set in the designer; a renamed tag finds no cell.
         Dim DisplayCell = Sub(CellTag As String, Value As String)
@@ -22,15 +21,15 @@ Public Class frmLtcDRGBatchCheckLoad
         End With
 
 
-        user환자평가표090 = New 환자평가표090(True)
-        With user환자평가표090
+        ' The record is shown in the form of its own version (090, 091 or 092).
+        Dim user환자평가표 As Object = If(ldlR.Version >= "092", New 환자평가표092(True), If(ldlR.Version = "091", CObj(New 환자평가표091(True)), New 환자평가표090(True)))
+        With user환자평가표
             .Dock = DockStyle.Fill
-            .frmLtcDRG = Nothing
             .FormLoadChk = True
             .LtcDRGClear(False)
             .LtcDRGDisplay(ldlR, False, False)
         End With
-        pnlBody.Controls.Add(user환자평가표090)
+        pnlBody.Controls.Add(user환자평가표)
     End Sub
 
 End Class

@@ -857,6 +857,7 @@ Partial Class 환자평가표
         Me.spreadC5.Location = New System.Drawing.Point(158, 254)
         Me.spreadC5.Name = "spreadC5"
         Me.spreadC5.Size = New System.Drawing.Size(560, 302)
+        Me.spreadC5.Sheets.AddRange(New FarPoint.Win.Spread.SheetView() {New FarPoint.Win.Spread.SheetView()})
         Me.spreadC5.Visible = False
         Me.TabControlPanel2.Controls.Add(Me.spreadC5)
         Me.LabelX52.Location = New System.Drawing.Point(8, 562)

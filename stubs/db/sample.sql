@@ -258,7 +258,8 @@ UPDATE ltcdrglist SET ldl_f1_a = 1, ldl_f1_a2_a = '1', ldl_f1_a2_b1 = 7.2, ldl_f
 -- Evaluations are 평가구분 (A5) 2 = 계속입원중; the forms have no code 0.
 UPDATE ltcdrglist SET ldl_gubun = '2' WHERE ldl_index = '0';
 
--- 101's sepsis checklist of last month (Q24 only), aspirin's newer fee version and the won per point (issue 12).
+-- 101's sepsis checklist of last month (Q24 only), aspirin's newer fee version, the won per point and the group 106's
+-- first period falls in (issue 12).
 INSERT INTO seplist (sep_chart, sep_yuhyung, sep_ibymd, sep_startymd, sep_ymd, sep_byungsil, sep_dc, sep_enctype, sep_etc1,
   sep_jumin, sep_nai, sep_sex, sep_suname, sep_q1, sep_q21, sep_q22, sep_q23, sep_q24, sep_doctor, sep_tester, sep_inuser,
   sep_indate) VALUES ('00000101', '04', '20190510', @p01, @p15, '1010101', '0', '', '0', '4005151234567', '86', 'M',
@@ -266,4 +267,13 @@ INSERT INTO seplist (sep_chart, sep_yuhyung, sep_ibymd, sep_startymd, sep_ymd, s
 INSERT INTO jk (jk_code, jk_ymd, jk_kormyung, jk_bodanga, jk_ycode, jk_bogasan) VALUES
   ('ASA01', @p01, '아스피린정100mg', 60, '641200020', '1');
 INSERT INTO jumdanga VALUES ('00', '04', '20080101', 80);
+INSERT INTO sdr VALUES ('G08121', '20080101', '충수절제술, 중증 합병증');
+-- Saved evaluations hold the answers their forms require: the old form's B2-C6a, F1 a1, blood pressure, height date.
 UPDATE ltcdrglist SET ldl_b2 = '0', ldl_c1 = '0', ldl_c2 = '0', ldl_c3 = '0', ldl_c4 = '0', ldl_c6_a = '0' WHERE ldl_version = '' AND ldl_index = '0';
+UPDATE ltcdrglist SET ldl_f1_a1_a = '0' WHERE ldl_f1_a = 1 AND ldl_f1_a1_a = '';
+UPDATE ltcdrglist SET ldl_bphigh = 130, ldl_bplow = 80, ldl_h23_b2 = ldl_h21_b2 WHERE ldl_index = '0';
+-- 101's vital signs in the old form's month (the old form's result lookup).
+INSERT INTO vs (vs_chart, vs_ymd, vs_time, vs_nurse, vs_hulap1, vs_hulap2, vs_weight, vs_glucose, vs_dc) VALUES
+  ('00000101', '20190515', '0900', '이간호', '85', '135', '58.5', '120', '0');
+-- 102's 090 evaluation used the ventilator (K1 j in 090's numbering; K1 i from 091 on).
+UPDATE ltcdrglist SET ldl_k1_j = 1 WHERE ldl_chart = '00000102' AND ldl_version = '090';

@@ -1,0 +1,44 @@
+Imports dalnoRen
+
+' Job 13: the old form's result lookup (FrmLtcDRGResultSeek) and the 090+ forms' patient data panel (user평가표정보조회).
+Public Class ResultSeekTests
+    Private Shared Function OldForm() As 환자평가표
+        Return MainForm("00000101", "04", "20190510", "20190510", "0").pnl환자평가표.Controls.OfType(Of 환자평가표)().Single()
+    End Function
+
+    ' The old form's A9 button opens the lookup on the stay's vital signs; a double-click brings the pressures back.
+    <Fact>
+    Public Sub OldFormTakesBloodPressureFromTheLookup()
+        Dim old = OldForm()
+        UiActs.WhenShown(Of FrmLtcDRGResultSeek)(Sub(r) UiActs.DoubleClick(r.sprResult, 0, 0))
+        old.btnA9.PerformClick()
+        Assert.Equal("135", old.txtA9H.Text)
+        Assert.Equal("85", old.txtA9L.Text)
+    End Sub
+
+    ' Closing the lookup without a choice leaves the form as it was.
+    <Fact>
+    Public Sub ClosingTheLookupKeepsTheForm()
+        Dim old = OldForm()
+        UiActs.WhenShown(Of FrmLtcDRGResultSeek)(Sub(r) r.btnExit.PerformClick())
+        old.btnA9.PerformClick()
+        Assert.Equal("130", old.txtA9H.Text)
+    End Sub
+
+    ' In the 092 form the A9 button shows the data panel over the page; a double-click fills A9 and hides it.
+    <Fact>
+    Public Sub PanelOf092FillsBloodPressure()
+        Dim f = MainForm()
+        Dim list = f.sprIbList.ActiveSheet
+        UiActs.DoubleClick(f.sprIbList, Enumerable.Range(0, list.RowCount).First(Function(i) list.Cells(i, 0).Text = "00000103"), 0)
+        Dim form = UiActs.Form092(f)
+        form.btnA9.PerformClick()
+        Dim info = UiActs.Descendants(form).OfType(Of user평가표정보조회)().Single()
+        Assert.True(info.Visible)
+        Assert.Equal("혈압", info.sprInfo.ActiveSheet.SheetName)
+        UiActs.DoubleClick(info.sprInfo, 0, 0)
+        Assert.Equal("140", form.txtA9H.Text)
+        Assert.Equal("85", form.txtA9L.Text)
+        Assert.False(info.Visible)
+    End Sub
+End Class
