@@ -458,7 +458,7 @@ Public Class ClsDRG
             RR.dcSign = sepR.dcSign
             RR.Etc6 = RR.End_
             RR.Etc7 = sepR.Etc2
-            RR.lineText = IIf(sepR.Q1 = 1, "Y", "N") & "/" & IIf(sepR.Q21 = 1, "Y", "N") & "/" & IIf(sepR.Q22 = 1, "Y", "N") & "/" & IIf(sepR.Q23 = 1, "Y", "N") & "/" & IIf(sepR.Q23 = 1, "Y", "N") & "/" & RR.Ymd
+            RR.lineText = IIf(sepR.Q1 = 1, "Y", "N") & "/" & IIf(sepR.Q21 = 1, "Y", "N") & "/" & IIf(sepR.Q22 = 1, "Y", "N") & "/" & IIf(sepR.Q23 = 1, "Y", "N") & "/" & IIf(sepR.Q24 = 1, "Y", "N") & "/" & RR.Ymd
             ' A row is inserted only when none exists for this key with index 2.
             RR.Auto = ldlAutoSeek(RR.Saup, RR.Chart, RR.Yuhyung, RR.Ibymd, RR.Startymd, 2, "", "", "")
             If RR.Auto = 0 Then

@@ -428,14 +428,12 @@ Partial Public Class DrgForm
 
             ' The lookup runs after the row is written. If it returns a message, the save still
             ' counts as done, but drr_drgcode is not updated and DrgRecord is not reassigned.
-            .drgCode = drgCodeSeek(.Yoyangkiho, .Saup, .Chart, .Yuhyung, .Ibymd, .Startymd, .Teymd, .Jumin, seekMsg, 0, 0, "", "", "", "", False, "", "", "", "", "", "", "", "")
+            .drgCode = drgCodeSeek(.Yoyangkiho, .Saup, .Chart, .Yuhyung, .Ibymd, .Startymd, .Teymd, .Jumin, seekMsg, 0, 0, "", "", "", .drgName, False, "", "", "", "", "", "", "", "")
             If Trim(seekMsg) <> "" Then
                 Call cspModCommon.modCommon.Msg(seekMsg, MessageBoxButtons.OK, 1, "")
                 DRGSave = True
                 Exit Function
             End If
-            ' The name is taken from the label text, not from the lookup's return value.
-            .drgName = Trim(lblDRGName.Text)
             bz = " UPDATE drgreport SET "
             bz = bz & " drr_drgcode = '" & SqlText(.drgCode) & "', "
             bz = bz & " drr_drgname = '" & SqlText(.drgName) & "' "

@@ -539,7 +539,7 @@ Module modDRG
             aRecord(18) = "Y"
         End If
         aRecord(19) = "N"
-        If tdrR.dr3_2_5 = 1 Then
+        If tdrR.dr3_2_6 = 1 Then
             aRecord(19) = "Y"
         End If
         Return Join(aRecord, "/")

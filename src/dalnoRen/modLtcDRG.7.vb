@@ -334,7 +334,7 @@ Partial Module modLtcDRG
                 '20160102 변경 jumsuDangga 구하기
                 Jumdanga = clsCalcModule.getJumdanga(Saup, Ymd, "04")
 
-                Call DllReflection("cspCalculate.dll", "clsCalculate").JumsuDangGaesan(Ymd,
+                rtnValue = DllReflection("cspCalculate.dll", "clsCalculate").JumsuDangGaesan(Ymd,
                                                                                        Bodanga, Jumdanga)
             End If
         End If
@@ -564,7 +564,7 @@ Partial Module modLtcDRG
                 ' Single quotes in jy_myung are turned into backticks, so the returned names hold
                 ' no single quote.
                 sbSQL.AppendLine(" SELECT jy_ymd, jy_yscode, REPLACE(jy_myung, '\'', '`') jy_myung, jy_gu, jy_hcode, jy_mcode, jy_username, jy_gschk, ys_hmcode, LEFT(ys_sungbun, 4) sungbun, ys_etc12, ys_etc13 ")
-                sbSQL.AppendLine(" ,(SELECT jk_ycode FROM " & WSREC.DBDir & ".jk WHERE jk_code = jy_yscode AND jk_ymd <= jy_ymd ORDER BY jy_ymd DESC LIMIT 1) ycode ")
+                sbSQL.AppendLine(" ,(SELECT jk_ycode FROM " & WSREC.DBDir & ".jk WHERE jk_code = jy_yscode AND jk_ymd <= jy_ymd ORDER BY jk_ymd DESC LIMIT 1) ycode ")
                 sbSQL.AppendLine(" FROM " & TableNm)
                 sbSQL.AppendLine(" INNER JOIN " & WSREC.DBDir & ".ys")
                 sbSQL.AppendLine(" ON ys_code = jy_yscode ")
