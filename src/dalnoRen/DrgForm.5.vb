@@ -255,10 +255,6 @@ Partial Public Class DrgForm
 
             .Respiration = Trim(txtRespiration.Text)
 
-            ' makingRecord runs after the checklist fields above are set. The flags, except index
-            ' and eye fields assigned below are not yet current when it runs.
-            .MT036 = makingRecord(r)
-
             .drgGasan1 = 0
             If chkGasan1.Checked = True Then .drgGasan1 = 1
 
@@ -314,6 +310,9 @@ Partial Public Class DrgForm
                     End If
                 End If
             End If
+
+            ' makingRecord runs after the checklist, eye and daily-life fields above are set.
+            .MT036 = makingRecord(r)
 
             ' A zero key first tries to find an existing row for the same saup, chart, yuhyung,
             ' Ibymd and Startymd. A row is inserted only if none is found.

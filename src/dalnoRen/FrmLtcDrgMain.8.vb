@@ -9,7 +9,7 @@ Partial Public Class FrmLtcDrgMain
     ' check, the group code comes from the grouper, and the row goes to ltcdrglist (index 0).
     Private Function LtcDRGSave() As Boolean
         Dim ldlR As New emrLtcDrgListRecord
-        If Not user평가표.patRecordSetting(ldlR) Then Return False
+        If Not YmdEntered() OrElse Not user평가표.patRecordSetting(ldlR) Then Return False
         If Not LtcDRG090_AnalysisProgram(ldlR) Then Return False
         If Not SaveReady(ldlR, 0) Then Return False
         With ldlR
@@ -26,6 +26,7 @@ Partial Public Class FrmLtcDrgMain
     Private Function specifySave(ByVal Index As Integer) As Boolean
         Dim ldlR As New emrLtcDrgListRecord
         Dim packed As Boolean
+        If Not YmdEntered() Then Return False
         Select Case Index
             Case 1 : packed = user폐렴점검표.pneToStructureSetting(ldlR)
             Case 2 : packed = user패혈증점검표.sepToStructureSetting(ldlR)
@@ -34,6 +35,13 @@ Partial Public Class FrmLtcDrgMain
         If Not packed OrElse Not SaveReady(ldlR, Index) Then Return False
         LtcDRGDataSet(ldlR, If(ldlR.Auto > 0, "update", "insert"))
         Return True
+    End Function
+
+    ' DataLoad leaves the date empty when the stay has no record yet.
+    Private Function YmdEntered() As Boolean
+        If dtpYmd.Value <> Date.MinValue Then Return True
+        ErrCheck("작성일자를 입력하세요.!!", dtpYmd)
+        Return False
     End Function
 
     ' What the packers leave to the main form (index, version, date, end flag, the row to update),
