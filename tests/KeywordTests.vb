@@ -1,0 +1,93 @@
+Imports cspModCommon.modCommon
+Imports dalnoRen
+Imports FarPoint.Win.Spread
+
+' Job 12: the keyword search of nursing notes (frmLtcDRGNsSelectKeword, modal, from an evaluation form's C5/D/G2
+' items through ClsDRG.Ns_SelectKeyWord) and its keyword settings (FrmKeywordSetting, kept in My.Settings).
+Public Class KeywordTests
+    ' On 101's 092 form the user double-clicks C5 a; in the search 설정 changes a's keyword to 통증 and saves; a
+    ' then lists the one matching note, its day scores 1 and 적용 ticks score 1 on the form. The setting loads back.
+    <Fact>
+    Public Sub SettingAKeywordSearchesScoresAndTicksTheItem()
+        Dim f = MainForm("00000101", "04", "20190510", ThisMonth() & "01", "0")
+        Dim c5 = f.pnl환자평가표.Controls.OfType(Of 환자평가표092)().First().SpreadC5
+        Dim k As New KeywordSettingController
+        k.Init("C5")
+        Dim was = New Global.My.MySettings().keywords_c5, times As New List(Of String), failed As Exception = Nothing
+        Try
+            k.SettingSave(New Specialized.StringCollection From {"a" & vbTab & "망상" & vbTab & "망상"})
+            ' The search and the settings are modal, one over the other: a timer acts in each as the user would (and
+            ' closes it on a failure).
+            Using t1 As New Timer With {.Interval = 100}, t2 As New Timer With {.Interval = 100}
+                AddHandler t2.Tick, Sub()
+                                        Dim ks As FrmKeywordSetting = Application.OpenForms("FrmKeywordSetting")
+                                        If ks Is Nothing OrElse Not ks.Visible Then Return
+                                        t2.Stop()
+                                        Try
+                                            ks.sprIbList.Sheets(0).Cells(0, 2).Value = "통증"
+                                            ks.btnSave.PerformClick()
+                                        Catch ex As Exception
+                                            failed = ex
+                                        End Try
+                                        ks.btnExit.PerformClick()
+                                    End Sub
+                AddHandler t1.Tick, Sub()
+                                        Dim d As frmLtcDRGNsSelectKeword = Application.OpenForms("frmLtcDRGNsSelectKeword")
+                                        If d Is Nothing OrElse Not d.Visible Then Return
+                                        t1.Stop()
+                                        Try
+                                            d.btnKeywordSetting.PerformClick()
+                                            GridClicks.Click(d.sprMenu, 0, 0, "CellClick")
+                                            Dim s = d.sprList.Sheets(0)
+                                            times.AddRange(Enumerable.Range(0, s.RowCount).Select(Function(r) s.Cells(r, 1).Text))
+                                            GridClicks.Click(d.sprList, 0, 0)
+                                            d.btnAdd.PerformClick()
+                                        Catch ex As Exception
+                                            failed = ex
+                                            d.Close()
+                                        End Try
+                                    End Sub
+                t1.Start() : t2.Start()
+                GridClicks.Click(c5, 0, 0)
+            End Using
+            If failed IsNot Nothing Then Throw failed
+            k.Init("C5")
+            Assert.Equal({"통증", "14:00", "True"}, {k.GetModel("a").keyword, String.Join(",", times), c5.Sheets(0).Cells(0, 2).Value & ""})
+        Finally
+            k.SettingSave(was)
+        End Try
+    End Sub
+
+    ' A C5 item scores by the days with a matching note, not the notes: 1 day 1, 2 to 6 days 2, 7 days or more 3.
+    <Fact>
+    Public Sub ItemScoreCountsDaysWithMatchingNotes()
+        Open()
+        Dim ins = Sub(d As Integer) My_EXECUTE(myCon, "INSERT INTO ns (ns_chart, ns_ymd, ns_time, ns_dup, ns_neyong1, ns_neyong2, ns_nurse, ns_username, ns_etc2, ns_etc3, ns_etc4, ns_dc) " &
+                                                      $"VALUES ('00000105', '{Format(Now.AddDays(-d), "yyyyMMdd")}', '10{d:00}', 9, '배회', '', '이간호', 'nurse1', '', '', '0', '0')", WSREC.DBDir)
+        Dim scores As New List(Of Integer)
+        Try
+            Using d As New frmLtcDRGNsSelectKeword(New Control With {.Name = "환자평가표092"}) With {.Gubun = "C5", .Code = "n", .Chart = "00000105"}
+                d.dtiSymd.Value = Now.AddDays(-10) : d.dtiEymd.Value = Now : d.txtKeyWord.Text = "배회"
+                For Each day In {0, 0, 1, 2, 3, 4, 5, 6}
+                    ins(day)
+                    d.ListLoad()
+                    GridClicks.Click(d.sprList, 0, 0)
+                    scores.Add(d.sprMenu.Sheets(0).GetCellFromTag(Nothing, "n_cmb").Value)
+                Next
+            End Using
+        Finally
+            My_EXECUTE(myCon, "DELETE FROM ns WHERE ns_chart = '00000105' AND ns_neyong1 = '배회'", WSREC.DBDir)
+        End Try
+        Assert.Equal({1, 1, 2, 2, 2, 2, 2, 3}, scores)
+    End Sub
+End Class
+
+Friend Module GridClicks
+    ' Raises a grid's CellDoubleClick (or CellClick) as a left click on (row, col) of its active sheet does.
+    Sub Click(spr As FpSpread, row As Integer, col As Integer, Optional evt As String = "CellDoubleClick")
+        spr.ActiveSheet.SetActiveCell(row, col)
+        Dim d = CType(GetType(FpSpread).GetField(evt & "Event", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(spr), [Delegate])
+        d?.DynamicInvoke(spr, New CellClickEventArgs(spr.GetRootWorkbook(), row, col, 0, 0, MouseButtons.Left, False, False))
+        Application.DoEvents()
+    End Sub
+End Module
