@@ -12,7 +12,7 @@ install_missing() {
   command -v Xvfb >/dev/null || need+=(xvfb xauth)
   command -v mariadbd >/dev/null || need+=(mariadb-server mariadb-client)
   command -v gcc >/dev/null || need+=(gcc)
-  command -v fc-list >/dev/null && fc-list | grep -qi nanum || need+=(fonts-nanum)
+  [ -n "$(fc-list 2>/dev/null | grep -i nanum)" ] || need+=(fonts-nanum)
   if [ ${#need[@]} -gt 0 ]; then
     apt-get update -qq
     DEBIAN_FRONTEND=noninteractive apt-get install -y -qq "${need[@]}" >/dev/null
