@@ -29,9 +29,10 @@ Public Module Program
         Dim s = My.Settings
         myCon = New MySqlConnection($"server={s.DbServer};port={s.DbPort};database={s.DbName};uid={s.DbUser};pwd={s.DbPassword};charset=utf8mb4;SslMode=None;AllowUserVariables=true")
         myCon.Open()
-        Dim ws As Object = WSREC
-        ws.DBDir = s.DbName
-        ws.JinryoDir = s.DbName
+        WSREC.DBDir = s.DbName
+        WSREC.JinryoDir = s.DbName
+        ' Boxed once: SetValue changes this box (an Object variable would hand SetValue a copy).
+        Dim ws As ValueType = WSREC
         For Each r As DataRow In My_SELECT(myCon, "SELECT ws_field, ws_value FROM wssetup", s.DbName).Rows
             Dim f = GetType(SuRec).GetField(r("ws_field").ToString())
             If f IsNot Nothing Then f.SetValue(ws, Convert.ChangeType(r("ws_value"), f.FieldType))

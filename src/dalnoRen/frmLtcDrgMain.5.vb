@@ -215,16 +215,16 @@ ORDER BY ldl_ibymd DESC, ldl_startymd DESC ", MySqlHelper.EscapeString(ADKey.Cha
             Case 0
                 DeleteTrue = LtcDRGDelete()
             Case 1
-                ' For checklists on versions other than "090", success of either delete counts as
+                ' For checklists of versions before "090", success of either delete counts as
                 ' success.
                 DeleteTrue = specifyDelete(1, user폐렴점검표.ADKey)
-                If MainVersion <> "090" Then
+                If MainVersion < "090" Then
                     If user폐렴점검표.PNEDelete() Then DeleteTrue = True
                 End If
                 If DeleteTrue Then user폐렴점검표.PNEClear(False)
             Case 2
                 DeleteTrue = specifyDelete(2, user패혈증점검표.ADKey)
-                If MainVersion <> "090" Then
+                If MainVersion < "090" Then
                     If user패혈증점검표.SEPDelete() Then DeleteTrue = True
                 End If
                 If DeleteTrue Then user패혈증점검표.SEPClear(False)
@@ -330,7 +330,7 @@ ORDER BY ldl_ibymd DESC, ldl_startymd DESC ", MySqlHelper.EscapeString(ADKey.Cha
             Case 1
                 If specifySave(1) Then
                     SaveOk = True
-                    If MainVersion <> "090" Then
+                    If MainVersion < "090" Then
                         ' The PNESave result is ignored; success rests on specifySave alone.
                         user폐렴점검표.PNESave()
                     End If
@@ -339,7 +339,7 @@ ORDER BY ldl_ibymd DESC, ldl_startymd DESC ", MySqlHelper.EscapeString(ADKey.Cha
             Case 2
                 If specifySave(2) Then
                     SaveOk = True
-                    If MainVersion <> "090" Then
+                    If MainVersion < "090" Then
                         If user패혈증점검표.SEPSave() Then SaveOk = True
                     End If
                     user패혈증점검표.SEPClear(False)

@@ -1,5 +1,5 @@
 ' Stand-ins for the classes the program loads by name (DllReflection/DllRef): cspEMRAuth.dll
-' clsEMRAuth (signature pad), cspEMRNewViewer.dll clsEMRNewViewer (EMR print settings),
+' clsEMRAuth (signature pad), cspEMRNewViewer.dll clsEMRNewViewer (EMR print settings, EMR form window),
 ' cspCalculate.dll clsCalculate (fee amount) and pelnodexEMRWardRecord.dll clsEMRWardRecode
 ' (nursing statistics). They live in Stubs.dll, where DllReflection finds them by class name.
 Imports MySql.Data.MySqlClient
@@ -27,6 +27,18 @@ Namespace cspEMRNewViewer
             pi.ShowPrintDialog = False
             If mrfCode IsNot Nothing Then pi.Header = "/r" & mrfCode.ToString()
             spread.Sheets(nSheet).PrintInfo = pi
+        End Sub
+
+        ' The EMR form window for the patient: the form mrfCode, or with no code the user's forms to choose from.
+        Public Sub EMRFormLoad(usr As userRecord, chart As String, mrfCode As String)
+            Dim sql = "SELECT mrf_code, mrf_name FROM emr.mrform WHERE mrf_code = '" & MySqlHelper.EscapeString(mrfCode) & "'"
+            If mrfCode = "" Then sql = "SELECT euf_mrfcode, euf_mrfname FROM emr.emrusersform, emr.mrform WHERE euf_mrfcode = mrf_code " &
+                                       "AND euf_user = '" & MySqlHelper.EscapeString(usr.ID & "") & "' ORDER BY euf_seq"
+            Dim forms = My_SELECT(myCon, sql, WSREC.DBDir).Rows.Cast(Of DataRow)().Select(Function(r) r(0) & " " & r(1))
+            Dim f As New Form With {.Text = If(mrfCode = "", "서식리스트", "서식"), .Size = New Size(360, 240), .StartPosition = FormStartPosition.CenterScreen}
+            f.Controls.Add(New ListBox With {.Dock = DockStyle.Fill, .DataSource = forms.ToList()})
+            f.Controls.Add(New Label With {.Dock = DockStyle.Top, .Text = "환자: " & chart & " " & wjSunameSeek(chart) & "  사용자: " & usr.Name})
+            f.Show()
         End Sub
     End Class
 End Namespace
