@@ -1,5 +1,3 @@
-Imports cspModCommon
-
 Namespace dalnoRen
 Partial Public Class FrmLtcDrgMain
     Inherits DevComponents.DotNetBar.OfficeForm

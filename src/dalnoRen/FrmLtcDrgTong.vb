@@ -1,5 +1,3 @@
-Imports cspModCommon
-
 Namespace dalnoRen
 Public Class FrmLtcDrgTong
 

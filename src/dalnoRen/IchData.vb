@@ -1,5 +1,3 @@
-Imports cspModCommon
-
 Namespace dalnoRen
 Public Class IchData
     ' One stay row of ich; a column left out of the select list stays empty.

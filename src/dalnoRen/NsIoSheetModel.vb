@@ -1,5 +1,3 @@
-Imports MySql.Data.MySqlClient
-
 Namespace dalnoRen
 ''' <summary>
 ''' One nsiosheet intake row as NsIoSheetRepository selects it.

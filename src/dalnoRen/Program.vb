@@ -1,6 +1,3 @@
-Imports cspModCommon.modCommon
-Imports cspVarSetup.clsVarSetup
-
 Namespace dalnoRen
 ' The start. In a hospital the EMR launcher logs the user in, fills the shared globals and calls ClsDRG;
 ' with no launcher here, this does that part from the program's settings and the database.
@@ -34,7 +31,7 @@ Public Module Program
         ' Boxed once: SetValue changes this box (an Object variable would hand SetValue a copy).
         Dim ws As ValueType = WSREC
         For Each r As DataRow In My_SELECT(myCon, "SELECT ws_field, ws_value FROM wssetup", s.DbName).Rows
-            Dim f = GetType(SuRec).GetField(r("ws_field").ToString())
+            Dim f = GetType(cspVarSetup.clsVarSetup.SuRec).GetField(r("ws_field").ToString())
             If f IsNot Nothing Then f.SetValue(ws, Convert.ChangeType(r("ws_value"), f.FieldType))
         Next
         WSREC = ws

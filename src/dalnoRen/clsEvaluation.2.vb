@@ -1,8 +1,3 @@
-Imports dalnoRen.Structures
-Imports dalnoRen.modLtcDRG
-Imports cspModCommon
-Imports cspModCommon.modCommon
-
 Namespace dalnoRen
 Partial Public Class clsEvaluation
 

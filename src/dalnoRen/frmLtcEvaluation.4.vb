@@ -1,6 +1,4 @@
 Imports FarPoint.Win.Spread
-Imports dalnoRen.modLtcDRG
-Imports cspModCommon
 
 Namespace dalnoRen
 Partial Public Class frmLtcEvaluation
