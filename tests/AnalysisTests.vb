@@ -1,7 +1,3 @@
-Imports cspModCommon.modCommon
-Imports dalnoRen
-Imports FarPoint.Win.Spread
-
 ' Job 9: 기타 → 장기요양점검표 분석 (frmAnalysisProgramList); job 11: the pre-save analysis check of 090+
 ' evaluations (frmAnalysisProgram as LtcDRG090_AnalysisProgram opens it); the rules under them.
 Public Class AnalysisTests

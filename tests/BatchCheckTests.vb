@@ -1,6 +1,3 @@
-Imports cspModCommon.modCommon
-Imports dalnoRen
-
 ' Job 15: the doctors' batch confirmation (ClsDRG.batchLDRGChecking → frmLtcDRGBatchCheck) and its detail view.
 Public Class BatchCheckTests
     Private Shared Function Open(Optional jinchal As String = Nothing) As frmLtcDRGBatchCheck

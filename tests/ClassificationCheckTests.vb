@@ -1,5 +1,3 @@
-Imports dalnoRen
-
 ' Job 8: the main window's 환자군 분류체계 button runs the loaded evaluation through frmLtcDRGCheck.
 Public Class ClassificationCheckTests
     <Fact>

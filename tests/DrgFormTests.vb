@@ -1,6 +1,3 @@
-Imports cspModCommon.modCommon
-Imports dalnoRen
-
 ' Job 14: the acute-care DRG checklist (DrgForm) as the start's DRG argument opens it, on 106's first period
 ' (admitted on the 15th of last month); then the record builders the grouper and the payer's file rest on.
 Public Class DrgFormTests

@@ -1,7 +1,3 @@
-Imports System.Text.RegularExpressions
-Imports dalnoRen
-Imports FarPoint.Win.Spread
-
 ' Job 10: 기타 → 요양병원 적정성 평가 (frmLtcEvaluationList) → indicator patients (frmLtcEvaluation) → definitions
 ' (frmLtcEvaluationIndicators); then the indicator ratios on the sample's numbers.
 Public Class EvaluationTests

@@ -1,6 +1,3 @@
-Imports dalnoRen
-Imports FarPoint.Win.Spread
-
 ' Job 6: the history grid of the main window — repeat an old record, compare, diagnosis history.
 Public Class HistoryTests
     Private Shared Function Patient101() As FrmLtcDrgMain

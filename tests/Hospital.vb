@@ -1,6 +1,3 @@
-Imports cspModCommon.modCommon
-Imports dalnoRen
-
 ' Joins the program as its start does (Program.Connect, then the ClsDRG entries the launcher calls),
 ' against the sample database that ./test loads.
 Public Module Hospital

@@ -1,7 +1,3 @@
-Imports cspModCommon.modCommon
-Imports dalnoRen
-Imports FarPoint.Win.Spread
-
 ' Job 12: the keyword search of nursing notes (frmLtcDRGNsSelectKeword, modal, from an evaluation form's C5/D/G2
 ' items through ClsDRG.Ns_SelectKeyWord) and its keyword settings (FrmKeywordSetting, kept in My.Settings).
 Public Class KeywordTests

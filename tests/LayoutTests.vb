@@ -1,5 +1,3 @@
-Imports dalnoRen
-
 ' Job 18: 종료 menu → 화면저장 keeps the window's place and size for the next start; 화면 초기화 drops it.
 Public Class LayoutTests
     Private Shared Sub Choose(item As DevComponents.DotNetBar.BaseItem)

@@ -1,5 +1,3 @@
-Imports dalnoRen
-
 Public Class MainWindowTests
     <Fact>
     Public Sub ListsThisMonthsPatientsFromTheStart()

@@ -1,7 +1,3 @@
-Imports System.Text
-Imports dalnoRen
-Imports cspModCommon.modCommon
-
 ' Job 16: the 기타 menu and 설정; job 17: the 서식, 서식리스트, 상병 and EMR뷰어 buttons.
 Public Class MenuTests
     Private Shared Function Window(title As String) As Form

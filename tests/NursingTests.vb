@@ -1,6 +1,3 @@
-Imports dalnoRen
-Imports FarPoint.Win.Spread
-
 ' Job 7: the main window's 간호 opens the nursing-record window (FrmLtcDRGNsLoad) on the patient's period; each tab
 ' shows the patient's records of it.
 Public Class NursingTests

@@ -1,6 +1,3 @@
-Imports System.IO
-Imports dalnoRen
-
 ' Job 5: 출력 of an evaluation and a checklist, the list's 리스트 출력 and 리스트 엑셀 저장 (pages land as PNG files in
 ' LTCDRG_PRINT_DIR, the list as CSV in LTCDRG_OUT).
 Public Class PrintTests

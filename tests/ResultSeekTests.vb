@@ -1,5 +1,3 @@
-Imports dalnoRen
-
 ' Job 13: the old form's result lookup (FrmLtcDRGResultSeek) and the 090+ forms' patient data panel (user평가표정보조회).
 Public Class ResultSeekTests
     Private Shared Function OldForm() As 환자평가표

@@ -1,8 +1,3 @@
-Imports System.Reflection
-Imports System.Text
-Imports dalnoRen
-Imports cspModCommon.modCommon
-
 ' Jobs 3 and 4: an evaluation of each form version and each checklist saved with 저장, loaded back by a double-click
 ' in the month's list and deleted with 삭제, as a user does in the main window; then the rules they rest on.
 Public Class SaveTests

@@ -1,6 +1,3 @@
-Imports dalnoRen
-Imports cspModCommon.modCommon
-
 ' Issue 12: the plain slips, each shown on the sample data through the program's own code.
 Public Class SlipTests
     ' Old form (2019-05): the pneumonia tab loads pnelist through PNELoad; the head shows it_fymd.
