@@ -2,7 +2,6 @@
 ' clsEMRAuth (signature pad), cspEMRNewViewer.dll clsEMRNewViewer (EMR print settings, EMR form window),
 ' cspCalculate.dll clsCalculate (fee amount) and pelnodexEMRWardRecord.dll clsEMRWardRecode
 ' (nursing statistics). They live in Stubs.dll, where DllReflection finds them by class name.
-Imports MySql.Data.MySqlClient
 Imports cspModCommon.modCommon
 Imports cspVarSetup.clsVarSetup
 

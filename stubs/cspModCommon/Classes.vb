@@ -3,7 +3,6 @@
 ' switches (clsBaseList), keyword colouring (clsSelectionTextColor), and the plain stand-ins for the
 ' signature pad (clsSign), the certificate login (clsCert) and the EMR viewer (cls열람).
 Imports System.IO
-Imports MySql.Data.MySqlClient
 Imports cspVarSetup.clsVarSetup
 
 Namespace cspModCommon

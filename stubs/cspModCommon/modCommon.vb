@@ -4,7 +4,6 @@
 Imports System.IO
 Imports System.Reflection
 Imports System.Text.RegularExpressions
-Imports MySql.Data.MySqlClient
 Imports cspVarSetup.clsVarSetup
 
 Namespace cspModCommon
