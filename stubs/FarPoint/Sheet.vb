@@ -719,20 +719,17 @@ Namespace FarPoint.Win.Spread
         End Function
     End Class
 
-    ' A row (or a block of rows) of the data area or of a header; index -1 is the collection's Default.
-    Public Class Row
-        Private ReadOnly s As SheetView, a As Area, i1, i2 As Integer
+    ' What a row and a column (or a block of them) share: reading gives the first line, setting applies to all.
+    Public MustInherit Class SheetLine
+        Friend ReadOnly s As SheetView, a As Area, i1, i2 As Integer
         Friend Sub New(sheet As SheetView, area As Area, index As Integer, index2 As Integer)
             s = sheet : a = area : i1 = index : i2 = index2
         End Sub
-        Private Function Lines() As IEnumerable(Of LineData)
-            If i1 < 0 Then Return {s.defRow}
-            Return Enumerable.Range(i1, i2 - i1 + 1).Select(Function(i) s.Line(a, i)).Where(Function(l) l IsNot Nothing)
-        End Function
-        Private Function L1() As LineData
+        Friend MustOverride Function Lines() As IEnumerable(Of LineData)
+        Friend Function L1() As LineData
             Return If(Lines().FirstOrDefault(), New LineData)
         End Function
-        Private Sub SetAll(act As Action(Of LineData))
+        Friend Sub SetAll(act As Action(Of LineData))
             For Each l In Lines() : act(l) : Next
             s.Changed()
         End Sub
@@ -740,14 +737,6 @@ Namespace FarPoint.Win.Spread
             Get
                 Return i1
             End Get
-        End Property
-        Public Property Height As Single
-            Get
-                Return If(L1().Size < 0, s.defRow.Size, L1().Size)
-            End Get
-            Set(v As Single)
-                SetAll(Sub(l) l.Size = v)
-            End Set
         End Property
         Public Property Visible As Boolean
             Get
@@ -763,15 +752,6 @@ Namespace FarPoint.Win.Spread
             End Get
             Set(v As Boolean)
                 SetAll(Sub(l) l.Resizable = v)
-            End Set
-        End Property
-        Public Property Label As String
-            Get
-                Return s.HeaderText(Area.RowHeader, i1, s.RowHeader.ColumnCount - 1)
-            End Get
-            Set(v As String)
-                SetAll(Sub(l) l.Label = v)
-                If i1 >= 0 AndAlso s.RowHeader.ColumnCount > 0 Then s.RowHeader.Cells(i1, s.RowHeader.ColumnCount - 1, i2, s.RowHeader.ColumnCount - 1).Value = v
             End Set
         End Property
         Public Property Tag As Object
@@ -838,16 +818,6 @@ Namespace FarPoint.Win.Spread
                 SetAll(Sub(l) l.VAlign = v)
             End Set
         End Property
-        ' A row's border is drawn on each of its cells.
-        Public Property Border As CellBorder
-            Get
-                Return L1().Border
-            End Get
-            Set(v As CellBorder)
-                If i1 >= 0 Then s.Cells(i1, 0, i2, s.ColumnCount - 1).Border = v
-                SetAll(Sub(l) l.Border = v)
-            End Set
-        End Property
         Public Property VisualStyles As VisualStyles
             Get
                 Return L1().VisualStyles
@@ -858,50 +828,61 @@ Namespace FarPoint.Win.Spread
         End Property
     End Class
 
-    Public Class Column
-        Private ReadOnly s As SheetView, a As Area, i1, i2 As Integer
+    ' A row (or a block of rows) of the data area or of a header; index -1 is the collection's Default.
+    Public Class Row
+        Inherits SheetLine
         Friend Sub New(sheet As SheetView, area As Area, index As Integer, index2 As Integer)
-            s = sheet : a = area : i1 = index : i2 = index2
+            MyBase.New(sheet, area, index, index2)
         End Sub
-        Private Function Lines() As IEnumerable(Of LineData)
+        Friend Overrides Function Lines() As IEnumerable(Of LineData)
+            If i1 < 0 Then Return {s.defRow}
+            Return Enumerable.Range(i1, i2 - i1 + 1).Select(Function(i) s.Line(a, i)).Where(Function(l) l IsNot Nothing)
+        End Function
+        Public Property Height As Single
+            Get
+                Return If(L1().Size < 0, s.defRow.Size, L1().Size)
+            End Get
+            Set(v As Single)
+                SetAll(Sub(l) l.Size = v)
+            End Set
+        End Property
+        Public Property Label As String
+            Get
+                Return s.HeaderText(Area.RowHeader, i1, s.RowHeader.ColumnCount - 1)
+            End Get
+            Set(v As String)
+                SetAll(Sub(l) l.Label = v)
+                If i1 >= 0 AndAlso s.RowHeader.ColumnCount > 0 Then s.RowHeader.Cells(i1, s.RowHeader.ColumnCount - 1, i2, s.RowHeader.ColumnCount - 1).Value = v
+            End Set
+        End Property
+        ' A row's border is drawn on each of its cells.
+        Public Property Border As CellBorder
+            Get
+                Return L1().Border
+            End Get
+            Set(v As CellBorder)
+                If i1 >= 0 Then s.Cells(i1, 0, i2, s.ColumnCount - 1).Border = v
+                SetAll(Sub(l) l.Border = v)
+            End Set
+        End Property
+    End Class
+
+    Public Class Column
+        Inherits SheetLine
+        Friend Sub New(sheet As SheetView, area As Area, index As Integer, index2 As Integer)
+            MyBase.New(sheet, area, index, index2)
+        End Sub
+        Friend Overrides Function Lines() As IEnumerable(Of LineData)
             If i1 < 0 Then Return {s.defCol}
             Dim lst = If(a = Area.RowHeader, s.RowHeader.colList, s.colList)
             Return Enumerable.Range(i1, i2 - i1 + 1).Where(Function(i) i < lst.Count).Select(Function(i) lst(i))
         End Function
-        Private Function L1() As LineData
-            Return If(Lines().FirstOrDefault(), New LineData)
-        End Function
-        Private Sub SetAll(act As Action(Of LineData))
-            For Each l In Lines() : act(l) : Next
-            s.Changed()
-        End Sub
-        Public ReadOnly Property Index As Integer
-            Get
-                Return i1
-            End Get
-        End Property
         Public Property Width As Single
             Get
                 Return If(L1().Size < 0, If(a = Area.RowHeader, 35, s.defCol.Size), L1().Size)
             End Get
             Set(v As Single)
                 SetAll(Sub(l) l.Size = v)
-            End Set
-        End Property
-        Public Property Visible As Boolean
-            Get
-                Return L1().Visible
-            End Get
-            Set(v As Boolean)
-                SetAll(Sub(l) l.Visible = v)
-            End Set
-        End Property
-        Public Property Resizable As Boolean
-            Get
-                Return L1().Resizable
-            End Get
-            Set(v As Boolean)
-                SetAll(Sub(l) l.Resizable = v)
             End Set
         End Property
         Public Property TabStop As Boolean
@@ -922,14 +903,6 @@ Namespace FarPoint.Win.Spread
                 If i1 >= 0 AndAlso s.ColumnHeader.RowCount > 0 Then s.ColumnHeader.Cells(s.ColumnHeader.RowCount - 1, i1, s.ColumnHeader.RowCount - 1, i2).Value = v
             End Set
         End Property
-        Public Property Tag As Object
-            Get
-                Return L1().Tag
-            End Get
-            Set(v As Object)
-                SetAll(Sub(l) l.Tag = v)
-            End Set
-        End Property
         Public Property StyleName As String
             Get
                 Return L1().StyleName
@@ -938,76 +911,12 @@ Namespace FarPoint.Win.Spread
                 SetAll(Sub(l) l.StyleName = v)
             End Set
         End Property
-        Public Property Locked As Boolean
-            Get
-                Return If(L1().Locked, False)
-            End Get
-            Set(v As Boolean)
-                SetAll(Sub(l) l.Locked = v)
-            End Set
-        End Property
-        Public Property BackColor As Color
-            Get
-                Return L1().BackColor
-            End Get
-            Set(v As Color)
-                SetAll(Sub(l) l.BackColor = v)
-            End Set
-        End Property
-        Public Property ForeColor As Color
-            Get
-                Return L1().ForeColor
-            End Get
-            Set(v As Color)
-                SetAll(Sub(l) l.ForeColor = v)
-            End Set
-        End Property
-        Public Property Font As Font
-            Get
-                Return L1().Font
-            End Get
-            Set(v As Font)
-                SetAll(Sub(l) l.Font = v)
-            End Set
-        End Property
-        Public Property CellType As BaseCellType
-            Get
-                Return L1().CellType
-            End Get
-            Set(v As BaseCellType)
-                SetAll(Sub(l) l.CellType = v)
-            End Set
-        End Property
-        Public Property HorizontalAlignment As CellHorizontalAlignment
-            Get
-                Return L1().HAlign
-            End Get
-            Set(v As CellHorizontalAlignment)
-                SetAll(Sub(l) l.HAlign = v)
-            End Set
-        End Property
-        Public Property VerticalAlignment As CellVerticalAlignment
-            Get
-                Return L1().VAlign
-            End Get
-            Set(v As CellVerticalAlignment)
-                SetAll(Sub(l) l.VAlign = v)
-            End Set
-        End Property
         Public Property SortIndicator As Model.SortIndicator
             Get
                 Return L1().SortIndicator
             End Get
             Set(v As Model.SortIndicator)
                 SetAll(Sub(l) l.SortIndicator = v)
-            End Set
-        End Property
-        Public Property VisualStyles As VisualStyles
-            Get
-                Return L1().VisualStyles
-            End Get
-            Set(v As VisualStyles)
-                SetAll(Sub(l) l.VisualStyles = v)
             End Set
         End Property
     End Class
