@@ -83,6 +83,32 @@ Public Class AnalysisTests
         Assert.Equal({4, 4, 4, 4, 4, 4, 4, 4, 4, 4, 1}, ldlR.ActivityScores.Skip(1).Append(ldlR.FallRiskCode))
     End Sub
 
+    ' 저장 of a new 092 evaluation of 104 with E3 a ticked and 배뇨일지 작성여부 아니오: the check knows the form's
+    ' version and flags E3_0002.
+    <Fact>
+    Public Sub SaveChecksByTheFormVersion()
+        Dim f = MainForm("00000104", "05", "20240805", ThisMonth() & "01", "0")
+        Dim form As 환자평가표092 = SaveTests.Fill(f, ThisMonth(), Format(Now.AddMonths(-1), "yyyy-MM-01"), "46.5")
+        form.chkE3(1).Checked = True : form.optE4a_0.Checked = True
+        Dim seen As New List(Of String)
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   Dim a As frmAnalysisProgram = Application.OpenForms("frmAnalysisProgram")
+                                   If a Is Nothing OrElse Not a.Visible Then Return
+                                   t.Stop()
+                                   Dim s = a.Spread.Sheets(0)
+                                   seen.AddRange(Enumerable.Range(0, s.RowCount).Where(Function(r) s.Rows(r).Visible).Select(Function(r) CStr(s.Rows(r).Tag)))
+                                   a.btnExit.PerformClick()
+                               End Sub
+            t.Start()
+            f.btnSave.PerformClick()
+        End Using
+        For Each table In {"ltcdrglist", "ltcdrglistlog"}
+            My_EXECUTE(myCon, $"DELETE FROM {table} WHERE ldl_chart = '00000104' AND ldl_startymd LIKE '{ThisMonth()}%' AND ldl_index = '0'", WSREC.DBDir)
+        Next
+        Assert.Contains("S_E3_0002", seen)
+    End Sub
+
     ' The K1 checks read answers left empty (CDbl("") threw): they flag in both record layouts.
     <Theory, InlineData("092", 9), InlineData("090", 10)>
     Public Sub EmptyAnswersFlagTheK1Checks(version As String, k1 As Integer)

@@ -20,7 +20,7 @@ Public Class SaveTests
     End Sub
 
     ' Another evaluation of the patient repeated from the history grid, then the date, names and weight typed in.
-    Private Shared Function Fill(f As FrmLtcDrgMain, ym As String, repeat As String, weight As String) As Control
+    Friend Shared Function Fill(f As FrmLtcDrgMain, ym As String, repeat As String, weight As String) As Control
         Dim h = f.sprHistory.Sheets(0)
         UiActs.DoubleClick(f.sprHistory, Enumerable.Range(0, h.RowCount).First(Function(i) h.Cells(i, 2).Text = repeat), 0)
         f.dtpYmd.Value = DateSerial(Left(ym, 4), Mid(ym, 5), 8)

@@ -8,6 +8,7 @@ Partial Public Class FrmLtcDrgMain
     Private Function LtcDRGSave() As Boolean
         Dim ldlR As New emrLtcDrgListRecord
         If Not YmdEntered() OrElse Not user평가표.patRecordSetting(ldlR) Then Return False
+        ldlR.Version = MainVersion
         If Not LtcDRG090_AnalysisProgram(ldlR) Then Return False
         If Not SaveReady(ldlR, 0) Then Return False
         With ldlR
