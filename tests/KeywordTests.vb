@@ -76,6 +76,34 @@ Public Class KeywordTests
         End Try
         Assert.Equal({1, 1, 2, 2, 2, 2, 2, 3}, scores)
     End Sub
+
+    ' On 101's 092 form the user double-clicks D item 6 (scored 4), scores it 2 in the search and applies: the ADL
+    ' goes from 18 to 16 and the total from 44 to 42, as after a header click.
+    <Fact>
+    Public Sub KeywordScoresOfDailyLivingUpdateTheAdl()
+        Dim f = MainForm("00000101", "04", "20190510", ThisMonth() & "01", "0")
+        Dim form = f.pnl환자평가표.Controls.OfType(Of 환자평가표092)().First()
+        Dim was = {form.txtADL.Text, form.txtADLSum.Text}
+        Dim failed As Exception = Nothing
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   Dim d As frmLtcDRGNsSelectKeword = Application.OpenForms("frmLtcDRGNsSelectKeword")
+                                   If d Is Nothing OrElse Not d.Visible Then Return
+                                   t.Stop()
+                                   Try
+                                       d.sprMenu.ActiveSheet.GetCellFromTag(Nothing, "6_cmb").Value = 2
+                                       d.btnAdd.PerformClick()
+                                   Catch ex As Exception
+                                       failed = ex
+                                       d.Close()
+                                   End Try
+                               End Sub
+            t.Start()
+            GridClicks.Click(form.SpreadD, 5, 0)
+        End Using
+        If failed IsNot Nothing Then Throw failed
+        Assert.Equal({"18", "44", "16", "42"}, was.Concat({form.txtADL.Text, form.txtADLSum.Text}))
+    End Sub
 End Class
 
 Friend Module GridClicks

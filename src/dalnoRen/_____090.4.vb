@@ -624,6 +624,7 @@ Namespace dalnoRen
                                 Func.SpreadCheck(AssessmentSpread, i - 1, checkCol)
                                 AssessmentSpread.Sheets(0).Cells(i - 1, checkCol).Value = True
                             Next
+                            ADLSet()
                         End If
                         sClsDRG = Nothing
                 End Select

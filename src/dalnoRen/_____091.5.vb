@@ -83,8 +83,7 @@ Partial Public Class 환자평가표091
                 s.Cells(i, e.Column).Value = True
             Next
 
-            ' Only the daily-living grid needs ADLSet after a bulk fill. The symptom grid does not
-            ' call it here, and neither grid calls it after a keyword fill.
+            ' Only the daily-living grid needs ADLSet after a bulk fill, as after its keyword fill.
             If spr.Name = DetailSpread.Name Then
                 Call ADLSet()
             End If
@@ -965,6 +964,7 @@ Partial Public Class 환자평가표091
                         Call SpreadCheck(DetailSpread, i - 1, k)
                         DetailSpread.Sheets(0).Cells(i - 1, k).Value = True
                     Next
+                    Call ADLSet()
                 End If
 
                 dt = Nothing

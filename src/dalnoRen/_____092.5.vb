@@ -734,6 +734,7 @@ Partial Public Class 환자평가표092
                         SpreadD.Sheets(0).Cells(i - 1, j).Value = True
 
                     Next
+                    ADLSet()
                 End If
 
             Case "G2"
