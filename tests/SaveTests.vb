@@ -69,7 +69,8 @@ Public Class SaveTests
 
     ' Job 4, stays with no checklist yet: 105 this month (092) on the three tabs, 101 in 2019-07 (old form) on the two it
     ' has. The answers go to ltcdrglist (index = tab) as a Y/N line in question order, for the old form also to
-    ' pnelist/seplist, where its tabs read them; they load back; 삭제 marks both deleted.
+    ' pnelist/seplist, where its tabs read them (doctor 0 there, as in its ltcdrglist rows); they load back, the
+    ' tab and the history grid showing the doctor; 삭제 marks both deleted.
     <Theory>
     <InlineData(1, "", "00000105", "optCQ1_1,optCQ3_1", "Y/N/Y/N/N/N")>
     <InlineData(2, "", "00000105", "_q1YesOption2,_q24YesOption2", "Y/N/N/N/Y")>
@@ -93,12 +94,14 @@ Public Class SaveTests
         Dim p = If(tab = 1, "pne", "sep")
         Dim old = $" FROM {p}list WHERE {p}_chart = '{chart}' AND {p}_startymd LIKE '{ym}%'"
         Try
-            Assert.Equal(line & "|1|이간호", Scalar("SELECT CONCAT_WS('|', ldl_linetext, ldl_doctor, ldl_tester)" & where))
-            Assert.Equal(If(ym < "201911", "1|1|0", ""), Scalar($"SELECT CONCAT_WS('|', {p}_q1, {p}_doctor, {p}_dc)" & old))
+            Assert.Equal(line & If(ym < "201911", "|0|", "|1|") & "이간호", Scalar("SELECT CONCAT_WS('|', ldl_linetext, ldl_doctor, ldl_tester)" & where))
+            Assert.Equal(If(ym < "201911", "1|0|0", ""), Scalar($"SELECT CONCAT_WS('|', {p}_q1, {p}_doctor, {p}_dc)" & old))
             f.btnCancel.PerformClick()
             Pick(f, chart)
             Assert.All(ticks, Sub(n) Assert.True(CType(Ctl(checklist(), n), RadioButton).Checked, n))
             Assert.Equal("이간호", Ctl(checklist(), $"txt{letter}Tester").Text)
+            Dim h = f.sprHistory.Sheets(0)
+            Assert.Equal("의사", h.Cells(Enumerable.Range(0, h.RowCount).Single(Function(i) h.Cells(i, 2).Text = Format(Val(ym & "01"), "0000-00-00")), 8).Text)
             f.btnDelete.PerformClick()
             Assert.Equal("1", Scalar("SELECT ldl_dc" & where))
             Assert.Equal(If(ym < "201911", "1", ""), Scalar($"SELECT {p}_dc" & old))

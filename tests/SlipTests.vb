@@ -1,19 +1,22 @@
 ' Issue 12: the plain slips, each shown on the sample data through the program's own code.
 Public Class SlipTests
-    ' Old form (2019-05): the pneumonia tab loads pnelist through PNELoad; the head shows it_fymd.
+    ' Old form (2019-05): the pneumonia tab loads pnelist through PNELoad (doctor 0, nurse 1) and shows the role the
+    ' history grid shows for the row moved into ltcdrglist; the head shows it_fymd.
     <Fact>
-    Public Sub OldPneumoniaChecklistLoadsDoctorAndFirstAdmission()
+    Public Sub OldPneumoniaChecklistLoadsNurseAndFirstAdmission()
         Dim f = MainForm("00000101", "04", "20190510", "20190510", "1")
         Dim c = f.pnl폐렴점검표.Controls.OfType(Of 폐렴점검표)().First()
-        Assert.True(c.optCDoctor.Checked)
+        Dim h = f.sprHistory.Sheets(0)
+        Assert.True(c.optCNurse.Checked)
+        Assert.Equal("간호사", h.Cells(h.RowCount - 1, 8).Text)
         Assert.Equal("2019-05-10", f.lblFIbYmd.Text)
     End Sub
 
     ' The sepsis tab loads seplist through SEPLoad and migrates its rows to ltcdrglist (Q1/Q21-Q24 line).
     <Fact>
-    Public Sub OldSepsisChecklistLoadsDoctorAndMigratesQ24()
+    Public Sub OldSepsisChecklistLoadsNurseAndMigratesQ24()
         Dim f = MainForm("00000101", "04", "20190510", "20190510", "2")
-        Assert.True(f.pnl패혈증점검표.Controls.OfType(Of 패혈증점검표)().First().optDDoctor.Checked)
+        Assert.True(f.pnl패혈증점검표.Controls.OfType(Of 패혈증점검표)().First().optDNurse.Checked)
         Dim p = Format(Now.AddMonths(-1), "yyyyMM")
         Assert.Equal("Y/N/N/N/Y/" & p & "15", Scalar("SELECT ldl_linetext FROM ltcdrglist WHERE ldl_chart = '00000101' AND ldl_index = '2' AND ldl_startymd = '" & p & "01'"))
     End Sub

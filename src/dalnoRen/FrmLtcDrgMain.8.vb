@@ -32,6 +32,8 @@ Partial Public Class FrmLtcDrgMain
             Case 3 : packed = user체내출혈점검표.hemToStructureSetting(ldlR)
         End Select
         If Not packed OrElse Not SaveReady(ldlR, Index) Then Return False
+        ' Checklists starting before 2019-11 hold doctor 0 and nurse 1, as pnelist/seplist and the history grid do.
+        If ldlR.Startymd < "20191101" Then ldlR.Doctor = If(Val(ldlR.Doctor) = 1, 0, 1)
         LtcDRGDataSet(ldlR, If(ldlR.Auto > 0, "update", "insert"))
         Return True
     End Function

@@ -151,7 +151,7 @@ Public Class 폐렴점검표
 		optCQ5_1.Checked = IIf(crec.Q5 = 1, True, False)
 		optCQ6_1.Checked = IIf(crec.Q6 = 1, True, False)
 
-		If Val(crec.Doctor) <> 0 Then
+		If Val(crec.Doctor) = 0 Then
 			optCDoctor.Checked = True
 		Else
 			optCNurse.Checked = True

@@ -170,7 +170,7 @@ Public Class 패혈증점검표
             _q24NoOption2.Checked = True
         End If
 
-        If Val(sepR.Doctor) <> 0 Then
+        If Val(sepR.Doctor) = 0 Then
             optDDoctor.Checked = True
         Else
             optDNurse.Checked = True

@@ -59,12 +59,12 @@ Partial Module modLtcDRGSeek
     End Function
 
     ' The pre-090 checklist table (prefix "pne" pnelist, "sep" seplist) that PNELoad/SEPLoad read:
-    ' one row per stay, auto 0 adds it. There doctor is 1 and nurse 0 (as PNELoad/SEPLoad read it); etc1
+    ' one row per stay, auto 0 adds it. There doctor is 0 and nurse 1 (as PNELoad/SEPLoad read it); etc1
     ' is the end flag, and etc3 '1' marks the row as already in ltcdrglist, where specifySave put it.
     Friend Sub OldListSave(prefix As String, qColumns() As String, auto As Double, ldlR As Structures.emrLtcDrgListRecord, Ymd As String, endFlag As String)
         Dim yn() As String = Split(ldlR.lineText, "/")
         Dim cols As New List(Of String) From {"ymd", "doctor", "tester", "etc1"}
-        Dim vals As New List(Of Object) From {Ymd, Val(ldlR.Doctor), ldlR.Tester & "", endFlag}
+        Dim vals As New List(Of Object) From {Ymd, If(Val(ldlR.Doctor) = 1, 0, 1), ldlR.Tester & "", endFlag}
         For i As Integer = 0 To qColumns.Length - 1
             cols.Add(qColumns(i))
             vals.Add(If(i <= UBound(yn) AndAlso yn(i) = "Y", 1, 0))
