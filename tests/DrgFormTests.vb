@@ -5,7 +5,8 @@ Public Class DrgFormTests
     Private Shared ReadOnly Stay As String = " FROM drgreport WHERE drr_chart = '00000106' AND drr_startymd = '" & P15 & "'"
 
     ' Lists the stay, saves a first checklist with the group the grouper finds (the main diagnosis and the other
-    ' codes once each, 4.2 with its reason in the payer's record), loads it back from the list, prints, deletes.
+    ' codes once each, 4.2 with its reason in the payer's record), loads it back from the list, prints, deletes,
+    ' saves again.
     <Fact>
     Public Sub ListsSavesLoadsPrintsAndDeletes()
         Open()
@@ -32,6 +33,10 @@ Public Class DrgFormTests
             GridClicks.Click(f.sprIbList, row, 0)
             f.btnDelete.PerformClick()
             Assert.Equal("1", Scalar("SELECT drr_dc" & Stay))
+            ' Filled and saved again after the delete: a new checklist, which the list shows.
+            f.txtNurse.Text = "이간호" : f.dtpOpYmd.Value = CDate(Format(Val(P15), "0000-00-00")) : f.opt111_1.Checked = True
+            f.btnSave.PerformClick()
+            Assert.Equal(Drawing.Color.Blue, s.Cells(row, 0).ForeColor)
         Finally
             Answer = DialogResult.Yes
             My_EXECUTE(myCon, "DELETE" & Stay, WSREC.DBDir)

@@ -35,6 +35,13 @@ Public Class PrintTests
         Assert.Equal({"박정호", "▣", "▣"}, {"환자명", "DQ1_1", "DQ21_0"}.Select(Function(t) sv.GetCellFromTag(Nothing, t).Text))
     End Sub
 
+    ' The EMR's print of a saved DRG checklist by its key (ClsDRG.DRGPrint(drAuto), the start's DRGPRINT).
+    <Fact>
+    Public Sub PrintsASavedDrgChecklistByItsKey()
+        Dim key = CLng(Scalar($"SELECT drr_auto FROM drgreport WHERE drr_chart = '00000106' AND drr_startymd = '{ThisMonth()}01'"))
+        Assert.Contains(Pages(Sub() Call New ClsDRG().DRGPrint(key)), Function(p) p.StartsWith("DRG점검표20230301_"))
+    End Sub
+
     <Fact>
     Public Sub PrintsAndSavesTheList()
         Dim f = MainForm()

@@ -203,14 +203,17 @@ Public Class ClsDRG
 
 #Region "DRG 중증도분류"
     ''' <summary>
-    ''' Unlike the record overload, this applies print settings only and never calls SafePrint.
+    ''' Prints the saved checklist of this key as the record overload does: the sheet that
+    ''' GetSheetView_DRG filled, through SafePrint.
     ''' </summary>
     Public Function DRGPrint(ByVal drAuto As Long) As Boolean
         Dim sv As FarPoint.Win.Spread.SheetView = GetSheetView_DRG(drAuto)
         If sv Is Nothing Then Return False
         ' Late-bound object, so PrintInfoSetting and its argument names are resolved at run time.
         Dim objectClass = cspModCommon.modCommon.DllRef("cspEMRNewViewer.dll", "clsEMRNewViewer")
-        Call objectClass.PrintInfoSetting(spread:=sv.FpSpread, nSheet:=0, mrfCode:=Nothing)
+        Dim nSheet As Integer = sv.FpSpread.Sheets.IndexOf(sv)
+        Call objectClass.PrintInfoSetting(spread:=sv.FpSpread, nSheet:=nSheet, mrfCode:=Nothing)
+        Call sv.FpSpread.SafePrint(sv.FpSpread, nSheet)
         Return True
     End Function
 

@@ -51,6 +51,8 @@ Partial Public Class DrgForm
         UpdSql = UpdSql & " drr_dcdate = DATE_FORMAT(now(), '%Y%m%d%H%i%s') "
         UpdSql = UpdSql & " WHERE drr_auto = " & DAuto & " "
         My_EXECUTE(myCon, UpdSql, WSREC.DBDir)
+        ' The deleted row's key is dropped, so the next save looks the key up again and inserts.
+        DrgRecord.Auto = 0
         ' The form is cleared only after the UPDATE has been sent.
         DRGClear()
 

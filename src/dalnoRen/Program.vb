@@ -2,7 +2,9 @@ Namespace dalnoRen
 ' The start. In a hospital the EMR launcher logs the user in, fills the shared globals and calls ClsDRG;
 ' with no launcher here, this does that part from the program's settings and the database.
 ' Arguments: none (the evaluation program), "DRG [chart yuhyung ibymd startymd]" (the acute-care DRG
-' checklist) or "BATCH" (the doctors' batch confirmation).
+' checklist), "BATCH" (the doctors' batch confirmation), and the EMR's own calls: "DRGCODE chart yuhyung
+' ibymd startymd endymd" (the stay's DRG code, its name, the days and any error text on standard output,
+' tab-separated) and "DRGPRINT drr_auto" (prints that saved DRG checklist).
 Public Module Program
     Sub Main(args As String())
         Application.EnableVisualStyles()
@@ -12,6 +14,13 @@ Public Module Program
         Select Case arg(0).ToUpper()
             Case "DRG"
                 drg.DRGReportLoad(myCon, WSREC, WKSREC, "", LusrR, "1", arg(1), arg(2), arg(3), arg(4))
+            Case "DRGCODE"
+                Dim days As Integer, drgName As String = "", errMessage As String = ""
+                Dim code = drg.DRGCodeFromInterface(myCon, WSREC, WKSREC(1).Yoyangno, "1", arg(1), arg(2), arg(3), arg(4), arg(5), wjJuminSeek(arg(1), ""),
+                                                    days, errMessage:=errMessage, drgName:=drgName)
+                Console.WriteLine(code & vbTab & drgName & vbTab & days & vbTab & errMessage)
+            Case "DRGPRINT"
+                drg.DRGPrint(CLng(Val(arg(1))))
             Case "BATCH"
                 drg.batchLDRGChecking(LusrR.Jinchal, LusrR, 0, "", "")
             Case Else
