@@ -20,7 +20,15 @@ Public Class KeywordTests
                                         If ks Is Nothing OrElse Not ks.Visible Then Return
                                         t2.Stop()
                                         Try
-                                            ks.sprIbList.Sheets(0).Cells(0, 2).Value = "통증"
+                                            ' The user double-clicks a's Keyword cell, types 통증 and presses Enter.
+                                            Dim sh = ks.sprIbList.Sheets(0), bf = BindingFlags.NonPublic Or BindingFlags.Instance
+                                            Dim x = CInt(sh.RowHeader.Columns(0).Width + sh.Columns(0).Width + sh.Columns(1).Width) + 5, y = CInt(sh.ColumnHeader.Rows(0).Height) + 5
+                                            For Each m In {"OnMouseDown", "OnMouseUp", "OnMouseDoubleClick"}
+                                                GetType(FpSpread).GetMethod(m, bf).Invoke(ks.sprIbList, {New MouseEventArgs(MouseButtons.Left, 2, x, y, 0)})
+                                            Next
+                                            Dim ed = ks.sprIbList.Controls.OfType(Of TextBox)().Single()
+                                            ed.Text = "통증"
+                                            GetType(TextBox).GetMethod("OnKeyDown", bf).Invoke(ed, {New KeyEventArgs(Keys.Enter)})
                                             ks.btnSave.PerformClick()
                                         Catch ex As Exception
                                             failed = ex

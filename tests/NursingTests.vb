@@ -13,6 +13,26 @@ Public Class NursingTests
         Next
     End Sub
 
+    ' 102's I/O tab: the day's Total row shows the sum of its D and E diets (300 + 300) as the grid paints it, i.e. the
+    ' Total cell paints as a plain cell holding 600 does.
+    <Fact>
+    Public Sub IoTotalRowShowsTheDaysSums()
+        Dim f = MainForm("00000102", "05", "20200115", ThisMonth() & "01", "0")
+        f.btnNS.PerformClick()
+        Dim ns As FrmLtcDRGNsLoad = Application.OpenForms("FrmLtcDRGNsLoad")
+        ns.stabNs.SelectedTabIndex = 3
+        Dim spr = ns.pnlBody.Controls.OfType(Of frmWardIOSheet)().Single().sprNs
+        Dim shot = Function()
+                       Using b As New Drawing.Bitmap(spr.Width, spr.Height), m As New MemoryStream
+                           spr.DrawToBitmap(b, New Drawing.Rectangle(0, 0, b.Width, b.Height)) : b.Save(m, Drawing.Imaging.ImageFormat.Png)
+                           Return m.ToArray()
+                       End Using
+                   End Function
+        Dim painted = shot()
+        spr.ActiveSheet.Cells(6, 5).Formula = Nothing : spr.ActiveSheet.Cells(6, 5).Value = "600"
+        Assert.Equal(painted, shot())
+    End Sub
+
     ' The cell texts of the grids under c (FarPoint sheets and plain grids).
     Private Shared Function Texts(c As Control) As List(Of String)
         Dim all As New List(Of String)

@@ -76,8 +76,17 @@ Namespace FarPoint.Win.Spread.CellType
         End Sub
     End Class
 
+    ' The value is RTF; the cell shows the text it holds. Mono's RichTextBox writes a character as \' and its code in hex
+    ' (four digits past U+0FFF, as Hangul) but reads two digits only, so four are read as \uN.
     Public Class RichTextCellType
         Inherits TextCellType
+        Public Overrides Function Format(value As Object) As String
+            Dim s = MyBase.Format(value)
+            If Not s.StartsWith("{\rtf") Then Return s
+            Using box As New RichTextBox With {.Rtf = System.Text.RegularExpressions.Regex.Replace(s, "\\'([0-9A-F]{4})", Function(m) "\u" & Convert.ToInt32(m.Groups(1).Value, 16) & "?")}
+                Return box.Text.TrimEnd(vbLf)
+            End Using
+        End Function
     End Class
 
     Public Class FilterBarCellType

@@ -251,6 +251,7 @@ Namespace FarPoint.Win.Spread
                 value = Math.Max(0, value)
                 If value < rowList.Count Then rowList.RemoveRange(value, rowList.Count - value)
                 While rowList.Count < value : rowList.Add(New LineData) : End While
+                TopRow = Math.Min(TopRow, Math.Max(0, value - 1))
                 Changed()
             End Set
         End Property

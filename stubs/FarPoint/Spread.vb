@@ -108,7 +108,7 @@ Namespace FarPoint.Win.Spread
             g.SetClip(rect, Drawing2D.CombineMode.Intersect)
             If a = Area.Data Then
                 Dim ct = If(e.Type, New CellType.GeneralCellType)
-                ct.Paint(g, rect, s.Data(a, r, c, False)?.Value, e.Font, e.Fore, e.H, e.V, False)
+                ct.Paint(g, rect, s.ValueOf(s.Data(a, r, c, False)), e.Font, e.Fore, e.H, e.V, False)
             Else
                 CellType.BaseCellType.DrawText(g, s.HeaderText(a, r, c), rect, e.Font, e.Fore, e.H, e.V, True)
             End If
@@ -450,7 +450,7 @@ Namespace FarPoint.Win.Spread
         End Sub
 
         Private Function CanEdit(s As SheetView, r As Integer, c As Integer) As Boolean
-            If s.OperationMode = OperationMode.ReadOnly OrElse s.OperationMode = OperationMode.RowMode Then Return False
+            If s.OperationMode = OperationMode.ReadOnly Then Return False
             Return r >= 0 AndAlso c >= 0 AndAlso r < s.RowCount AndAlso c < s.ColumnCount AndAlso Not (s.Protect AndAlso s.Eff(Area.Data, r, c).Locked)
         End Function
         ' A click on a check box toggles it (and raises ButtonClicked); a combo box shows its list.
