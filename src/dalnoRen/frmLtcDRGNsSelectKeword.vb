@@ -56,6 +56,7 @@ Public Class frmLtcDRGNsSelectKeword
             ' G2 searches a fixed keyword with no item menu and skips SetMenu.
             Case "G2"
                 sprMenu.Visible = False
+                btnKeywordSetting.Visible = False
                 txtKeyWord.Text = "통증"
                 ListLoad()
                 Exit Sub
