@@ -18,12 +18,13 @@ End Namespace
 
 Namespace cspEMRNewViewer
     Public Class clsEMRNewViewer
-        ' EMR print layout of the sheet: no grid borders, colours kept, no dialog, form code in the header.
+        ' EMR print layout of the sheet: no grid borders, colours kept, no dialog, form code in the header, scaled to one page.
         Public Sub PrintInfoSetting(spread As Object, nSheet As Integer, Optional mrfCode As Object = Nothing)
             Dim pi = spread.Sheets(nSheet).PrintInfo
             pi.ShowBorder = False
             pi.ShowColor = True
             pi.ShowPrintDialog = False
+            pi.SmartPrintRules = New FarPoint.Win.Spread.SmartPrintRulesCollection From {New FarPoint.Win.Spread.ScaleRule(FarPoint.Win.Spread.ResetOption.All, 1, 0.3, 0.01)}
             If mrfCode IsNot Nothing Then pi.Header = "/r" & mrfCode.ToString()
             spread.Sheets(nSheet).PrintInfo = pi
         End Sub
