@@ -30,7 +30,7 @@ Namespace cspModCommon
             Return Q1("SELECT " & column & " FROM bsh WHERE bsh_chart = @p0 AND bsh_ymd <= @p1 ORDER BY bsh_ymd DESC LIMIT 1", chart, ymd)
         End Function
 
-        ' Ward code "1010203" → "<station name> 203호".
+        ' Ward code "101020301" → "<station name> 203호".
         Public Function GetBsCodeStr(bscode As String) As String
             If Len(bscode) < 4 Then Return bscode & ""
             Return Trim(bsBaseNameSeek("0", Left(bscode, 3)) & " " & Val(Mid(bscode, 4, 4)) & "호")
