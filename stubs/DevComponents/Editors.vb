@@ -166,6 +166,7 @@ Namespace DevComponents.Editors.DateTimeAdv
         Private Sub ApplyFormat()
             MyBase.Format = DateTimePickerFormat.Custom
             MyBase.CustomFormat = If(_empty, " ", Pattern)
+            Invalidate()
         End Sub
 
         Public Shadows Property Value As Date
@@ -204,8 +205,8 @@ Namespace DevComponents.Editors.DateTimeAdv
             MyBase.OnValueChanged(e)
         End Sub
 
-        Protected Overrides Sub OnCloseUp(e As EventArgs)
-            MyBase.OnCloseUp(e)
+        ' So does opening the calendar: Mono raises no CloseUp, and picking the date it opens on changes no value.
+        Private Sub CalendarOpened(sender As Object, e As EventArgs) Handles MyBase.DropDown
             If _empty Then Me.Value = MyBase.Value
         End Sub
 
