@@ -84,7 +84,8 @@ Public Class AnalysisTests
     End Sub
 
     ' 저장 of a new 092 evaluation of 104 with E3 a ticked and 배뇨일지 작성여부 아니오: the check knows the form's
-    ' version and flags E3_0002.
+    ' version and flags E3_0002. The user picks 예 from that cell's list, types 7 in the 작성일수 it opens and presses
+    ' 수정: the evaluation saves with them.
     <Fact>
     Public Sub SaveChecksByTheFormVersion()
         Dim f = MainForm("00000104", "05", "20240805", ThisMonth() & "01", "0")
@@ -98,15 +99,30 @@ Public Class AnalysisTests
                                    t.Stop()
                                    Dim s = a.Spread.Sheets(0)
                                    seen.AddRange(Enumerable.Range(0, s.RowCount).Where(Function(r) s.Rows(r).Visible).Select(Function(r) CStr(s.Rows(r).Tag)))
-                                   a.btnExit.PerformClick()
+                                   Dim bf = BindingFlags.NonPublic Or BindingFlags.Instance
+                                   Dim yes = s.GetCellFromTag(Nothing, "E3_0002_배뇨일지작성여부"), days = s.GetCellFromTag(Nothing, "E3_0002_배뇨일지작성일수")
+                                   ' Once the window has painted, Space on 작성여부 shows its list (one of Mono's tool strips) to pick 예
+                                   ' from; then 7 and Enter in 작성일수.
+                                   Application.DoEvents()
+                                   s.SetActiveCell(yes.Row.Index, yes.Column.Index)
+                                   GetType(FpSpread).GetMethod("OnKeyDown", bf).Invoke(a.Spread, {New KeyEventArgs(Keys.Space)})
+                                   Dim list = CType(GetType(ToolStripManager).GetField("toolstrips", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), List(Of WeakReference)).Select(Function(w) w.Target).OfType(Of ContextMenuStrip)().Last(Function(m) m.Visible)
+                                   list.Items.Cast(Of ToolStripItem)().Single(Function(i) i.Text = "예").PerformClick()
+                                   s.SetActiveCell(days.Row.Index, days.Column.Index)
+                                   GetType(FpSpread).GetMethod("OnKeyPress", bf).Invoke(a.Spread, {New KeyPressEventArgs("7"c)})
+                                   GetType(TextBox).GetMethod("OnKeyDown", bf).Invoke(a.Spread.Controls.OfType(Of TextBox)().Single(), {New KeyEventArgs(Keys.Enter)})
+                                   a.btnUpdate.PerformClick()
+                                   If a.Visible Then a.btnExit.PerformClick()
                                End Sub
             t.Start()
             f.btnSave.PerformClick()
         End Using
+        Dim saved = Scalar($"SELECT CONCAT(ldl_e4_a, ' ', ldl_e4_b) FROM ltcdrglist WHERE ldl_chart = '00000104' AND ldl_startymd LIKE '{ThisMonth()}%' AND ldl_index = '0'")
         For Each table In {"ltcdrglist", "ltcdrglistlog"}
             My_EXECUTE(myCon, $"DELETE FROM {table} WHERE ldl_chart = '00000104' AND ldl_startymd LIKE '{ThisMonth()}%' AND ldl_index = '0'", WSREC.DBDir)
         Next
         Assert.Contains("S_E3_0002", seen)
+        Assert.Equal("1 7", saved)
     End Sub
 
     ' The K1 checks read answers left empty (CDbl("") threw): they flag in both record layouts.

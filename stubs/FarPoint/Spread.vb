@@ -1,8 +1,8 @@
 ' Stand-in for FarPoint.Win.Spread.FpSpread (the FarPoint Spread grid control).
 ' Paints the active sheet as a plain grid (column header rows, row header columns, cells with their cell types,
 ' spans, grid lines and borders), sheet tabs at the bottom, scroll bars; hit-tests the mouse to raise CellClick,
-' CellDoubleClick, ButtonClicked (check boxes toggle) and ActiveSheetChanged; keys raise KeyDown and DialogKey and
-' move the active cell; typing, F2 or a double-click edits a text cell in place with a TextBox.
+' CellDoubleClick, ButtonClicked (check boxes toggle, combo box lists pick) and ActiveSheetChanged; keys raise KeyDown and
+' DialogKey and move the active cell; typing, F2 or a double-click edits a text cell in place with a TextBox.
 Imports System.ComponentModel
 
 Namespace FarPoint.Win.Spread
@@ -453,7 +453,7 @@ Namespace FarPoint.Win.Spread
             If s.OperationMode = OperationMode.ReadOnly Then Return False
             Return r >= 0 AndAlso c >= 0 AndAlso r < s.RowCount AndAlso c < s.ColumnCount AndAlso Not (s.Protect AndAlso s.Eff(Area.Data, r, c).Locked)
         End Function
-        ' A click on a check box toggles it (and raises ButtonClicked); a combo box shows its list.
+        ' A click on a check box toggles it; a combo box shows its list, a pick from which sets it. Both raise ButtonClicked.
         Private Sub ActivateCell(s As SheetView, r As Integer, c As Integer)
             If Not CanEdit(s, r, c) Then Return
             Dim ct = s.CellTypeOf(Area.Data, r, c)
@@ -467,7 +467,10 @@ Namespace FarPoint.Win.Spread
                 Dim menu As New ContextMenuStrip
                 For i = 0 To cb.Items.Length - 1
                     Dim idx = i
-                    menu.Items.Add(cb.Items(i), Nothing, Sub() s.Cells(r, c).Value = cb.ValueAt(idx))
+                    menu.Items.Add(cb.Items(i), Nothing, Sub()
+                                                             s.Cells(r, c).Value = cb.ValueAt(idx)
+                                                             RaiseEvent ButtonClicked(Me, New EditorNotifyEventArgs(GetRootWorkbook(), Nothing, r, c))
+                                                         End Sub)
                 Next
                 menu.Show(Me, New Point(rc.Value.X, rc.Value.Bottom))
             ElseIf EditModePermanent AndAlso If(ct, New CellType.GeneralCellType).Editable Then
