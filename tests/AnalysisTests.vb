@@ -63,22 +63,16 @@ Public Class AnalysisTests
         Dim f = MainForm("00000101", "04", "20190510", ThisMonth() & "01", "0")
         Dim ldlR = Record("00000101")
         Dim seen As New List(Of String)
-        Using t As New Timer With {.Interval = 100}
-            AddHandler t.Tick, Sub()
-                                   Dim a As frmAnalysisProgram = Application.OpenForms("frmAnalysisProgram")
-                                   If a Is Nothing OrElse Not a.Visible Then Return
-                                   t.Stop()
-                                   Dim s = a.Spread.Sheets(0)
-                                   seen.AddRange(Enumerable.Range(0, s.RowCount).Where(Function(r) s.Rows(r).Visible AndAlso CStr(s.Rows(r).Tag) Like "S_*").Select(Function(r) CStr(s.Rows(r).Tag)))
-                                   Dim h = s.GetCellFromTag(Nothing, "D4_Header")
-                                   ScreenActs.Raise(a.Spread, "CellClick", New CellClickEventArgs(a.Spread.GetRootWorkbook(), h.Row.Index, h.Column.Index, 0, 0, MouseButtons.Left, False, False))
-                                   s.GetCellFromTag(Nothing, "M_H22_0001_체중감소여부").Value = "1"
-                                   a.btnUpdate.PerformClick()
-                                   If a.Visible Then a.btnExit.PerformClick()
-                               End Sub
-            t.Start()
-            Assert.True(f.LtcDRG090_AnalysisProgram(ldlR))
-        End Using
+        UiActs.WhenShown(Of frmAnalysisProgram)(Sub(a)
+                                                    Dim s = a.Spread.Sheets(0)
+                                                    seen.AddRange(Enumerable.Range(0, s.RowCount).Where(Function(r) s.Rows(r).Visible AndAlso CStr(s.Rows(r).Tag) Like "S_*").Select(Function(r) CStr(s.Rows(r).Tag)))
+                                                    Dim h = s.GetCellFromTag(Nothing, "D4_Header")
+                                                    ScreenActs.Raise(a.Spread, "CellClick", New CellClickEventArgs(a.Spread.GetRootWorkbook(), h.Row.Index, h.Column.Index, 0, 0, MouseButtons.Left, False, False))
+                                                    s.GetCellFromTag(Nothing, "M_H22_0001_체중감소여부").Value = "1"
+                                                    a.btnUpdate.PerformClick()
+                                                    If a.Visible Then a.btnExit.PerformClick()
+                                                End Sub)
+        Assert.True(f.LtcDRG090_AnalysisProgram(ldlR))
         Assert.Equal({"S_D1_11_0001", "S_D1_11_0002", "S_D1_11_0003", "S_D", "S_M_H22_0001"}, seen)
         Assert.Equal({4, 4, 4, 4, 4, 4, 4, 4, 4, 4, 1}, ldlR.ActivityScores.Skip(1).Append(ldlR.FallRiskCode))
     End Sub
@@ -92,31 +86,25 @@ Public Class AnalysisTests
         Dim form As 환자평가표092 = SaveTests.Fill(f, ThisMonth(), Format(Now.AddMonths(-1), "yyyy-MM-01"), "46.5")
         form.chkE3(1).Checked = True : form.optE4a_0.Checked = True
         Dim seen As New List(Of String)
-        Using t As New Timer With {.Interval = 100}
-            AddHandler t.Tick, Sub()
-                                   Dim a As frmAnalysisProgram = Application.OpenForms("frmAnalysisProgram")
-                                   If a Is Nothing OrElse Not a.Visible Then Return
-                                   t.Stop()
-                                   Dim s = a.Spread.Sheets(0)
-                                   seen.AddRange(Enumerable.Range(0, s.RowCount).Where(Function(r) s.Rows(r).Visible).Select(Function(r) CStr(s.Rows(r).Tag)))
-                                   Dim bf = BindingFlags.NonPublic Or BindingFlags.Instance
-                                   Dim yes = s.GetCellFromTag(Nothing, "E3_0002_배뇨일지작성여부"), days = s.GetCellFromTag(Nothing, "E3_0002_배뇨일지작성일수")
-                                   ' Once the window has painted, Space on 작성여부 shows its list (one of Mono's tool strips) to pick 예
-                                   ' from; then 7 and Enter in 작성일수.
-                                   Application.DoEvents()
-                                   s.SetActiveCell(yes.Row.Index, yes.Column.Index)
-                                   GetType(FpSpread).GetMethod("OnKeyDown", bf).Invoke(a.Spread, {New KeyEventArgs(Keys.Space)})
-                                   Dim list = CType(GetType(ToolStripManager).GetField("toolstrips", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), List(Of WeakReference)).Select(Function(w) w.Target).OfType(Of ContextMenuStrip)().Last(Function(m) m.Visible)
-                                   list.Items.Cast(Of ToolStripItem)().Single(Function(i) i.Text = "예").PerformClick()
-                                   s.SetActiveCell(days.Row.Index, days.Column.Index)
-                                   GetType(FpSpread).GetMethod("OnKeyPress", bf).Invoke(a.Spread, {New KeyPressEventArgs("7"c)})
-                                   GetType(TextBox).GetMethod("OnKeyDown", bf).Invoke(a.Spread.Controls.OfType(Of TextBox)().Single(), {New KeyEventArgs(Keys.Enter)})
-                                   a.btnUpdate.PerformClick()
-                                   If a.Visible Then a.btnExit.PerformClick()
-                               End Sub
-            t.Start()
-            f.btnSave.PerformClick()
-        End Using
+        UiActs.WhenShown(Of frmAnalysisProgram)(Sub(a)
+                                                    Dim s = a.Spread.Sheets(0)
+                                                    seen.AddRange(Enumerable.Range(0, s.RowCount).Where(Function(r) s.Rows(r).Visible).Select(Function(r) CStr(s.Rows(r).Tag)))
+                                                    Dim bf = BindingFlags.NonPublic Or BindingFlags.Instance
+                                                    Dim yes = s.GetCellFromTag(Nothing, "E3_0002_배뇨일지작성여부"), days = s.GetCellFromTag(Nothing, "E3_0002_배뇨일지작성일수")
+                                                    ' Once the window has painted, Space on 작성여부 shows its list (one of Mono's tool strips) to pick 예
+                                                    ' from; then 7 and Enter in 작성일수.
+                                                    Application.DoEvents()
+                                                    s.SetActiveCell(yes.Row.Index, yes.Column.Index)
+                                                    GetType(FpSpread).GetMethod("OnKeyDown", bf).Invoke(a.Spread, {New KeyEventArgs(Keys.Space)})
+                                                    Dim list = CType(GetType(ToolStripManager).GetField("toolstrips", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), List(Of WeakReference)).Select(Function(w) w.Target).OfType(Of ContextMenuStrip)().Last(Function(m) m.Visible)
+                                                    list.Items.Cast(Of ToolStripItem)().Single(Function(i) i.Text = "예").PerformClick()
+                                                    s.SetActiveCell(days.Row.Index, days.Column.Index)
+                                                    GetType(FpSpread).GetMethod("OnKeyPress", bf).Invoke(a.Spread, {New KeyPressEventArgs("7"c)})
+                                                    GetType(TextBox).GetMethod("OnKeyDown", bf).Invoke(a.Spread.Controls.OfType(Of TextBox)().Single(), {New KeyEventArgs(Keys.Enter)})
+                                                    a.btnUpdate.PerformClick()
+                                                    If a.Visible Then a.btnExit.PerformClick()
+                                                End Sub)
+        f.btnSave.PerformClick()
         Dim saved = Scalar($"SELECT CONCAT(ldl_e4_a, ' ', ldl_e4_b) FROM ltcdrglist WHERE ldl_chart = '00000104' AND ldl_startymd LIKE '{ThisMonth()}%' AND ldl_index = '0'")
         For Each table In {"ltcdrglist", "ltcdrglistlog"}
             My_EXECUTE(myCon, $"DELETE FROM {table} WHERE ldl_chart = '00000104' AND ldl_startymd LIKE '{ThisMonth()}%' AND ldl_index = '0'", WSREC.DBDir)

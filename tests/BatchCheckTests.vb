@@ -37,7 +37,7 @@ Public Class BatchCheckTests
     <Fact>
     Public Sub DetailShowsTheRecordInItsVersionsForm()
         Dim b = Open()
-        UiActs.DoubleClick(b.sprList, Row(b, "00000103"), 1)
+        GridClicks.Click(b.sprList, Row(b, "00000103"), 1)
         Dim l = Application.OpenForms.OfType(Of frmLtcDRGBatchCheckLoad)().Single()
         Dim form = l.pnlBody.Controls.OfType(Of 환자평가표092)().Single()
         Assert.Equal("00000103", l.FpSpread2.Sheets(0).GetCellFromTag(Nothing, "차트번호").Text)

@@ -4,7 +4,7 @@ Public Class ClassificationCheckTests
     Public Sub ButtonClassifiesTheLoadedEvaluation()
         Dim f = MainForm()
         Dim list = f.sprIbList.ActiveSheet
-        UiActs.DoubleClick(f.sprIbList, Enumerable.Range(0, list.RowCount).First(Function(i) list.Cells(i, 0).Text = "00000101"), 0)
+        GridClicks.Click(f.sprIbList, Enumerable.Range(0, list.RowCount).First(Function(i) list.Cells(i, 0).Text = "00000101"), 0)
         Dim form = UiActs.Form092(f)
         form.ChecklistK1ItemA.Checked = True
         form.K1aIntegerInput.Value = 3

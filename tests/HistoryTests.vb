@@ -10,7 +10,7 @@ Public Class HistoryTests
         Dim f = Patient101()
         Assert.Equal("54.5", UiActs.Form092(f).txtH21b_1.Text)
         Shown.Clear()
-        UiActs.DoubleClick(f.sprHistory, 1, 0)
+        GridClicks.Click(f.sprHistory, 1, 0)
         Assert.Contains("계속하시겠습니까?", Shown.Single())
         Assert.Equal("58", UiActs.Form092(f).txtH21b_1.Text)
         f.chkCompare.Checked = True
@@ -28,7 +28,7 @@ Public Class HistoryTests
         Dim f = Patient101()
         Hospital.Answer = DialogResult.No
         Try
-            UiActs.DoubleClick(f.sprHistory, 1, 0)
+            GridClicks.Click(f.sprHistory, 1, 0)
         Finally
             Hospital.Answer = DialogResult.Yes
         End Try
@@ -40,7 +40,7 @@ Public Class HistoryTests
     Public Sub RepeatOfA090RecordRenumbersK1()
         Dim f = MainForm("00000102", "05", "20200115", ThisMonth() & "01", "0")
         Dim h = f.sprHistory.Sheets(0)
-        UiActs.DoubleClick(f.sprHistory, h.RowCount - 1, 0)
+        GridClicks.Click(f.sprHistory, h.RowCount - 1, 0)
         Assert.True(UiActs.Form092(f).ChecklistK1ItemI.Checked)
         Assert.False(UiActs.Form092(f).ChecklistK1ItemJ.Checked)
     End Sub
@@ -81,12 +81,4 @@ Friend Module UiActs
     Function Form092(f As FrmLtcDrgMain) As 환자평가표092
         Return f.pnl환자평가표.Controls.OfType(Of 환자평가표092)().First()
     End Function
-
-    ' Raises the grid's CellDoubleClick as a double-click on (row, col) of the active sheet does.
-    Sub DoubleClick(spr As FpSpread, row As Integer, col As Integer)
-        spr.ActiveSheet.SetActiveCell(row, col)
-        Dim d = CType(GetType(FpSpread).GetField("CellDoubleClickEvent", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(spr), [Delegate])
-        d.DynamicInvoke(spr, New CellClickEventArgs(spr.GetRootWorkbook(), row, col, 0, 0, MouseButtons.Left, False, False))
-        Application.DoEvents()
-    End Sub
 End Module

@@ -14,46 +14,37 @@ Public Class KeywordTests
             k.SettingSave(New Specialized.StringCollection From {"a" & vbTab & "망상" & vbTab & "망상"})
             ' The search and the settings are modal, one over the other: a timer acts in each as the user would (and
             ' closes it on a failure).
-            Using t1 As New Timer With {.Interval = 100}, t2 As New Timer With {.Interval = 100}
-                AddHandler t2.Tick, Sub()
-                                        Dim ks As FrmKeywordSetting = Application.OpenForms("FrmKeywordSetting")
-                                        If ks Is Nothing OrElse Not ks.Visible Then Return
-                                        t2.Stop()
-                                        Try
-                                            ' The user double-clicks a's Keyword cell, types 통증 and presses Enter.
-                                            Dim sh = ks.sprIbList.Sheets(0), bf = BindingFlags.NonPublic Or BindingFlags.Instance
-                                            Dim x = CInt(sh.RowHeader.Columns(0).Width + sh.Columns(0).Width + sh.Columns(1).Width) + 5, y = CInt(sh.ColumnHeader.Rows(0).Height) + 5
-                                            For Each m In {"OnMouseDown", "OnMouseUp", "OnMouseDoubleClick"}
-                                                GetType(FpSpread).GetMethod(m, bf).Invoke(ks.sprIbList, {New MouseEventArgs(MouseButtons.Left, 2, x, y, 0)})
-                                            Next
-                                            Dim ed = ks.sprIbList.Controls.OfType(Of TextBox)().Single()
-                                            ed.Text = "통증"
-                                            GetType(TextBox).GetMethod("OnKeyDown", bf).Invoke(ed, {New KeyEventArgs(Keys.Enter)})
-                                            ks.btnSave.PerformClick()
-                                        Catch ex As Exception
-                                            failed = ex
-                                        End Try
-                                        ks.btnExit.PerformClick()
-                                    End Sub
-                AddHandler t1.Tick, Sub()
-                                        Dim d As frmLtcDRGNsSelectKeword = Application.OpenForms("frmLtcDRGNsSelectKeword")
-                                        If d Is Nothing OrElse Not d.Visible Then Return
-                                        t1.Stop()
-                                        Try
-                                            d.btnKeywordSetting.PerformClick()
-                                            GridClicks.Click(d.sprMenu, 0, 0, "CellClick")
-                                            Dim s = d.sprList.Sheets(0)
-                                            times.AddRange(Enumerable.Range(0, s.RowCount).Select(Function(r) s.Cells(r, 1).Text))
-                                            GridClicks.Click(d.sprList, 0, 0)
-                                            d.btnAdd.PerformClick()
-                                        Catch ex As Exception
-                                            failed = ex
-                                            d.Close()
-                                        End Try
-                                    End Sub
-                t1.Start() : t2.Start()
-                GridClicks.Click(c5, 0, 0)
-            End Using
+            UiActs.WhenShown(Of FrmKeywordSetting)(Sub(ks)
+                                                       Try
+                                                           ' The user double-clicks a's Keyword cell, types 통증 and presses Enter.
+                                                           Dim sh = ks.sprIbList.Sheets(0), bf = BindingFlags.NonPublic Or BindingFlags.Instance
+                                                           Dim x = CInt(sh.RowHeader.Columns(0).Width + sh.Columns(0).Width + sh.Columns(1).Width) + 5, y = CInt(sh.ColumnHeader.Rows(0).Height) + 5
+                                                           For Each m In {"OnMouseDown", "OnMouseUp", "OnMouseDoubleClick"}
+                                                               GetType(FpSpread).GetMethod(m, bf).Invoke(ks.sprIbList, {New MouseEventArgs(MouseButtons.Left, 2, x, y, 0)})
+                                                           Next
+                                                           Dim ed = ks.sprIbList.Controls.OfType(Of TextBox)().Single()
+                                                           ed.Text = "통증"
+                                                           GetType(TextBox).GetMethod("OnKeyDown", bf).Invoke(ed, {New KeyEventArgs(Keys.Enter)})
+                                                           ks.btnSave.PerformClick()
+                                                       Catch ex As Exception
+                                                           failed = ex
+                                                       End Try
+                                                       ks.btnExit.PerformClick()
+                                                   End Sub)
+            UiActs.WhenShown(Of frmLtcDRGNsSelectKeword)(Sub(d)
+                                                             Try
+                                                                 d.btnKeywordSetting.PerformClick()
+                                                                 GridClicks.Click(d.sprMenu, 0, 0, "CellClick")
+                                                                 Dim s = d.sprList.Sheets(0)
+                                                                 times.AddRange(Enumerable.Range(0, s.RowCount).Select(Function(r) s.Cells(r, 1).Text))
+                                                                 GridClicks.Click(d.sprList, 0, 0)
+                                                                 d.btnAdd.PerformClick()
+                                                             Catch ex As Exception
+                                                                 failed = ex
+                                                                 d.Close()
+                                                             End Try
+                                                         End Sub)
+            GridClicks.Click(c5, 0, 0)
             If failed IsNot Nothing Then Throw failed
             k.Init("C5")
             Assert.Equal({"통증", "14:00", "True"}, {k.GetModel("a").keyword, String.Join(",", times), c5.Sheets(0).Cells(0, 2).Value & ""})
@@ -93,22 +84,16 @@ Public Class KeywordTests
         Dim form = f.pnl환자평가표.Controls.OfType(Of 환자평가표092)().First()
         Dim was = {form.txtADL.Text, form.txtADLSum.Text}
         Dim failed As Exception = Nothing
-        Using t As New Timer With {.Interval = 100}
-            AddHandler t.Tick, Sub()
-                                   Dim d As frmLtcDRGNsSelectKeword = Application.OpenForms("frmLtcDRGNsSelectKeword")
-                                   If d Is Nothing OrElse Not d.Visible Then Return
-                                   t.Stop()
-                                   Try
-                                       d.sprMenu.ActiveSheet.GetCellFromTag(Nothing, "6_cmb").Value = 2
-                                       d.btnAdd.PerformClick()
-                                   Catch ex As Exception
-                                       failed = ex
-                                       d.Close()
-                                   End Try
-                               End Sub
-            t.Start()
-            GridClicks.Click(form.SpreadD, 5, 0)
-        End Using
+        UiActs.WhenShown(Of frmLtcDRGNsSelectKeword)(Sub(d)
+                                                         Try
+                                                             d.sprMenu.ActiveSheet.GetCellFromTag(Nothing, "6_cmb").Value = 2
+                                                             d.btnAdd.PerformClick()
+                                                         Catch ex As Exception
+                                                             failed = ex
+                                                             d.Close()
+                                                         End Try
+                                                     End Sub)
+        GridClicks.Click(form.SpreadD, 5, 0)
         If failed IsNot Nothing Then Throw failed
         Assert.Equal({"18", "44", "16", "42"}, was.Concat({form.txtADL.Text, form.txtADLSum.Text}))
     End Sub
@@ -119,7 +104,7 @@ Friend Module GridClicks
     Sub Click(spr As FpSpread, row As Integer, col As Integer, Optional evt As String = "CellDoubleClick")
         spr.ActiveSheet.SetActiveCell(row, col)
         Dim d = CType(GetType(FpSpread).GetField(evt & "Event", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(spr), [Delegate])
-        d?.DynamicInvoke(spr, New CellClickEventArgs(spr.GetRootWorkbook(), row, col, 0, 0, MouseButtons.Left, False, False))
+        d.DynamicInvoke(spr, New CellClickEventArgs(spr.GetRootWorkbook(), row, col, 0, 0, MouseButtons.Left, False, False))
         Application.DoEvents()
     End Sub
 End Module

@@ -4,7 +4,7 @@ Public Class LoadTests
     Friend Shared Sub OpenRow(f As FrmLtcDrgMain, ym As String, chart As String)
         f.cmbYy.Text = Left(ym, 4) : f.cmbMm.Text = Right(ym, 2)
         Dim list = f.sprIbList.ActiveSheet
-        UiActs.DoubleClick(f.sprIbList, Enumerable.Range(0, list.RowCount).First(Function(i) list.Cells(i, 0).Text = chart), 0)
+        GridClicks.Click(f.sprIbList, Enumerable.Range(0, list.RowCount).First(Function(i) list.Cells(i, 0).Text = chart), 0)
     End Sub
 
     ' 103's 092 evaluation this month has F1 a with its HbA1c answers (the row that once failed to load).

@@ -16,13 +16,13 @@ Public Class SaveTests
 
     Private Shared Sub Pick(f As FrmLtcDrgMain, chart As String)
         Dim l = f.sprIbList.Sheets(0)
-        UiActs.DoubleClick(f.sprIbList, Enumerable.Range(0, l.RowCount).First(Function(i) l.Cells(i, 0).Text = chart), 0)
+        GridClicks.Click(f.sprIbList, Enumerable.Range(0, l.RowCount).First(Function(i) l.Cells(i, 0).Text = chart), 0)
     End Sub
 
     ' Another evaluation of the patient repeated from the history grid, then the date, names and weight typed in.
     Friend Shared Function Fill(f As FrmLtcDrgMain, ym As String, repeat As String, weight As String) As Control
         Dim h = f.sprHistory.Sheets(0)
-        UiActs.DoubleClick(f.sprHistory, Enumerable.Range(0, h.RowCount).First(Function(i) h.Cells(i, 2).Text = repeat), 0)
+        GridClicks.Click(f.sprHistory, Enumerable.Range(0, h.RowCount).First(Function(i) h.Cells(i, 2).Text = repeat), 0)
         f.dtpYmd.Value = DateSerial(Left(ym, 4), Mid(ym, 5), 8)
         Dim form = f.pnl환자평가표.Controls(0)
         For Each v In {("txtDoctor", "김의사"), ("txtNurse", "이간호"), ("txtTester", "이간호"), ("txtH21b_1", weight)}
