@@ -77,6 +77,32 @@ Public Class AnalysisTests
         Assert.Equal({4, 4, 4, 4, 4, 4, 4, 4, 4, 4, 1}, ldlR.ActivityScores.Skip(1).Append(ldlR.FallRiskCode))
     End Sub
 
+    Private Shared ReadOnly bf As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
+
+    ' Once the window has painted, Space on the cell shows its list (one of Mono's tool strips) to pick from.
+    Private Shared Sub PickIn(a As frmAnalysisProgram, tag As String, item As String)
+        Dim cell = a.Spread.Sheets(0).GetCellFromTag(Nothing, tag)
+        Application.DoEvents()
+        a.Spread.Sheets(0).SetActiveCell(cell.Row.Index, cell.Column.Index)
+        GetType(FpSpread).GetMethod("OnKeyDown", bf).Invoke(a.Spread, {New KeyEventArgs(Keys.Space)})
+        Dim list = CType(GetType(ToolStripManager).GetField("toolstrips", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), List(Of WeakReference)).Select(Function(w) w.Target).OfType(Of ContextMenuStrip)().Last(Function(m) m.Visible)
+        list.Items.Cast(Of ToolStripItem)().Single(Function(i) i.Text = item).PerformClick()
+    End Sub
+
+    ' A digit and Enter typed in the cell.
+    Private Shared Sub TypeIn(a As frmAnalysisProgram, tag As String, digit As Char)
+        Dim cell = a.Spread.Sheets(0).GetCellFromTag(Nothing, tag)
+        a.Spread.Sheets(0).SetActiveCell(cell.Row.Index, cell.Column.Index)
+        GetType(FpSpread).GetMethod("OnKeyPress", bf).Invoke(a.Spread, {New KeyPressEventArgs(digit)})
+        GetType(TextBox).GetMethod("OnKeyDown", bf).Invoke(a.Spread.Controls.OfType(Of TextBox)().Single(), {New KeyEventArgs(Keys.Enter)})
+    End Sub
+
+    Private Shared Sub DeleteThisMonths(chart As String)
+        For Each table In {"ltcdrglist", "ltcdrglistlog"}
+            My_EXECUTE(myCon, $"DELETE FROM {table} WHERE ldl_chart = '{chart}' AND ldl_startymd LIKE '{ThisMonth()}%' AND ldl_index = '0'", WSREC.DBDir)
+        Next
+    End Sub
+
     ' 저장 of a new 092 evaluation of 104 with E3 a ticked and 배뇨일지 작성여부 아니오: the check knows the form's
     ' version and flags E3_0002. The user picks 예 from that cell's list, types 7 in the 작성일수 it opens and presses
     ' 수정: the evaluation saves with them.
@@ -89,28 +115,40 @@ Public Class AnalysisTests
         UiActs.WhenShown(Of frmAnalysisProgram)(Sub(a)
                                                     Dim s = a.Spread.Sheets(0)
                                                     seen.AddRange(Enumerable.Range(0, s.RowCount).Where(Function(r) s.Rows(r).Visible).Select(Function(r) CStr(s.Rows(r).Tag)))
-                                                    Dim bf = BindingFlags.NonPublic Or BindingFlags.Instance
-                                                    Dim yes = s.GetCellFromTag(Nothing, "E3_0002_배뇨일지작성여부"), days = s.GetCellFromTag(Nothing, "E3_0002_배뇨일지작성일수")
-                                                    ' Once the window has painted, Space on 작성여부 shows its list (one of Mono's tool strips) to pick 예
-                                                    ' from; then 7 and Enter in 작성일수.
-                                                    Application.DoEvents()
-                                                    s.SetActiveCell(yes.Row.Index, yes.Column.Index)
-                                                    GetType(FpSpread).GetMethod("OnKeyDown", bf).Invoke(a.Spread, {New KeyEventArgs(Keys.Space)})
-                                                    Dim list = CType(GetType(ToolStripManager).GetField("toolstrips", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), List(Of WeakReference)).Select(Function(w) w.Target).OfType(Of ContextMenuStrip)().Last(Function(m) m.Visible)
-                                                    list.Items.Cast(Of ToolStripItem)().Single(Function(i) i.Text = "예").PerformClick()
-                                                    s.SetActiveCell(days.Row.Index, days.Column.Index)
-                                                    GetType(FpSpread).GetMethod("OnKeyPress", bf).Invoke(a.Spread, {New KeyPressEventArgs("7"c)})
-                                                    GetType(TextBox).GetMethod("OnKeyDown", bf).Invoke(a.Spread.Controls.OfType(Of TextBox)().Single(), {New KeyEventArgs(Keys.Enter)})
+                                                    PickIn(a, "E3_0002_배뇨일지작성여부", "예")
+                                                    TypeIn(a, "E3_0002_배뇨일지작성일수", "7"c)
                                                     a.btnUpdate.PerformClick()
                                                     If a.Visible Then a.btnExit.PerformClick()
                                                 End Sub)
         f.btnSave.PerformClick()
         Dim saved = Scalar($"SELECT CONCAT(ldl_e4_a, ' ', ldl_e4_b) FROM ltcdrglist WHERE ldl_chart = '00000104' AND ldl_startymd LIKE '{ThisMonth()}%' AND ldl_index = '0'")
-        For Each table In {"ltcdrglist", "ltcdrglistlog"}
-            My_EXECUTE(myCon, $"DELETE FROM {table} WHERE ldl_chart = '00000104' AND ldl_startymd LIKE '{ThisMonth()}%' AND ldl_index = '0'", WSREC.DBDir)
-        Next
+        DeleteThisMonths("00000104")
         Assert.Contains("S_E3_0002", seen)
         Assert.Equal("1 7", saved)
+    End Sub
+
+    ' 저장 of a new 092 evaluation of 104 in a coma with no feeding flags B1_0003. The user picks 경관영양 예, types 9
+    ' days and picks 칼로리 2 and 수분량 3 from the lists it opens, then 수정: saved, the form loads back ticking them.
+    <Fact>
+    Public Sub NutritionAnswersOfTheCheckSaveAndLoadBack()
+        Dim f = MainForm("00000104", "05", "20240805", ThisMonth() & "01", "0")
+        Dim form As 환자평가표092 = SaveTests.Fill(f, ThisMonth(), Format(Now.AddMonths(-1), "yyyy-MM-01"), "46.5")
+        form.optB1_1.Checked = True
+        UiActs.WhenShown(Of frmAnalysisProgram)(Sub(a)
+                                                    PickIn(a, "B1_0003_경관영양", "예")
+                                                    TypeIn(a, "B1_0003_경관영양일수", "9"c)
+                                                    PickIn(a, "B1_0003_칼로리", "2. 26~50%")
+                                                    PickIn(a, "B1_0003_수분량", "3. 1001~1500ml")
+                                                    a.btnUpdate.PerformClick()
+                                                    If a.Visible Then a.btnExit.PerformClick()
+                                                End Sub)
+        f.btnSave.PerformClick()
+        Try
+            form = MainForm("00000104", "05", "20240805", ThisMonth() & "01", "0").pnl환자평가표.Controls(0)
+            Assert.Equal("9 True True", $"{form.H3bInput.Value} {form.optH4a_2.Checked} {form.optH4b_3.Checked}")
+        Finally
+            DeleteThisMonths("00000104")
+        End Try
     End Sub
 
     ' The K1 checks read answers left empty (CDbl("") threw): they flag in both record layouts.

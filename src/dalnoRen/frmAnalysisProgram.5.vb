@@ -6,7 +6,7 @@ Partial Public Class frmAnalysisProgram
 
     ' Shows the section of a flagged code (its rows S_code..E_code; the ADL codes also the ADL grid
     ' S_D..E_D) and opens its answer cells (예/아니오, check boxes, this month's I-1 values). The
-    ' number cells stay locked until spr_ButtonClicked opens them.
+    ' number cells and the 칼로리/수분량 answers stay locked until spr_ButtonClicked opens them.
     Private Sub fstNursering(cell As FarPoint.Win.Spread.Cell)
         If cell Is Nothing Then Exit Sub
         Dim code As String = Trim(cell.Tag & "")
@@ -20,7 +20,7 @@ Partial Public Class frmAnalysisProgram
                     .Rows(r).Visible = True
                     For c As Integer = 1 To .ColumnCount - 1
                         Dim t As String = Trim(.Cells(r, c).Tag & "")
-                        If TypeOf .Cells(r, c).CellType Is ComboBoxCellType OrElse TypeOf .Cells(r, c).CellType Is CheckBoxCellType OrElse
+                        If TypeOf .Cells(r, c).CellType Is ComboBoxCellType AndAlso Not t Like "B1_0003_[칼수]*" OrElse TypeOf .Cells(r, c).CellType Is CheckBoxCellType OrElse
                            t Like "M_I1_0001_[ab]#" Then .Cells(r, c).Locked = False
                     Next
                 Next

@@ -84,7 +84,8 @@ Partial Public Class frmAnalysisProgram
     ' One section per check code: "code|title|kind:tag:label|..". The title row is tagged
     ' S_<code> and its first cell <code>; a blank row tagged E_<code> ends the section. Kinds:
     ' Y 예/아니오 combo, N number (locked until the code opens it), C check box, V value shown,
-    ' R/W four cells tagged <tag>1..<tag>4 (R shown, W editable). "D" is the ADL grid (S_D..E_D).
+    ' R/W four cells tagged <tag>1..<tag>4 (R shown, W editable), H a locked combo of the answers
+    ' "code. text;.." after the label. "D" is the ADL grid (S_D..E_D).
     Private Shared ReadOnly AnalysisSections As String() = {
         "C5_0001|C5 항목이 있는데 ADL에 '전적인 도움(4)' 항목이 있습니다. 아래 ADL을 확인하세요.",
         "D11_0001|와상상태(D11)인데 ADL에 '독립(0)' 항목이 있습니다. 아래 ADL을 확인하세요.",
@@ -103,7 +104,7 @@ Partial Public Class frmAnalysisProgram
         "B1_0002|혼수(B1) 환자인데 ADL이 모두 '전적인 도움(4)'은 아닙니다. 아래 ADL을 확인하세요.",
         "D",
         "B1_0001|혼수(B1) 환자입니다. 와상상태 여부를 확인하세요.|Y:B1_0001_와상상태:와상상태",
-        "B1_0003|혼수(B1) 환자입니다. 영양 공급 방법을 확인하세요.|Y:B1_0003_정맥영양:정맥영양|Y:B1_0003_경관영양:경관영양|N:B1_0003_경관영양일수:경관영양 일수|Y:B1_0003_정맥주사:정맥주사|N:B1_0003_칼로리:칼로리|N:B1_0003_수분량:수분량",
+        "B1_0003|혼수(B1) 환자입니다. 영양 공급 방법을 확인하세요.|Y:B1_0003_정맥영양:정맥영양|Y:B1_0003_경관영양:경관영양|N:B1_0003_경관영양일수:경관영양 일수|Y:B1_0003_정맥주사:정맥주사|H:B1_0003_칼로리:칼로리:0. 없음;1. 1~25%;2. 26~50%;3. 51~75%;4. 76~100%|H:B1_0003_수분량:수분량:0. 없음;1. 1~500ml;2. 501~1000ml;3. 1001~1500ml;4. 1501~2000ml;5. 2001ml이상",
         "B1_0004|혼수(B1) 환자입니다. 연하장애 여부를 확인하세요.|Y:B1_0004_연하장애:연하장애",
         "K1_0001|인식기술이 심하게 손상되었는지 확인하세요.|Y:K1_0001_인식기술심하게손상:인식기술 심하게 손상",
         "K1_0002|의사를 거의 전혀 이해시키지 못하는지 확인하세요.|Y:K1_0002_거의전혀이해시키지못함:거의 전혀 이해시키지 못함",
@@ -207,9 +208,17 @@ Partial Public Class frmAnalysisProgram
                             .Locked = False
                         Case "N"
                             .Locked = True
+                        Case "H"
+                            Dim answers As New FarPoint.Win.Spread.CellType.ComboBoxCellType()
+                            answers.EditorValue = FarPoint.Win.Spread.CellType.EditorValue.ItemData
+                            answers.Items = a(3).Split(";"c)
+                            answers.ItemData = answers.Items.Select(Function(t) t.Substring(0, 1)).ToArray()
+                            .CellType = answers
+                            .Value = 0
+                            .Locked = True
                     End Select
                 End With
-                If a(0) = "V" Then sheet.Cells.Get(r, 1).ColumnSpan = 2
+                If a(0) = "V" OrElse a(0) = "H" Then sheet.Cells.Get(r, 1).ColumnSpan = 2
             Next
             sheet.Rows.Get(r + 1).Tag = "E_" & parts(0)
             r += 2
