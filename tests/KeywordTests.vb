@@ -97,6 +97,27 @@ Public Class KeywordTests
         If failed IsNot Nothing Then Throw failed
         Assert.Equal({"18", "44", "16", "42"}, was.Concat({form.txtADL.Text, form.txtADLSum.Text}))
     End Sub
+
+    ' Opened from D, the user scores item 6 2, clicks the C5 tab and applies: D's scores still reach the form (issue 23).
+    <Fact>
+    Public Sub ApplyingFromTheC5TabKeepsTheDailyLivingScores()
+        Dim f = MainForm("00000101", "04", "20190510", ThisMonth() & "01", "0")
+        Dim form = f.pnl환자평가표.Controls.OfType(Of 환자평가표092)().First()
+        Dim failed As Exception = Nothing
+        UiActs.WhenShown(Of frmLtcDRGNsSelectKeword)(Sub(d)
+                                                         Try
+                                                             d.sprMenu.ActiveSheet.GetCellFromTag(Nothing, "6_cmb").Value = 2
+                                                             d.sprMenu.ActiveSheet = d.sprMenu.Sheets("C5")
+                                                             d.btnAdd.PerformClick()
+                                                         Catch ex As Exception
+                                                             failed = ex
+                                                             d.Close()
+                                                         End Try
+                                                     End Sub)
+        GridClicks.Click(form.SpreadD, 5, 0)
+        If failed IsNot Nothing Then Throw failed
+        Assert.Equal({"16", "42"}, {form.txtADL.Text, form.txtADLSum.Text})
+    End Sub
 End Class
 
 Friend Module GridClicks

@@ -271,7 +271,7 @@ Public Class frmLtcDRGNsSelectKeword
     End Sub
 
     Private Sub btnAdd_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnAdd.Click
-        Dim Sht As Spread.SheetView = sprMenu.ActiveSheet
+        Dim Sht As Spread.SheetView = sprMenu.Sheets(Gubun)
         Select Case Gubun
             Case "C5"
                 Dim alp() As String = New String() {Nothing, "a", "b", "c", "d", "e", "f", "g", "h", "i", "j", "k", "l", "m", "n"}
