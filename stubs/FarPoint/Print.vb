@@ -1,8 +1,8 @@
 ' Stand-in for FarPoint Spread's printing (FpSpread.PrintSheet with the sheet's PrintInfo).
 ' Lays the sheet's cells out on pages (scaled down by a ScaleRule until it fits SmartPrintPagesWide x Tall), with the
 ' PrintInfo header and footer (/l /c /r /n /p /pc codes), and prints them through System.Drawing.Printing.PrintDocument.
-' Where the machine has no printer, or LTCDRG_PRINT_DIR is set, each page is written as a PNG file into that folder
-' (default: "prints" under the temp folder) so that a print can be looked at.
+' Where the machine has no printer, or LTCDRG_PRINT_DIR is set, each page is written as a PNG file at 300 dots an inch
+' (A4: 2481 x 3507) into that folder (default: "prints" under the temp folder) so that a print can be looked at.
 Imports System.Drawing.Printing
 Imports System.IO
 Imports System.Text.RegularExpressions
@@ -41,8 +41,10 @@ Namespace FarPoint.Win.Spread
                 Dim stamp = Date.Now.ToString("yyyyMMdd_HHmmss_fff")
                 Dim safe = String.Concat(sheet.SheetName.Select(Function(ch) If(Path.GetInvalidFileNameChars().Contains(ch), "_"c, ch)))
                 For i = 0 To p.pages.Count - 1
-                    Using bmp As New Bitmap(size.Width, size.Height), g = Graphics.FromImage(bmp)
+                    Using bmp As New Bitmap(size.Width * 3, size.Height * 3), g = Graphics.FromImage(bmp)
                         g.Clear(Color.White)
+                        g.ScaleTransform(3, 3) ' the page in hundredths of an inch, drawn at 300 dots an inch
+                        bmp.SetResolution(300, 300)
                         p.RenderPage(g, New Rectangle(Point.Empty, size), i)
                         Dim f = Path.Combine(dir, $"{safe}_{stamp}_p{i + 1}.png")
                         bmp.Save(f, Imaging.ImageFormat.Png)
