@@ -148,6 +148,8 @@ Partial Public Class frmAnalysisProgram
         yesNo.ItemData = New String() {"0", "1"}
         yesNo.Items = New String() {"아니오", "예"}
         Dim check As New FarPoint.Win.Spread.CellType.CheckBoxCellType()
+        Dim number As New FarPoint.Win.Spread.CellType.NumberCellType()
+        number.DecimalPlaces = 0
         Dim r As Integer = 3
         For Each section As String In AnalysisSections
             If section = "D" Then
@@ -207,6 +209,7 @@ Partial Public Class frmAnalysisProgram
                             .Value = False
                             .Locked = False
                         Case "N"
+                            .CellType = number
                             .Locked = True
                         Case "H"
                             Dim answers As New FarPoint.Win.Spread.CellType.ComboBoxCellType()

@@ -35,6 +35,10 @@ Namespace FarPoint.Win.Spread.CellType
             Return text
         End Function
         Friend Overridable ReadOnly Property Editable As Boolean = True
+        ' Whether the in-place editor takes a typed character.
+        Friend Overridable Function Accepts(ch As Char) As Boolean
+            Return True
+        End Function
         Friend Overridable Sub Paint(g As Graphics, r As Rectangle, value As Object, font As Font, fore As Color, h As CellHorizontalAlignment, v As CellVerticalAlignment, wrap As Boolean)
             DrawText(g, Format(value), r, font, fore, h, v, wrap OrElse Format(value).Contains(vbLf))
         End Sub
@@ -86,6 +90,24 @@ Namespace FarPoint.Win.Spread.CellType
             Using box As New RichTextBox With {.Rtf = System.Text.RegularExpressions.Regex.Replace(s, "\\'([0-9A-F]{4})", Function(m) "\u" & Convert.ToInt32(m.Groups(1).Value, 16) & "?")}
                 Return box.Text.TrimEnd(vbLf)
             End Using
+        End Function
+    End Class
+
+    ' The value is a Double, Nothing when empty; the editor takes digits only (whole numbers of 0 and more).
+    Public Class NumberCellType
+        Inherits BaseCellType
+        Public Property DecimalPlaces As Integer = 2
+        Public Overrides Function Format(value As Object) As String
+            If TypeOf value Is Double Then Return CDbl(value).ToString("F" & DecimalPlaces)
+            Return MyBase.Format(value)
+        End Function
+        Public Overrides Function Parse(text As String) As Object
+            Dim d As Double
+            If Double.TryParse(text, d) Then Return d
+            Return Nothing
+        End Function
+        Friend Overrides Function Accepts(ch As Char) As Boolean
+            Return ch >= "0"c AndAlso ch <= "9"c
         End Function
     End Class
 

@@ -2,7 +2,7 @@
 ' Paints the active sheet as a plain grid (column header rows, row header columns, cells with their cell types,
 ' spans, grid lines and borders), sheet tabs at the bottom, scroll bars; hit-tests the mouse to raise CellClick,
 ' CellDoubleClick, ButtonClicked (check boxes toggle, combo box lists pick) and ActiveSheetChanged; keys raise KeyDown and
-' DialogKey and move the active cell; typing, F2 or a double-click edits a text cell in place with a TextBox.
+' DialogKey and move the active cell; typing, F2 or a double-click edits a text cell in place with a TextBox (a number cell's takes digits only).
 Imports System.ComponentModel
 
 Namespace FarPoint.Win.Spread
@@ -580,7 +580,7 @@ Namespace FarPoint.Win.Spread
             Dim r = s.ActiveRowIndex, c = s.ActiveColumnIndex
             If Not CanEdit(s, r, c) Then Return
             Dim ct = s.CellTypeOf(Area.Data, r, c)
-            If ct IsNot Nothing AndAlso Not ct.Editable Then Return
+            If ct IsNot Nothing AndAlso Not (ct.Editable AndAlso If(first, "").All(AddressOf ct.Accepts)) Then Return
             EnsureVisible(s, r, c)
             lay = MakeLayout()
             Dim rc = lay.CellRect(r, c)
@@ -589,6 +589,7 @@ Namespace FarPoint.Win.Spread
                 editor = New EditBox With {.BorderStyle = BorderStyle.None, .Visible = False}
                 Controls.Add(editor)
                 AddHandler editor.KeyDown, AddressOf EditorKeyDown
+                AddHandler editor.KeyPress, Sub(o, e) e.Handled = Not Char.IsControl(e.KeyChar) AndAlso Not If(ActiveSheet?.CellTypeOf(Area.Data, editRow, editCol), New CellType.GeneralCellType).Accepts(e.KeyChar)
                 AddHandler editor.LostFocus, Sub() EndEdit(True)
             End If
             Dim tc = TryCast(ct, CellType.TextCellType)
