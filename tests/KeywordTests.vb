@@ -76,33 +76,13 @@ Public Class KeywordTests
         Assert.Equal({1, 1, 2, 2, 2, 2, 2, 3}, scores)
     End Sub
 
-    ' On 101's 092 form the user double-clicks D item 6 (scored 4), scores it 2 in the search and applies: the ADL
-    ' goes from 18 to 16 and the total from 44 to 42, as after a header click.
+    ' On 101's 092 form the user double-clicks D item 6 (scored 4), scores it 2 in the search, clicks the C5 tab and
+    ' applies: D's scores reach the form, the ADL going from 18 to 16 and the total from 44 to 42, as after a header click.
     <Fact>
     Public Sub KeywordScoresOfDailyLivingUpdateTheAdl()
         Dim f = MainForm("00000101", "04", "20190510", ThisMonth() & "01", "0")
         Dim form = f.pnl환자평가표.Controls.OfType(Of 환자평가표092)().First()
         Dim was = {form.txtADL.Text, form.txtADLSum.Text}
-        Dim failed As Exception = Nothing
-        UiActs.WhenShown(Of frmLtcDRGNsSelectKeword)(Sub(d)
-                                                         Try
-                                                             d.sprMenu.ActiveSheet.GetCellFromTag(Nothing, "6_cmb").Value = 2
-                                                             d.btnAdd.PerformClick()
-                                                         Catch ex As Exception
-                                                             failed = ex
-                                                             d.Close()
-                                                         End Try
-                                                     End Sub)
-        GridClicks.Click(form.SpreadD, 5, 0)
-        If failed IsNot Nothing Then Throw failed
-        Assert.Equal({"18", "44", "16", "42"}, was.Concat({form.txtADL.Text, form.txtADLSum.Text}))
-    End Sub
-
-    ' Opened from D, the user scores item 6 2, clicks the C5 tab and applies: D's scores still reach the form (issue 23).
-    <Fact>
-    Public Sub ApplyingFromTheC5TabKeepsTheDailyLivingScores()
-        Dim f = MainForm("00000101", "04", "20190510", ThisMonth() & "01", "0")
-        Dim form = f.pnl환자평가표.Controls.OfType(Of 환자평가표092)().First()
         Dim failed As Exception = Nothing
         UiActs.WhenShown(Of frmLtcDRGNsSelectKeword)(Sub(d)
                                                          Try
@@ -116,7 +96,7 @@ Public Class KeywordTests
                                                      End Sub)
         GridClicks.Click(form.SpreadD, 5, 0)
         If failed IsNot Nothing Then Throw failed
-        Assert.Equal({"16", "42"}, {form.txtADL.Text, form.txtADLSum.Text})
+        Assert.Equal({"18", "44", "16", "42"}, was.Concat({form.txtADL.Text, form.txtADLSum.Text}))
     End Sub
 End Class
 
