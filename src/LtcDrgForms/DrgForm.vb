@@ -255,7 +255,8 @@ Partial Public Class DrgForm
                 SQL = SQL & " AND js_ymd <= '" & Format(dtToMm, "yyyyMMdd") & "' "
                 SQL = SQL & " ORDER BY js_symd ASC, js_etc1 ASC, js_dup ASC "
 
-                ds = My_SELECT(myCon, SQL, WSREC.DBDir)
+                ' A month with no table yet is skipped, as jsRead in modDRG does.
+                ds = If(TableExists(WSREC.JinryoDir & DrgRecord.Saup, "js" & Format(dtFrMm, "yyyyMM")), My_SELECT(myCon, SQL, WSREC.DBDir), New DataTable)
                 If ds.Rows.Count = 0 Then
                     ds = Nothing
                 Else
@@ -294,6 +295,7 @@ Partial Public Class DrgForm
             Loop
         Catch ex As Exception
             ds = Nothing
+            Msg(ex.Message, MessageBoxButtons.OK, MsgBoxStyle.OkCancel, "")
         End Try
     End Sub
 
