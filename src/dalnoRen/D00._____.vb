@@ -332,6 +332,7 @@ Partial Public Class 환자평가표
         ' are left unchanged. If only Value2 comes back, both values are still copied out but the
         ' result is False. So ByRef text boxes can change even when the call returns False.
         If Trim(tmpForm.Value1) = "" And Trim(tmpForm.Value2) = "" Then   ''취소선택
+            tmpForm.Dispose()
             ltcDRGResultSeek = False
             Exit Function
         Else
