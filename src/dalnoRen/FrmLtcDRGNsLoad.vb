@@ -154,6 +154,11 @@ Namespace dalnoRen
                 Me.frmWardProgress = Nothing
             End If
 
+            If Me.frmMedication IsNot Nothing Then
+                Me.frmMedication.Dispose()
+                Me.frmMedication = Nothing
+            End If
+
 
             Select Case SelectedTabText
 
