@@ -17,6 +17,7 @@ Partial Public Class FrmLtcDrgMain
         Call 환자평가표Clear(False)
         Call user폐렴점검표.PNEClear(False)
         Call user패혈증점검표.SEPClear(False)
+        Call user체내출혈점검표.HemClear(False)
         Me.dtpYmd.Value = Date.Now()
     End Sub
 
@@ -136,6 +137,7 @@ Partial Public Class FrmLtcDrgMain
                     If Msg(ADKey.Suname & "(" & ADKey.Chart & ")님의 시작일자(" & Format(Val(YmdttonCrt), "0000-00-00") & ")에 해당월 점검표가 존재합니다.!! 해당 데이터를 불러오겠습니까?", MessageBoxButtons.YesNo, 1, "") = DialogResult.No Then
                         YmdttonCrt = ""
                         YH = ""
+                        ibYmd = ""
                     Else
                         DtonCrt = True
                     End If
@@ -303,6 +305,9 @@ Partial Public Class FrmLtcDrgMain
             sSql = sSql & " AND ldl_ymd = '" & Symd & "' "
         End If
         sSql = sSql & " AND ldl_dc <> '1' "
+        If BaseListR.점검표작성기준.사용 Then
+            sSql = sSql & " ORDER BY ldl_startymd DESC "
+        End If
 
         Dt = My_SELECT(myCon, sSql, WSREC.DBDir)
         If Dt.Rows.Count = 0 Then
