@@ -257,7 +257,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.AddSpanCell(115, 1, 1, 5)
         ' Single-choice rows use boxes at columns 29, 35 and 39, with labels at 30, 36 and 40.
         ' Later yes/no rows reuse these columns so the answers line up down the page.
-        mf.Cells(115, 1).Value = "2. 낙상 여부*"
+        mf.Cells(115, 1).Value = "3. 낙상 여부*"
         mf.Cells(115, 1).VerticalAlignment = CellVerticalAlignment.Center
         mf.Cells(115, 1).HorizontalAlignment = CellHorizontalAlignment.Left
         mf.Cells(115, 1).Font = ftTitle
@@ -380,7 +380,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(116, 40).Font = ftData
 
         mf.AddSpanCell(117, 1, 1, 5)
-        mf.Cells(117, 1).Value = "3. 말기 질환*"
+        mf.Cells(117, 1).Value = "4. 말기 질환*"
         mf.Cells(117, 1).VerticalAlignment = CellVerticalAlignment.Center
         mf.Cells(117, 1).HorizontalAlignment = CellHorizontalAlignment.Left
         mf.Cells(117, 1).Font = ftTitle
@@ -899,7 +899,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(132, 31).Font = ftData
 
         mf.AddSpanCell(132, 32, 1, 6)
-        mf.Cells(132, 32).Value = "5. 1501-2000ml"
+        mf.Cells(132, 32).Value = "4. 1501-2000ml"
         mf.Cells(132, 32).VerticalAlignment = CellVerticalAlignment.Center
         mf.Cells(132, 32).HorizontalAlignment = CellHorizontalAlignment.Left
         mf.Cells(132, 32).Font = ftData
@@ -916,7 +916,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(132, 38).Font = ftData
 
         mf.AddSpanCell(132, 39, 1, 6)
-        mf.Cells(132, 39).Value = "6. 2001ml이상"
+        mf.Cells(132, 39).Value = "5. 2001ml이상"
         mf.Cells(132, 39).VerticalAlignment = CellVerticalAlignment.Center
         mf.Cells(132, 39).HorizontalAlignment = CellHorizontalAlignment.Left
         mf.Cells(132, 39).Font = ftData
