@@ -99,6 +99,7 @@ Public Class 폐렴점검표
 		Dim dr As DataRow
 		Dim Nursing As String
 		Dim signImg As Image = Nothing
+		Dim signKey As String = ""
 
 		lsm = " SELECT pne_ymd, pne_q1, pne_q2, pne_q3, pne_q4, pne_q5, pne_q6, pne_etc1, pne_doctor, pne_tester, pne_insign FROM pnelist "
 		lsm = lsm & " WHERE pne_chart = '" & SqlText(aKEY.Chart) & "' "
@@ -132,6 +133,7 @@ Public Class 폐렴점검표
 				Dim inSign As String = ""
 
 				EMRSignRead(binayInSign, signImg, inSign)
+				signKey = inSign
 			End If
 		End If
 
@@ -167,6 +169,7 @@ Public Class 폐렴점검표
 
 		If UCase(WSREC.Setup240) = "Y" And signImg IsNot Nothing Then
 			picSign1.Image = signImg
+			picSign1.Tag = signKey
 		End If
 	End Function
 	Friend Sub pneDisplay(lineText As String, Doctor As String, Tester As String, pneEnd As String, Ymd As String, signImg As Image, inSign As String, nRepeat As Boolean, Optional Compare As Boolean = False)
@@ -226,7 +229,7 @@ Public Class 폐렴점검표
 			Else
 				ldlR.YoyangKiho = WKSREC(Val(ldlR.Saup)).Yoyangno
 				If Trim(ADKey.Yuhyung) = "08" Then
-					ADKey.YoyangKiho = WKSREC(Val(ldlR.Saup)).SYoyangNo & "0"
+					ldlR.YoyangKiho = WKSREC(Val(ldlR.Saup)).SYoyangNo & "0"
 				End If
 			End If
 			ldlR.Chart = ADKey.Chart
