@@ -268,7 +268,7 @@ Public Class 패혈증점검표
         Else
             ldlR.YoyangKiho = WKSREC(CInt(ldlR.Saup)).Yoyangno
             If Trim(ADKey.Yuhyung) = "08" Then
-                ADKey.YoyangKiho = WKSREC(CInt(ldlR.Saup)).SYoyangNo & "0"
+                ldlR.YoyangKiho = WKSREC(CInt(ldlR.Saup)).SYoyangNo & "0"
             End If
         End If
         ldlR.Chart = ADKey.Chart
