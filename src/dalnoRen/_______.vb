@@ -139,7 +139,7 @@ Public Class 체내출혈점검표
 
         '100세환자거나 요양병원인경우 특수키
         If Trim(ADKey.Yuhyung) = "08" Then
-            ADKey.YoyangKiho = WKSREC(ldlR.Saup).SYoyangNo & "0"
+            ldlR.YoyangKiho = WKSREC(ldlR.Saup).SYoyangNo & "0"
         End If
 
         ldlR.Chart = ADKey.Chart
