@@ -983,7 +983,7 @@ GROUP BY ldl_saup, ldl_chart, ldl_yuhyung, ldl_ibymd "
                     lastLdlR.Byungsil = bscode
 
                     If teMDate = Nothing Then teMDate = $"{eYear}-{eMonth}-{eDay}"
-                    If teMDate.Month > Val(eMonth) Then teMDate = $"{eYear}-{eMonth}-{eDay}"
+                    If teMDate > CDate($"{eYear}-{eMonth}-{eDay}") Then teMDate = $"{eYear}-{eMonth}-{eDay}"
 
                     IbhdNow = GetHD(ibMDate, teMDate)
 
@@ -1097,7 +1097,7 @@ GROUP BY ldl_saup, ldl_chart, ldl_yuhyung, ldl_ibymd "
                     If Not IsDate(eitymd) Then eitymd = $"{eYear}-{eMonth}-{eDay}"
 
                     If IsDate(eitymd) Then
-                        If CDate(eitymd).Month > Val(eMonth) Then eitymd = $"{eYear}-{eMonth}-{eDay}"
+                        If CDate(eitymd) > CDate($"{eYear}-{eMonth}-{eDay}") Then eitymd = $"{eYear}-{eMonth}-{eDay}"
                         Dim tspan = CDate(eitymd) - CDate(fymd)
 
                         '20241231 feature | 전산수정 dftHd만 중복제거 적용하여 DUR점검일수, 입원일수 표기
@@ -1318,6 +1318,7 @@ GROUP BY ldl_saup, ldl_chart, ldl_yuhyung, ldl_ibymd "
                 ldlR.Suname = suname
                 ldlR.Yuhyung = yuhyung
                 ldlR.Ibymd = itIbymd
+                ldlR.Byungsil = byungsil
                 ldlR.Startymd = Trim(dr("ch_startymd") & "")
                 ldlR.Jinchal = bshJinchalSeek(myCon, ldlR.Chart, ldlR.Ibymd, ldlR.Startymd, ldlR.Byungsil)
                 '20240609  bug | hotfix | KClistGaesantable() 에만 평가자료 Byungsil 중분류 보정 적용 
