@@ -306,7 +306,7 @@ Partial Public Class frmAnalysisProgramList
 
                         If AddCheck() = 1 Then
                             Call AddTag2("고도_경관영양")
-                            t("고도_경관영양", Index, BunryuRecord.ADL, aphotocheck(1))
+                            t("고도_경관영양", Index, IIf(BunryuRecord.경관영양사용, "√", ""), aphotocheck(1))
                             t("고도_경관영양1", Index, IIf(BunryuRecord.칼로리51이상, "√", ""), aphotocheck(2))
                             ' Shows a tick only when both 칼로리26_50 and 섭취수분501이상 are set, matching
                             ' the second branch above.
