@@ -148,8 +148,8 @@ Public Class frmLtcDRGNsSelectKeword
                     End With
                 End With
             Case "D1-10"
-            Case Else
                 modCommon.Msg("`일상생활수행능력` 항목은 더블클릭 이벤트를 지원하지 않습니다.", MessageBoxButtons.OK, 1, "")
+            Case Else
         End Select
     End Sub
 
@@ -300,6 +300,7 @@ Public Class frmLtcDRGNsSelectKeword
     Private Sub KeywordSettingLoad()
         Dim result As FrmKeywordSetting = New FrmKeywordSetting(keyController)
         result.ShowDialog()
+        result.Dispose()
         ' Reloads titles in case the keyword settings changed them.
         SetMenu()
     End Sub
