@@ -386,7 +386,8 @@ ORDER BY ldl_ibymd DESC, ldl_startymd DESC ", MySqlHelper.EscapeString(ADKey.Cha
         If MainVersion < "090" Then
             Return True
         End If
-        With New frmAnalysisProgram
+        Using frmAnalysis As New frmAnalysisProgram
+        With frmAnalysis
             If .BaseSetting(ldlR) Then
                 .ShowDialog()
                 If .CanSave Then ldlR = .DrgListRecord
@@ -396,6 +397,7 @@ ORDER BY ldl_ibymd DESC, ldl_startymd DESC ", MySqlHelper.EscapeString(ADKey.Cha
             End If
 
         End With
+        End Using
     End Function
 
     Private Sub LtcDRGCheck(ldlR As Structures.emrLtcDrgListRecord)
