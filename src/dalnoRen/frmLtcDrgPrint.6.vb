@@ -306,7 +306,7 @@ Partial Public Class FrmLtcDrgPrint
             .AddSpanCell(56, 6, 2, 30)
             ' This criterion's text continues on row 58. Its boxes are drawn only beside the first
             ' line, at row 56.
-            .Cells(56, 6).Value = "(4). 백혈구수 > 12,000/㎣ 또는 4,000/㎣ 또는 "
+            .Cells(56, 6).Value = "(4). 백혈구수 > 12,000/㎣ 또는 < 4,000/㎣ 또는 "
             .Cells(56, 6).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
             .Cells(56, 6).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
             .Cells(56, 6).Font = strFont2
