@@ -185,7 +185,7 @@ Public Class frmWardIOSheet
             nsio.out_Spare2 = CDbl(rec("io_out_spare2"))
             nsio.out_Spare3 = CDbl(rec("io_out_spare3"))
             nsio.out_Spare4 = CDbl(rec("io_out_spare4"))
-            nsio.out_Spare5 = CDbl(rec("io_out_spare1"))
+            nsio.out_Spare5 = CDbl(rec("io_out_spare5"))
             nsio.DC = Trim(rec("io_dc") & "")
             nsio.inDate = Trim(rec("io_indate") & "")
             nsio.upDate = Trim(rec("io_update") & "")

@@ -255,7 +255,7 @@ CREATE TABLE IF NOT EXISTS nsiosheet (
   io_inuser VARCHAR(64) DEFAULT '', io_itauto DOUBLE DEFAULT 0, io_jinchal VARCHAR(64) DEFAULT '',
   io_nai VARCHAR(64) DEFAULT '', io_nurse VARCHAR(64) DEFAULT '', io_out_urinefreq DOUBLE DEFAULT 0,
   io_out_etc DOUBLE DEFAULT 0, io_out_spare1 DOUBLE DEFAULT 0, io_out_spare2 DOUBLE DEFAULT 0,
-  io_out_spare3 DOUBLE DEFAULT 0, io_out_spare4 DOUBLE DEFAULT 0, io_out_stool DOUBLE DEFAULT 0,
+  io_out_spare3 DOUBLE DEFAULT 0, io_out_spare4 DOUBLE DEFAULT 0, io_out_spare5 DOUBLE DEFAULT 0, io_out_stool DOUBLE DEFAULT 0,
   io_out_total DOUBLE DEFAULT 0, io_out_urine DOUBLE DEFAULT 0, io_out_vomit DOUBLE DEFAULT 0,
   io_sex VARCHAR(64) DEFAULT '', io_suname VARCHAR(64) DEFAULT '', io_upcert VARCHAR(64) DEFAULT '',
   io_update VARCHAR(64) DEFAULT '', io_upsign BLOB, io_upuser VARCHAR(64) DEFAULT '',
