@@ -36,7 +36,6 @@ Public Class frmWardNs
         sprWardNs.ActiveSheet.RowCount = 0
         SQL = String.Format("SELECT ns_ymd, ns_time, ns_neyong1, ns_neyong2, ns_nurse, ns_etc4 FROM ns 
                 WHERE ns_chart = '{0}' 
-                AND NOT ( ns_etc2 <> '' AND ns_etc3 = '0' ) 
                 AND ns_dc <> '1' ", MySqlHelper.EscapeString(Chart & ""))
 
 
@@ -57,6 +56,8 @@ Public Class frmWardNs
             If BaseListR.전송간호기록 = False Then
                 SQL = SQL & " AND NOT ( ns_etc2 <> '' AND ns_etc3 = '0' ) "
             End If
+        Else
+            SQL = SQL & " AND NOT ( ns_etc2 <> '' AND ns_etc3 = '0' ) "
         End If
         SQL = SQL & " ORDER BY ns_ymd " & If(WSREC.listAscending, "ASC", "DESC") & ", ns_time DESC, ns_dup ASC "
 
