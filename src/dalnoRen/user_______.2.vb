@@ -77,7 +77,7 @@ Partial Public Class user평가표정보조회
                     Dim rowCell2 As Cell
                     ' Change is measured against the queried weight: queried 60 and current 57
                     ' give (60-57)/60*100 = 5, so changeWt is -5 and the row shows red with ↓.
-                    Dim weght = (WT.FallHistoryRate - Height) / WT.FallHistoryRate * 100
+                    Dim weght = If(Height = 0, 0, (WT.FallHistoryRate - Height) / WT.FallHistoryRate * 100)
 
                     weght = RoundD(weght, 2)
                     changeWt = -(weght)
