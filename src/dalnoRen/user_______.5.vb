@@ -124,7 +124,7 @@ Partial Public Class user평가표정보조회
             .AddRows(0, 2)
             .Cells(0, 0).Value = "칼로리비율:"
             .Cells(0, 1).Value = ioRec.KCal6DayAveragePercent & "%"
-            .AddSpanCell(0, 1, 1, .ColumnCount - 1)
+            .AddSpanCell(0, 1, 1, sheetView.Columns("Diet.kcal").Index - 1)
             .Cells(1, 0).Value = "수분섭취량:"
             .Cells(1, 1).Value = ioRec.Water6DayAverage & "ml"
             .AddSpanCell(1, 1, 1, .ColumnCount - 1)
