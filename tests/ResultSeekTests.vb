@@ -39,4 +39,20 @@ Public Class ResultSeekTests
         Assert.Equal("85", form.txtA9L.Text)
         Assert.False(info.Visible)
     End Sub
+
+    ' 103's fall on the 15th of last month lies within 30 days of this month's start: G3a's panel lists it and a
+    ' double-click answers G3a 예.
+    <Fact>
+    Public Sub FallPanelListsFallsOfTheLast30Days()
+        Dim f = MainForm()
+        Dim list = f.sprIbList.ActiveSheet
+        GridClicks.Click(f.sprIbList, Enumerable.Range(0, list.RowCount).First(Function(i) list.Cells(i, 0).Text = "00000103"), 0)
+        Dim form = UiActs.Form092(f)
+        form.tabPatient.SelectedTab = form.tabiFG
+        form.btnG3a.PerformClick()
+        Dim info = UiActs.Descendants(form).OfType(Of user평가표정보조회)().Single()
+        Assert.Equal(1, info.sprInfo.ActiveSheet.RowCount)
+        GridClicks.Click(info.sprInfo, 0, 0)
+        Assert.True(form.optG3a_1.Checked)
+    End Sub
 End Class

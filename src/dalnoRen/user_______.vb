@@ -122,8 +122,8 @@ Partial Public Class user평가표정보조회
             Case "MMSE" : Startymd = getDate(Endymd, Date.MinValue).AddMonths(-6).ToString("yyyyMMdd") '지난6개월 월단위
             Case "CDR", "GDS" : Startymd = getDate(Endymd, Date.MinValue).AddMonths(-12).ToString("yyyyMMdd") '지난1년 월단위
             Case "HbA1c" : Startymd = getDate(Endymd, Date.MinValue).AddMonths(-3).ToString("yyyyMMdd") '지난3개월 월단위
-            ' The start and end are the same single day, 30 days before the start date.
-            Case "낙상30일이내" : Startymd = dsYmd.AddDays(-30).ToString("yyyyMMdd") : Endymd = Startymd '지난1개월 일단위, 3개월간 평일 1회(정기낙상30일이내), 3개월간 임시낙상30일이내
+            ' The range runs from 30 days before the start date to the start date.
+            Case "낙상30일이내" : Startymd = dsYmd.AddDays(-30).ToString("yyyyMMdd") : Endymd = dsYmd.ToString("yyyyMMdd") '지난1개월 일단위, 3개월간 평일 1회(정기낙상30일이내), 3개월간 임시낙상30일이내
             Case "낙상31-180일" : Startymd = dsYmd.AddDays(-180).ToString("yyyyMMdd") : Endymd = dsYmd.AddDays(-31).ToString("yyyyMMdd") '낙상31-180일
             Case "산소" : Startymd = dsYmd.AddDays(-7).ToString("yyyyMMdd") : Endymd = dsYmd.AddDays(6).ToString("yyyyMMdd") '지난1주 일단위
             ' Endymd is moved back first, and Startymd is then taken from the new Endymd. This
