@@ -183,7 +183,7 @@ Public Class 패혈증점검표
             SEPLoad = False
         End If
 
-        If UCase(WSREC.Setup240) = "Y" And inSign IsNot Nothing Then picSign2.Image = inSign
+        If UCase(WSREC.Setup240) = "Y" And inSign IsNot Nothing Then picSign2.Image = inSign : picSign2.Tag = inSign2
 
     End Function
 
