@@ -70,15 +70,20 @@ Public Class SaveTests
     ' Job 4, stays with no checklist yet: 105 this month (092) on the three tabs, 101 in 2019-07 (old form) on the two it
     ' has. The answers go to ltcdrglist (index = tab) as a Y/N line in question order, for the old form also to
     ' pnelist/seplist, where its tabs read them (doctor 0 there, as in its ltcdrglist rows); they load back, the
-    ' tab and the history grid showing the doctor; 삭제 marks both deleted.
+    ' tab and the history grid showing the doctor; 삭제 marks both deleted. A type-08 stay's row takes the special
+    ' care-home number (SYoyangNo and "0"), the others the ordinary one.
     <Theory>
     <InlineData(1, "", "00000105", "optCQ1_1,optCQ3_1", "Y/N/Y/N/N/N")>
     <InlineData(2, "", "00000105", "_q1YesOption2,_q24YesOption2", "Y/N/N/N/Y")>
     <InlineData(3, "", "00000105", "optE2_1", "N/Y/N")>
     <InlineData(1, "201907", "00000101", "optCQ1_1,optCQ3_1", "Y/N/Y/N/N/N")>
     <InlineData(2, "201907", "00000101", "_q1YesOption2,_q24YesOption2", "Y/N/N/N/Y")>
-    Public Sub SaveLoadDeleteChecklist(tab As Integer, ym As String, chart As String, yes As String, line As String)
+    <InlineData(1, "", "00000105", "optCQ1_1,optCQ3_1", "Y/N/Y/N/N/N", "08")>
+    Public Sub SaveLoadDeleteChecklist(tab As Integer, ym As String, chart As String, yes As String, line As String, Optional kind As String = "")
         If ym = "" Then ym = ThisMonth()
+        Dim stay = $" WHERE ch_chart = '{chart}' AND ch_startymd LIKE '{ym}%'"
+        Dim was = Scalar("SELECT ch_yuhyung FROM ich" & stay)
+        If kind <> "" Then My_EXECUTE(myCon, $"UPDATE ich SET ch_yuhyung = '{kind}'" & stay, WSREC.DBDir)
         Dim f = Month(ym, tab)
         Pick(f, chart)
         Dim letter = "CDE"(tab - 1)
@@ -95,6 +100,7 @@ Public Class SaveTests
         Dim old = $" FROM {p}list WHERE {p}_chart = '{chart}' AND {p}_startymd LIKE '{ym}%'"
         Try
             Assert.Equal(line & If(ym < "201911", "|0|", "|1|") & "이간호", Scalar("SELECT CONCAT_WS('|', ldl_linetext, ldl_doctor, ldl_tester)" & where))
+            Assert.Equal(If(kind = "08", "123456790", "12345678"), Scalar("SELECT ldl_yoyangkiho" & where))
             Assert.Equal(If(ym < "201911", "1|0|0", ""), Scalar($"SELECT CONCAT_WS('|', {p}_q1, {p}_doctor, {p}_dc)" & old))
             f.btnCancel.PerformClick()
             Pick(f, chart)
@@ -108,6 +114,7 @@ Public Class SaveTests
         Finally
             My_EXECUTE(myCon, "DELETE" & where, WSREC.DBDir)
             My_EXECUTE(myCon, "DELETE" & old, WSREC.DBDir)
+            My_EXECUTE(myCon, $"UPDATE ich SET ch_yuhyung = '{was}'" & stay, WSREC.DBDir)
         End Try
     End Sub
 
