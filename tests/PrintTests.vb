@@ -35,6 +35,18 @@ Public Class PrintTests
         Assert.Equal({"박정호", "▣", "▣"}, {"환자명", "DQ1_1", "DQ21_0"}.Select(Function(t) sv.GetCellFromTag(Nothing, t).Text))
     End Sub
 
+    ' The old form's page 3 (101's 2019-05 evaluation) numbers G's items and H4b's options as the form does.
+    <Fact>
+    Public Sub PrintsTheOldFormsNumbersAsTheForm()
+        Open()
+        Dim ifm As New FrmLtcDrgPrint With {.Ymd = "20190517", .Yuhyung = "04", .StartYmd = "20190510"}
+        ifm.AdmissionRecord.Chart = "00000101" : ifm.AdmissionRecord.Ibymd = "20190510"
+        Assert.NotEmpty(Pages(Sub() ifm.LDRG_Print()))
+        Dim sv = ifm.sprList.Sheets(0)
+        Assert.Equal({"2. 통증의 강도 및 빈도* (해당 칸에 '√'표시)", "3. 낙상 여부*", "4. 말기 질환*", "4. 1501-2000ml", "5. 2001ml이상"},
+                     {sv.Cells(110, 1), sv.Cells(115, 1), sv.Cells(117, 1), sv.Cells(132, 32), sv.Cells(132, 39)}.Select(Function(c) c.Text))
+    End Sub
+
     ' The EMR's print of a saved DRG checklist by its key (ClsDRG.DRGPrint(drAuto), the start's DRGPRINT).
     <Fact>
     Public Sub PrintsASavedDrgChecklistByItsKey()
