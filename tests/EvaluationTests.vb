@@ -67,6 +67,9 @@ Public Class EvaluationTests
                             " AND it_ibymd = ch_ibymd WHERE ch_startymd <= '20200630' AND (ch_endymd = '' OR ch_endymd >= '20200101') AND ch_jabo < '1' " &
                             " AND ch_yuhyung IN ('04', '05') AND ch_kwamok < '80' GROUP BY it_chart, it_ibymd) s"),
                      Rate(Sub(c) clsEvaluation.GetDataTable_DUR점검("202001", "202006", c)))
+        ' July-December 2019: 101's stay from the half's start (184 days) and 102's stay from 2019-11-01, discharged
+        ' 2020-01-14, counted to the half's end only (61 days); no DUR check in 2019.
+        Assert.Equal("0/245", Rate(Sub(c) clsEvaluation.GetDataTable_DUR점검("201907", "201912", c)))
     End Sub
 End Class
 
