@@ -30,6 +30,8 @@ Partial Public Class FrmLtcDrgMain
         For Each ofrm As System.Windows.Forms.Form In System.Windows.Forms.Application.OpenForms
             If ofrm.Name = "FrmLtcDRGTong" Then
                 ofrm.WindowState = System.Windows.Forms.FormWindowState.Normal
+                ofrm.Activate()
+                Exit Sub
             End If
         Next ofrm
 
