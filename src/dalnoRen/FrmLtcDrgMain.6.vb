@@ -572,6 +572,7 @@ Partial Public Class FrmLtcDrgMain
 
         Dim frm As New frmLtcDRGSetting
         frm.ShowDialog()
+        frm.Dispose()
 
     End Sub
 
