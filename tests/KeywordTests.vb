@@ -98,6 +98,23 @@ Public Class KeywordTests
         If failed IsNot Nothing Then Throw failed
         Assert.Equal({"18", "44", "16", "42"}, was.Concat({form.txtADL.Text, form.txtADLSum.Text}))
     End Sub
+
+    ' A double-click on a found note says that `일상생활수행능력` (D1-10) items take none, and says nothing in G2's 통증 search.
+    <Fact>
+    Public Sub OnlyDailyLivingSaysItTakesNoDoubleClick()
+        Open()
+        Dim said As New List(Of String)
+        For Each g In {"G2", "D1-10"}
+            Using d As New frmLtcDRGNsSelectKeword(New Control With {.Name = "환자평가표092"}) With {.Gubun = g, .Chart = "00000101"}
+                d.dtiSymd.Value = Now.AddDays(-1) : d.dtiEymd.Value = Now : d.txtKeyWord.Text = "통증"
+                d.ListLoad()
+                Dim n = Shown.Count
+                GridClicks.Click(d.sprList, 0, 0)
+                said.Add(g & ":" & String.Join("|", Shown.Skip(n)))
+            End Using
+        Next
+        Assert.Equal({"G2:", "D1-10:`일상생활수행능력` 항목은 더블클릭 이벤트를 지원하지 않습니다."}, said)
+    End Sub
 End Class
 
 Friend Module GridClicks
