@@ -865,7 +865,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(132, 17).Font = ftData
 
         mf.AddSpanCell(132, 18, 1, 6)
-        mf.Cells(132, 18).Value = "2. 501-100ml"
+        mf.Cells(132, 18).Value = "2. 501-1000ml"
         mf.Cells(132, 18).VerticalAlignment = CellVerticalAlignment.Center
         mf.Cells(132, 18).HorizontalAlignment = CellHorizontalAlignment.Left
         mf.Cells(132, 18).Font = ftData
