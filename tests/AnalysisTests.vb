@@ -1,4 +1,4 @@
-' Job 9: 기타 → 장기요양점검표 분석 (frmAnalysisProgramList); job 11: the pre-save analysis check of 090+
+' 기타 → 장기요양점검표 분석 (frmAnalysisProgramList); the pre-save analysis check of 090+
 ' evaluations (frmAnalysisProgram as LtcDRG090_AnalysisProgram opens it); the rules under them.
 Public Class AnalysisTests
     Private Const Cur As String = " ldl_index = '0' AND ldl_dc <> '1' AND ldl_startymd LIKE CONCAT(DATE_FORMAT(CURDATE(), '%Y%m'), '%') "
@@ -56,7 +56,7 @@ Public Class AnalysisTests
         End Try
     End Sub
 
-    ' Job 11: a 092 evaluation of 101 (ADL 10 below 6, 7, 9; weight 6 % down on last month) shows those sections; the
+    ' A 092 evaluation of 101 (ADL 10 below 6, 7, 9; weight 6 % down on last month) shows those sections; the
     ' user ticks 전적도움 for all ADL items, answers 체중감소 예 and presses 수정: the check passes and the record takes it.
     <Fact>
     Public Sub PreSaveCheckShowsFlagsAndTakesTheAnswers()

@@ -1,4 +1,4 @@
-' Job 15: the doctors' batch confirmation (ClsDRG.batchLDRGChecking → frmLtcDRGBatchCheck) and its detail view.
+' The doctors' batch confirmation (ClsDRG.batchLDRGChecking → frmLtcDRGBatchCheck) and its detail view.
 Public Class BatchCheckTests
     Private Shared Function Open(Optional jinchal As String = Nothing) As frmLtcDRGBatchCheck
         Hospital.Open()

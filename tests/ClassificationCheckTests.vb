@@ -1,4 +1,4 @@
-' Job 8: the main window's 환자군 분류체계 button runs the loaded evaluation through frmLtcDRGCheck.
+' The main window's 환자군 분류체계 button runs the loaded evaluation through frmLtcDRGCheck.
 Public Class ClassificationCheckTests
     <Fact>
     Public Sub ButtonClassifiesTheLoadedEvaluation()

@@ -1,4 +1,4 @@
-' Job 14: the acute-care DRG checklist (DrgForm) as the start's DRG argument opens it, on 106's first period
+' The acute-care DRG checklist (DrgForm) as the start's DRG argument opens it, on 106's first period
 ' (admitted on the 15th of last month); then the record builders the grouper and the payer's file rest on.
 Public Class DrgFormTests
     Private Shared ReadOnly P15 As String = Format(Now.AddMonths(-1), "yyyyMM") & "15"

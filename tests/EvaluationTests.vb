@@ -1,4 +1,4 @@
-' Job 10: 기타 → 요양병원 적정성 평가 (frmLtcEvaluationList) → indicator patients (frmLtcEvaluation) → definitions
+' 기타 → 요양병원 적정성 평가 (frmLtcEvaluationList) → indicator patients (frmLtcEvaluation) → definitions
 ' (frmLtcEvaluationIndicators); then the indicator ratios on the sample's numbers.
 Public Class EvaluationTests
     Private Const Month As String = "ldl_startymd LIKE CONCAT(DATE_FORMAT(CURDATE(), '%Y%m'), '%')"

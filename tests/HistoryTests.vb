@@ -1,4 +1,4 @@
-' Job 6: the history grid of the main window — repeat an old record, compare, diagnosis history.
+' The history grid of the main window — repeat an old record, compare, diagnosis history.
 Public Class HistoryTests
     Private Shared Function Patient101() As FrmLtcDrgMain
         Return MainForm("00000101", "04", "20190510", ThisMonth() & "01", "0")
@@ -60,7 +60,7 @@ Public Class HistoryTests
     End Sub
 End Class
 
-' What a user's mouse does, for the tests of jobs 6, 8, 13 and 15.
+' What a user's mouse does, for the tests of the history grid, the classification check, the result lookup and the batch confirmation.
 Friend Module UiActs
     Function Descendants(c As Control) As IEnumerable(Of Control)
         Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(Descendants(x)))

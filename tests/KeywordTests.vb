@@ -1,4 +1,4 @@
-' Job 12: the keyword search of nursing notes (frmLtcDRGNsSelectKeword, modal, from an evaluation form's C5/D/G2
+' The keyword search of nursing notes (frmLtcDRGNsSelectKeword, modal, from an evaluation form's C5/D/G2
 ' items through ClsDRG.Ns_SelectKeyWord) and its keyword settings (FrmKeywordSetting, kept in My.Settings).
 Public Class KeywordTests
     ' On 101's 092 form the user double-clicks C5 a; in the search 설정 changes a's keyword to 통증 and saves; a

@@ -1,4 +1,4 @@
-' Job 18: 종료 menu → 화면저장 keeps the window's place and size for the next start; 화면 초기화 drops it.
+' 종료 menu → 화면저장 keeps the window's place and size for the next start; 화면 초기화 drops it.
 Public Class LayoutTests
     Private Shared Sub Choose(item As DevComponents.DotNetBar.BaseItem)
         GetType(DevComponents.DotNetBar.BaseItem).GetMethod("RaiseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(item, Nothing)

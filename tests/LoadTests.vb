@@ -1,4 +1,4 @@
-' Job 2: a row of the list loads into the evaluation form of the list's year-month (old, 090, 091, 092).
+' A row of the list loads into the evaluation form of the list's year-month (old, 090, 091, 092).
 Public Class LoadTests
     ' Sets the list's year-month and double-clicks the patient's row on the active list sheet.
     Friend Shared Sub OpenRow(f As FrmLtcDrgMain, ym As String, chart As String)

@@ -1,4 +1,4 @@
-' Job 16: the 기타 menu and 설정; job 17: the 서식, 서식리스트, 상병 and EMR뷰어 buttons.
+' The 기타 menu and 설정; the 서식, 서식리스트, 상병 and EMR뷰어 buttons.
 Public Class MenuTests
     Private Shared Function Window(title As String) As Form
         Return Application.OpenForms.Cast(Of Form)().Single(Function(x) x.Text = title)

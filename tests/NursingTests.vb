@@ -1,4 +1,4 @@
-' Job 7: the main window's 간호 opens the nursing-record window (FrmLtcDRGNsLoad) on the patient's period; each tab
+' The main window's 간호 opens the nursing-record window (FrmLtcDRGNsLoad) on the patient's period; each tab
 ' shows the patient's records of it.
 Public Class NursingTests
     <Fact>

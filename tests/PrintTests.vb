@@ -1,4 +1,4 @@
-' Job 5: 출력 of an evaluation and a checklist, the list's 리스트 출력 and 리스트 엑셀 저장 (pages land as PNG files in
+' 출력 of an evaluation and a checklist, the list's 리스트 출력 and 리스트 엑셀 저장 (pages land as PNG files in
 ' LTCDRG_PRINT_DIR, the list as CSV in LTCDRG_OUT).
 Public Class PrintTests
     ' The PNG pages that act prints; 출력's "save first?" is answered No, so the stored record is printed.

@@ -1,4 +1,4 @@
-' Job 13: the old form's result lookup (FrmLtcDRGResultSeek) and the 090+ forms' patient data panel (user평가표정보조회).
+' The old form's result lookup (FrmLtcDRGResultSeek) and the 090+ forms' patient data panel (user평가표정보조회).
 Public Class ResultSeekTests
     Private Shared Function OldForm() As 환자평가표
         Return MainForm("00000101", "04", "20190510", "20190510", "0").pnl환자평가표.Controls.OfType(Of 환자평가표)().Single()

@@ -1,4 +1,4 @@
-' Jobs 3 and 4: an evaluation of each form version and each checklist saved with 저장, loaded back by a double-click
+' An evaluation of each form version and each checklist saved with 저장, loaded back by a double-click
 ' in the month's list and deleted with 삭제, as a user does in the main window; then the rules they rest on.
 Public Class SaveTests
     ' A control of a form by its field name; Nothing where that form version has none.
@@ -32,7 +32,7 @@ Public Class SaveTests
         Return form
     End Function
 
-    ' Job 3, stays with no evaluation yet: old form (2019-06), 090, 091 and 092 (this month). The row takes the form's
+    ' Stays with no evaluation yet: old form (2019-06), 090, 091 and 092 (this month). The row takes the form's
     ' version, the weight and the group code the grouper gives; loaded back it shows them with the code's name; 삭제
     ' marks it deleted, and the history no longer lists it.
     <Theory>
@@ -67,7 +67,7 @@ Public Class SaveTests
         End Try
     End Sub
 
-    ' Job 4, stays with no checklist yet: 105 this month (092) on the three tabs, 101 in 2019-07 (old form) on the two it
+    ' Stays with no checklist yet: 105 this month (092) on the three tabs, 101 in 2019-07 (old form) on the two it
     ' has. The answers go to ltcdrglist (index = tab) as a Y/N line in question order, for the old form also to
     ' pnelist/seplist, where its tabs read them (doctor 0 there, as in its ltcdrglist rows); they load back, the
     ' tab and the history grid showing the doctor; 삭제 marks both deleted. A type-08 stay's row takes the special

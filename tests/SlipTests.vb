@@ -1,4 +1,4 @@
-' Issue 12: the plain slips, each shown on the sample data through the program's own code.
+' The plain slips, each shown on the sample data through the program's own code.
 Public Class SlipTests
     ' Old form (2019-05): the pneumonia tab loads pnelist through PNELoad (doctor 0, nurse 1) and shows the role the
     ' history grid shows for the row moved into ltcdrglist; the head shows it_fymd.

@@ -260,7 +260,7 @@ UPDATE ltcdrglist SET ldl_f1_a = 1, ldl_f1_a2_a = '1', ldl_f1_a2_b1 = 7.2, ldl_f
 UPDATE ltcdrglist SET ldl_gubun = '2' WHERE ldl_index = '0';
 
 -- 101's sepsis checklist of last month (Q24 only), aspirin's newer fee version, the won per point and the group 106's
--- first period falls in (issue 12).
+-- first period falls in.
 INSERT INTO seplist (sep_chart, sep_yuhyung, sep_ibymd, sep_startymd, sep_ymd, sep_byungsil, sep_dc, sep_enctype, sep_etc1,
   sep_jumin, sep_nai, sep_sex, sep_suname, sep_q1, sep_q21, sep_q22, sep_q23, sep_q24, sep_doctor, sep_tester, sep_inuser,
   sep_indate) VALUES ('00000101', '04', '20190510', @p01, @p15, '101010101', '0', '', '0', '4005151234567', '86', 'M',
