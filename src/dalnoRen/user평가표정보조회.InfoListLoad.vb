@@ -66,10 +66,10 @@ Partial Public Class user평가표정보조회
             With sprInfo.ActiveSheet
                 .RowCount = DT.Rows.Count
                 Dim rowIdx As Integer = -1
-                Dim strHeight As String = CType(_controls.txtH21b_1, TextBox).Text
-                ' Blank or non-numeric text in the height box makes Height 0, and the
+                Dim strWeight As String = CType(_controls.txtH21b_1, TextBox).Text
+                ' Blank or non-numeric text in the weight box makes currentWeight 0, and the
                 ' current-weight column then shows 미입력.
-                Dim Height As Double = If(IsNumeric(strHeight), CDbl(strHeight), 0)
+                Dim currentWeight As Double = If(IsNumeric(strWeight), CDbl(strWeight), 0)
                 For Each DR As DataRow In DT.Rows
                     Dim WT = ldlReadFromRs(DR)
                     Dim changeWt As Single
@@ -77,16 +77,16 @@ Partial Public Class user평가표정보조회
                     Dim rowCell2 As Cell
                     ' Change is measured against the queried weight: queried 60 and current 57
                     ' give (60-57)/60*100 = 5, so changeWt is -5 and the row shows red with ↓.
-                    Dim weght = If(Height = 0, 0, (WT.FallHistoryRate - Height) / WT.FallHistoryRate * 100)
+                    Dim weightLoss = If(currentWeight = 0, 0, (WT.FallHistoryRate - currentWeight) / WT.FallHistoryRate * 100)
 
-                    weght = RoundD(weght, 2)
-                    changeWt = -(weght)
+                    weightLoss = RoundD(weightLoss, 2)
+                    changeWt = -(weightLoss)
 
                     rowIdx += 1
 
                     .Cells(rowIdx, .Columns("조회시작일자").Index).Value = sFormat(WT.Startymd, "0000-00-00")
                     .Cells(rowIdx, .Columns("조회체중").Index).Value = WT.FallHistoryRate
-                    .Cells(rowIdx, .Columns("현재체중").Index).Value = If(Height = 0, "미입력", CObj(Height))
+                    .Cells(rowIdx, .Columns("현재체중").Index).Value = If(currentWeight = 0, "미입력", CObj(currentWeight))
                     .Cells(rowIdx, .Columns("체중변경률").Index).Value = changeWt
 
                     rowCell = .Cells(rowIdx, .Columns("체중변경률").Index)
