@@ -74,7 +74,7 @@ Public Class AnalysisTests
                                                 End Sub)
         Assert.True(f.LtcDRG090_AnalysisProgram(ldlR))
         Assert.Equal({"S_D1_11_0001", "S_D1_11_0002", "S_D1_11_0003", "S_D", "S_M_H22_0001"}, seen)
-        Assert.Equal({4, 4, 4, 4, 4, 4, 4, 4, 4, 4, 1}, ldlR.ActivityScores.Skip(1).Append(ldlR.FallRiskCode))
+        Assert.Equal({4, 4, 4, 4, 4, 4, 4, 4, 4, 4, 1}, ldlR.ActivityScores.Skip(1).Append(ldlR.WeightLossCode))
     End Sub
 
     Private Shared ReadOnly bf As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
@@ -156,8 +156,8 @@ Public Class AnalysisTests
     Public Sub EmptyAnswersFlagTheK1Checks(version As String, k1 As Integer)
         Dim rec = Record("00000103")
         rec.Version = version
-        rec.ScoreRecords(k1) = 1
-        rec.ComplaintNote = "" : rec.ComplaintDetail = "" : rec.SkinCode = ""
+        rec.SpecialTreatmentFlags(k1) = 1
+        rec.DecisionMakingCode = "" : rec.MakeUnderstoodCode = "" : rec.KmmseTestedCode = ""
         Using a As New frmAnalysisProgram
             Assert.True(a.BaseSetting(rec))
             Assert.True(a.Spread.Sheets(0).Rows("S_K1_0001").Visible AndAlso a.Spread.Sheets(0).Rows("S_K1_0002").Visible)

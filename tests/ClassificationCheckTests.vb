@@ -36,8 +36,8 @@ Public Class ClassificationCheckTests
     Public Sub GradeOfARecord(version As String, adl As Integer, k1 As Integer, ivDays As Integer, grade As String)
         Dim r As New Structures.emrLtcDrgListRecord
         r.init()
-        r.Version = version : r.ADL = adl : r.ScoreRecordCode = ivDays
-        If k1 > 0 Then r.ScoreRecords(k1) = 1
+        r.Version = version : r.ADL = adl : r.IvMedicationDays = ivDays
+        If k1 > 0 Then r.SpecialTreatmentFlags(k1) = 1
         Using c As New frmLtcDRGCheck(r)
             c.Check_Grade()
             Assert.Equal(grade, Summary(c, "등급"))
@@ -52,15 +52,15 @@ Public Class ClassificationCheckTests
     Public Sub EveryCriterionMarksItsCell(version As String)
         Dim r As New Structures.emrLtcDrgListRecord
         r.init()
-        r.Version = version : r.ADL = 18 : r.DietCode = 1 : r.PainFrequencyCode = 2 : r.VasCode = 7 : r.NrsCode = 5 : r.FpsCode = 3
-        r.CognitionLevel = 1 : r.MoodScore = 1 : r.MoodCode = 1 : r.MoodFrequency = 7 : r.NutritionCount = 3 : r.NutritionCode = 1
-        r.RestraintDetail = 1 : r.RestraintScore = 1 : r.RestraintNote = 7 : r.ScoreRecordCode = 3 : r.ScoreRecordNote = 7 : r.ScoreRecordRate = 90
-        r.PainReliefScore = 1 : r.PainReliefNote = 1 : r.PainReliefCode = 1 : r.SafetyNoteA = "3" : r.SafetyNoteB = "2" : r.SummaryCode = 2
-        r.MedicationNameA = "1" : r.FallRiskCode = 1 : r.DischargePlanCode = 2 : r.DischargeReadiness = 1 : r.DischargeTarget = 1 : r.ServiceEndCode = 1
-        For Each a In {r.ActivityScores, r.ComplaintItems, r.BehaviorScores, r.MedicationScores, r.NutritionScores, r.SupportScores, r.ServiceScores, r.ScoreRecords, r.NeedsScores}
+        r.Version = version : r.ADL = 18 : r.ComaCode = 1 : r.PainFrequencyCode = 2 : r.VasCode = 7 : r.NrsCode = 5 : r.FpsCode = 3
+        r.BladderContinenceCode = 1 : r.VoidingDiaryCode = 1 : r.VoidingDiaryCode090 = 1 : r.VoidingDiaryDays = 7 : r.FeverDays = 3 : r.FeverWorkupCode = 1
+        r.TubeFeedingDoneCode = 1 : r.TubeFeedingCode = 1 : r.TubeFeedingDays = 7 : r.IvMedicationDays = 3 : r.OxygenDays = 7 : r.OxygenSaturation = 90
+        r.PainTreatmentCode = 1 : r.CancerPainTreatmentCode = 1 : r.PainReliefCode = 1 : r.CalorieIntakeCode = "3" : r.FluidIntakeCode = "2" : r.RehabTherapyDays = 2
+        r.GlucoseTestCode = "1" : r.WeightLossCode = 1 : r.InjectionFrequencyCode = 2 : r.BpsdMedicationCode = 1 : r.DementiaMedicationCode = 1 : r.OtherDressingFootCode = 1
+        For Each a In {r.ActivityScores, r.BehaviorSymptomFrequencies, r.ContinenceAidFlags, r.DiseaseFlags, r.HealthProblemFlags, r.OtherSkinProblemFlags, r.SkinTreatmentFlags, r.SpecialTreatmentFlags, r.PressureUlcerCounts}
             For i = 1 To a.Length - 1 : a(i) = 4 : Next
         Next
-        For Each a In {r.BehaviorScores, r.MedicationScores, r.NutritionScores, r.SupportScores, r.ServiceScores, r.ScoreRecords}
+        For Each a In {r.ContinenceAidFlags, r.DiseaseFlags, r.HealthProblemFlags, r.OtherSkinProblemFlags, r.SkinTreatmentFlags, r.SpecialTreatmentFlags}
             For i = 1 To a.Length - 1 : a(i) = 1 : Next
         Next
         Using c As New frmLtcDRGCheck(r)

@@ -97,7 +97,7 @@ Partial Public Class FrmLtcDrgPrint
 
             .AddSpanCell(7, 30, 1, 6)
             ' Etc2 is printed under the "3. 입원일" label. The mask has 4 + 2 + 2 = 8 digit places
-            ' for year, month and day, and the same mask is used for Startymd, Ymd and SkinNote.
+            ' for year, month and day, and the same mask is used for Startymd, Ymd and KmmseTestDate.
             .Cells(7, 30).Value = modLtcDRG.vbFormat(oldlR.Etc2, "0000년 00월 00일")
             .Cells(7, 30).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
             .Cells(7, 30).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
@@ -189,7 +189,7 @@ Partial Public Class FrmLtcDrgPrint
 
             .AddSpanCell(10, 1, 1, 48)
             ' The admission-only restriction is printed text only. Stay is checked from whatever
-            ' it holds, whatever Gubun is, and the same holds for Career under item 8.
+            ' it holds, whatever Gubun is, and the same holds for EducationLevelCode under item 8.
             .Cells(10, 1).Value = "7. 입원 1개월전에 주로 살던 곳 ( 5. 평가구분중 입원 평가인 경우만 체크 )"
             .Cells(10, 1).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
             .Cells(10, 1).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
@@ -311,8 +311,8 @@ Partial Public Class FrmLtcDrgPrint
 
 
             i = "□"
-            ' Career codes "1"–"6" all sit on row 14, with "6" as the 확인불가 box.
-            If Trim(oldlR.Career) = "1" Then i = "▣"
+            ' EducationLevelCode codes "1"–"6" all sit on row 14, with "6" as the 확인불가 box.
+            If Trim(oldlR.EducationLevelCode) = "1" Then i = "▣"
 
             .AddSpanCell(14, 2, 1, 1)
             .Cells(14, 2).Value = i
@@ -327,7 +327,7 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(14, 3).Font = fontN09
 
             i = "□"
-            If Trim(oldlR.Career) = "2" Then i = "▣"
+            If Trim(oldlR.EducationLevelCode) = "2" Then i = "▣"
 
             .AddSpanCell(14, 7, 1, 1)
             .Cells(14, 7).Value = i
@@ -342,7 +342,7 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(14, 8).Font = fontN09
 
             i = "□"
-            If Trim(oldlR.Career) = "3" Then i = "▣"
+            If Trim(oldlR.EducationLevelCode) = "3" Then i = "▣"
 
             .AddSpanCell(14, 13, 1, 1)
             .Cells(14, 13).Value = i
@@ -357,7 +357,7 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(14, 14).Font = fontN09
 
             i = "□"
-            If Trim(oldlR.Career) = "4" Then i = "▣"
+            If Trim(oldlR.EducationLevelCode) = "4" Then i = "▣"
 
             .AddSpanCell(14, 19, 1, 1)
             .Cells(14, 19).Value = i
@@ -372,7 +372,7 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(14, 20).Font = fontN09
 
             i = "□"
-            If Trim(oldlR.Career) = "5" Then i = "▣"
+            If Trim(oldlR.EducationLevelCode) = "5" Then i = "▣"
 
             .AddSpanCell(14, 25, 1, 1)
             .Cells(14, 25).Value = i
@@ -387,7 +387,7 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(14, 26).Font = fontN09
 
             i = "□"
-            If Trim(oldlR.Career) = "6" Then i = "▣"
+            If Trim(oldlR.EducationLevelCode) = "6" Then i = "▣"
 
             .AddSpanCell(14, 33, 1, 1)
             .Cells(14, 33).Value = i
@@ -467,8 +467,8 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(21, 1).Font = fontB09
 
             i = "□"
-            ' The 혼수 answer is read from DietCode: "0" checks 아니오 and "1" checks 예.
-            If Trim(oldlR.DietCode) = "0" Then i = "▣"
+            ' The 혼수 answer is read from ComaCode: "0" checks 아니오 and "1" checks 예.
+            If Trim(oldlR.ComaCode) = "0" Then i = "▣"
 
             .AddSpanCell(21, 5, 1, 1)
             .Cells(21, 5).Value = i
@@ -483,7 +483,7 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(21, 6).Font = fontN09
 
             i = "□"
-            If Trim(oldlR.DietCode) = "1" Then i = "▣"
+            If Trim(oldlR.ComaCode) = "1" Then i = "▣"
 
             .AddSpanCell(21, 11, 1, 1)
             .Cells(21, 11).Value = i
@@ -499,7 +499,7 @@ Partial Public Class FrmLtcDrgPrint
 
             .AddSpanCell(21, 15, 1, 20)
             ' The skip to section D is printed guidance only. Every later question on this page is
-            ' filled regardless of the DietCode answer.
+            ' filled regardless of the ComaCode answer.
             .Cells(21, 15).Value = "(☞ '예'라고 답한경우 'D. 신체적 기능영역'으로 넘어감)"
             .Cells(21, 15).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
             .Cells(21, 15).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
@@ -512,9 +512,9 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(22, 1).Font = fontB09
 
             i = "□"
-            ' DietNote codes run "0"–"2". The label sits on row 22 and the boxes on rows 23 and
+            ' DeliriumCode codes run "0"–"2". The label sits on row 22 and the boxes on rows 23 and
             ' 24, with "2" alone on row 24 because its text spans 40 columns.
-            If Trim(oldlR.DietNote) = "0" Then i = "▣"
+            If Trim(oldlR.DeliriumCode) = "0" Then i = "▣"
 
             .AddSpanCell(23, 2, 1, 1)
             .Cells(23, 2).Value = i
@@ -529,7 +529,7 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(23, 3).Font = fontN09
 
             i = "□"
-            If Trim(oldlR.DietNote) = "1" Then i = "▣"
+            If Trim(oldlR.DeliriumCode) = "1" Then i = "▣"
 
             .AddSpanCell(23, 25, 1, 1)
             .Cells(23, 25).Value = i
@@ -544,7 +544,7 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(23, 26).Font = fontN09
 
             i = "□"
-            If Trim(oldlR.DietNote) = "2" Then i = "▣"
+            If Trim(oldlR.DeliriumCode) = "2" Then i = "▣"
 
             .AddSpanCell(24, 2, 1, 1)
             .Cells(24, 2).Value = i
@@ -574,8 +574,8 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(29, 1).Font = fontB09
 
             i = "□"
-            ' ComplaintCode codes "0"–"2" all sit on row 29.
-            If Trim(oldlR.ComplaintCode) = "0" Then i = "▣"
+            ' ShortTermMemoryCode codes "0"–"2" all sit on row 29.
+            If Trim(oldlR.ShortTermMemoryCode) = "0" Then i = "▣"
 
             .AddSpanCell(29, 7, 1, 1)
             .Cells(29, 7).Value = i
@@ -590,7 +590,7 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(29, 8).Font = fontN09
 
             i = "□"
-            If Trim(oldlR.ComplaintCode) = "1" Then i = "▣"
+            If Trim(oldlR.ShortTermMemoryCode) = "1" Then i = "▣"
 
             .AddSpanCell(29, 12, 1, 1)
             .Cells(29, 12).Value = i
@@ -605,7 +605,7 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(29, 13).Font = fontN09
 
             i = "□"
-            If Trim(oldlR.ComplaintCode) = "2" Then i = "▣"
+            If Trim(oldlR.ShortTermMemoryCode) = "2" Then i = "▣"
 
             .AddSpanCell(29, 18, 1, 1)
             .Cells(29, 18).Value = i
@@ -626,9 +626,9 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(30, 1).Font = fontB09
 
             i = "□"
-            ' ComplaintNote codes run "0"–"3", two per row, with boxes at columns 2 and 25: "0"
+            ' DecisionMakingCode codes run "0"–"3", two per row, with boxes at columns 2 and 25: "0"
             ' and "1" on row 31, "2" and "3" on row 32.
-            If Trim(oldlR.ComplaintNote) = "0" Then i = "▣"
+            If Trim(oldlR.DecisionMakingCode) = "0" Then i = "▣"
 
             .AddSpanCell(31, 2, 1, 1)
             .Cells(31, 2).Value = i
@@ -643,7 +643,7 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(31, 3).Font = fontN09
 
             i = "□"
-            If Trim(oldlR.ComplaintNote) = "1" Then i = "▣"
+            If Trim(oldlR.DecisionMakingCode) = "1" Then i = "▣"
 
             .AddSpanCell(31, 25, 1, 1)
             .Cells(31, 25).Value = i
@@ -658,7 +658,7 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(31, 26).Font = fontN09
 
             i = "□"
-            If Trim(oldlR.ComplaintNote) = "2" Then i = "▣"
+            If Trim(oldlR.DecisionMakingCode) = "2" Then i = "▣"
 
             .AddSpanCell(32, 2, 1, 1)
             .Cells(32, 2).Value = i
@@ -673,7 +673,7 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(32, 3).Font = fontN09
 
             i = "□"
-            If Trim(oldlR.ComplaintNote) = "3" Then i = "▣"
+            If Trim(oldlR.DecisionMakingCode) = "3" Then i = "▣"
 
             .AddSpanCell(32, 25, 1, 1)
             .Cells(32, 25).Value = i
@@ -695,8 +695,8 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(33, 1).Font = fontB09
 
             i = "□"
-            ' ComplaintDetail codes "0"–"3" all sit on row 33.
-            If Trim(oldlR.ComplaintDetail) = "0" Then i = "▣"
+            ' MakeUnderstoodCode codes "0"–"3" all sit on row 33.
+            If Trim(oldlR.MakeUnderstoodCode) = "0" Then i = "▣"
 
             .AddSpanCell(33, 9, 1, 1)
             .Cells(33, 9).Value = i
@@ -711,7 +711,7 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(33, 10).Font = fontN09
 
             i = "□"
-            If Trim(oldlR.ComplaintDetail) = "1" Then i = "▣"
+            If Trim(oldlR.MakeUnderstoodCode) = "1" Then i = "▣"
 
             .AddSpanCell(33, 15, 1, 1)
             .Cells(33, 15).Value = i
@@ -726,7 +726,7 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(33, 16).Font = fontN09
 
             i = "□"
-            If Trim(oldlR.ComplaintDetail) = "2" Then i = "▣"
+            If Trim(oldlR.MakeUnderstoodCode) = "2" Then i = "▣"
 
             .AddSpanCell(33, 23, 1, 1)
             .Cells(33, 23).Value = i
@@ -741,7 +741,7 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(33, 24).Font = fontN09
 
             i = "□"
-            If Trim(oldlR.ComplaintDetail) = "3" Then i = "▣"
+            If Trim(oldlR.MakeUnderstoodCode) = "3" Then i = "▣"
 
             .AddSpanCell(33, 31, 1, 1)
             .Cells(33, 31).Value = i
@@ -763,8 +763,8 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(34, 1).Font = fontB09
 
             i = "□"
-            ' ComplaintSummary has two codes: "0" for 아니오 and "1" for 예.
-            If Trim(oldlR.ComplaintSummary) = "0" Then i = "▣"
+            ' VerbalExpressionCode has two codes: "0" for 아니오 and "1" for 예.
+            If Trim(oldlR.VerbalExpressionCode) = "0" Then i = "▣"
 
             .AddSpanCell(34, 13, 1, 1)
             .Cells(34, 13).Value = i
@@ -779,7 +779,7 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(34, 14).Font = fontN09
 
             i = "□"
-            If Trim(oldlR.ComplaintSummary) = "1" Then i = "▣"
+            If Trim(oldlR.VerbalExpressionCode) = "1" Then i = "▣"
 
             .AddSpanCell(34, 19, 1, 1)
             .Cells(34, 19).Value = i
@@ -835,7 +835,7 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(36, 27).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
             .Cells(36, 27).Font = fontN09
 
-            ' The labels a to n on rows 37–50 must stay in the order of ComplaintItems indexes 1
+            ' The labels a to n on rows 37–50 must stay in the order of BehaviorSymptomFrequencies indexes 1
             ' to 14 used by the loop below.
             .AddSpanCell(37, 1, 1, 14)
             .Cells(37, 1).Value = " a. 망상"
@@ -921,7 +921,7 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(50, 1).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
             .Cells(50, 1).Font = fontN09
 
-            ' colCnt starts at 0 and is raised before each use, so ComplaintItems is read at
+            ' colCnt starts at 0 and is raised before each use, so BehaviorSymptomFrequencies is read at
             ' indexes 1 to 14 and never at 0. Row 37 (a. 망상) reads item 1 and row 50 (n. 배회) reads
             ' item 14. The source must hold an entry at every index the loop reaches.
             colCnt = 0
@@ -937,7 +937,7 @@ Partial Public Class FrmLtcDrgPrint
                 ' At most one of the four cells gets a mark, because each test compares the same
                 ' trimmed value with a different code. A value outside "0" to "3", or an empty
                 ' one, leaves the row without a mark.
-                If Trim(oldlR.ComplaintItems(colCnt)) = "0" Then
+                If Trim(oldlR.BehaviorSymptomFrequencies(colCnt)) = "0" Then
                     .Cells(rowNum, 15).Value = "√"
                     .Cells(rowNum, 15).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
                     .Cells(rowNum, 15).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
@@ -945,7 +945,7 @@ Partial Public Class FrmLtcDrgPrint
                 End If
 
                 .AddSpanCell(rowNum, 19, 1, 4)
-                If Trim(oldlR.ComplaintItems(colCnt)) = "1" Then
+                If Trim(oldlR.BehaviorSymptomFrequencies(colCnt)) = "1" Then
                     .Cells(rowNum, 19).Value = "√"
                     .Cells(rowNum, 19).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
                     .Cells(rowNum, 19).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
@@ -953,7 +953,7 @@ Partial Public Class FrmLtcDrgPrint
                 End If
 
                 .AddSpanCell(rowNum, 23, 1, 4)
-                If Trim(oldlR.ComplaintItems(colCnt)) = "2" Then
+                If Trim(oldlR.BehaviorSymptomFrequencies(colCnt)) = "2" Then
                     .Cells(rowNum, 23).Value = "√"
                     .Cells(rowNum, 23).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
                     .Cells(rowNum, 23).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
@@ -961,7 +961,7 @@ Partial Public Class FrmLtcDrgPrint
                 End If
 
                 .AddSpanCell(rowNum, 27, 1, 4)
-                If Trim(oldlR.ComplaintItems(colCnt)) = "3" Then
+                If Trim(oldlR.BehaviorSymptomFrequencies(colCnt)) = "3" Then
                     .Cells(rowNum, 27).Value = "√"
                     .Cells(rowNum, 27).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
                     .Cells(rowNum, 27).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
@@ -1001,8 +1001,8 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(52, 2).Font = fontN09
 
             i = "□"
-            ' SkinCode holds the K-MMSE yes/no answer: "0" for 아니오 and "1" for 예.
-            If Trim(oldlR.SkinCode) = "0" Then i = "▣"
+            ' KmmseTestedCode holds the K-MMSE yes/no answer: "0" for 아니오 and "1" for 예.
+            If Trim(oldlR.KmmseTestedCode) = "0" Then i = "▣"
 
             .AddSpanCell(52, 29, 1, 1)
             .Cells(52, 29).Value = i
@@ -1017,7 +1017,7 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(52, 30).Font = fontN09
 
             i = "□"
-            If Trim(oldlR.SkinCode) = "1" Then i = "▣"
+            If Trim(oldlR.KmmseTestedCode) = "1" Then i = "▣"
 
             .AddSpanCell(52, 35, 1, 1)
             .Cells(52, 35).Value = i
@@ -1045,9 +1045,9 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(53, 12).Font = fontN09
 
             .AddSpanCell(53, 17, 1, 3)
-            ' SkinScore and the SkinNote date are printed whatever SkinCode holds. "검사를 실시한 경우" is
+            ' KmmseScore and the KmmseTestDate date are printed whatever KmmseTestedCode holds. "검사를 실시한 경우" is
             ' guidance only.
-            .Cells(53, 17).Value = Trim(oldlR.SkinScore)
+            .Cells(53, 17).Value = Trim(oldlR.KmmseScore)
             .Cells(53, 17).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
             .Cells(53, 17).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
             .Cells(53, 17).Font = fontN09
@@ -1059,7 +1059,7 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(53, 20).Font = fontN09
 
             .AddSpanCell(53, 25, 1, 15)
-            .Cells(53, 25).Value = modLtcDRG.vbFormat(oldlR.SkinNote, "0000년 00월 00일")
+            .Cells(53, 25).Value = modLtcDRG.vbFormat(oldlR.KmmseTestDate, "0000년 00월 00일")
             .Cells(53, 25).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
             .Cells(53, 25).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
             .Cells(53, 25).Font = fontN09

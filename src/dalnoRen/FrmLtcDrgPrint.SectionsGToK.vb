@@ -58,9 +58,9 @@ Partial Public Class FrmLtcDrgPrint
         sStr = "□"
         ' This is a multi-select question: each flag is tested on its own, and only a value of
         ' exactly 1 ticks the box. Any other value leaves it empty. Indexes 1 to 5 are read and
-        ' element 0 is never used, so NutritionScores needs at least six elements or the access
+        ' element 0 is never used, so HealthProblemFlags needs at least six elements or the access
         ' throws.
-        If oldlR.NutritionScores(1) = 1 Then
+        If oldlR.HealthProblemFlags(1) = 1 Then
             sStr = "▣"
         End If
 
@@ -77,7 +77,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(109, 17).Font = ftData
 
         sStr = "□"
-        If oldlR.NutritionScores(2) = 1 Then
+        If oldlR.HealthProblemFlags(2) = 1 Then
             sStr = "▣"
         End If
 
@@ -94,7 +94,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(109, 20).Font = ftData
 
         sStr = "□"
-        If oldlR.NutritionScores(3) = 1 Then
+        If oldlR.HealthProblemFlags(3) = 1 Then
             sStr = "▣"
         End If
 
@@ -111,7 +111,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(109, 24).Font = ftData
 
         sStr = "□"
-        If oldlR.NutritionScores(4) = 1 Then
+        If oldlR.HealthProblemFlags(4) = 1 Then
             sStr = "▣"
         End If
 
@@ -128,7 +128,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(109, 28).Font = ftData
 
         sStr = "□"
-        If oldlR.NutritionScores(5) = 1 Then
+        If oldlR.HealthProblemFlags(5) = 1 Then
             sStr = "▣"
         End If
 
@@ -139,7 +139,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(109, 33).Font = ftData
 
         mf.AddSpanCell(109, 34, 1, 8)
-        ' "None of the above" is just NutritionScores(5). Nothing here clears a to d when it is
+        ' "None of the above" is just HealthProblemFlags(5). Nothing here clears a to d when it is
         ' set; the sheet prints whatever flags are stored.
         mf.Cells(109, 34).Value = "e. 해당사항 없음"
         mf.Cells(109, 34).VerticalAlignment = CellVerticalAlignment.Center
@@ -269,9 +269,9 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(115, 7).Font = ftData
 
         sStr = "□"
-        ' This answer comes from SkinRiskScore: 0 is no, 1 is yes, 2 is cannot tell. At most one
+        ' This answer comes from FallPast30DaysCode: 0 is no, 1 is yes, 2 is cannot tell. At most one
         ' box is ticked, and a value outside 0 to 2 leaves all three empty.
-        If oldlR.SkinRiskScore = 0 Then
+        If oldlR.FallPast30DaysCode = 0 Then
             sStr = "▣"
         End If
 
@@ -288,7 +288,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(115, 30).Font = ftData
 
         sStr = "□"
-        If oldlR.SkinRiskScore = 1 Then
+        If oldlR.FallPast30DaysCode = 1 Then
             sStr = "▣"
         End If
 
@@ -305,7 +305,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(115, 36).Font = ftData
 
         sStr = "□"
-        If oldlR.SkinRiskScore = 2 Then
+        If oldlR.FallPast30DaysCode = 2 Then
             sStr = "▣"
         End If
 
@@ -328,8 +328,8 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(116, 7).Font = ftData
 
         sStr = "□"
-        ' The 30-to-180-day answer comes from SkinRiskCode and uses the same 0, 1, 2 coding.
-        If oldlR.SkinRiskCode = 0 Then
+        ' The 30-to-180-day answer comes from Fall31To180DaysCode and uses the same 0, 1, 2 coding.
+        If oldlR.Fall31To180DaysCode = 0 Then
             sStr = "▣"
         End If
 
@@ -346,7 +346,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(116, 30).Font = ftData
 
         sStr = "□"
-        If oldlR.SkinRiskCode = 1 Then
+        If oldlR.Fall31To180DaysCode = 1 Then
             sStr = "▣"
         End If
 
@@ -363,7 +363,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(116, 36).Font = ftData
 
         sStr = "□"
-        If oldlR.SkinRiskCode = 2 Then
+        If oldlR.Fall31To180DaysCode = 2 Then
             sStr = "▣"
         End If
 
@@ -386,9 +386,9 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(117, 1).Font = ftTitle
 
         sStr = "□"
-        ' This answer comes from WoundCode and offers only 0 and 1. There is no "cannot tell" box,
+        ' This answer comes from TerminalIllnessCode and offers only 0 and 1. There is no "cannot tell" box,
         ' so a 2 ticks nothing.
-        If oldlR.WoundCode = 0 Then
+        If oldlR.TerminalIllnessCode = 0 Then
             sStr = "▣"
         End If
 
@@ -405,7 +405,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(117, 8).Font = ftData
 
         sStr = "□"
-        If oldlR.WoundCode = 1 Then
+        If oldlR.TerminalIllnessCode = 1 Then
             sStr = "▣"
         End If
 
@@ -436,8 +436,8 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(122, 1).Font = ftTitle
 
         sStr = "□"
-        ' The swallowing answer comes from FallCode, 0 or 1.
-        If oldlR.FallCode = 0 Then
+        ' The swallowing answer comes from SwallowingDifficultyCode, 0 or 1.
+        If oldlR.SwallowingDifficultyCode = 0 Then
             sStr = "▣"
         End If
 
@@ -454,7 +454,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(122, 30).Font = ftData
 
         sStr = "□"
-        If oldlR.FallCode = 1 Then
+        If oldlR.SwallowingDifficultyCode = 1 Then
             sStr = "▣"
         End If
 
@@ -483,8 +483,8 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(123, 7).Font = ftData
 
         sStr = "□"
-        ' Whether weight was measured comes from FallHistoryCode, 0 or 1.
-        If oldlR.FallHistoryCode = 0 Then
+        ' Whether weight was measured comes from WeightMeasuredCode, 0 or 1.
+        If oldlR.WeightMeasuredCode = 0 Then
             sStr = "▣"
         End If
 
@@ -501,7 +501,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(123, 30).Font = ftData
 
         sStr = "□"
-        If oldlR.FallHistoryCode = 1 Then
+        If oldlR.WeightMeasuredCode = 1 Then
             sStr = "▣"
         End If
 
@@ -530,10 +530,10 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(124, 15).Font = ftData
 
         mf.AddSpanCell(124, 17, 1, 3)
-        ' FallHistoryRate is printed as stored, with no rounding or unit change; the "Kg." label
+        ' BodyWeight is printed as stored, with no rounding or unit change; the "Kg." label
         ' follows in column 20. It is printed even when the answer above is 0, because nothing
         ' here blanks it.
-        mf.Cells(124, 17).Value = oldlR.FallHistoryRate
+        mf.Cells(124, 17).Value = oldlR.BodyWeight
         mf.Cells(124, 17).VerticalAlignment = CellVerticalAlignment.Center
         mf.Cells(124, 17).HorizontalAlignment = CellHorizontalAlignment.Center
         mf.Cells(124, 17).Font = ftData
@@ -554,7 +554,7 @@ Partial Public Class FrmLtcDrgPrint
         ' The pattern is laid out for an eight-digit year-month-day value, split 4-2-2 around the
         ' year, month and day suffixes. A value in another shape will not line up with those
         ' suffixes.
-        mf.Cells(124, 28).Value = vbFormat(oldlR.FallHistoryNote, "0000년 00월 00일")
+        mf.Cells(124, 28).Value = vbFormat(oldlR.WeightMeasureDate, "0000년 00월 00일")
         mf.Cells(124, 28).VerticalAlignment = CellVerticalAlignment.Center
         mf.Cells(124, 28).HorizontalAlignment = CellHorizontalAlignment.Left
         mf.Cells(124, 28).Font = ftData
@@ -567,8 +567,8 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(125, 1).Font = ftTitle
 
         sStr = "□"
-        ' The weight-loss answer comes from FallRiskCode: 0 is no, 1 is yes, 2 is cannot tell.
-        If oldlR.FallRiskCode = 0 Then
+        ' The weight-loss answer comes from WeightLossCode: 0 is no, 1 is yes, 2 is cannot tell.
+        If oldlR.WeightLossCode = 0 Then
             sStr = "▣"
         End If
 
@@ -585,7 +585,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(125, 30).Font = ftData
 
         sStr = "□"
-        If oldlR.FallRiskCode = 1 Then
+        If oldlR.WeightLossCode = 1 Then
             sStr = "▣"
         End If
 
@@ -602,7 +602,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(125, 36).Font = ftData
 
         sStr = "□"
-        If oldlR.FallRiskCode = 2 Then
+        If oldlR.WeightLossCode = 2 Then
             sStr = "▣"
         End If
 
@@ -632,9 +632,9 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(126, 9).Font = ftData
 
         sStr = "□"
-        ' Parenteral feeding comes from RestraintCode and tube feeding from RestraintScore, each 0
+        ' Parenteral feeding comes from ParenteralNutritionCode and tube feeding from TubeFeedingCode, each 0
         ' or 1.
-        If oldlR.RestraintCode = 0 Then
+        If oldlR.ParenteralNutritionCode = 0 Then
             sStr = "▣"
         End If
 
@@ -651,7 +651,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(126, 30).Font = ftData
 
         sStr = "□"
-        If oldlR.RestraintCode = 1 Then
+        If oldlR.ParenteralNutritionCode = 1 Then
             sStr = "▣"
         End If
 
@@ -674,7 +674,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(127, 9).Font = ftData
 
         sStr = "□"
-        If oldlR.RestraintScore = 0 Then
+        If oldlR.TubeFeedingCode = 0 Then
             sStr = "▣"
         End If
 
@@ -691,7 +691,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(127, 30).Font = ftData
 
         sStr = "□"
-        If oldlR.RestraintScore = 1 Then
+        If oldlR.TubeFeedingCode = 1 Then
             sStr = "▣"
         End If
 
@@ -722,9 +722,9 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(129, 2).Font = ftData
 
         sStr = "□"
-        ' SafetyNoteA is compared as trimmed text, so surrounding spaces still match. A value such
+        ' CalorieIntakeCode is compared as trimmed text, so surrounding spaces still match. A value such
         ' as "03" does not match "3", and an empty value ticks nothing. The codes run from 0 to 4.
-        If Trim(oldlR.SafetyNoteA) = "0" Then
+        If Trim(oldlR.CalorieIntakeCode) = "0" Then
             sStr = "▣"
         End If
 
@@ -743,7 +743,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(130, 4).Font = ftData
 
         sStr = "□"
-        If Trim(oldlR.SafetyNoteA) = "1" Then
+        If Trim(oldlR.CalorieIntakeCode) = "1" Then
             sStr = "▣"
         End If
 
@@ -760,7 +760,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(130, 11).Font = ftData
 
         sStr = "□"
-        If Trim(oldlR.SafetyNoteA) = "2" Then
+        If Trim(oldlR.CalorieIntakeCode) = "2" Then
             sStr = "▣"
         End If
 
@@ -777,7 +777,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(130, 18).Font = ftData
 
         sStr = "□"
-        If Trim(oldlR.SafetyNoteA) = "3" Then
+        If Trim(oldlR.CalorieIntakeCode) = "3" Then
             sStr = "▣"
         End If
 
@@ -794,7 +794,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(130, 25).Font = ftData
 
         sStr = "□"
-        If Trim(oldlR.SafetyNoteA) = "4" Then
+        If Trim(oldlR.CalorieIntakeCode) = "4" Then
             sStr = "▣"
         End If
 
@@ -818,9 +818,9 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(131, 2).Font = ftData
 
         sStr = "□"
-        ' SafetyNoteB uses the same trimmed-text match with codes 0 to 5. The extra option puts a
+        ' FluidIntakeCode uses the same trimmed-text match with codes 0 to 5. The extra option puts a
         ' sixth box at column 38.
-        If Trim(oldlR.SafetyNoteB) = "0" Then
+        If Trim(oldlR.FluidIntakeCode) = "0" Then
             sStr = "▣"
         End If
 
@@ -837,7 +837,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(132, 4).Font = ftData
 
         sStr = "□"
-        If Trim(oldlR.SafetyNoteB) = "1" Then
+        If Trim(oldlR.FluidIntakeCode) = "1" Then
             sStr = "▣"
         End If
 
@@ -854,7 +854,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(132, 11).Font = ftData
 
         sStr = "□"
-        If Trim(oldlR.SafetyNoteB) = "2" Then
+        If Trim(oldlR.FluidIntakeCode) = "2" Then
             sStr = "▣"
         End If
 
@@ -871,7 +871,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(132, 18).Font = ftData
 
         sStr = "□"
-        If Trim(oldlR.SafetyNoteB) = "3" Then
+        If Trim(oldlR.FluidIntakeCode) = "3" Then
             sStr = "▣"
         End If
 
@@ -888,7 +888,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(132, 25).Font = ftData
 
         sStr = "□"
-        If Trim(oldlR.SafetyNoteB) = "4" Then
+        If Trim(oldlR.FluidIntakeCode) = "4" Then
             sStr = "▣"
         End If
 
@@ -905,7 +905,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(132, 32).Font = ftData
 
         sStr = "□"
-        If Trim(oldlR.SafetyNoteB) = "5" Then
+        If Trim(oldlR.FluidIntakeCode) = "5" Then
             sStr = "▣"
         End If
 
@@ -983,51 +983,51 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(140, 1).Font = ftData
 
         mf.AddSpanCell(139, 11, 1, 3)
-        ' Row 139 takes NeedsScores(1 to 4) and row 140 takes NeedsDetails(1 to 4), one value per
+        ' Row 139 takes PressureUlcerCounts(1 to 4) and row 140 takes VascularUlcerCounts(1 to 4), one value per
         ' stage. Both arrays need an element at index 4.
-        mf.Cells(139, 11).Value = oldlR.NeedsScores(1)
+        mf.Cells(139, 11).Value = oldlR.PressureUlcerCounts(1)
         mf.Cells(139, 11).VerticalAlignment = CellVerticalAlignment.Center
         mf.Cells(139, 11).HorizontalAlignment = CellHorizontalAlignment.Center
         mf.Cells(139, 11).Font = ftData
 
         mf.AddSpanCell(139, 14, 1, 3)
-        mf.Cells(139, 14).Value = oldlR.NeedsScores(2)
+        mf.Cells(139, 14).Value = oldlR.PressureUlcerCounts(2)
         mf.Cells(139, 14).VerticalAlignment = CellVerticalAlignment.Center
         mf.Cells(139, 14).HorizontalAlignment = CellHorizontalAlignment.Center
         mf.Cells(139, 14).Font = ftData
 
         mf.AddSpanCell(139, 17, 1, 3)
-        mf.Cells(139, 17).Value = oldlR.NeedsScores(3)
+        mf.Cells(139, 17).Value = oldlR.PressureUlcerCounts(3)
         mf.Cells(139, 17).VerticalAlignment = CellVerticalAlignment.Center
         mf.Cells(139, 17).HorizontalAlignment = CellHorizontalAlignment.Center
         mf.Cells(139, 17).Font = ftData
 
         mf.AddSpanCell(139, 20, 1, 3)
-        mf.Cells(139, 20).Value = oldlR.NeedsScores(4)
+        mf.Cells(139, 20).Value = oldlR.PressureUlcerCounts(4)
         mf.Cells(139, 20).VerticalAlignment = CellVerticalAlignment.Center
         mf.Cells(139, 20).HorizontalAlignment = CellHorizontalAlignment.Center
         mf.Cells(139, 20).Font = ftData
 
         mf.AddSpanCell(140, 11, 1, 3)
-        mf.Cells(140, 11).Value = oldlR.NeedsDetails(1)
+        mf.Cells(140, 11).Value = oldlR.VascularUlcerCounts(1)
         mf.Cells(140, 11).VerticalAlignment = CellVerticalAlignment.Center
         mf.Cells(140, 11).HorizontalAlignment = CellHorizontalAlignment.Center
         mf.Cells(140, 11).Font = ftData
 
         mf.AddSpanCell(140, 14, 1, 3)
-        mf.Cells(140, 14).Value = oldlR.NeedsDetails(2)
+        mf.Cells(140, 14).Value = oldlR.VascularUlcerCounts(2)
         mf.Cells(140, 14).VerticalAlignment = CellVerticalAlignment.Center
         mf.Cells(140, 14).HorizontalAlignment = CellHorizontalAlignment.Center
         mf.Cells(140, 14).Font = ftData
 
         mf.AddSpanCell(140, 17, 1, 3)
-        mf.Cells(140, 17).Value = oldlR.NeedsDetails(3)
+        mf.Cells(140, 17).Value = oldlR.VascularUlcerCounts(3)
         mf.Cells(140, 17).VerticalAlignment = CellVerticalAlignment.Center
         mf.Cells(140, 17).HorizontalAlignment = CellHorizontalAlignment.Center
         mf.Cells(140, 17).Font = ftData
 
         mf.AddSpanCell(140, 20, 1, 3)
-        mf.Cells(140, 20).Value = oldlR.NeedsDetails(4)
+        mf.Cells(140, 20).Value = oldlR.VascularUlcerCounts(4)
         mf.Cells(140, 20).VerticalAlignment = CellVerticalAlignment.Center
         mf.Cells(140, 20).HorizontalAlignment = CellHorizontalAlignment.Center
         mf.Cells(140, 20).Font = ftData
@@ -1061,8 +1061,8 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(142, 2).Font = ftData
 
         sStr = "□"
-        ' A new pressure ulcer comes from CarerCode: 0 is none, 1 is present.
-        If oldlR.CarerCode = 0 Then
+        ' A new pressure ulcer comes from NewPressureUlcerCode: 0 is none, 1 is present.
+        If oldlR.NewPressureUlcerCode = 0 Then
             sStr = "▣"
         End If
 
@@ -1079,7 +1079,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(142, 30).Font = ftData
 
         sStr = "□"
-        If oldlR.CarerCode = 1 Then
+        If oldlR.NewPressureUlcerCode = 1 Then
             sStr = "▣"
         End If
 
@@ -1109,9 +1109,9 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(143, 9).Font = ftData
 
         mf.AddSpanCell(143, 13, 1, 10)
-        ' The onset date in CarerNote uses the same eight-digit pattern as the weighing date. It
-        ' is printed whatever CarerCode holds.
-        mf.Cells(143, 13).Value = vbFormat(oldlR.CarerNote, "0000년 00월 00일")
+        ' The onset date in NewPressureUlcerDate uses the same eight-digit pattern as the weighing date. It
+        ' is printed whatever NewPressureUlcerCode holds.
+        mf.Cells(143, 13).Value = vbFormat(oldlR.NewPressureUlcerDate, "0000년 00월 00일")
         mf.Cells(143, 13).VerticalAlignment = CellVerticalAlignment.Center
         mf.Cells(143, 13).HorizontalAlignment = CellHorizontalAlignment.Left
         mf.Cells(143, 13).Font = ftData
@@ -1124,8 +1124,8 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(144, 1).Font = ftTitle
 
         sStr = "□"
-        ' Ulcer history comes from FamilyCode: 0 is none, 1 is present, 2 is cannot tell.
-        If oldlR.FamilyCode = 0 Then
+        ' Ulcer history comes from PressureUlcerHistoryCode: 0 is none, 1 is present, 2 is cannot tell.
+        If oldlR.PressureUlcerHistoryCode = 0 Then
             sStr = "▣"
         End If
 
@@ -1142,7 +1142,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(144, 30).Font = ftData
 
         sStr = "□"
-        If oldlR.FamilyCode = 1 Then
+        If oldlR.PressureUlcerHistoryCode = 1 Then
             sStr = "▣"
         End If
 
@@ -1159,7 +1159,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(144, 36).Font = ftData
 
         sStr = "□"
-        If oldlR.FamilyCode = 2 Then
+        If oldlR.PressureUlcerHistoryCode = 2 Then
             sStr = "▣"
         End If
 
@@ -1183,9 +1183,9 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(145, 1).Font = ftTitle
 
         sStr = "□"
-        ' SupportScores(1 to 5) drive items a to e, each ticked only when equal to 1. The array
+        ' OtherSkinProblemFlags(1 to 5) drive items a to e, each ticked only when equal to 1. The array
         ' needs an element at index 5.
-        If oldlR.SupportScores(1) = 1 Then
+        If oldlR.OtherSkinProblemFlags(1) = 1 Then
             sStr = "▣"
         End If
 
@@ -1202,7 +1202,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(146, 3).Font = ftData
 
         sStr = "□"
-        If oldlR.SupportScores(2) = 1 Then
+        If oldlR.OtherSkinProblemFlags(2) = 1 Then
             sStr = "▣"
         End If
 
@@ -1232,10 +1232,10 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(146, 19).Font = New System.Drawing.Font("돋움", 9, ((CType(FontStyle.Underline, System.Drawing.FontStyle))))
 
         sStr = "□"
-        ' The open-lesion site boxes come from SupportRate (foot) and SupportNote (other than
+        ' The open-lesion site boxes come from OpenLesionFootCode (foot) and OpenLesionNonFootCode (other than
         ' foot), each ticked when equal to 1. Both can be ticked together, and they print whether
         ' or not item b is ticked.
-        If oldlR.SupportRate = 1 Then
+        If oldlR.OpenLesionFootCode = 1 Then
             sStr = "▣"
         End If
 
@@ -1252,7 +1252,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(146, 26).Font = ftData
 
         sStr = "□"
-        If oldlR.SupportNote = 1 Then
+        If oldlR.OpenLesionNonFootCode = 1 Then
             sStr = "▣"
         End If
 
@@ -1275,7 +1275,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(146, 33).Font = ftData
 
         sStr = "□"
-        If oldlR.SupportScores(3) = 1 Then
+        If oldlR.OtherSkinProblemFlags(3) = 1 Then
             sStr = "▣"
         End If
 
@@ -1294,7 +1294,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(147, 3).Font = ftData
 
         sStr = "□"
-        If oldlR.SupportScores(4) = 1 Then
+        If oldlR.OtherSkinProblemFlags(4) = 1 Then
             sStr = "▣"
         End If
 
@@ -1311,7 +1311,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(147, 11).Font = ftData
 
         sStr = "□"
-        If oldlR.SupportScores(5) = 1 Then
+        If oldlR.OtherSkinProblemFlags(5) = 1 Then
             sStr = "▣"
         End If
 
@@ -1336,8 +1336,8 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(148, 1).Font = ftTitle
 
         sStr = "□"
-        ' ServiceScores(1 to 7) drive items a to g. The array needs an element at index 7.
-        If oldlR.ServiceScores(1) = 1 Then
+        ' SkinTreatmentFlags(1 to 7) drive items a to g. The array needs an element at index 7.
+        If oldlR.SkinTreatmentFlags(1) = 1 Then
             sStr = "▣"
         End If
 
@@ -1354,7 +1354,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(149, 3).Font = ftData
 
         sStr = "□"
-        If oldlR.ServiceScores(2) = 1 Then
+        If oldlR.SkinTreatmentFlags(2) = 1 Then
             sStr = "▣"
         End If
 
@@ -1371,7 +1371,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(149, 19).Font = ftData
 
         sStr = "□"
-        If oldlR.ServiceScores(3) = 1 Then
+        If oldlR.SkinTreatmentFlags(3) = 1 Then
             sStr = "▣"
         End If
 
@@ -1388,7 +1388,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(149, 27).Font = ftData
 
         sStr = "□"
-        If oldlR.ServiceScores(4) = 1 Then
+        If oldlR.SkinTreatmentFlags(4) = 1 Then
             sStr = "▣"
         End If
 
@@ -1417,9 +1417,9 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(150, 19).Font = New System.Drawing.Font("돋움", 9, ((CType(FontStyle.Underline, System.Drawing.FontStyle))))
 
         sStr = "□"
-        ' The dressing sites for item d come from ServiceDayCode (foot) and ServiceDayNote (other
-        ' than foot), each ticked on 1 and independent of ServiceScores(4).
-        If oldlR.ServiceDayCode = 1 Then
+        ' The dressing sites for item d come from UlcerDressingFootCode (foot) and UlcerDressingNonFootCode (other
+        ' than foot), each ticked on 1 and independent of SkinTreatmentFlags(4).
+        If oldlR.UlcerDressingFootCode = 1 Then
             sStr = "▣"
         End If
 
@@ -1436,7 +1436,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(150, 26).Font = ftData
 
         sStr = "□"
-        If oldlR.ServiceDayNote = 1 Then
+        If oldlR.UlcerDressingNonFootCode = 1 Then
             sStr = "▣"
         End If
 
@@ -1459,7 +1459,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(150, 33).Font = ftData
 
         sStr = "□"
-        If oldlR.ServiceScores(5) = 1 Then
+        If oldlR.SkinTreatmentFlags(5) = 1 Then
             sStr = "▣"
         End If
 
@@ -1488,9 +1488,9 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(151, 19).Font = New System.Drawing.Font("돋움", 9, ((CType(FontStyle.Underline, System.Drawing.FontStyle))))
 
         sStr = "□"
-        ' The dressing sites for item e come from ServiceEndCode and ServiceEndNote, with the same
+        ' The dressing sites for item e come from OtherDressingFootCode and OtherDressingNonFootCode, with the same
         ' rule as the sites for item d.
-        If oldlR.ServiceEndCode = 1 Then
+        If oldlR.OtherDressingFootCode = 1 Then
             sStr = "▣"
         End If
 
@@ -1507,7 +1507,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(151, 26).Font = ftData
 
         sStr = "□"
-        If oldlR.ServiceEndNote = 1 Then
+        If oldlR.OtherDressingNonFootCode = 1 Then
             sStr = "▣"
         End If
 
@@ -1530,7 +1530,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(151, 33).Font = ftData
 
         sStr = "□"
-        If oldlR.ServiceScores(6) = 1 Then
+        If oldlR.SkinTreatmentFlags(6) = 1 Then
             sStr = "▣"
         End If
 
@@ -1547,7 +1547,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(152, 3).Font = ftData
 
         sStr = "□"
-        If oldlR.ServiceScores(7) = 1 Then
+        If oldlR.SkinTreatmentFlags(7) = 1 Then
             sStr = "▣"
         End If
 
@@ -1578,9 +1578,9 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(157, 1).Font = ftTitle
 
         sStr = "□"
-        ' The injection count comes from DischargePlanCode: 0 is none, 1 is some days (1 to 6), 2
+        ' The injection count comes from InjectionFrequencyCode: 0 is none, 1 is some days (1 to 6), 2
         ' is every day (7). Any other value ticks nothing.
-        If oldlR.DischargePlanCode = 0 Then
+        If oldlR.InjectionFrequencyCode = 0 Then
             sStr = "▣"
         End If
 
@@ -1597,7 +1597,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(157, 11).Font = ftData
 
         sStr = "□"
-        If oldlR.DischargePlanCode = 1 Then
+        If oldlR.InjectionFrequencyCode = 1 Then
             sStr = "▣"
         End If
 
@@ -1614,7 +1614,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(157, 19).Font = ftData
 
         sStr = "□"
-        If oldlR.DischargePlanCode = 2 Then
+        If oldlR.InjectionFrequencyCode = 2 Then
             sStr = "▣"
         End If
 
@@ -1646,9 +1646,9 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(162, 1).Font = ftTitle
 
         sStr = "□"
-        ' ScoreRecords(1 to 12) drive items a to l, five per row with boxes at columns 2, 12, 20,
+        ' SpecialTreatmentFlags(1 to 12) drive items a to l, five per row with boxes at columns 2, 12, 20,
         ' 28 and 36. The array needs an element at index 12.
-        If oldlR.ScoreRecords(1) = 1 Then
+        If oldlR.SpecialTreatmentFlags(1) = 1 Then
             sStr = "▣"
         End If
 
@@ -1665,7 +1665,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(163, 3).Font = ftData
 
         sStr = "□"
-        If oldlR.ScoreRecords(2) = 1 Then
+        If oldlR.SpecialTreatmentFlags(2) = 1 Then
             sStr = "▣"
         End If
 
@@ -1682,7 +1682,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(163, 13).Font = ftData
 
         sStr = "□"
-        If oldlR.ScoreRecords(3) = 1 Then
+        If oldlR.SpecialTreatmentFlags(3) = 1 Then
             sStr = "▣"
         End If
 
@@ -1699,7 +1699,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(163, 21).Font = ftData
 
         sStr = "□"
-        If oldlR.ScoreRecords(4) = 1 Then
+        If oldlR.SpecialTreatmentFlags(4) = 1 Then
             sStr = "▣"
         End If
 
@@ -1716,7 +1716,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(163, 29).Font = ftData
 
         sStr = "□"
-        If oldlR.ScoreRecords(5) = 1 Then
+        If oldlR.SpecialTreatmentFlags(5) = 1 Then
             sStr = "▣"
         End If
 
@@ -1734,7 +1734,7 @@ Partial Public Class FrmLtcDrgPrint
 
 
         sStr = "□"
-        If oldlR.ScoreRecords(6) = 1 Then
+        If oldlR.SpecialTreatmentFlags(6) = 1 Then
             sStr = "▣"
         End If
 
@@ -1751,7 +1751,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(164, 3).Font = ftData
 
         sStr = "□"
-        If oldlR.ScoreRecords(7) = 1 Then
+        If oldlR.SpecialTreatmentFlags(7) = 1 Then
             sStr = "▣"
         End If
 
@@ -1769,7 +1769,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(164, 13).Font = ftData
 
         sStr = "□"
-        If oldlR.ScoreRecords(8) = 1 Then
+        If oldlR.SpecialTreatmentFlags(8) = 1 Then
             sStr = "▣"
         End If
 
@@ -1786,7 +1786,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(164, 21).Font = ftData
 
         sStr = "□"
-        If oldlR.ScoreRecords(9) = 1 Then
+        If oldlR.SpecialTreatmentFlags(9) = 1 Then
             sStr = "▣"
         End If
 
@@ -1803,7 +1803,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(164, 29).Font = ftData
 
         sStr = "□"
-        If oldlR.ScoreRecords(10) = 1 Then
+        If oldlR.SpecialTreatmentFlags(10) = 1 Then
             sStr = "▣"
         End If
 
@@ -1820,7 +1820,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(164, 37).Font = ftData
 
         sStr = "□"
-        If oldlR.ScoreRecords(11) = 1 Then
+        If oldlR.SpecialTreatmentFlags(11) = 1 Then
             sStr = "▣"
         End If
 
@@ -1838,7 +1838,7 @@ Partial Public Class FrmLtcDrgPrint
 
 
         sStr = "□"
-        If oldlR.ScoreRecords(12) = 1 Then
+        If oldlR.SpecialTreatmentFlags(12) = 1 Then
             sStr = "▣"
         End If
 
@@ -1850,7 +1850,7 @@ Partial Public Class FrmLtcDrgPrint
 
 
         mf.AddSpanCell(165, 13, 1, 7)
-        ' "None of the above" is ScoreRecords(12), an independent flag. It does not clear items a
+        ' "None of the above" is SpecialTreatmentFlags(12), an independent flag. It does not clear items a
         ' to k.
         mf.Cells(165, 13).Value = "l. 해당사항 없음"
         mf.Cells(165, 13).VerticalAlignment = CellVerticalAlignment.Center
@@ -1865,9 +1865,9 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(166, 1).Font = ftTitle
 
         mf.AddSpanCell(166, 29, 1, 2)
-        ' SummaryCode is printed as stored, as the number of days. Nothing here checks that it
+        ' RehabTherapyDays is printed as stored, as the number of days. Nothing here checks that it
         ' falls between 0 and 7.
-        mf.Cells(166, 29).Value = oldlR.SummaryCode
+        mf.Cells(166, 29).Value = oldlR.RehabTherapyDays
         mf.Cells(166, 29).VerticalAlignment = CellVerticalAlignment.Center
         mf.Cells(166, 29).HorizontalAlignment = CellHorizontalAlignment.Center
         mf.Cells(166, 29).Font = ftData

@@ -38,7 +38,7 @@ Public Class Structures
         Dim SagoYmd As String
         Dim Gubun As String
         Dim Stay As String
-        Dim Career As String
+        Dim EducationLevelCode As String
 
         Friend ReadOnly Property Is의료최고도() As Boolean
             Get
@@ -57,55 +57,55 @@ Public Class Structures
         ' BOD_1: 혈압기록
         Dim BPHigh As Integer       ' 혈압(mmHg), 고혈압
         Dim BPLow As Integer        ' 혈압(mmHg), 저혈압
-        Dim ConsciousnessScores() As Integer
-        Dim OrientationCode As Integer
-        Dim RespirationCode As Integer
-        Dim RespirationScores() As Integer
-        Dim SwallowingCode As Integer
-        Dim FeedingScores() As Integer
-        Dim DietCode As Integer
-        Dim DietNote As String
-        Dim ComplaintCode As String
-        Dim ComplaintNote As String
-        Dim ComplaintDetail As String
-        Dim ComplaintSummary As String
-        Dim ComplaintItems() As String
-        Dim SkinCode As String
-        Dim SkinScore As Integer
-        Dim SkinNote As String
-        Dim ExcretionCode As Integer
-        Dim ExcretionRate As Single
-        Dim ExcretionNote As String
-        Dim ExcretionFrequency As Integer
-        Dim ExcretionAid As Integer
-        Dim ExcretionAidNote As String
+        Dim HealthHabitFlags() As Integer
+        Dim LtcGradeApplicationCode As Integer
+        Dim LtcGradeCode As Integer
+        Dim LtcServiceFlags() As Integer
+        Dim LtcServiceIntentCode As Integer
+        Dim SocialScreeningFlags() As Integer
+        Dim ComaCode As Integer
+        Dim DeliriumCode As String
+        Dim ShortTermMemoryCode As String
+        Dim DecisionMakingCode As String
+        Dim MakeUnderstoodCode As String
+        Dim VerbalExpressionCode As String
+        Dim BehaviorSymptomFrequencies() As String
+        Dim KmmseTestedCode As String
+        Dim KmmseScore As Integer
+        Dim KmmseTestDate As String
+        Dim CdrTestedCode As Integer
+        Dim CdrScore As Single
+        Dim CdrTestDate As String
+        Dim GdsTestedCode As Integer
+        Dim GdsScore As Integer
+        Dim GdsTestDate As String
         Dim ActivityScores() As Integer        ' ADL
         Dim ActivityCode As Integer
-        Dim TransferCode As Integer
-        Dim TransferScore As Integer
-        Dim TransferAid As Integer
-        Dim CognitionCode As Integer
-        Dim CognitionLevel As Integer
-        Dim BehaviorScores() As Integer
-        Dim BehaviorGroupNote As String
-        Dim BehaviorGroupNotes1() As String
-        Dim BehaviorGroupNotes2() As String
-        Dim BehaviorGroupCode As Integer
-        Dim MoodCode As Integer
-        Dim MoodScore As Integer
-        Dim MoodFrequency As Integer
-        Dim MedicationScores() As Integer
-        Dim MedicationNameA As String
-        Dim MedicationDoseA As Integer
-        Dim MedicationUnitA As Integer
-        Dim MedicationNameB As String
-        Dim MedicationDoseB As Single
-        Dim MedicationUnitB As String
-        Dim MedicationFrequencies() As Integer
-        Dim NutritionScores() As Integer
-        Dim NutritionRate As Single
-        Dim NutritionCode As Integer
-        Dim NutritionCount As Integer
+        Dim AdlImprovableCode As Integer
+        Dim AdlSlowButAbleCode As Integer
+        Dim AdlAmPmVariesCode As Integer
+        Dim BowelContinenceCode As Integer
+        Dim BladderContinenceCode As Integer
+        Dim ContinenceAidFlags() As Integer
+        Dim CatheterInsertDate As String
+        Dim CatheterInsertDates() As String
+        Dim CatheterRemoveDates() As String
+        Dim CatheterOtherDays As Integer
+        Dim VoidingDiaryCode090 As Integer
+        Dim VoidingDiaryCode As Integer
+        Dim VoidingDiaryDays As Integer
+        Dim DiseaseFlags() As Integer
+        Dim GlucoseTestCode As String
+        Dim FastingGlucose As Integer
+        Dim PostprandialGlucose As Integer
+        Dim HbA1cTestCode As String
+        Dim HbA1cValue As Single
+        Dim HbA1cTestDate As String
+        Dim NutritionDisorderFlags() As Integer
+        Dim HealthProblemFlags() As Integer
+        Dim BodyTemperature As Single
+        Dim FeverWorkupCode As Integer
+        Dim FeverDays As Integer
         Dim PainScores() As Integer
         Dim PainFrequencyCode As Integer
         Dim G2_b As Integer
@@ -113,51 +113,51 @@ Public Class Structures
         Dim NrsCode As Integer ' Pain Scale: NRS
         Dim FpsCode As Integer ' Pain Scale: Wong-Baker FPS
         Dim PainReliefCode As Integer
-        Dim PainReliefScore As Integer
-        Dim PainReliefNote As Integer
-        Dim SkinRiskScore As Integer
-        Dim SkinRiskCode As Integer
-        Dim WoundCode As Integer
-        Dim FallCode As Integer
-        Dim FallHistoryCode As Integer
-        Dim FallHistoryRate As Single
-        Dim FallHistoryNote As String
-        Dim FallRiskCode As Integer
-        Dim FallEnvironmentCode As Integer
-        Dim FallEnvironmentRate As Single
-        Dim FallEnvironmentNote As String
-        Dim RestraintCode As Integer
-        Dim RestraintScore As Integer
-        Dim RestraintDetail As Integer
-        Dim RestraintNote As Integer
-        Dim SafetyNoteA As String
-        Dim SafetyNoteB As String
-        Dim NeedsScores() As Integer
-        Dim NeedsDetails() As Integer
-        Dim CarerCode As Integer
-        Dim CarerNote As String
-        Dim FamilyCode As Integer
-        Dim SupportScores() As Integer
-        Dim SupportRate As Integer
-        Dim SupportNote As Integer
-        Dim ServiceScores() As Integer
-        Dim ServiceDayCode As Integer
-        Dim ServiceDayNote As Integer
-        Dim ServiceEndCode As Integer
-        Dim ServiceEndNote As Integer
-        Dim DischargePlanCode As Integer
-        Dim DischargeReadiness As Integer
-        Dim DischargeTarget As Integer
-        Dim DischargeNotes As Integer
-        Dim ScoreRecords() As Integer
-        Dim ScoreRecordCode As Integer
-        Dim ScoreRecordRate As Single
-        Dim ScoreRecordNote As Integer
-        Dim ScoreRecordFlag1 As Integer
-        Dim ScoreRecordFlag2 As Integer
-        Dim ScoreRecordMark1 As Integer
-        Dim ScoreRecordMark2 As Integer
-        Dim SummaryCode As Integer
+        Dim PainTreatmentCode As Integer
+        Dim CancerPainTreatmentCode As Integer
+        Dim FallPast30DaysCode As Integer
+        Dim Fall31To180DaysCode As Integer
+        Dim TerminalIllnessCode As Integer
+        Dim SwallowingDifficultyCode As Integer
+        Dim WeightMeasuredCode As Integer
+        Dim BodyWeight As Single
+        Dim WeightMeasureDate As String
+        Dim WeightLossCode As Integer
+        Dim HeightMeasuredCode As Integer
+        Dim BodyHeight As Single
+        Dim HeightMeasureDate As String
+        Dim ParenteralNutritionCode As Integer
+        Dim TubeFeedingCode As Integer
+        Dim TubeFeedingDoneCode As Integer
+        Dim TubeFeedingDays As Integer
+        Dim CalorieIntakeCode As String
+        Dim FluidIntakeCode As String
+        Dim PressureUlcerCounts() As Integer
+        Dim VascularUlcerCounts() As Integer
+        Dim NewPressureUlcerCode As Integer
+        Dim NewPressureUlcerDate As String
+        Dim PressureUlcerHistoryCode As Integer
+        Dim OtherSkinProblemFlags() As Integer
+        Dim OpenLesionFootCode As Integer
+        Dim OpenLesionNonFootCode As Integer
+        Dim SkinTreatmentFlags() As Integer
+        Dim UlcerDressingFootCode As Integer
+        Dim UlcerDressingNonFootCode As Integer
+        Dim OtherDressingFootCode As Integer
+        Dim OtherDressingNonFootCode As Integer
+        Dim InjectionFrequencyCode As Integer
+        Dim BpsdMedicationCode As Integer
+        Dim DementiaMedicationCode As Integer
+        Dim MedicationCountCode As Integer
+        Dim SpecialTreatmentFlags() As Integer
+        Dim IvMedicationDays As Integer
+        Dim OxygenSaturation As Single
+        Dim OxygenDays As Integer
+        Dim VentilatorPersonalCode As Integer
+        Dim VentilatorHospitalCode As Integer
+        Dim VentilatorPersonalCode090 As Integer
+        Dim VentilatorHospitalCode090 As Integer
+        Dim RehabTherapyDays As Integer
 
         Dim ADL As Integer
         Dim Doctor As String
@@ -345,25 +345,25 @@ Public Class Structures
         ''' Calling init again clears every score array.
         ''' </summary>
         Friend Sub init()
-            ReDim ConsciousnessScores(4)
-            ReDim RespirationScores(8)
-            ReDim FeedingScores(7)
-            ReDim ComplaintItems(14)
+            ReDim HealthHabitFlags(4)
+            ReDim LtcServiceFlags(8)
+            ReDim SocialScreeningFlags(7)
+            ReDim BehaviorSymptomFrequencies(14)
             ' Eleven elements, 0 to 10. GetAdlSum reads only indexes 1 to 10, so index 0 is never
             ' summed.
             ReDim ActivityScores(10)
-            ReDim BehaviorScores(8)
-            ReDim BehaviorGroupNotes1(10)
-            ReDim BehaviorGroupNotes2(10)
-            ReDim MedicationScores(28)
-            ReDim MedicationFrequencies(8)
-            ReDim NutritionScores(7)
+            ReDim ContinenceAidFlags(8)
+            ReDim CatheterInsertDates(10)
+            ReDim CatheterRemoveDates(10)
+            ReDim DiseaseFlags(28)
+            ReDim NutritionDisorderFlags(8)
+            ReDim HealthProblemFlags(7)
             ReDim PainScores(3)
-            ReDim NeedsScores(4)
-            ReDim NeedsDetails(4)
-            ReDim SupportScores(5)
-            ReDim ServiceScores(8)
-            ReDim ScoreRecords(12)
+            ReDim PressureUlcerCounts(4)
+            ReDim VascularUlcerCounts(4)
+            ReDim OtherSkinProblemFlags(5)
+            ReDim SkinTreatmentFlags(8)
+            ReDim SpecialTreatmentFlags(12)
         End Sub
 
         Friend Function GetAdlSum() As Integer

@@ -32,19 +32,19 @@ Partial Public Class clsEvaluation
                     상병.Add(Trim(sb("dd_code") & "") & " " & Trim(sb("dd_myung") & ""))
                 Next
             End If
-            Dim 치매여부 As String = If(ldlR.MedicationScores(23) = 1, "1", "0")
+            Dim 치매여부 As String = If(ldlR.DiseaseFlags(23) = 1, "1", "0")
             If 치매여부 = "0" AndAlso 상병.Count = 0 Then Continue For
 
             Dim sDate As Date = getDate(ldlR.Startymd, Nothing)
-            Dim mmse As String = If(Trim(ldlR.SkinCode) = "1", ldlR.SkinNote, "")
-            Dim cdr As String = If(ldlR.ExcretionCode = 1, ldlR.ExcretionNote, "")
-            Dim gds As String = If(ldlR.ExcretionFrequency = 1, ldlR.ExcretionAidNote, "")
+            Dim mmse As String = If(Trim(ldlR.KmmseTestedCode) = "1", ldlR.KmmseTestDate, "")
+            Dim cdr As String = If(ldlR.CdrTestedCode = 1, ldlR.CdrTestDate, "")
+            Dim gds As String = If(ldlR.GdsTestedCode = 1, ldlR.GdsTestDate, "")
             Dim inTerm = Function(ymd As String, months As Integer) ymd <> "" AndAlso ymd >= Format(sDate.AddMonths(-months), "yyyyMMdd")
             Dim 분자 As Boolean = inTerm(mmse, 6) AndAlso (inTerm(cdr, 12) OrElse inTerm(gds, 12))
 
             result.Rows.Add(If(분자, "1", "0"), ldlR.Startymd, ldlR.Chart, ldlR.Suname, ldlR.Ibymd, ldlR.Byungsil, 치매여부, Join(상병.ToArray, ", "),
-                            mmse, If(mmse = "", "", CStr(ldlR.SkinScore)), cdr, If(cdr = "", "", CStr(ldlR.ExcretionRate)),
-                            gds, If(gds = "", "", CStr(ldlR.ExcretionAid)), ldlR)
+                            mmse, If(mmse = "", "", CStr(ldlR.KmmseScore)), cdr, If(cdr = "", "", CStr(ldlR.CdrScore)),
+                            gds, If(gds = "", "", CStr(ldlR.GdsScore)), ldlR)
         Next
         dt.Dispose()
 
@@ -65,11 +65,11 @@ Partial Public Class clsEvaluation
         Dim c = 0
         For Each dr As DataRow In dt.Rows
             Dim ldlR = ldlReadFromRs(dr)
-            Dim 검사 As Boolean = Val(ldlR.MedicationNameB) = 1
-            Dim 분자 As Boolean = 검사 AndAlso ldlR.MedicationDoseB > 0 AndAlso ldlR.MedicationDoseB <= 8.0
+            Dim 검사 As Boolean = Val(ldlR.HbA1cTestCode) = 1
+            Dim 분자 As Boolean = 검사 AndAlso ldlR.HbA1cValue > 0 AndAlso ldlR.HbA1cValue <= 8.0
 
             result.Rows.Add(If(분자, "1", "0"), ldlR.Startymd, ldlR.Chart, ldlR.Suname, ldlR.Ibymd, ldlR.Byungsil, If(검사, "1", "0"),
-                            If(검사, ldlR.MedicationUnitB, ""), If(검사, CStr(ldlR.MedicationDoseB), ""), ldlR)
+                            If(검사, ldlR.HbA1cTestDate, ""), If(검사, CStr(ldlR.HbA1cValue), ""), ldlR)
 
             c += 1
             If clsCell Is Nothing = False Then clsCell.ProgressValue(c / dt.Rows.Count * 100)

@@ -120,17 +120,17 @@ Public Class clsEvaluation
                 Dim ldlR = ldlReadFromRs(dr)
 
                 If Left(Ym, 4) < "2024" OrElse ldlR.Is의료최고도 = False Then
-                    If ldlR.CognitionCode = 3 Then
+                    If ldlR.BowelContinenceCode = 3 Then
                         변실금 = "1"
                         분자 = True
                     End If
 
-                    If ldlR.NeedsScores(3) > 0 Or ldlR.NeedsScores(4) > 0 Then
+                    If ldlR.PressureUlcerCounts(3) > 0 Or ldlR.PressureUlcerCounts(4) > 0 Then
                         욕창3단계이상 = "1"
                         분자 = True
                     End If
 
-                    If ldlR.DietCode = 1 Then
+                    If ldlR.ComaCode = 1 Then
                         Dim score10 As Boolean = True
                         For a = 1 To 10
                             If ldlR.ActivityScores(a) < 4 Then
@@ -144,27 +144,27 @@ Public Class clsEvaluation
                         End If
                     End If
 
-                    If ldlR.MedicationScores(5) = 1 Then
+                    If ldlR.DiseaseFlags(5) = 1 Then
                         하지마비 = "1"
                         분자 = True
                     End If
 
-                    If ldlR.MedicationScores(6) = 1 Then
+                    If ldlR.DiseaseFlags(6) = 1 Then
                         사지마비 = "1"
                         분자 = True
                     End If
 
-                    If ldlR.MedicationScores(11) = 1 Then
+                    If ldlR.DiseaseFlags(11) = 1 Then
                         척수손상 = "1"
                         분자 = True
                     End If
 
                     Dim 장기입원자 = "0"
-                    If ldlR.BehaviorScores(7) = 1 Then
+                    If ldlR.ContinenceAidFlags(7) = 1 Then
                         If Left(Ym, 4) >= "2024" Then
                             '의료최고도의 경우 EMR과 계산방식 상이+e3_g_1 (전월26일 ~ 해당월 ~25일 평가를 위한 전월25일까지 산정)
                             ldlR.prevMonthStart = prevCheckDateSeek(ldlR.Saup, ldlR.Chart, ldlR.Yuhyung, ldlR.Ibymd, ldlR.Startymd, ldlR.Fibymd)
-                            ldlR.Etc12 = If(is14DayOver(ldlR.BehaviorGroupNotes1, ldlR.BehaviorGroupNotes2, ldlR.Ibymd, ldlR.Ymd, ldlR.prevMonthStart), "1", "0")
+                            ldlR.Etc12 = If(is14DayOver(ldlR.CatheterInsertDates, ldlR.CatheterRemoveDates, ldlR.Ibymd, ldlR.Ymd, ldlR.prevMonthStart), "1", "0")
                         End If
                         If Left(Ym, 4) < "2024" OrElse Trim(ldlR.Etc12) = "1" Then
                             If 분자 Then
@@ -284,7 +284,7 @@ Public Class clsEvaluation
                 Dim ldlR = ldlReadFromRs(dr)
 
                 Dim bmi As String = Nothing
-                Dim h22 As String = ldlR.FallRiskCode.ToString
+                Dim h22 As String = ldlR.WeightLossCode.ToString
                 Dim ibymd As String = ldlR.Ibymd
                 Dim byungsil As String = ldlR.Byungsil
 
@@ -393,11 +393,11 @@ Public Class clsEvaluation
                     Dim bunja As String
                     If Trim(Ym) >= "202407" Then
                         '2024.07월 9번지표 항목(I-1항목) d·e번 항목은 욕창소견(3, 4단계)을 제거하고 1~4단계만 적용
-                        ohCharge = ldlR.NeedsScores.Skip(2).Any(Function(x) x > 0)
-                        preOhCharge = p_ldlR.NeedsScores.Skip(2).Any(Function(x) x > 0)
+                        ohCharge = ldlR.PressureUlcerCounts.Skip(2).Any(Function(x) x > 0)
+                        preOhCharge = p_ldlR.PressureUlcerCounts.Skip(2).Any(Function(x) x > 0)
                     Else
-                        ohCharge = ldlR.NeedsScores.Any(Function(x) x > 0)
-                        preOhCharge = p_ldlR.NeedsScores.Any(Function(x) x > 0)
+                        ohCharge = ldlR.PressureUlcerCounts.Any(Function(x) x > 0)
+                        preOhCharge = p_ldlR.PressureUlcerCounts.Any(Function(x) x > 0)
                     End If
                     bunja = If(preOhCharge = False AndAlso ohCharge, "1", "0")
 
@@ -405,7 +405,7 @@ Public Class clsEvaluation
                         bunja,
                         ldlR.Chart, ldlR.Suname, ldlR.Ibymd, ldlR.Byungsil, ldlR.Startymd,
                         ldlR.ActivityScores(6), ldlR.ActivityScores(7), ldlR.ActivityScores(8), ldlR.ActivityScores(9),
-                        ldlR.NeedsScores(1), ldlR.NeedsScores(2), ldlR.NeedsScores(3), ldlR.NeedsScores(4),
+                        ldlR.PressureUlcerCounts(1), ldlR.PressureUlcerCounts(2), ldlR.PressureUlcerCounts(3), ldlR.PressureUlcerCounts(4),
                         p_ldlR.Startymd,
                         p_ldlR.ActivityScores(6), p_ldlR.ActivityScores(7), p_ldlR.ActivityScores(8), p_ldlR.ActivityScores(9),
                         ldlR
@@ -486,15 +486,15 @@ Public Class clsEvaluation
                 Dim cSum, pSum As Integer
 
                 If Left(Ym, 4) >= "2024" Then
-                    cLastIndex = Array.FindLastIndex(ldlR.NeedsScores, Function(x) x > 0)
-                    cSum = ldlR.NeedsScores.Skip(2).Sum()
-                    pLastIndex = Array.FindLastIndex(p_ldlR.NeedsScores, Function(x) x > 0)
-                    pSum = p_ldlR.NeedsScores.Skip(2).Sum()
+                    cLastIndex = Array.FindLastIndex(ldlR.PressureUlcerCounts, Function(x) x > 0)
+                    cSum = ldlR.PressureUlcerCounts.Skip(2).Sum()
+                    pLastIndex = Array.FindLastIndex(p_ldlR.PressureUlcerCounts, Function(x) x > 0)
+                    pSum = p_ldlR.PressureUlcerCounts.Skip(2).Sum()
                 Else
-                    cLastIndex = Array.FindLastIndex(ldlR.NeedsScores, Function(x) x > 0)
-                    cSum = ldlR.NeedsScores.Sum()
-                    pLastIndex = Array.FindLastIndex(p_ldlR.NeedsScores, Function(x) x > 0)
-                    pSum = p_ldlR.NeedsScores.Sum()
+                    cLastIndex = Array.FindLastIndex(ldlR.PressureUlcerCounts, Function(x) x > 0)
+                    cSum = ldlR.PressureUlcerCounts.Sum()
+                    pLastIndex = Array.FindLastIndex(p_ldlR.PressureUlcerCounts, Function(x) x > 0)
+                    pSum = p_ldlR.PressureUlcerCounts.Sum()
                 End If
 
                 Dim isUp As Boolean = (cSum > pSum) Or (cLastIndex > pLastIndex)
@@ -509,7 +509,7 @@ Public Class clsEvaluation
 
                     ElseIf Left(Ym, 4) < "2024" Then
                         '2022.07-2024.06월까지 I-1항목 & I-5항목 포함
-                        bunja = If(isUp = False AndAlso isDown AndAlso (ldlR.ServiceScores(1) = 1 OrElse ldlR.ServiceScores(2) = 1 OrElse ldlR.ServiceScores(3) = 1 OrElse ldlR.ServiceScores(4) = 1), "1", "0")
+                        bunja = If(isUp = False AndAlso isDown AndAlso (ldlR.SkinTreatmentFlags(1) = 1 OrElse ldlR.SkinTreatmentFlags(2) = 1 OrElse ldlR.SkinTreatmentFlags(3) = 1 OrElse ldlR.SkinTreatmentFlags(4) = 1), "1", "0")
 
                     End If
 
@@ -520,15 +520,15 @@ Public Class clsEvaluation
                         ldlR.Ibymd,
                         ldlR.Byungsil,
                         ldlR.Startymd,
-                        ldlR.NeedsScores(1),
-                        ldlR.NeedsScores(2),
-                        ldlR.NeedsScores(3),
-                        ldlR.NeedsScores(4),
+                        ldlR.PressureUlcerCounts(1),
+                        ldlR.PressureUlcerCounts(2),
+                        ldlR.PressureUlcerCounts(3),
+                        ldlR.PressureUlcerCounts(4),
                         p_ldlR.Startymd,
-                        p_ldlR.NeedsScores(1),
-                        p_ldlR.NeedsScores(2),
-                        p_ldlR.NeedsScores(3),
-                        p_ldlR.NeedsScores(4),
+                        p_ldlR.PressureUlcerCounts(1),
+                        p_ldlR.PressureUlcerCounts(2),
+                        p_ldlR.PressureUlcerCounts(3),
+                        p_ldlR.PressureUlcerCounts(4),
                         ldlR
                     )
                 End If
@@ -864,7 +864,7 @@ GROUP BY ldl_saup, ldl_chart, ldl_yuhyung, ldl_ibymd "
 
             For Each dr As DataRow In dt.Rows
                 Dim ldlR = ldlReadFromRs(dr)
-                Dim 요로감염 = If(ldlR.MedicationScores(3) = 1, "1", "0")
+                Dim 요로감염 = If(ldlR.DiseaseFlags(3) = 1, "1", "0")
 
                 result.Rows.Add(
                     요로감염,
@@ -1752,10 +1752,10 @@ GROUP BY jy_yscode, jy_myung "
                 If TryGetPrevLdlR(ldlR, "20", Ym, p_ldlR) = False Then Continue For
 
                 Dim 분자 As Boolean
-                If If(ldlR.NeedsScores(2) >= 1 OrElse ldlR.NeedsScores(3) >= 1, False, ldlR.NeedsScores(4) < 1) Then
-                    분자 = ldlR.ServiceScores(1) = 1 AndAlso ldlR.ServiceScores(2) = 1 AndAlso ldlR.ServiceScores(3) = 1
+                If If(ldlR.PressureUlcerCounts(2) >= 1 OrElse ldlR.PressureUlcerCounts(3) >= 1, False, ldlR.PressureUlcerCounts(4) < 1) Then
+                    분자 = ldlR.SkinTreatmentFlags(1) = 1 AndAlso ldlR.SkinTreatmentFlags(2) = 1 AndAlso ldlR.SkinTreatmentFlags(3) = 1
                 Else
-                    분자 = ldlR.ServiceScores(1) = 1 AndAlso ldlR.ServiceScores(2) = 1 AndAlso ldlR.ServiceScores(3) = 1 AndAlso ldlR.ServiceScores(4) = 1
+                    분자 = ldlR.SkinTreatmentFlags(1) = 1 AndAlso ldlR.SkinTreatmentFlags(2) = 1 AndAlso ldlR.SkinTreatmentFlags(3) = 1 AndAlso ldlR.SkinTreatmentFlags(4) = 1
                 End If
 
                 Dim bunja = If(분자, "1", "0")
@@ -1767,15 +1767,15 @@ GROUP BY jy_yscode, jy_myung "
                         ldlR.Ibymd,
                         ldlR.Byungsil,
                         ldlR.Startymd,
-                        ldlR.NeedsScores(1),
-                        ldlR.NeedsScores(2),
-                        ldlR.NeedsScores(3),
-                        ldlR.NeedsScores(4),
+                        ldlR.PressureUlcerCounts(1),
+                        ldlR.PressureUlcerCounts(2),
+                        ldlR.PressureUlcerCounts(3),
+                        ldlR.PressureUlcerCounts(4),
                         p_ldlR.Startymd,
-                        p_ldlR.NeedsScores(1),
-                        p_ldlR.NeedsScores(2),
-                        p_ldlR.NeedsScores(3),
-                        p_ldlR.NeedsScores(4),
+                        p_ldlR.PressureUlcerCounts(1),
+                        p_ldlR.PressureUlcerCounts(2),
+                        p_ldlR.PressureUlcerCounts(3),
+                        p_ldlR.PressureUlcerCounts(4),
                         ldlR
                     )
 

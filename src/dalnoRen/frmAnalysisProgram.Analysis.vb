@@ -68,7 +68,7 @@ Partial Public Class frmAnalysisProgram
         ' Rebuilt on every run. Each key is a check code that is also the tag of a worksheet cell.
         ' Dictionary.Add throws on a duplicate key, so each code may be added only once per run.
         DicCode = New Dictionary(Of String, String)
-        If Val(DrgListRecord.ComplaintItems(14)) >= 1 Then
+        If Val(DrgListRecord.BehaviorSymptomFrequencies(14)) >= 1 Then
             If adlCheck(DrgListRecord.ActivityScores, 4, True) = False Then
                 If ExceptList.Contains("C5_0001") = False Then
                     DicCode.Add("C5_0001", "선택")
@@ -160,7 +160,7 @@ Partial Public Class frmAnalysisProgram
             End If
         End If
 
-        If DrgListRecord.DietCode = 1 Then
+        If DrgListRecord.ComaCode = 1 Then
             If ExceptList.Contains("B1_0001") = False Then
                 If DrgListRecord.ActivityCode <> 1 Then
                     DicCode.Add("B1_0001", "선택")
@@ -175,13 +175,13 @@ Partial Public Class frmAnalysisProgram
 
             If ExceptList.Contains("B1_0003") = False Then
                 '2021-05-28 추가 B1_3a/3b 점수 계산에 포함
-                If (DrgListRecord.RestraintCode <> 1) And ((DrgListRecord.Version = "090" And DrgListRecord.RestraintScore <> 1) Or (DrgListRecord.Version >= "091" And DrgListRecord.RestraintDetail <> 1)) And (DrgListRecord.ScoreRecords(1) <> 1) Then
+                If (DrgListRecord.ParenteralNutritionCode <> 1) And ((DrgListRecord.Version = "090" And DrgListRecord.TubeFeedingCode <> 1) Or (DrgListRecord.Version >= "091" And DrgListRecord.TubeFeedingDoneCode <> 1)) And (DrgListRecord.SpecialTreatmentFlags(1) <> 1) Then
                     DicCode.Add("B1_0003", "선택")
                 End If
             End If
 
             If ExceptList.Contains("B1_0004") = False Then
-                If DrgListRecord.FallCode <> 1 And (DrgListRecord.RestraintCode = 0 And DrgListRecord.RestraintScore = 0) Then
+                If DrgListRecord.SwallowingDifficultyCode <> 1 And (DrgListRecord.ParenteralNutritionCode = 0 And DrgListRecord.TubeFeedingCode = 0) Then
                     DicCode.Add("B1_0004", "선택")
                 End If
 
@@ -189,37 +189,37 @@ Partial Public Class frmAnalysisProgram
         End If
         '2021-05-28 추가 K1_0001/K1_0002 노인장기요양 점수 예외사항 추가
         If DrgListRecord.Version >= "091" Then
-            If DrgListRecord.ScoreRecords(9) = 1 Then
+            If DrgListRecord.SpecialTreatmentFlags(9) = 1 Then
                 If ExceptList.Contains("K1_0001") = False Then
-                    If Val(DrgListRecord.ComplaintNote) <> 3 Then
+                    If Val(DrgListRecord.DecisionMakingCode) <> 3 Then
                         DicCode.Add("K1_0001", "선택")
                     End If
                 End If
 
                 If ExceptList.Contains("K1_0002") = False Then
-                    If Val(DrgListRecord.ComplaintDetail) <> 3 Then
+                    If Val(DrgListRecord.MakeUnderstoodCode) <> 3 Then
                         DicCode.Add("K1_0002", "선택")
                     End If
                 End If
             End If
         Else
-            If DrgListRecord.ScoreRecords(10) = 1 Then
+            If DrgListRecord.SpecialTreatmentFlags(10) = 1 Then
                 If ExceptList.Contains("K1_0001") = False Then
-                    If Val(DrgListRecord.ComplaintNote) <> 3 Then
+                    If Val(DrgListRecord.DecisionMakingCode) <> 3 Then
                         DicCode.Add("K1_0001", "선택")
                     End If
                 End If
 
                 If ExceptList.Contains("K1_0002") = False Then
-                    If Val(DrgListRecord.ComplaintDetail) <> 3 Then
+                    If Val(DrgListRecord.MakeUnderstoodCode) <> 3 Then
                         DicCode.Add("K1_0002", "선택")
                     End If
                 End If
             End If
         End If
 
-        If Val(DrgListRecord.SkinCode) = 1 Then
-            If DrgListRecord.SkinScore <= 25 And (Val(DrgListRecord.ComplaintCode) <> 1) Then
+        If Val(DrgListRecord.KmmseTestedCode) = 1 Then
+            If DrgListRecord.KmmseScore <= 25 And (Val(DrgListRecord.ShortTermMemoryCode) <> 1) Then
                 If ExceptList.Contains("C6a_0001") = False Then
                     DicCode.Add("C6a_0001", "선택")
                 End If
@@ -229,35 +229,35 @@ Partial Public Class frmAnalysisProgram
             ' the worksheet cell tags. Cases are tried in order and the first match wins. Scores
             ' 11 to 15 expect 2 and 16 to 24 expect 1. Scores above 25 are not checked.
             If ExceptList.Contains("C6a_0002") = False Then
-                Select Case DrgListRecord.SkinScore
+                Select Case DrgListRecord.KmmseScore
                     Case Is <= 10
-                        If Val(DrgListRecord.ComplaintNote) <> 3 Then
+                        If Val(DrgListRecord.DecisionMakingCode) <> 3 Then
                             DicCode.Add("C6a_0002_3", "선택")
                         End If
                     Case Is <= 15
-                        If Val(DrgListRecord.ComplaintNote) <> 2 Then
+                        If Val(DrgListRecord.DecisionMakingCode) <> 2 Then
                             DicCode.Add("C6a_0002_2", "선택")
                         End If
                     Case Is <= 24
-                        If Val(DrgListRecord.ComplaintNote) <> 1 Then
+                        If Val(DrgListRecord.DecisionMakingCode) <> 1 Then
                             DicCode.Add("C6a_0002_1", "선택")
                         End If
                     Case 25
-                        If Val(DrgListRecord.ComplaintNote) <> 0 Then
+                        If Val(DrgListRecord.DecisionMakingCode) <> 0 Then
                             DicCode.Add("C6a_0002_0", "선택")
                         End If
                 End Select
             End If
 
-            If DrgListRecord.SkinScore <= 19 Then
+            If DrgListRecord.KmmseScore <= 19 Then
                 If ExceptList.Contains("C6a_0003") = False Then
-                    If Val(DrgListRecord.ComplaintDetail) <> 3 Then
+                    If Val(DrgListRecord.MakeUnderstoodCode) <> 3 Then
                         DicCode.Add("C6a_0003", "선택")
                     End If
                 End If
 
                 If ExceptList.Contains("C6a_0004") = False Then
-                    If DrgListRecord.BehaviorScores(2) = 1 Then
+                    If DrgListRecord.ContinenceAidFlags(2) = 1 Then
                         DicCode.Add("C6a_0004", "선택")
                     End If
                 End If
@@ -266,36 +266,36 @@ Partial Public Class frmAnalysisProgram
 
         End If
 
-        If DrgListRecord.BehaviorScores(2) = 1 Then
+        If DrgListRecord.ContinenceAidFlags(2) = 1 Then
             If ExceptList.Contains("E3_0001") = False Then
-                If DrgListRecord.ScoreRecords(2) = 1 Then
+                If DrgListRecord.SpecialTreatmentFlags(2) = 1 Then
                     DicCode.Add("E3_0001", "선택")
                 End If
             End If
         End If
 
-        ' The complement of E4_0001 below: any of BehaviorScores 1 to 3 equal to 1 here, all three
+        ' The complement of E4_0001 below: any of ContinenceAidFlags 1 to 3 equal to 1 here, all three
         ' 0 there.
-        If DrgListRecord.BehaviorScores(1) = 1 Or DrgListRecord.BehaviorScores(2) = 1 Or DrgListRecord.BehaviorScores(3) = 1 Then
+        If DrgListRecord.ContinenceAidFlags(1) = 1 Or DrgListRecord.ContinenceAidFlags(2) = 1 Or DrgListRecord.ContinenceAidFlags(3) = 1 Then
             If ExceptList.Contains("E3_0002") = False Then
                 '2021-09-03
-                If (DrgListRecord.Version = "090" And DrgListRecord.MoodCode <> 1) Or (DrgListRecord.Version >= "091" And DrgListRecord.MoodScore <> 1) Then
+                If (DrgListRecord.Version = "090" And DrgListRecord.VoidingDiaryCode090 <> 1) Or (DrgListRecord.Version >= "091" And DrgListRecord.VoidingDiaryCode <> 1) Then
                     DicCode.Add("E3_0002", "선택")
                 End If
             End If
         End If
 
-        If DrgListRecord.BehaviorScores(1) = 0 And DrgListRecord.BehaviorScores(2) = 0 And DrgListRecord.BehaviorScores(3) = 0 Then
+        If DrgListRecord.ContinenceAidFlags(1) = 0 And DrgListRecord.ContinenceAidFlags(2) = 0 And DrgListRecord.ContinenceAidFlags(3) = 0 Then
             If ExceptList.Contains("E4_0001") = False Then
                 '2021-09-03
-                If (DrgListRecord.Version = "090" And DrgListRecord.MoodCode = 1) Or (DrgListRecord.Version >= "091" And DrgListRecord.MoodScore = 1) Then
+                If (DrgListRecord.Version = "090" And DrgListRecord.VoidingDiaryCode090 = 1) Or (DrgListRecord.Version >= "091" And DrgListRecord.VoidingDiaryCode = 1) Then
                     DicCode.Add("E4_0001", "선택")
                 End If
             End If
         End If
 
-        If DrgListRecord.MedicationScores(5) = 1 Then
-            If DrgListRecord.BehaviorScores(2) = 1 Then
+        If DrgListRecord.DiseaseFlags(5) = 1 Then
+            If DrgListRecord.ContinenceAidFlags(2) = 1 Then
                 If ExceptList.Contains("F1_0001") = False Then
                     DicCode.Add("F1_0001", "선택")
                 End If
@@ -303,8 +303,8 @@ Partial Public Class frmAnalysisProgram
         End If
 
 
-        If DrgListRecord.RestraintCode = 1 Or DrgListRecord.RestraintScore = 1 Then
-            If DrgListRecord.FallCode <> 1 Then
+        If DrgListRecord.ParenteralNutritionCode = 1 Or DrgListRecord.TubeFeedingCode = 1 Then
+            If DrgListRecord.SwallowingDifficultyCode <> 1 Then
                 If ExceptList.Contains("H3_0001") = False Then
                     DicCode.Add("H3_0001", "선택")
                 End If
@@ -323,10 +323,10 @@ Partial Public Class frmAnalysisProgram
             For ii As Integer = 1 To 4
                 ' M_I1_0001 is raised when any of items 1 to 4 was nonzero last month and all are
                 ' zero now.
-                If DrgListRecord.NeedsScores(ii) > 0 Or DrgListRecord.NeedsDetails(ii) > 0 Then
+                If DrgListRecord.PressureUlcerCounts(ii) > 0 Or DrgListRecord.VascularUlcerCounts(ii) > 0 Then
                     bI1_Enable = True
                 End If
-                If SavedDrgListRecord.NeedsScores(ii) > 0 Or SavedDrgListRecord.NeedsDetails(ii) > 0 Then
+                If SavedDrgListRecord.PressureUlcerCounts(ii) > 0 Or SavedDrgListRecord.VascularUlcerCounts(ii) > 0 Then
                     bI1_Enable_1 = True
                 End If
             Next
@@ -337,11 +337,11 @@ Partial Public Class frmAnalysisProgram
             End If
             '2021-08-06
             If ExceptList.Contains("M_H22_0001") = False Then
-                If ((DrgListRecord.FallHistoryRate > 0 And SavedDrgListRecord.FallHistoryRate > 0) And (DrgListRecord.FallHistoryRate < SavedDrgListRecord.FallHistoryRate)) Then
+                If ((DrgListRecord.BodyWeight > 0 And SavedDrgListRecord.BodyWeight > 0) And (DrgListRecord.BodyWeight < SavedDrgListRecord.BodyWeight)) Then
                     ' The drop is a percentage of the earlier value. For example, 60 to 57 Kg
-                    ' gives 3 / 60 * 100 = 5%, which is flagged unless FallRiskCode is 1. Both
+                    ' gives 3 / 60 * 100 = 5%, which is flagged unless WeightLossCode is 1. Both
                     ' values must be above 0, which also rules out division by zero.
-                    If ((SavedDrgListRecord.FallHistoryRate - DrgListRecord.FallHistoryRate) / SavedDrgListRecord.FallHistoryRate * 100 >= 5) And (DrgListRecord.FallRiskCode <> 1) Then
+                    If ((SavedDrgListRecord.BodyWeight - DrgListRecord.BodyWeight) / SavedDrgListRecord.BodyWeight * 100 >= 5) And (DrgListRecord.WeightLossCode <> 1) Then
                         DicCode.Add("M_H22_0001", "선택")
                     End If
                 End If
@@ -351,10 +351,10 @@ Partial Public Class frmAnalysisProgram
         '6개월전 데이터 비교
         If ExceptList.Contains("M_H22_0001") = False Then
             If LoadedDrgListRecord.Chart <> "" Then
-                If ((DrgListRecord.FallHistoryRate > 0 And LoadedDrgListRecord.FallHistoryRate > 0) And (DrgListRecord.FallHistoryRate < LoadedDrgListRecord.FallHistoryRate)) Then
+                If ((DrgListRecord.BodyWeight > 0 And LoadedDrgListRecord.BodyWeight > 0) And (DrgListRecord.BodyWeight < LoadedDrgListRecord.BodyWeight)) Then
                     ' Same test against six months earlier, with a 10% threshold. For example, 70
                     ' to 63 Kg gives 7 / 70 * 100 = 10%, which is flagged.
-                    If ((LoadedDrgListRecord.FallHistoryRate - DrgListRecord.FallHistoryRate) / LoadedDrgListRecord.FallHistoryRate * 100 >= 10) And (DrgListRecord.FallRiskCode <> 1) Then
+                    If ((LoadedDrgListRecord.BodyWeight - DrgListRecord.BodyWeight) / LoadedDrgListRecord.BodyWeight * 100 >= 10) And (DrgListRecord.WeightLossCode <> 1) Then
                         ' The one-month check may already have added this code. Without this
                         ' guard, Add would throw.
                         If DicCode.Keys.Contains("M_H22_0001") = False Then
@@ -453,24 +453,24 @@ Partial Public Class frmAnalysisProgram
                 End If
             Next
             For ii As Integer = 1 To 4
-                .GetCellFromTag(Nothing, "M_I1_0001_p_a" & ii).Value = SavedDrgListRecord.NeedsScores(ii)
-                .GetCellFromTag(Nothing, "M_I1_0001_p_b" & ii).Value = SavedDrgListRecord.NeedsDetails(ii)
-                .GetCellFromTag(Nothing, "M_I1_0001_a" & ii).Value = DrgListRecord.NeedsScores(ii)
-                .GetCellFromTag(Nothing, "M_I1_0001_b" & ii).Value = DrgListRecord.NeedsDetails(ii)
+                .GetCellFromTag(Nothing, "M_I1_0001_p_a" & ii).Value = SavedDrgListRecord.PressureUlcerCounts(ii)
+                .GetCellFromTag(Nothing, "M_I1_0001_p_b" & ii).Value = SavedDrgListRecord.VascularUlcerCounts(ii)
+                .GetCellFromTag(Nothing, "M_I1_0001_a" & ii).Value = DrgListRecord.PressureUlcerCounts(ii)
+                .GetCellFromTag(Nothing, "M_I1_0001_b" & ii).Value = DrgListRecord.VascularUlcerCounts(ii)
             Next
 
             ' Comparison cells are filled only when a current value exists. Percentages are shown
             ' unrounded.
-            If DrgListRecord.FallHistoryRate > 0 Then
-                .GetCellFromTag(Nothing, "M_H22_0001_현재몸무게").Value = DrgListRecord.FallHistoryRate & "Kg"
-                If LoadedDrgListRecord.FallHistoryRate > 0 Then
-                    .GetCellFromTag(Nothing, "M_H22_0001_6개월전몸무게").Value = LoadedDrgListRecord.FallHistoryRate & "Kg"
-                    .GetCellFromTag(Nothing, "M_H22_0001_6개월전감소비율").Value = (LoadedDrgListRecord.FallHistoryRate - DrgListRecord.FallHistoryRate) / LoadedDrgListRecord.FallHistoryRate * 100 & "%"
+            If DrgListRecord.BodyWeight > 0 Then
+                .GetCellFromTag(Nothing, "M_H22_0001_현재몸무게").Value = DrgListRecord.BodyWeight & "Kg"
+                If LoadedDrgListRecord.BodyWeight > 0 Then
+                    .GetCellFromTag(Nothing, "M_H22_0001_6개월전몸무게").Value = LoadedDrgListRecord.BodyWeight & "Kg"
+                    .GetCellFromTag(Nothing, "M_H22_0001_6개월전감소비율").Value = (LoadedDrgListRecord.BodyWeight - DrgListRecord.BodyWeight) / LoadedDrgListRecord.BodyWeight * 100 & "%"
                 End If
 
-                If SavedDrgListRecord.FallHistoryRate > 0 Then
-                    .GetCellFromTag(Nothing, "M_H22_0001_전월몸무게").Value = SavedDrgListRecord.FallHistoryRate & "Kg"
-                    .GetCellFromTag(Nothing, "M_H22_0001_전월감소비율").Value = (SavedDrgListRecord.FallHistoryRate - DrgListRecord.FallHistoryRate) / SavedDrgListRecord.FallHistoryRate * 100 & "%"
+                If SavedDrgListRecord.BodyWeight > 0 Then
+                    .GetCellFromTag(Nothing, "M_H22_0001_전월몸무게").Value = SavedDrgListRecord.BodyWeight & "Kg"
+                    .GetCellFromTag(Nothing, "M_H22_0001_전월감소비율").Value = (SavedDrgListRecord.BodyWeight - DrgListRecord.BodyWeight) / SavedDrgListRecord.BodyWeight * 100 & "%"
                 End If
             End If
 

@@ -23,12 +23,12 @@ Partial Public Class frmAnalysisProgram
                             End Sub
 
         Dim SetK1 = Sub(value As Integer)
-                        ' Version "090" keeps this flag at ScoreRecords(12). Other versions keep
-                        ' it at ScoreRecords(11).
+                        ' Version "090" keeps this flag at SpecialTreatmentFlags(12). Other versions keep
+                        ' it at SpecialTreatmentFlags(11).
                         If Me.DrgListRecord.Version = "090" Then
-                            Me.DrgListRecord.ScoreRecords(12) = value
+                            Me.DrgListRecord.SpecialTreatmentFlags(12) = value
                         Else
-                            Me.DrgListRecord.ScoreRecords(11) = value
+                            Me.DrgListRecord.SpecialTreatmentFlags(11) = value
                         End If
                     End Sub
 
@@ -53,18 +53,18 @@ Partial Public Class frmAnalysisProgram
                             .ActivityCode = 1
                         End If
                     Case "B1_0003" '영양
-                        If sView.GetCellFromTag(Nothing, "B1_0003_정맥영양").Text = "예" Then .RestraintCode = 1
+                        If sView.GetCellFromTag(Nothing, "B1_0003_정맥영양").Text = "예" Then .ParenteralNutritionCode = 1
                         If sView.GetCellFromTag(Nothing, "B1_0003_경관영양").Text = "예" Then
                             If Me.DrgListRecord.Version = "090" Then
-                                .RestraintScore = 1
+                                .TubeFeedingCode = 1
                             Else
                                 Dim GatherNo As FarPoint.Win.Spread.Cell = sView.GetCellFromTag(Nothing, "B1_0003_경관영양일수")
-                                .RestraintDetail = 1
+                                .TubeFeedingDoneCode = 1
                                 ' Val turns a blank or non-numeric cell into 0, so an empty day
                                 ' count fails the check below instead of throwing.
-                                .RestraintNote = CInt(Val(GatherNo.Value))
+                                .TubeFeedingDays = CInt(Val(GatherNo.Value))
 
-                                If .RestraintNote <= 0 Then
+                                If .TubeFeedingDays <= 0 Then
                                     ShowCellError(GatherNo, "경관영양일수를 입력하세요.!!")
                                     ' Leaving here skips every key not yet enumerated and the
                                     ' analysis, but fields already written to DrgListRecord in
@@ -75,55 +75,55 @@ Partial Public Class frmAnalysisProgram
                             End If
                         End If
                         If sView.GetCellFromTag(Nothing, "B1_0003_정맥주사").Text = "예" Then
-                            .ScoreRecords(1) = 1
+                            .SpecialTreatmentFlags(1) = 1
                             SetK1(0)
                         End If
 
-                        ' Tube feeding is RestraintScore in 090 and RestraintDetail in later versions.
-                        If .RestraintCode = 1 Or .RestraintScore = 1 Or .RestraintDetail = 1 Then     '//정맥영양 또는 경관영양
-                            .SafetyNoteA = CStr(sView.GetCellFromTag(Nothing, "B1_0003_칼로리").Value)
-                            .SafetyNoteB = CStr(sView.GetCellFromTag(Nothing, "B1_0003_수분량").Value)
+                        ' Tube feeding is TubeFeedingCode in 090 and TubeFeedingDoneCode in later versions.
+                        If .ParenteralNutritionCode = 1 Or .TubeFeedingCode = 1 Or .TubeFeedingDoneCode = 1 Then     '//정맥영양 또는 경관영양
+                            .CalorieIntakeCode = CStr(sView.GetCellFromTag(Nothing, "B1_0003_칼로리").Value)
+                            .FluidIntakeCode = CStr(sView.GetCellFromTag(Nothing, "B1_0003_수분량").Value)
 
                         End If
 
                     Case "B1_0004" '연하장애
                         If sView.GetCellFromTag(Nothing, "B1_0004_연하장애").Text = "예" Then
-                            .FallCode = 1
+                            .SwallowingDifficultyCode = 1
                         End If
 
                     Case "K1_0001"
                         If sView.GetCellFromTag(Nothing, "K1_0001_인식기술심하게손상").Text = "예" Then
-                            ' ComplaintNote is also written by the C6a_0002 keys. When several are
+                            ' DecisionMakingCode is also written by the C6a_0002 keys. When several are
                             ' present and answered 예, the last key enumerated decides the value.
-                            .ComplaintNote = "3"
+                            .DecisionMakingCode = "3"
                         End If
 
                     Case "K1_0002"
                         If sView.GetCellFromTag(Nothing, "K1_0002_거의전혀이해시키지못함").Text = "예" Then
-                            .ComplaintDetail = "3"
+                            .MakeUnderstoodCode = "3"
 
                         End If
                     Case "E3_0001"
                         If sView.GetCellFromTag(Nothing, "E3_0001_배뇨관련루관리").Text = "아니오" Then
-                            .ScoreRecords(2) = 0
+                            .SpecialTreatmentFlags(2) = 0
 
-                            ' The flag is set to 1 only when no other score in ScoreRecords is
+                            ' The flag is set to 1 only when no other score in SpecialTreatmentFlags is
                             ' still 1.
-                            If Not ChkK1(.ScoreRecords) Then SetK1(1)
+                            If Not ChkK1(.SpecialTreatmentFlags) Then SetK1(1)
 
                         End If
                     Case "E3_0002"
                         If sView.GetCellFromTag(Nothing, "E3_0002_배뇨일지작성여부").Text = "예" Then
                             If Me.DrgListRecord.Version = "090" Then
-                                .MoodCode = 1
+                                .VoidingDiaryCode090 = 1
                             Else
                                 Dim GatherNo As FarPoint.Win.Spread.Cell = sView.GetCellFromTag(Nothing, "E3_0002_배뇨일지작성일수")
-                                .MoodScore = 1
+                                .VoidingDiaryCode = 1
                                 ' Unlike the tube-feeding count, this converts without Val. A
                                 ' cleared cell (Nothing) becomes 0 and fails the check below.
-                                .MoodFrequency = CInt(GatherNo.Value)
+                                .VoidingDiaryDays = CInt(GatherNo.Value)
 
-                                If .MoodFrequency <= 0 Then
+                                If .VoidingDiaryDays <= 0 Then
                                     ShowCellError(GatherNo, "배뇨일지 작성일수를 입력하세요.!!")
                                     Exit Sub
                                 End If
@@ -131,78 +131,78 @@ Partial Public Class frmAnalysisProgram
                         End If
                     Case "E4_0001"
                         If sView.GetCellFromTag(Nothing, "E4_0001_일정하게짜여진배뇨계획").Value = True Then
-                            .BehaviorScores(1) = 1
+                            .ContinenceAidFlags(1) = 1
                         End If
                         If sView.GetCellFromTag(Nothing, "E4_0001_방광훈련프로그램").Value = True Then
-                            .BehaviorScores(2) = 1
+                            .ContinenceAidFlags(2) = 1
                         End If
                         If sView.GetCellFromTag(Nothing, "E4_0001_규칙적도뇨").Value = True Then
-                            .BehaviorScores(3) = 1
+                            .ContinenceAidFlags(3) = 1
                         End If
                         ' 1 (none of the above) only when none of items 1 to 7 is set; item 8
                         ' itself is left out of the scan.
-                        .BehaviorScores(8) = CInt(IIf(ChkK1(.BehaviorScores.Take(8).ToArray()), 0, 1))
+                        .ContinenceAidFlags(8) = CInt(IIf(ChkK1(.ContinenceAidFlags.Take(8).ToArray()), 0, 1))
                     Case "C6a_0001"
                         If sView.GetCellFromTag(Nothing, "C6a_0001_단기기억력이상").Text = "예" Then
-                            .ComplaintCode = CStr(1)
+                            .ShortTermMemoryCode = CStr(1)
                         End If
                     Case "C6a_0002_0"
                         If sView.GetCellFromTag(Nothing, "C6a_0002_0_합리적의사결정").Text = "예" Then
-                            .ComplaintNote = "0"
+                            .DecisionMakingCode = "0"
                         End If
                     Case "C6a_0002_1"
                         If sView.GetCellFromTag(Nothing, "C6a_0002_1_인식기술새로운상황의사결정어려움").Text = "예" Then
-                            .ComplaintNote = "1"
+                            .DecisionMakingCode = "1"
                         End If
                     Case "C6a_0002_2"
                         If sView.GetCellFromTag(Nothing, "C6a_0002_2_인식기술다소손상됨").Text = "예" Then
-                            .ComplaintNote = "2"
+                            .DecisionMakingCode = "2"
                         End If
 
                     Case "C6a_0002_3"
                         If sView.GetCellFromTag(Nothing, "C6a_0002_3_인식기술심하게손상됨").Text = "예" Then
-                            .ComplaintNote = "3"
+                            .DecisionMakingCode = "3"
                         End If
 
                     Case "C6a_0003"
                         If sView.GetCellFromTag(Nothing, "C6a_0003_거의전혀이해시키지못함").Text = "예" Then
-                            .ComplaintDetail = "3"
+                            .MakeUnderstoodCode = "3"
 
                         End If
 
                     Case "C6a_0004"
                         If sView.GetCellFromTag(Nothing, "C6a_0004_방광훈련프로그램").Text = "아니오" Then
-                            .BehaviorScores(2) = 0
+                            .ContinenceAidFlags(2) = 0
 
-                            ' This only raises BehaviorScores(8) to 1. It never clears it.
-                            If Not ChkK1(.BehaviorScores) Then .BehaviorScores(8) = 1
+                            ' This only raises ContinenceAidFlags(8) to 1. It never clears it.
+                            If Not ChkK1(.ContinenceAidFlags) Then .ContinenceAidFlags(8) = 1
 
                         End If
 
 
                     Case "F1_0001"
                         If sView.GetCellFromTag(Nothing, "F1_0001_방광훈련프로그램").Text = "아니오" Then
-                            .BehaviorScores(2) = 0
+                            .ContinenceAidFlags(2) = 0
 
-                            If Not ChkK1(.BehaviorScores) Then .BehaviorScores(8) = 1
+                            If Not ChkK1(.ContinenceAidFlags) Then .ContinenceAidFlags(8) = 1
 
                         End If
 
                     Case "H3_0001"
                         If sView.GetCellFromTag(Nothing, "H3_0001_연하장애").Text = "예" Then
-                            .FallCode = 1
+                            .SwallowingDifficultyCode = 1
                         End If
                     Case "M_I1_0001"
                         For i As Integer = 1 To 4
                             ' Blank cells become 0 through Val. Slots 1 to 4 come from the a1 to
                             ' a4 and b1 to b4 cells.
-                            .NeedsScores(i) = CInt(Val(sView.GetCellFromTag(Nothing, "M_I1_0001_a" & CStr(i)).Value))
-                            .NeedsDetails(i) = CInt(Val(sView.GetCellFromTag(Nothing, "M_I1_0001_b" & CStr(i)).Value))
+                            .PressureUlcerCounts(i) = CInt(Val(sView.GetCellFromTag(Nothing, "M_I1_0001_a" & CStr(i)).Value))
+                            .VascularUlcerCounts(i) = CInt(Val(sView.GetCellFromTag(Nothing, "M_I1_0001_b" & CStr(i)).Value))
                         Next
 
                     Case "M_H22_0001"
                         If sView.GetCellFromTag(Nothing, "M_H22_0001_체중감소여부").Text = "예" Then
-                            .FallRiskCode = 1
+                            .WeightLossCode = 1
                         End If
                 End Select
 

@@ -230,30 +230,30 @@ Partial Public Class frmAnalysisProgramList
                     For adlIdx = 1 To 10
                         .Cells(contentRowIdx, .Columns("ADL_" & adlIdx).Index).Value = ADLData_ToString(record.ActivityScores(adlIdx))
                     Next adlIdx
-                    Add_CheckString(record.NutritionScores(2) = 1, .Cells(contentRowIdx, .Columns("탈수").Index))
-                    Add_CheckString(record.NutritionScores(3) = 1, .Cells(contentRowIdx, .Columns("구토").Index))
-                    Add_CheckString(record.FallRiskCode = 1, .Cells(contentRowIdx, .Columns("체중감소").Index))
+                    Add_CheckString(record.HealthProblemFlags(2) = 1, .Cells(contentRowIdx, .Columns("탈수").Index))
+                    Add_CheckString(record.HealthProblemFlags(3) = 1, .Cells(contentRowIdx, .Columns("구토").Index))
+                    Add_CheckString(record.WeightLossCode = 1, .Cells(contentRowIdx, .Columns("체중감소").Index))
 
-                    Dim b6Bool As Boolean = If(ver >= "091", record.RestraintDetail = 1, record.RestraintScore = 1)
-                    Add_CheckString(record.RestraintCode = 1, .Cells(contentRowIdx, .Columns("정맥영양").Index))
+                    Dim b6Bool As Boolean = If(ver >= "091", record.TubeFeedingDoneCode = 1, record.TubeFeedingCode = 1)
+                    Add_CheckString(record.ParenteralNutritionCode = 1, .Cells(contentRowIdx, .Columns("정맥영양").Index))
                     Add_CheckString(b6Bool, .Cells(contentRowIdx, .Columns("경관영양").Index))
-                    Add_CheckString(record.BehaviorScores(2) = 1, .Cells(contentRowIdx, .Columns("방광 훈련").Index))
+                    Add_CheckString(record.ContinenceAidFlags(2) = 1, .Cells(contentRowIdx, .Columns("방광 훈련").Index))
 
                     ' Code 1 means pain that is not daily, and any higher code means daily pain.
                     .Cells(contentRowIdx, .Columns("통증").Index).Value = If(record.PainFrequencyCode > 0, record.PainFrequencyCode & " " & If(record.PainFrequencyCode = 1, "통증은 있으나 매일은 아님", "매일 통증이 있음"), "")
                     ' Cancer pain and the VAS, NRS and FPS scores are filled in only for daily
                     ' pain.
                     If record.PainFrequencyCode > 1 Then
-                        Add_CheckString(record.PainReliefNote = 1, .Cells(contentRowIdx, .Columns("암성통증").Index))
+                        Add_CheckString(record.CancerPainTreatmentCode = 1, .Cells(contentRowIdx, .Columns("암성통증").Index))
                         .Cells(contentRowIdx, .Columns("VAS").Index).Value = If(record.VasCode > 0, record.VasCode, "")
                         .Cells(contentRowIdx, .Columns("NRS").Index).Value = If(record.NrsCode > 0, record.NrsCode, "")
                         .Cells(contentRowIdx, .Columns("FPS").Index).Value = If(record.FpsCode > 0, record.FpsCode, "")
                     End If
 
-                    CellX(sprList.Sheets("분석"), contentRowIdx, "1단계").Value = record.NeedsScores(1)
-                    CellX(sprList.Sheets("분석"), contentRowIdx, "2단계").Value = record.NeedsScores(2)
-                    CellX(sprList.Sheets("분석"), contentRowIdx, "3단계").Value = record.NeedsScores(3)
-                    CellX(sprList.Sheets("분석"), contentRowIdx, "4단계").Value = record.NeedsScores(4)
+                    CellX(sprList.Sheets("분석"), contentRowIdx, "1단계").Value = record.PressureUlcerCounts(1)
+                    CellX(sprList.Sheets("분석"), contentRowIdx, "2단계").Value = record.PressureUlcerCounts(2)
+                    CellX(sprList.Sheets("분석"), contentRowIdx, "3단계").Value = record.PressureUlcerCounts(3)
+                    CellX(sprList.Sheets("분석"), contentRowIdx, "4단계").Value = record.PressureUlcerCounts(4)
 
                     '정보입력
                     .Cells(contentRowIdx, .Columns("수가코드").Index).Value = record.Etc4

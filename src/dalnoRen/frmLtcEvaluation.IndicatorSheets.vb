@@ -61,7 +61,7 @@ Partial Public Class frmLtcEvaluation
                                        Dim names = {"압력도구", "체위변경", "영양공급", "드레싱"}
                                        With sprList.Sheets("욕창개선")
                                            For i As Integer = 0 To 3
-                                               .Cells(r, .Columns(names(i)).Index).Value = If(rec.ServiceScores(i + 1) = 1, "√", "")
+                                               .Cells(r, .Columns(names(i)).Index).Value = If(rec.SkinTreatmentFlags(i + 1) = 1, "√", "")
                                            Next
                                        End With
                                    End Sub)

@@ -74,36 +74,36 @@ Partial Module modLtcDRG
         wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.Startymd, 8)
         wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.Gubun, 1)
         wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.Ymd, 8)
-        ' Stay and Career are sent only when Gubun is "1"; otherwise the slot gets an empty value.
+        ' Stay and EducationLevelCode are sent only when Gubun is "1"; otherwise the slot gets an empty value.
         wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.Gubun = "1", ldlR.Stay, ""), 1)
-        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.Gubun = "1", ldlR.Career, ""), 1)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.Gubun = "1", ldlR.EducationLevelCode, ""), 1)
         ' Val makes non-numeric input 0, so "85" becomes "085" and "abc" becomes "000".
         wYoyangKiho2 = wYoyangKiho2 + hLeft(Format(Val(ldlR.BPHigh), "000"), 3)
         wYoyangKiho2 = wYoyangKiho2 + hLeft(Format(Val(ldlR.BPLow), "000"), 3)
 
-        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.DietCode, 1)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.ComaCode, 1)
 
-        ' The diet, complaint and skin items that follow are only filled when DietCode is "0".
-        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.DietCode = "0", ldlR.DietNote, ""), 1)
+        ' The diet, complaint and skin items that follow are only filled when ComaCode is "0".
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.ComaCode = "0", ldlR.DeliriumCode, ""), 1)
 
-        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.DietCode = "0", ldlR.ComplaintCode, ""), 1)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.ComaCode = "0", ldlR.ShortTermMemoryCode, ""), 1)
 
-        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.DietCode = "0", ldlR.ComplaintNote, ""), 1)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.ComaCode = "0", ldlR.DecisionMakingCode, ""), 1)
 
-        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.DietCode = "0", ldlR.ComplaintDetail, ""), 1)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.ComaCode = "0", ldlR.MakeUnderstoodCode, ""), 1)
 
-        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.DietCode = "0", ldlR.ComplaintSummary, ""), 1)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.ComaCode = "0", ldlR.VerbalExpressionCode, ""), 1)
 
         For Cnt2 = 1 To 14
-            wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.DietCode = "0", ldlR.ComplaintItems(Cnt2), ""), 1)
+            wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.ComaCode = "0", ldlR.BehaviorSymptomFrequencies(Cnt2), ""), 1)
         Next
 
-        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.DietCode = "0", ldlR.SkinCode, ""), 1)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.ComaCode = "0", ldlR.KmmseTestedCode, ""), 1)
 
         ' If not applicable, zeros are written; a score of 7 becomes "07".
-        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.DietCode = "0" And ldlR.SkinCode = "1", Format(Val(ldlR.SkinScore), "00"), "00"), 2)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.ComaCode = "0" And ldlR.KmmseTestedCode = "1", Format(Val(ldlR.KmmseScore), "00"), "00"), 2)
 
-        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.DietCode = "0" And ldlR.SkinCode = "1", ldlR.SkinNote, "00000000"), 8)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.ComaCode = "0" And ldlR.KmmseTestedCode = "1", ldlR.KmmseTestDate, "00000000"), 8)
 
         For Cnt2 = 1 To 10
             wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.ActivityScores(Cnt2), 1)
@@ -111,111 +111,111 @@ Partial Module modLtcDRG
 
         wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.ActivityCode, 1)
 
-        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.TransferCode, 1)
-        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.TransferScore, 1)
-        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.TransferAid, 1)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.AdlImprovableCode, 1)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.AdlSlowButAbleCode, 1)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.AdlAmPmVariesCode, 1)
 
-        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.CognitionCode, 1)
-        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.CognitionLevel, 1)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.BowelContinenceCode, 1)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.BladderContinenceCode, 1)
 
         For Cnt2 = 1 To 8
-            wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.BehaviorScores(Cnt2), 1)
+            wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.ContinenceAidFlags(Cnt2), 1)
         Next
 
-        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.MedicationScores(1), 1)
-        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.MedicationScores(1) = "1", ldlR.MedicationNameA, ""), 1)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.DiseaseFlags(1), 1)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.DiseaseFlags(1) = "1", ldlR.GlucoseTestCode, ""), 1)
 
-        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.MedicationScores(1) = "1" And ldlR.MedicationNameA = "1", Format(Val(ldlR.MedicationDoseA), "000"), "000"), 3)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.DiseaseFlags(1) = "1" And ldlR.GlucoseTestCode = "1", Format(Val(ldlR.FastingGlucose), "000"), "000"), 3)
 
-        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.MedicationScores(1) = "1" And ldlR.MedicationNameA = "1", Format(Val(ldlR.MedicationUnitA), "000"), "000"), 3)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.DiseaseFlags(1) = "1" And ldlR.GlucoseTestCode = "1", Format(Val(ldlR.PostprandialGlucose), "000"), "000"), 3)
 
-        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.MedicationScores(1) = "1", ldlR.MedicationNameB, ""), 1)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.DiseaseFlags(1) = "1", ldlR.HbA1cTestCode, ""), 1)
 
         ' One decimal place is kept and the point removed, so 2.5 becomes "02.5" and then "025".
-        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.MedicationScores(1) = "1" And ldlR.MedicationNameB = "1", Replace(Format(Val(ldlR.MedicationDoseB), "00.0"), ".", ""), "000"), 3)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.DiseaseFlags(1) = "1" And ldlR.HbA1cTestCode = "1", Replace(Format(Val(ldlR.HbA1cValue), "00.0"), ".", ""), "000"), 3)
 
-        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.MedicationScores(1) = "1" And ldlR.MedicationNameB = "1", ldlR.MedicationUnitB, "00000000"), 8)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.DiseaseFlags(1) = "1" And ldlR.HbA1cTestCode = "1", ldlR.HbA1cTestDate, "00000000"), 8)
 
         For Cnt2 = 2 To 23
             ' The old layout skips item 22, which makes its record one character shorter than the
             ' newer one.
             If Not isOldVer OrElse Cnt2 <> 22 Then
-                wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.MedicationScores(Cnt2), 1)
+                wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.DiseaseFlags(Cnt2), 1)
             End If
         Next
 
         For Cnt2 = 1 To 8
-            wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.MedicationFrequencies(Cnt2), 1)
+            wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.NutritionDisorderFlags(Cnt2), 1)
         Next
 
         For Cnt2 = 1 To 5
-            wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.NutritionScores(Cnt2), 1)
+            wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.HealthProblemFlags(Cnt2), 1)
         Next
 
         For Cnt2 = 1 To 3
             wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.PainScores(Cnt2), 1)
         Next
-        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.SkinRiskScore, 1)
-        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.SkinRiskCode, 1)
-        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.WoundCode, 1)
-        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.FallCode, 1)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.FallPast30DaysCode, 1)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.Fall31To180DaysCode, 1)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.TerminalIllnessCode, 1)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.SwallowingDifficultyCode, 1)
 
-        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.FallHistoryCode, 1)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.WeightMeasuredCode, 1)
 
         ' 12.3 becomes "012.3" and then "0123", four characters.
-        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.FallHistoryCode = "1", Replace(Format(Val(ldlR.FallHistoryRate), "000.0"), ".", ""), "0000"), 4)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.WeightMeasuredCode = "1", Replace(Format(Val(ldlR.BodyWeight), "000.0"), ".", ""), "0000"), 4)
 
-        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.FallHistoryCode = "1", ldlR.FallHistoryNote, "00000000"), 8)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.WeightMeasuredCode = "1", ldlR.WeightMeasureDate, "00000000"), 8)
 
-        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.FallRiskCode, 1)
-        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.RestraintCode, 1)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.WeightLossCode, 1)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.ParenteralNutritionCode, 1)
 
-        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.RestraintScore, 1)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.TubeFeedingCode, 1)
 
-        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.RestraintCode = "1" Or ldlR.RestraintScore = "1", ldlR.SafetyNoteA, ""), 1)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.ParenteralNutritionCode = "1" Or ldlR.TubeFeedingCode = "1", ldlR.CalorieIntakeCode, ""), 1)
 
-        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.RestraintCode = "1" Or ldlR.RestraintScore = "1", ldlR.SafetyNoteB, ""), 1)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.ParenteralNutritionCode = "1" Or ldlR.TubeFeedingCode = "1", ldlR.FluidIntakeCode, ""), 1)
 
         For Cnt2 = 1 To 4
             ' Each needs value takes two digits, so 5 becomes "05".
-            wYoyangKiho2 = wYoyangKiho2 + hLeft(Format(Val(ldlR.NeedsScores(Cnt2)), "00"), 2)
+            wYoyangKiho2 = wYoyangKiho2 + hLeft(Format(Val(ldlR.PressureUlcerCounts(Cnt2)), "00"), 2)
         Next
         For Cnt2 = 1 To 4
-            wYoyangKiho2 = wYoyangKiho2 + hLeft(Format(Val(ldlR.NeedsDetails(Cnt2)), "00"), 2)
+            wYoyangKiho2 = wYoyangKiho2 + hLeft(Format(Val(ldlR.VascularUlcerCounts(Cnt2)), "00"), 2)
         Next
-        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.CarerCode, 1)
-        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.CarerCode = "1", ldlR.CarerNote, "00000000"), 8)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.NewPressureUlcerCode, 1)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.NewPressureUlcerCode = "1", ldlR.NewPressureUlcerDate, "00000000"), 8)
 
-        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.FamilyCode, 1)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.PressureUlcerHistoryCode, 1)
 
         For Cnt2 = 1 To 5
-            wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.SupportScores(Cnt2), 1)
+            wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.OtherSkinProblemFlags(Cnt2), 1)
             ' Support item 2 is followed by its rate and note, or "0" for each when the item is
             ' not "1".
             If Cnt2 = 2 Then
-                wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.SupportScores(2) = "1", ldlR.SupportRate, "0"), 1)
-                wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.SupportScores(2) = "1", ldlR.SupportNote, "0"), 1)
+                wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.OtherSkinProblemFlags(2) = "1", ldlR.OpenLesionFootCode, "0"), 1)
+                wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.OtherSkinProblemFlags(2) = "1", ldlR.OpenLesionNonFootCode, "0"), 1)
             End If
         Next
 
         For Cnt2 = 1 To 7
-            wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.ServiceScores(Cnt2), 1)
+            wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.SkinTreatmentFlags(Cnt2), 1)
             ' Service items 4 and 5 are each followed by two extra fields, with "0" written when
             ' the item is not "1".
             Select Case Cnt2
                 Case 4
-                    wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.ServiceScores(4) = "1", ldlR.ServiceDayCode, "0"), 1)
-                    wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.ServiceScores(4) = "1", ldlR.ServiceDayNote, "0"), 1)
+                    wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.SkinTreatmentFlags(4) = "1", ldlR.UlcerDressingFootCode, "0"), 1)
+                    wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.SkinTreatmentFlags(4) = "1", ldlR.UlcerDressingNonFootCode, "0"), 1)
                 Case 5
-                    wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.ServiceScores(5) = "1", ldlR.ServiceEndCode, "0"), 1)
-                    wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.ServiceScores(5) = "1", ldlR.ServiceEndNote, "0"), 1)
+                    wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.SkinTreatmentFlags(5) = "1", ldlR.OtherDressingFootCode, "0"), 1)
+                    wYoyangKiho2 = wYoyangKiho2 + hLeft(IIf(ldlR.SkinTreatmentFlags(5) = "1", ldlR.OtherDressingNonFootCode, "0"), 1)
             End Select
         Next
-        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.DischargePlanCode, 1)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.InjectionFrequencyCode, 1)
         For Cnt2 = 1 To 12
-            wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.ScoreRecords(Cnt2), 1)
+            wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.SpecialTreatmentFlags(Cnt2), 1)
         Next
-        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.SummaryCode, 1)
+        wYoyangKiho2 = wYoyangKiho2 + hLeft(ldlR.RehabTherapyDays, 1)
 
         '공란
         wYoyangKiho2 = wYoyangKiho2 + hLeft("", 32)

@@ -35,9 +35,9 @@ Partial Module modLtcDRG
         returnValue += hLeft(ldlR.Startymd, 8)
         returnValue += hLeft(ldlR.Gubun, 1)
         returnValue += hLeft(ldlR.Ymd, 8)
-        ' Stay and career are sent only for Gubun "1"; otherwise the byte is blank.
+        ' Stay and EducationLevelCode are sent only for Gubun "1"; otherwise the byte is blank.
         returnValue += hLeft(CType(IIf(ldlR.Gubun = "1", ldlR.Stay, ""), String), 1)
-        returnValue += hLeft(CType(IIf(ldlR.Gubun = "1", ldlR.Career, ""), String), 1)
+        returnValue += hLeft(CType(IIf(ldlR.Gubun = "1", ldlR.EducationLevelCode, ""), String), 1)
         ' Val of an empty value is 0, which gives "000"; a value of 1000 or more formats to four
         ' digits and only the first three are kept.
         returnValue += hLeft(Format(Val(ldlR.BPHigh), "000"), 3)
@@ -45,27 +45,27 @@ Partial Module modLtcDRG
 
         If ldlR.Gubun = "1" Then
             For index As Integer = 1 To 4
-                returnValue += hLeft(ldlR.ConsciousnessScores(index), 1)
+                returnValue += hLeft(ldlR.HealthHabitFlags(index), 1)
             Next
-            returnValue += hLeft(ldlR.OrientationCode, 1)
+            returnValue += hLeft(ldlR.LtcGradeApplicationCode, 1)
             ' A respiration code of 0 is sent as a blank.
-            returnValue += hLeft(CType(IIf(ldlR.RespirationCode = 0, "", ldlR.RespirationCode), String), 1)
+            returnValue += hLeft(CType(IIf(ldlR.LtcGradeCode = 0, "", ldlR.LtcGradeCode), String), 1)
         Else
             ' Six blanks stand for the four consciousness scores, orientation and respiration.
             returnValue += Space(6)
         End If
 
-        If ldlR.OrientationCode = 5 Then
+        If ldlR.LtcGradeApplicationCode = 5 Then
             For index As Integer = 1 To 8
-                Dim Num As Integer = ldlR.RespirationScores(index).ToString()
+                Dim Num As Integer = ldlR.LtcServiceFlags(index).ToString()
                 returnValue += hLeft(Num, 1)
             Next
         Else
             returnValue += Space(8)
         End If
 
-        If ldlR.OrientationCode = 2 Or ldlR.OrientationCode = 4 Then
-            returnValue += hLeft(ldlR.SwallowingCode, 1)
+        If ldlR.LtcGradeApplicationCode = 2 Or ldlR.LtcGradeApplicationCode = 4 Then
+            returnValue += hLeft(ldlR.LtcServiceIntentCode, 1)
         Else
             returnValue += Space(1)
         End If
@@ -73,13 +73,13 @@ Partial Module modLtcDRG
         If ldlR.Gubun = "1" Then
             ' Written without hLeft, so the field holds one byte only when the score is a single
             ' digit.
-            returnValue += CStr(ldlR.FeedingScores(1))
-            If ldlR.FeedingScores(1) = 1 Then
+            returnValue += CStr(ldlR.SocialScreeningFlags(1))
+            If ldlR.SocialScreeningFlags(1) = 1 Then
                 ' A first feeding score of 1 blanks the six follow-up items.
                 returnValue += Space(6)
             Else
                 For index As Integer = 2 To 7
-                    returnValue += hLeft(ldlR.FeedingScores(index), 1)
+                    returnValue += hLeft(ldlR.SocialScreeningFlags(index), 1)
                 Next
             End If
         Else
@@ -88,76 +88,76 @@ Partial Module modLtcDRG
 
         ' Every field from here to the excretion aid note depends on diet code "0"; otherwise it
         ' is blank or zero-filled at its full width.
-        returnValue += hLeft(ldlR.DietCode, 1)
-        returnValue += hLeft(CType(IIf(ldlR.DietCode = "0", ldlR.DietNote, ""), String), 1)
-        returnValue += hLeft(CType(IIf(ldlR.DietCode = "0", ldlR.ComplaintCode, ""), String), 1)
-        returnValue += hLeft(CType(IIf(ldlR.DietCode = "0", ldlR.ComplaintNote, ""), String), 1)
-        returnValue += hLeft(CType(IIf(ldlR.DietCode = "0", ldlR.ComplaintDetail, ""), String), 1)
-        returnValue += hLeft(CType(IIf(ldlR.DietCode = "0", ldlR.ComplaintSummary, ""), String), 1)
+        returnValue += hLeft(ldlR.ComaCode, 1)
+        returnValue += hLeft(CType(IIf(ldlR.ComaCode = "0", ldlR.DeliriumCode, ""), String), 1)
+        returnValue += hLeft(CType(IIf(ldlR.ComaCode = "0", ldlR.ShortTermMemoryCode, ""), String), 1)
+        returnValue += hLeft(CType(IIf(ldlR.ComaCode = "0", ldlR.DecisionMakingCode, ""), String), 1)
+        returnValue += hLeft(CType(IIf(ldlR.ComaCode = "0", ldlR.MakeUnderstoodCode, ""), String), 1)
+        returnValue += hLeft(CType(IIf(ldlR.ComaCode = "0", ldlR.VerbalExpressionCode, ""), String), 1)
         For index As Integer = 1 To 14
-            returnValue += hLeft(CType(IIf(ldlR.DietCode = "0", ldlR.ComplaintItems(index), ""), String), 1)
+            returnValue += hLeft(CType(IIf(ldlR.ComaCode = "0", ldlR.BehaviorSymptomFrequencies(index), ""), String), 1)
         Next
-        returnValue += hLeft(CType(IIf(ldlR.DietCode = "0", ldlR.SkinCode, ""), String), 1)
-        returnValue += hLeft(CType(IIf(ldlR.DietCode = "0" And ldlR.SkinCode = "1", Format(Val(ldlR.SkinScore), "00"), "00"), String), 2)
-        returnValue += hLeft(CType(IIf(ldlR.DietCode = "0" And ldlR.SkinCode = "1", ldlR.SkinNote, "00000000"), String), 8)
-        returnValue += hLeft(CType(IIf(ldlR.DietCode = "0", ldlR.ExcretionCode, ""), String), 1)
+        returnValue += hLeft(CType(IIf(ldlR.ComaCode = "0", ldlR.KmmseTestedCode, ""), String), 1)
+        returnValue += hLeft(CType(IIf(ldlR.ComaCode = "0" And ldlR.KmmseTestedCode = "1", Format(Val(ldlR.KmmseScore), "00"), "00"), String), 2)
+        returnValue += hLeft(CType(IIf(ldlR.ComaCode = "0" And ldlR.KmmseTestedCode = "1", ldlR.KmmseTestDate, "00000000"), String), 8)
+        returnValue += hLeft(CType(IIf(ldlR.ComaCode = "0", ldlR.CdrTestedCode, ""), String), 1)
         ' Drops the decimal point, so a rate of 2.5 becomes "25".
-        returnValue += hLeft(CType(IIf(ldlR.DietCode = "0" And ldlR.ExcretionCode = "1", Replace(Format(Val(ldlR.ExcretionRate), "0.0"), ".", ""), "00"), String), 2)
-        returnValue += hLeft(CType(IIf(ldlR.DietCode = "0" And ldlR.ExcretionCode = "1", ldlR.ExcretionNote, "00000000"), String), 8)
-        returnValue += hLeft(CType(IIf(ldlR.DietCode = "0", ldlR.ExcretionFrequency, ""), String), 1)
-        returnValue += hLeft(CType(IIf(ldlR.DietCode = "0" And ldlR.ExcretionFrequency = "1", ldlR.ExcretionAid, "0"), String), 1)
-        returnValue += hLeft(CType(IIf(ldlR.DietCode = "0" And ldlR.ExcretionFrequency = "1", ldlR.ExcretionAidNote, "00000000"), String), 8)
+        returnValue += hLeft(CType(IIf(ldlR.ComaCode = "0" And ldlR.CdrTestedCode = "1", Replace(Format(Val(ldlR.CdrScore), "0.0"), ".", ""), "00"), String), 2)
+        returnValue += hLeft(CType(IIf(ldlR.ComaCode = "0" And ldlR.CdrTestedCode = "1", ldlR.CdrTestDate, "00000000"), String), 8)
+        returnValue += hLeft(CType(IIf(ldlR.ComaCode = "0", ldlR.GdsTestedCode, ""), String), 1)
+        returnValue += hLeft(CType(IIf(ldlR.ComaCode = "0" And ldlR.GdsTestedCode = "1", ldlR.GdsScore, "0"), String), 1)
+        returnValue += hLeft(CType(IIf(ldlR.ComaCode = "0" And ldlR.GdsTestedCode = "1", ldlR.GdsTestDate, "00000000"), String), 8)
 
         For index As Integer = 1 To 10
             returnValue += hLeft(ldlR.ActivityScores(index), 1)
         Next
         returnValue += hLeft(ldlR.ActivityCode, 1)
 
-        returnValue += hLeft(ldlR.CognitionCode, 1)
-        returnValue += hLeft(ldlR.CognitionLevel, 1)
+        returnValue += hLeft(ldlR.BowelContinenceCode, 1)
+        returnValue += hLeft(ldlR.BladderContinenceCode, 1)
         For index As Integer = 1 To 8
-            returnValue += hLeft(ldlR.BehaviorScores(index), 1)
+            returnValue += hLeft(ldlR.ContinenceAidFlags(index), 1)
             ' The ten pairs of 8-digit notes and the 2-digit group code go between behaviour
             ' scores 7 and 8, not after the loop.
             If index = 7 Then
                 For index2 As Integer = 1 To 10
-                    returnValue += hLeft(Format(Val(ldlR.BehaviorGroupNotes1(index2)), "00000000"), 8)
-                    returnValue += hLeft(Format(Val(ldlR.BehaviorGroupNotes2(index2)), "00000000"), 8)
+                    returnValue += hLeft(Format(Val(ldlR.CatheterInsertDates(index2)), "00000000"), 8)
+                    returnValue += hLeft(Format(Val(ldlR.CatheterRemoveDates(index2)), "00000000"), 8)
                 Next
-                returnValue += hLeft(Format(ldlR.BehaviorGroupCode, "00"), 2)
+                returnValue += hLeft(Format(ldlR.CatheterOtherDays, "00"), 2)
             End If
         Next
-        returnValue += hLeft(ldlR.MoodScore, 1)
+        returnValue += hLeft(ldlR.VoidingDiaryCode, 1)
         ' The frequency is sent only when the mood score is 1; otherwise "00".
-        returnValue += If(ldlR.MoodScore = 1, hLeft(Format(ldlR.MoodFrequency, "00"), 2), "00")
+        returnValue += If(ldlR.VoidingDiaryCode = 1, hLeft(Format(ldlR.VoidingDiaryDays, "00"), 2), "00")
 
         For index As Integer = 1 To 28
-            returnValue += hLeft(ldlR.MedicationScores(index), 1)
+            returnValue += hLeft(ldlR.DiseaseFlags(index), 1)
             ' The dose and unit fields for A and B follow the first medication score, before score
             ' 2.
             If index = 1 Then
-                returnValue += hLeft(CType(IIf(ldlR.MedicationScores(1) = "1", ldlR.MedicationNameA, ""), String), 1)
-                returnValue += hLeft(CType(IIf(ldlR.MedicationScores(1) = "1" And ldlR.MedicationNameA = "1", Format(Val(ldlR.MedicationDoseA), "000"), "000"), String), 3)
-                returnValue += hLeft(CType(IIf(ldlR.MedicationScores(1) = "1" And ldlR.MedicationNameA = "1", Format(Val(ldlR.MedicationUnitA), "000"), "000"), String), 3)
-                returnValue += hLeft(CType(IIf(ldlR.MedicationScores(1) = "1", ldlR.MedicationNameB, ""), String), 1)
+                returnValue += hLeft(CType(IIf(ldlR.DiseaseFlags(1) = "1", ldlR.GlucoseTestCode, ""), String), 1)
+                returnValue += hLeft(CType(IIf(ldlR.DiseaseFlags(1) = "1" And ldlR.GlucoseTestCode = "1", Format(Val(ldlR.FastingGlucose), "000"), "000"), String), 3)
+                returnValue += hLeft(CType(IIf(ldlR.DiseaseFlags(1) = "1" And ldlR.GlucoseTestCode = "1", Format(Val(ldlR.PostprandialGlucose), "000"), "000"), String), 3)
+                returnValue += hLeft(CType(IIf(ldlR.DiseaseFlags(1) = "1", ldlR.HbA1cTestCode, ""), String), 1)
                 ' Dose B 1.5 formats as "01.5" and is sent as "015".
-                returnValue += hLeft(CType(IIf(ldlR.MedicationScores(1) = "1" And ldlR.MedicationNameB = "1", Replace(Format(Val(ldlR.MedicationDoseB), "00.0"), ".", ""), "000"), String), 3)
-                returnValue += hLeft(CType(IIf(ldlR.MedicationScores(1) = "1" And ldlR.MedicationNameB = "1", ldlR.MedicationUnitB, "00000000"), String), 8)
+                returnValue += hLeft(CType(IIf(ldlR.DiseaseFlags(1) = "1" And ldlR.HbA1cTestCode = "1", Replace(Format(Val(ldlR.HbA1cValue), "00.0"), ".", ""), "000"), String), 3)
+                returnValue += hLeft(CType(IIf(ldlR.DiseaseFlags(1) = "1" And ldlR.HbA1cTestCode = "1", ldlR.HbA1cTestDate, "00000000"), String), 8)
             End If
         Next
 
         For index As Integer = 1 To 8
-            returnValue += hLeft(ldlR.MedicationFrequencies(index), 1)
+            returnValue += hLeft(ldlR.NutritionDisorderFlags(index), 1)
         Next
         For index As Integer = 1 To 6
-            returnValue += hLeft(ldlR.NutritionScores(index), 1)
+            returnValue += hLeft(ldlR.HealthProblemFlags(index), 1)
             If index = 1 Then
                 ' The rate is written whatever the first nutrition score is; only the code and
                 ' count depend on it.
-                returnValue += hLeft(Replace(Format(ldlR.NutritionRate, "00.0"), ".", ""), 3)
-                If ldlR.NutritionScores(1) = 1 Then
-                    returnValue += hLeft(ldlR.NutritionCode, 1)
-                    returnValue += If(ldlR.NutritionCode = 1, hLeft(Format(ldlR.NutritionCount, "00"), 2), "00")
+                returnValue += hLeft(Replace(Format(ldlR.BodyTemperature, "00.0"), ".", ""), 3)
+                If ldlR.HealthProblemFlags(1) = 1 Then
+                    returnValue += hLeft(ldlR.FeverWorkupCode, 1)
+                    returnValue += If(ldlR.FeverWorkupCode = 1, hLeft(Format(ldlR.FeverDays, "00"), 2), "00")
                 Else
                     returnValue += Space(1)
                     returnValue += "00"
@@ -169,83 +169,83 @@ Partial Module modLtcDRG
         returnValue += hLeft(Format(ldlR.VasCode, "00"), 2)
         returnValue += hLeft(Format(ldlR.NrsCode, "00"), 2)
         returnValue += hLeft(ldlR.FpsCode, 1)
-        returnValue += hLeft(ldlR.PainReliefScore, 1)
-        returnValue += hLeft(ldlR.PainReliefNote, 1)
+        returnValue += hLeft(ldlR.PainTreatmentCode, 1)
+        returnValue += hLeft(ldlR.CancerPainTreatmentCode, 1)
 
-        returnValue += hLeft(ldlR.SkinRiskScore, 1)
-        returnValue += hLeft(ldlR.SkinRiskCode, 1)
+        returnValue += hLeft(ldlR.FallPast30DaysCode, 1)
+        returnValue += hLeft(ldlR.Fall31To180DaysCode, 1)
 
-        returnValue += hLeft(ldlR.WoundCode, 1)
+        returnValue += hLeft(ldlR.TerminalIllnessCode, 1)
 
-        returnValue += hLeft(ldlR.FallCode, 1)
-        returnValue += hLeft(ldlR.FallHistoryCode, 1)
+        returnValue += hLeft(ldlR.SwallowingDifficultyCode, 1)
+        returnValue += hLeft(ldlR.WeightMeasuredCode, 1)
         ' A rate of 12.5 formats as "012.5" and is sent as "0125".
-        returnValue += hLeft(Replace(Format(ldlR.FallHistoryRate, "000.0"), ".", ""), 4)
-        returnValue += hLeft(Format(Val(ldlR.FallHistoryNote), "00000000"), 8)
-        returnValue += hLeft(ldlR.FallRiskCode, 1)
-        returnValue += hLeft(ldlR.FallEnvironmentCode, 1)
-        returnValue += hLeft(Replace(Format(ldlR.FallEnvironmentRate, "000.0"), ".", ""), 4)
-        returnValue += hLeft(Format(Val(ldlR.FallEnvironmentNote), "00000000"), 8)
-        returnValue += hLeft(ldlR.RestraintCode, 1)
-        returnValue += hLeft(ldlR.RestraintDetail, 1)
-        returnValue += If(ldlR.RestraintDetail = 1, hLeft(Format(ldlR.RestraintNote, "00"), 2), "00")
+        returnValue += hLeft(Replace(Format(ldlR.BodyWeight, "000.0"), ".", ""), 4)
+        returnValue += hLeft(Format(Val(ldlR.WeightMeasureDate), "00000000"), 8)
+        returnValue += hLeft(ldlR.WeightLossCode, 1)
+        returnValue += hLeft(ldlR.HeightMeasuredCode, 1)
+        returnValue += hLeft(Replace(Format(ldlR.BodyHeight, "000.0"), ".", ""), 4)
+        returnValue += hLeft(Format(Val(ldlR.HeightMeasureDate), "00000000"), 8)
+        returnValue += hLeft(ldlR.ParenteralNutritionCode, 1)
+        returnValue += hLeft(ldlR.TubeFeedingDoneCode, 1)
+        returnValue += If(ldlR.TubeFeedingDoneCode = 1, hLeft(Format(ldlR.TubeFeedingDays, "00"), 2), "00")
         ' The two safety notes are sent when any restraint flag is 1; otherwise two blanks keep
         ' the width.
-        If ldlR.RestraintCode = 1 OrElse ldlR.RestraintScore = 1 OrElse ldlR.RestraintDetail = 1 Then
-            returnValue += hLeft(Val(ldlR.SafetyNoteA), 1)
-            returnValue += hLeft(Val(ldlR.SafetyNoteB), 1)
+        If ldlR.ParenteralNutritionCode = 1 OrElse ldlR.TubeFeedingCode = 1 OrElse ldlR.TubeFeedingDoneCode = 1 Then
+            returnValue += hLeft(Val(ldlR.CalorieIntakeCode), 1)
+            returnValue += hLeft(Val(ldlR.FluidIntakeCode), 1)
         Else
             returnValue += Space(2)
         End If
 
         For index As Integer = 1 To 4
-            returnValue += hLeft(Format(ldlR.NeedsScores(index), "00"), 2)
+            returnValue += hLeft(Format(ldlR.PressureUlcerCounts(index), "00"), 2)
         Next
 
         For index As Integer = 1 To 4
-            returnValue += hLeft(Format(ldlR.NeedsDetails(index), "00"), 2)
+            returnValue += hLeft(Format(ldlR.VascularUlcerCounts(index), "00"), 2)
         Next
-        returnValue += hLeft(ldlR.CarerCode, 1)
-        returnValue += hLeft(Format(Val(ldlR.CarerNote), "00000000"), 8)
-        returnValue += hLeft(ldlR.FamilyCode, 1)
+        returnValue += hLeft(ldlR.NewPressureUlcerCode, 1)
+        returnValue += hLeft(Format(Val(ldlR.NewPressureUlcerDate), "00000000"), 8)
+        returnValue += hLeft(ldlR.PressureUlcerHistoryCode, 1)
         For index As Integer = 1 To 5
-            returnValue += hLeft(ldlR.SupportScores(index), 1)
+            returnValue += hLeft(ldlR.OtherSkinProblemFlags(index), 1)
         Next
 
         For index As Integer = 1 To 8
-            returnValue += hLeft(ldlR.ServiceScores(index), 1)
+            returnValue += hLeft(ldlR.SkinTreatmentFlags(index), 1)
             ' Day code and note go after service score 4; end code and note go after score 5.
             If index = 4 Then
-                returnValue += hLeft(ldlR.ServiceDayCode, 1)
-                returnValue += hLeft(ldlR.ServiceDayNote, 1)
+                returnValue += hLeft(ldlR.UlcerDressingFootCode, 1)
+                returnValue += hLeft(ldlR.UlcerDressingNonFootCode, 1)
             End If
             If index = 5 Then
-                returnValue += hLeft(ldlR.ServiceEndCode, 1)
-                returnValue += hLeft(ldlR.ServiceEndNote, 1)
+                returnValue += hLeft(ldlR.OtherDressingFootCode, 1)
+                returnValue += hLeft(ldlR.OtherDressingNonFootCode, 1)
             End If
         Next
-        returnValue += hLeft(ldlR.DischargePlanCode, 1)
-        returnValue += hLeft(ldlR.DischargeReadiness, 1)
-        returnValue += hLeft(ldlR.DischargeTarget, 1)
-        returnValue += hLeft(ldlR.DischargeNotes, 1)
+        returnValue += hLeft(ldlR.InjectionFrequencyCode, 1)
+        returnValue += hLeft(ldlR.BpsdMedicationCode, 1)
+        returnValue += hLeft(ldlR.DementiaMedicationCode, 1)
+        returnValue += hLeft(ldlR.MedicationCountCode, 1)
 
         For index As Integer = 1 To 11
-            returnValue += hLeft(ldlR.ScoreRecords(index), 1)
+            returnValue += hLeft(ldlR.SpecialTreatmentFlags(index), 1)
             ' Extra fields follow scores 1, 5 and 9 inside the loop, so they sit between numbered
             ' scores.
             Select Case index
                 Case 1
-                    returnValue += If(ldlR.ScoreRecords(index) = 1, hLeft(Format(ldlR.ScoreRecordCode, "00"), 2), "00")
+                    returnValue += If(ldlR.SpecialTreatmentFlags(index) = 1, hLeft(Format(ldlR.IvMedicationDays, "00"), 2), "00")
                 Case 5
-                    returnValue += hLeft(Replace(Format(ldlR.ScoreRecordRate, "000.0"), ".", ""), 4)
-                    returnValue += hLeft(Format(ldlR.ScoreRecordNote, "00"), 2)
+                    returnValue += hLeft(Replace(Format(ldlR.OxygenSaturation, "000.0"), ".", ""), 4)
+                    returnValue += hLeft(Format(ldlR.OxygenDays, "00"), 2)
                 Case 9
-                    returnValue += hLeft(ldlR.ScoreRecordFlag1, 1)
-                    returnValue += hLeft(ldlR.ScoreRecordFlag2, 1)
+                    returnValue += hLeft(ldlR.VentilatorPersonalCode, 1)
+                    returnValue += hLeft(ldlR.VentilatorHospitalCode, 1)
             End Select
         Next
 
-        returnValue += hLeft(ldlR.SummaryCode, 1)
+        returnValue += hLeft(ldlR.RehabTherapyDays, 1)
         ' Twelve bytes hold fewer than twelve double-byte characters.
         returnValue += hLeft(ldlR.doctorName, 12)
         returnValue += hLeft(ldlR.Tester, 12)

@@ -63,80 +63,80 @@ Partial Public Class userSpread_환자평가표
                 If .Gubun = "1" Then
                     oSet("A6", Format(Val(.Ymd), "0000년 00월 00일"))
                     oSet("A7_" & Val(.Stay), "▣")
-                    oSet("A8_" & Val(.Career), "▣")
+                    oSet("A8_" & Val(.EducationLevelCode), "▣")
                 End If
                 oSet("A9_H", CStr(.BPHigh))
                 oSet("A9_L", CStr(.BPLow))
                 If .Gubun = "1" Then
-                    oSet("A10a_" & (.ConsciousnessScores(1)), "▣")
-                    oSet("A10b_" & (.ConsciousnessScores(2)), "▣")
-                    oSet("A10c_" & (.ConsciousnessScores(3)), "▣")
-                    oSet("A10d_" & (.ConsciousnessScores(4)), "▣")
-                    oSet("A11_" & CStr(.OrientationCode), "▣")
-                    If .OrientationCode = 5 Then
-                        oSet("A12a_" & CStr(.RespirationCode), "▣")
+                    oSet("A10a_" & (.HealthHabitFlags(1)), "▣")
+                    oSet("A10b_" & (.HealthHabitFlags(2)), "▣")
+                    oSet("A10c_" & (.HealthHabitFlags(3)), "▣")
+                    oSet("A10d_" & (.HealthHabitFlags(4)), "▣")
+                    oSet("A11_" & CStr(.LtcGradeApplicationCode), "▣")
+                    If .LtcGradeApplicationCode = 5 Then
+                        oSet("A12a_" & CStr(.LtcGradeCode), "▣")
                         For iCnt = 1 To 8
-                            If .RespirationScores(iCnt) = 1 Then oSet("A12b_" & CStr(iCnt), "▣")
+                            If .LtcServiceFlags(iCnt) = 1 Then oSet("A12b_" & CStr(iCnt), "▣")
                         Next
                     End If
-                    If (.OrientationCode = 2) Or (.OrientationCode = 4) Then oSet("A13_" & (.SwallowingCode), "▣")
+                    If (.LtcGradeApplicationCode = 2) Or (.LtcGradeApplicationCode = 4) Then oSet("A13_" & (.LtcServiceIntentCode), "▣")
 
-                    oSet("A14a_" & CStr(.FeedingScores(1)), "▣")
+                    oSet("A14a_" & CStr(.SocialScreeningFlags(1)), "▣")
                     ' The item details show only when the first score is 0. Item 1 rewrites A14a
                     ' with the same value.
-                    If .FeedingScores(1) = 0 Then
+                    If .SocialScreeningFlags(1) = 0 Then
                         For iCnt = 1 To 7
-                            oSet("A14" & listTag(iCnt) & "_" & CStr(.FeedingScores(iCnt)), "▣")
+                            oSet("A14" & listTag(iCnt) & "_" & CStr(.SocialScreeningFlags(iCnt)), "▣")
                         Next
                     End If
                 End If
-                oSet("B1_" & (.DietCode), "▣")
-                oSet("B2_" & (.DietNote), "▣")
+                oSet("B1_" & (.ComaCode), "▣")
+                oSet("B2_" & (.DeliriumCode), "▣")
 
-                ' Section C is left blank when DietCode is "1".
-                If .DietCode <> "1" Then
-                    oSet("C1_" & CStr(Val(.ComplaintCode)), "▣")
-                    oSet("C2_" & CStr(Val(.ComplaintNote)), "▣")
-                    oSet("C3_" & CStr(Val(.ComplaintDetail)), "▣")
-                    oSet("C4_" & CStr(Val(.ComplaintSummary)), "▣")
+                ' Section C is left blank when ComaCode is "1".
+                If .ComaCode <> "1" Then
+                    oSet("C1_" & CStr(Val(.ShortTermMemoryCode)), "▣")
+                    oSet("C2_" & CStr(Val(.DecisionMakingCode)), "▣")
+                    oSet("C3_" & CStr(Val(.MakeUnderstoodCode)), "▣")
+                    oSet("C4_" & CStr(Val(.VerbalExpressionCode)), "▣")
                     For iCnt = 1 To 14
-                        oSet("C5" & listTag(iCnt) & "_" & CStr(.ComplaintItems(iCnt)), "√")
+                        oSet("C5" & listTag(iCnt) & "_" & CStr(.BehaviorSymptomFrequencies(iCnt)), "√")
                     Next
-                    oSet("C6a_" & CStr(Val(.SkinCode)), "▣")
-                    oSet("C6b_1", CStr(.SkinScore))
+                    oSet("C6a_" & CStr(Val(.KmmseTestedCode)), "▣")
+                    oSet("C6b_1", CStr(.KmmseScore))
                     ' Empty notes are skipped so no all-zero date is printed. The same applies to
                     ' every later "<> """ check before Format.
-                    If .SkinNote <> "" Then oSet("C6b_2", Format(Val(.SkinNote), "0000년 00월 00일"))
-                    oSet("C7a_" & CStr(Val(.ExcretionCode)), "▣")
-                    oSet("C7b_1", CStr(.ExcretionRate))
-                    If .ExcretionNote <> "" Then oSet("C7b_2", Format(Val(.ExcretionNote), "0000년 00월 00일"))
-                    oSet("C7c_" & CStr(Val(.ExcretionFrequency)), "▣")
-                    oSet("C7d_1", CStr(.ExcretionAid))
-                    If .ExcretionAidNote <> "" Then oSet("C7d_2", Format(Val(.ExcretionAidNote), "0000년 00월 00일"))
+                    If .KmmseTestDate <> "" Then oSet("C6b_2", Format(Val(.KmmseTestDate), "0000년 00월 00일"))
+                    oSet("C7a_" & CStr(Val(.CdrTestedCode)), "▣")
+                    oSet("C7b_1", CStr(.CdrScore))
+                    If .CdrTestDate <> "" Then oSet("C7b_2", Format(Val(.CdrTestDate), "0000년 00월 00일"))
+                    oSet("C7c_" & CStr(Val(.GdsTestedCode)), "▣")
+                    oSet("C7d_1", CStr(.GdsScore))
+                    If .GdsTestDate <> "" Then oSet("C7d_2", Format(Val(.GdsTestDate), "0000년 00월 00일"))
                 End If
 
                 For iCnt = 1 To 10
                     oSet("D" & CStr(iCnt) & "_" & CStr(.ActivityScores(iCnt)), "√")
                 Next
                 oSet("D11_" & (.ActivityCode), "▣")
-                oSet("E1_" & (.CognitionCode), "▣")
-                oSet("E2_" & (.CognitionLevel), "▣")
+                oSet("E1_" & (.BowelContinenceCode), "▣")
+                oSet("E2_" & (.BladderContinenceCode), "▣")
                 For iCnt = 1 To 8
-                    If .BehaviorScores(iCnt) = 1 Then
+                    If .ContinenceAidFlags(iCnt) = 1 Then
                         oSet("E3_" & listTag(iCnt), "▣")
                         If iCnt = 7 Then
                             ' Versions from "092" on store up to ten date pairs plus a group code
                             ' for item 7. Older ones store one date.
                             If Trim(.Version) >= "092" Then
                                 For jCnt = 1 To 10
-                                    If Trim(.BehaviorGroupNotes1(jCnt)) <> "" Then oSet("E3_g_" & jCnt & "_1", Format(Val(.BehaviorGroupNotes1(jCnt)), "0000-00-00"))
-                                    If Trim(.BehaviorGroupNotes2(jCnt)) <> "" Then oSet("E3_g_" & jCnt & "_2", Format(Val(.BehaviorGroupNotes2(jCnt)), "0000-00-00"))
+                                    If Trim(.CatheterInsertDates(jCnt)) <> "" Then oSet("E3_g_" & jCnt & "_1", Format(Val(.CatheterInsertDates(jCnt)), "0000-00-00"))
+                                    If Trim(.CatheterRemoveDates(jCnt)) <> "" Then oSet("E3_g_" & jCnt & "_2", Format(Val(.CatheterRemoveDates(jCnt)), "0000-00-00"))
                                 Next
                                 ' Format pads the code to two digits, so 5 prints "05". Zero or
                                 ' negative codes leave the cell blank.
-                                If .BehaviorGroupCode > 0 Then oSet("E3_g_11", Format(.BehaviorGroupCode, "00"))
+                                If .CatheterOtherDays > 0 Then oSet("E3_g_11", Format(.CatheterOtherDays, "00"))
                             Else
-                                If .BehaviorGroupNote <> "" Then oSet("E3g_1", Format(Val(.BehaviorGroupNote), "0000년 00월 00일"))
+                                If .CatheterInsertDate <> "" Then oSet("E3g_1", Format(Val(.CatheterInsertDate), "0000년 00월 00일"))
                             End If
                         End If
                     End If
@@ -145,38 +145,38 @@ Partial Public Class userSpread_환자평가표
                 ' only while versions keep the same zero-padded width.
                 If .Version >= "091" Then
 
-                    oSet("E4a_" & (.MoodScore), "▣")
-                    If .MoodScore = 1 Then
-                        oSet("E4_b", CStr(.MoodFrequency))
+                    oSet("E4a_" & (.VoidingDiaryCode), "▣")
+                    If .VoidingDiaryCode = 1 Then
+                        oSet("E4_b", CStr(.VoidingDiaryDays))
                     End If
                 Else
-                    oSet("E4_" & (.MoodCode), "▣")
+                    oSet("E4_" & (.VoidingDiaryCode090), "▣")
                 End If
 
                 For iCnt = 1 To 28
-                    If .MedicationScores(iCnt) = 1 Then oSet("F1_" & listTag(iCnt), "▣")
+                    If .DiseaseFlags(iCnt) = 1 Then oSet("F1_" & listTag(iCnt), "▣")
                     ' The F1a detail cells are written on every call, whether item 1 is ticked or
                     ' not.
                     If iCnt = 1 Then
-                        oSet("F1a1a_" & CStr(Val(.MedicationNameA)), "▣")
-                        oSet("F1a1b_1", CStr(.MedicationDoseA))
-                        oSet("F1a1b_2", CStr(.MedicationUnitA))
-                        oSet("F1a2a_" & CStr(Val(.MedicationNameB)), "▣")
-                        oSet("F1a2b_1", CStr(.MedicationDoseB))
-                        If .MedicationUnitB <> "" Then oSet("F1a2b_2", Format(Val(.MedicationUnitB), "0000년 00월 00일"))
+                        oSet("F1a1a_" & CStr(Val(.GlucoseTestCode)), "▣")
+                        oSet("F1a1b_1", CStr(.FastingGlucose))
+                        oSet("F1a1b_2", CStr(.PostprandialGlucose))
+                        oSet("F1a2a_" & CStr(Val(.HbA1cTestCode)), "▣")
+                        oSet("F1a2b_1", CStr(.HbA1cValue))
+                        If .HbA1cTestDate <> "" Then oSet("F1a2b_2", Format(Val(.HbA1cTestDate), "0000년 00월 00일"))
                     End If
                 Next
 
                 For iCnt = 1 To 8
-                    If .MedicationFrequencies(iCnt) = 1 Then oSet("F2_" & listTag(iCnt), "▣")
+                    If .NutritionDisorderFlags(iCnt) = 1 Then oSet("F2_" & listTag(iCnt), "▣")
                 Next
 
                 For iCnt = 1 To 7
-                    If .NutritionScores(iCnt) = 1 Then oSet("G1_" & listTag(iCnt), "▣")
+                    If .HealthProblemFlags(iCnt) = 1 Then oSet("G1_" & listTag(iCnt), "▣")
                     If iCnt = 1 Then
-                        oSet("G1a1", CStr(.NutritionRate))
-                        oSet("G1a2_" & CStr(Val(.NutritionCode)), "▣")
-                        If .Version >= "091" Then oSet("G1a_3", CStr(.NutritionCount))
+                        oSet("G1a1", CStr(.BodyTemperature))
+                        oSet("G1a2_" & CStr(Val(.FeverWorkupCode)), "▣")
+                        If .Version >= "091" Then oSet("G1a_3", CStr(.FeverDays))
                     End If
                 Next
 
@@ -186,89 +186,89 @@ Partial Public Class userSpread_환자평가표
                 oSet("G2b_3", CStr(.FpsCode))
 
                 If .Version >= "091" Then
-                    oSet("G2c1_" & CStr(.PainReliefScore), "▣")
-                    oSet("G2c2_" & CStr(.PainReliefNote), "▣")
+                    oSet("G2c1_" & CStr(.PainTreatmentCode), "▣")
+                    oSet("G2c2_" & CStr(.CancerPainTreatmentCode), "▣")
                 Else
                     oSet("G2c_" & CStr(.PainReliefCode), "▣")
                 End If
 
-                oSet("G3a_" & CStr(.SkinRiskScore), "▣")
-                oSet("G3b_" & CStr(.SkinRiskCode), "▣")
-                oSet("G4_" & CStr(.WoundCode), "▣")
+                oSet("G3a_" & CStr(.FallPast30DaysCode), "▣")
+                oSet("G3b_" & CStr(.Fall31To180DaysCode), "▣")
+                oSet("G4_" & CStr(.TerminalIllnessCode), "▣")
 
-                oSet("H1_" & CStr(.FallCode), "▣")
-                oSet("H21a_" & CStr(.FallHistoryCode), "▣")
-                oSet("H21b_1", CStr(.FallHistoryRate))
-                If .FallHistoryNote <> "" Then oSet("H21b_2", Format(Val(.FallHistoryNote), "0000년 00월 00일"))
-                oSet("H22_" & CStr(.FallRiskCode), "▣")
-                oSet("H23a_" & CStr(.FallEnvironmentCode), "▣")
-                oSet("H23b_1", CStr(.FallEnvironmentRate))
-                If .FallEnvironmentNote <> "" Then oSet("H23b_2", Format(Val(.FallEnvironmentNote), "0000년 00월 00일"))
-                oSet("H3a_" & CStr(.RestraintCode), "▣")
+                oSet("H1_" & CStr(.SwallowingDifficultyCode), "▣")
+                oSet("H21a_" & CStr(.WeightMeasuredCode), "▣")
+                oSet("H21b_1", CStr(.BodyWeight))
+                If .WeightMeasureDate <> "" Then oSet("H21b_2", Format(Val(.WeightMeasureDate), "0000년 00월 00일"))
+                oSet("H22_" & CStr(.WeightLossCode), "▣")
+                oSet("H23a_" & CStr(.HeightMeasuredCode), "▣")
+                oSet("H23b_1", CStr(.BodyHeight))
+                If .HeightMeasureDate <> "" Then oSet("H23b_2", Format(Val(.HeightMeasureDate), "0000년 00월 00일"))
+                oSet("H3a_" & CStr(.ParenteralNutritionCode), "▣")
                 If .Version >= "091" Then
-                    oSet("H3b1_" & CStr(.RestraintDetail), "▣")
-                    If .RestraintDetail = 1 Then oSet("H3b_2", CStr(.RestraintNote))
+                    oSet("H3b1_" & CStr(.TubeFeedingDoneCode), "▣")
+                    If .TubeFeedingDoneCode = 1 Then oSet("H3b_2", CStr(.TubeFeedingDays))
                 Else
-                    oSet("H3b_" & CStr(.RestraintScore), "▣")
+                    oSet("H3b_" & CStr(.TubeFeedingCode), "▣")
                 End If
-                oSet("H4a_" & CStr(.SafetyNoteA), "▣")
-                oSet("H4b_" & CStr(.SafetyNoteB), "▣")
+                oSet("H4a_" & CStr(.CalorieIntakeCode), "▣")
+                oSet("H4b_" & CStr(.FluidIntakeCode), "▣")
                 For iCnt = 1 To 4
                     ' Scores and details are written as text rather than as ticks.
-                    oSet("I1a_" & CStr(iCnt), CStr(.NeedsScores(iCnt)))
-                    oSet("I1b_" & CStr(iCnt), CStr(.NeedsDetails(iCnt)))
+                    oSet("I1a_" & CStr(iCnt), CStr(.PressureUlcerCounts(iCnt)))
+                    oSet("I1b_" & CStr(iCnt), CStr(.VascularUlcerCounts(iCnt)))
                 Next
-                oSet("I2a_" & .CarerCode, "▣")
-                If .CarerNote <> "" Then oSet("I2b", Format(Val(.CarerNote), "0000년 00월 00일"))
-                oSet("I3_" & .FamilyCode, "▣")
+                oSet("I2a_" & .NewPressureUlcerCode, "▣")
+                If .NewPressureUlcerDate <> "" Then oSet("I2b", Format(Val(.NewPressureUlcerDate), "0000년 00월 00일"))
+                oSet("I3_" & .PressureUlcerHistoryCode, "▣")
                 For iCnt = 1 To 5
-                    If .SupportScores(iCnt) = 1 Then oSet("I4_" & listTag(iCnt), "▣")
+                    If .OtherSkinProblemFlags(iCnt) = 1 Then oSet("I4_" & listTag(iCnt), "▣")
                 Next
 
                 For iCnt = 1 To 8
-                    If .ServiceScores(iCnt) = 1 Then oSet("I5_" & listTag(iCnt), "▣")
+                    If .SkinTreatmentFlags(iCnt) = 1 Then oSet("I5_" & listTag(iCnt), "▣")
                     ' The sub-ticks for items 4 and 5 depend on their own flags, not on whether
                     ' the item itself is ticked.
                     If iCnt = 4 Then
-                        If .ServiceDayCode = 1 Then oSet("I5d_1", "▣")
-                        If .ServiceDayNote = 1 Then oSet("I5d_2", "▣")
+                        If .UlcerDressingFootCode = 1 Then oSet("I5d_1", "▣")
+                        If .UlcerDressingNonFootCode = 1 Then oSet("I5d_2", "▣")
                     End If
                     If iCnt = 5 Then
-                        If .ServiceEndCode = 1 Then oSet("I5e_1", "▣")
-                        If .ServiceEndNote = 1 Then oSet("I5e_2", "▣")
+                        If .OtherDressingFootCode = 1 Then oSet("I5e_1", "▣")
+                        If .OtherDressingNonFootCode = 1 Then oSet("I5e_2", "▣")
                     End If
                 Next
-                oSet("J1_" & .DischargePlanCode, "▣")
-                oSet("J2_" & .DischargeReadiness, "▣")
-                oSet("J3_" & .DischargeTarget, "▣")
-                oSet("J4_" & .DischargeNotes, "▣")
+                oSet("J1_" & .InjectionFrequencyCode, "▣")
+                oSet("J2_" & .BpsdMedicationCode, "▣")
+                oSet("J3_" & .DementiaMedicationCode, "▣")
+                oSet("J4_" & .MedicationCountCode, "▣")
 
                 For iCnt = 1 To 12
-                    If .ScoreRecords(iCnt) = 1 Then
+                    If .SpecialTreatmentFlags(iCnt) = 1 Then
                         oSet("K1_" & listTag(iCnt), "▣")
                         ' Rewritten with the same value for every ticked item.
-                        If .Version >= "091" Then oSet("K1a_1", CStr(.ScoreRecordCode))
+                        If .Version >= "091" Then oSet("K1a_1", CStr(.IvMedicationDays))
                     End If
                     If iCnt = 5 Then
-                        oSet("K1e_1", CStr(.ScoreRecordRate))
-                        oSet("K1e_2", CStr(.ScoreRecordNote))
+                        oSet("K1e_1", CStr(.OxygenSaturation))
+                        oSet("K1e_2", CStr(.OxygenDays))
                     End If
                     ' From "091" on, the two sub-ticks belong to item 9. Before that, they belong
                     ' to item 10.
                     If .Version >= "091" Then
                         If iCnt = 9 Then
-                            If .ScoreRecordFlag1 = 1 Then oSet("K1i_1", "▣")
-                            If .ScoreRecordFlag2 = 1 Then oSet("K1i_2", "▣")
+                            If .VentilatorPersonalCode = 1 Then oSet("K1i_1", "▣")
+                            If .VentilatorHospitalCode = 1 Then oSet("K1i_2", "▣")
                         End If
                     Else
                         If iCnt = 10 Then
-                            If .ScoreRecordMark1 = 1 Then oSet("K1j_1", "▣")
-                            If .ScoreRecordMark2 = 1 Then oSet("K1j_2", "▣")
+                            If .VentilatorPersonalCode090 = 1 Then oSet("K1j_1", "▣")
+                            If .VentilatorHospitalCode090 = 1 Then oSet("K1j_2", "▣")
                         End If
                     End If
 
                 Next
-                oSet("K2", CStr(.SummaryCode))
+                oSet("K2", CStr(.RehabTherapyDays))
 
                 oSet("의사", .doctorName)
                 ' A signature cell stays empty and keeps its cell type when no image is present.

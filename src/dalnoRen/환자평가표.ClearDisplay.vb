@@ -262,16 +262,16 @@ Partial Public Class 환자평가표
         ' slot 7 are then moved to slots 23 and 5. Both statements after Then belong to the
         ' single-line If, so slot 28 or slot 7 is cleared only when it was 1.
         If nRepeat And Trim(ldlR.Version) = "090" Then
-            ldlR.MedicationScores(23) = 0 '재활치료 받고 있지 않음 1 (으)로 바로 체크되는 것을 방지
-            ldlR.MedicationScores(24) = 0 '재활치료 받고 있지 않음 2
-            ldlR.MedicationScores(25) = 0 '재활치료 받고 있지 않음 3
-            ldlR.MedicationScores(26) = 0 '재활치료 받고 있지 않음 4
-            ldlR.MedicationScores(27) = 0 '재활치료 받고 있지 않음 5
-            If ldlR.MedicationScores(28) = 1 Then ldlR.MedicationScores(23) = 1 : ldlR.MedicationScores(28) = 0 '환자에서 '재활치료 받고 있지 않음 1' 이 체크되어있으면 '재가에서 '재활치료  않음 1' 이 체크되도록 변환
+            ldlR.DiseaseFlags(23) = 0 '재활치료 받고 있지 않음 1 (으)로 바로 체크되는 것을 방지
+            ldlR.DiseaseFlags(24) = 0 '재활치료 받고 있지 않음 2
+            ldlR.DiseaseFlags(25) = 0 '재활치료 받고 있지 않음 3
+            ldlR.DiseaseFlags(26) = 0 '재활치료 받고 있지 않음 4
+            ldlR.DiseaseFlags(27) = 0 '재활치료 받고 있지 않음 5
+            If ldlR.DiseaseFlags(28) = 1 Then ldlR.DiseaseFlags(23) = 1 : ldlR.DiseaseFlags(28) = 0 '환자에서 '재활치료 받고 있지 않음 1' 이 체크되어있으면 '재가에서 '재활치료  않음 1' 이 체크되도록 변환
 
-            ldlR.NutritionScores(5) = 0  '미사용번호로 바로 체크되는 것을 방지, 이행 추가
-            If ldlR.NutritionScores(7) = 1 Then ldlR.NutritionScores(5) = 1 : ldlR.NutritionScores(7) = 0 '환자에서 '이행 1'이 체크되어있으면 재가에서 '이행 1'이 체크되도록 변환
-            ldlR.NutritionScores(6) = 0  '미사용번호로 바로 체크되는 것을 방지, 재활 추가
+            ldlR.HealthProblemFlags(5) = 0  '미사용번호로 바로 체크되는 것을 방지, 이행 추가
+            If ldlR.HealthProblemFlags(7) = 1 Then ldlR.HealthProblemFlags(5) = 1 : ldlR.HealthProblemFlags(7) = 0 '환자에서 '이행 1'이 체크되어있으면 재가에서 '이행 1'이 체크되도록 변환
+            ldlR.HealthProblemFlags(6) = 0  '미사용번호로 바로 체크되는 것을 방지, 재활 추가
         End If
 
         ' A CompareLoad call leaves the change checkbox and the begin date on the form unchanged.
@@ -292,26 +292,26 @@ Partial Public Class 환자평가표
         If Trim(ldlR.Gubun) = "1" Then    '신규일때만
             Opt("A7")(ldlR.Stay).Checked = True
 
-            Opt("A8")(ldlR.Career).Checked = True
+            Opt("A8")(ldlR.EducationLevelCode).Checked = True
         End If
 
         txtA9H.Text = ldlR.BPHigh
         txtA9L.Text = ldlR.BPLow
 
-        Opt("B1")(ldlR.DietCode).Checked = True '의식명료여부
-        ' B2 through C6 are read only when DietCode is 0. For other codes those items keep their
+        Opt("B1")(ldlR.ComaCode).Checked = True '의식명료여부
+        ' B2 through C6 are read only when ComaCode is 0. For other codes those items keep their
         ' cleared defaults.
-        If ldlR.DietCode = 0 Then
-            Opt("B2")(ldlR.DietNote).Checked = True
-            Opt("C1")(ldlR.ComplaintCode).Checked = True
-            Opt("C2")(ldlR.ComplaintNote).Checked = True
-            Opt("C3")(ldlR.ComplaintDetail).Checked = True
-            Opt("C4")(ldlR.ComplaintSummary).Checked = True
-            ' ComplaintItems is 1-based and element jj goes to row jj-1. Values 1-3 map to columns
-            ' 2-4, and anything else maps to column 1. For example, ComplaintItems(3) = 2 checks
+        If ldlR.ComaCode = 0 Then
+            Opt("B2")(ldlR.DeliriumCode).Checked = True
+            Opt("C1")(ldlR.ShortTermMemoryCode).Checked = True
+            Opt("C2")(ldlR.DecisionMakingCode).Checked = True
+            Opt("C3")(ldlR.MakeUnderstoodCode).Checked = True
+            Opt("C4")(ldlR.VerbalExpressionCode).Checked = True
+            ' BehaviorSymptomFrequencies is 1-based and element jj goes to row jj-1. Values 1-3 map to columns
+            ' 2-4, and anything else maps to column 1. For example, BehaviorSymptomFrequencies(3) = 2 checks
             ' row 2, column 3.
-            For jj = 1 To UBound(ldlR.ComplaintItems)
-                Select Case ldlR.ComplaintItems(jj)
+            For jj = 1 To UBound(ldlR.BehaviorSymptomFrequencies)
+                Select Case ldlR.BehaviorSymptomFrequencies(jj)
                     Case 1 : dd = 2
                     Case 2 : dd = 3
                     Case 3 : dd = 4
@@ -319,10 +319,10 @@ Partial Public Class 환자평가표
                 End Select
                 sprC5.Sheets(0).Cells(jj - 1, dd).Value = True
             Next
-            Opt("C6a")(ldlR.SkinCode).Checked = True
-            If ldlR.SkinCode = 1 Then
-                txtC6b_1.Text = ldlR.SkinScore
-                dtiC6b_2.Text = Set_Date(ldlR.SkinNote)
+            Opt("C6a")(ldlR.KmmseTestedCode).Checked = True
+            If ldlR.KmmseTestedCode = 1 Then
+                txtC6b_1.Text = ldlR.KmmseScore
+                dtiC6b_2.Text = Set_Date(ldlR.KmmseTestDate)
             End If
         End If
 
@@ -339,29 +339,29 @@ Partial Public Class 환자평가표
             sprD.Sheets(0).Cells(kk - 1, dd).Value = True
         Next
         Opt("D11")(ldlR.ActivityCode).Checked = True
-        Opt("D12a")(ldlR.TransferCode).Checked = True
-        Opt("D12b")(ldlR.TransferScore).Checked = True
-        Opt("D12c")(ldlR.TransferAid).Checked = True
+        Opt("D12a")(ldlR.AdlImprovableCode).Checked = True
+        Opt("D12b")(ldlR.AdlSlowButAbleCode).Checked = True
+        Opt("D12c")(ldlR.AdlAmPmVariesCode).Checked = True
 
-        Opt("E1")(ldlR.CognitionCode).Checked = True '인지 능력
-        Opt("E2")(ldlR.CognitionLevel).Checked = True '말하기
-        ChkDisplay(GetCheckBoxesByGroup("E3"), ldlR.BehaviorScores)
-        ChkDisplay(GetCheckBoxesByGroup("F1"), ldlR.MedicationScores)
+        Opt("E1")(ldlR.BowelContinenceCode).Checked = True '인지 능력
+        Opt("E2")(ldlR.BladderContinenceCode).Checked = True '말하기
+        ChkDisplay(GetCheckBoxesByGroup("E3"), ldlR.ContinenceAidFlags)
+        ChkDisplay(GetCheckBoxesByGroup("F1"), ldlR.DiseaseFlags)
         'F1-a1
-        If ldlR.MedicationScores(1) = 1 Then
-            Opt("F1a1a")(ldlR.MedicationNameA).Checked = True
-            If ldlR.MedicationNameA = 1 Then
-                txtF1a1b_1.Text = ldlR.MedicationDoseA
-                txtF1a1b_2.Text = ldlR.MedicationUnitA
+        If ldlR.DiseaseFlags(1) = 1 Then
+            Opt("F1a1a")(ldlR.GlucoseTestCode).Checked = True
+            If ldlR.GlucoseTestCode = 1 Then
+                txtF1a1b_1.Text = ldlR.FastingGlucose
+                txtF1a1b_2.Text = ldlR.PostprandialGlucose
             End If
-            Opt("F1a2a")(ldlR.MedicationNameB).Checked = True
-            If ldlR.MedicationNameB = 1 Then
-                txtF1a2b_1.Text = ldlR.MedicationDoseB
-                dtiF1a2b_2.Text = Set_Date(ldlR.MedicationUnitB)
+            Opt("F1a2a")(ldlR.HbA1cTestCode).Checked = True
+            If ldlR.HbA1cTestCode = 1 Then
+                txtF1a2b_1.Text = ldlR.HbA1cValue
+                dtiF1a2b_2.Text = Set_Date(ldlR.HbA1cTestDate)
             End If
         End If
-        ChkDisplay(GetCheckBoxesByGroup("F2"), ldlR.MedicationFrequencies)
-        ChkDisplay(GetCheckBoxesByGroup("G1"), ldlR.NutritionScores)
+        ChkDisplay(GetCheckBoxesByGroup("F2"), ldlR.NutritionDisorderFlags)
+        ChkDisplay(GetCheckBoxesByGroup("G1"), ldlR.HealthProblemFlags)
         For kk As Integer = 1 To UBound(ldlR.PainScores)
             Select Case ldlR.PainScores(kk)
                 Case 1 : dd = 2
@@ -370,58 +370,58 @@ Partial Public Class 환자평가표
             End Select
             sprG2.Sheets(0).Cells(kk - 1, dd).Value = True
         Next
-        Opt("G3a")(ldlR.SkinRiskScore).Checked = True
-        Opt("G3b")(ldlR.SkinRiskCode).Checked = True
-        Opt("G4")(ldlR.WoundCode).Checked = True
-        Opt("H1")(ldlR.FallCode).Checked = True
-        Opt("H21a")(ldlR.FallHistoryCode).Checked = True
-        ' The fall count and date are read only when FallHistoryCode is 1.
-        If ldlR.FallHistoryCode = 1 Then
-            txtH21b_1.Text = ldlR.FallHistoryRate
-            dtiH21b_2.Text = Set_Date(ldlR.FallHistoryNote)
+        Opt("G3a")(ldlR.FallPast30DaysCode).Checked = True
+        Opt("G3b")(ldlR.Fall31To180DaysCode).Checked = True
+        Opt("G4")(ldlR.TerminalIllnessCode).Checked = True
+        Opt("H1")(ldlR.SwallowingDifficultyCode).Checked = True
+        Opt("H21a")(ldlR.WeightMeasuredCode).Checked = True
+        ' The fall count and date are read only when WeightMeasuredCode is 1.
+        If ldlR.WeightMeasuredCode = 1 Then
+            txtH21b_1.Text = ldlR.BodyWeight
+            dtiH21b_2.Text = Set_Date(ldlR.WeightMeasureDate)
         End If
-        Opt("H22")(ldlR.FallRiskCode).Checked = True
-        Opt("H3a")(ldlR.RestraintCode).Checked = True
-        Opt("H3b")(ldlR.RestraintScore).Checked = True
+        Opt("H22")(ldlR.WeightLossCode).Checked = True
+        Opt("H3a")(ldlR.ParenteralNutritionCode).Checked = True
+        Opt("H3b")(ldlR.TubeFeedingCode).Checked = True
         ' H4a and H4b are filled when either restraint value is 1. Otherwise they keep their
         ' cleared defaults.
-        If ldlR.RestraintCode = 1 Or ldlR.RestraintScore = 1 Then
-            Opt("H4a")(ldlR.SafetyNoteA).Checked = True
-            Opt("H4b")(ldlR.SafetyNoteB).Checked = True
+        If ldlR.ParenteralNutritionCode = 1 Or ldlR.TubeFeedingCode = 1 Then
+            Opt("H4a")(ldlR.CalorieIntakeCode).Checked = True
+            Opt("H4b")(ldlR.FluidIntakeCode).Checked = True
         End If
-        ' Row 0 takes NeedsScores and row 1 takes NeedsDetails. Columns 1-4 take elements 1-4, and
+        ' Row 0 takes PressureUlcerCounts and row 1 takes VascularUlcerCounts. Columns 1-4 take elements 1-4, and
         ' element 0 is never shown.
         For kk As Integer = 0 To 1
-            Dim arrI1 As Integer()() = {ldlR.NeedsScores, ldlR.NeedsDetails}
+            Dim arrI1 As Integer()() = {ldlR.PressureUlcerCounts, ldlR.VascularUlcerCounts}
             For dd = 1 To 4
                 Item1Spread.Sheets(0).Cells(kk, dd).Value = arrI1(kk)(dd)
             Next
         Next
-        Opt("I2a")(ldlR.CarerCode).Checked = True
-        If ldlR.CarerCode = 1 Then
-            Item2bDateTime.Text = Set_Date(ldlR.CarerNote)
+        Opt("I2a")(ldlR.NewPressureUlcerCode).Checked = True
+        If ldlR.NewPressureUlcerCode = 1 Then
+            Item2bDateTime.Text = Set_Date(ldlR.NewPressureUlcerDate)
         End If
-        Opt("I3")(ldlR.FamilyCode).Checked = True
-        ChkDisplay(GetCheckBoxesByGroup("I4"), ldlR.SupportScores)
+        Opt("I3")(ldlR.PressureUlcerHistoryCode).Checked = True
+        ChkDisplay(GetCheckBoxesByGroup("I4"), ldlR.OtherSkinProblemFlags)
         ' The I4b boxes are set only when support item 2 is checked.
-        If ldlR.SupportScores(2) = 1 Then
-            If ldlR.SupportRate = 1 Then Item4bCheck1.Checked = True Else Item4bCheck1.Checked = False
-            If ldlR.SupportNote = 1 Then Item4bCheck2.Checked = True Else Item4bCheck2.Checked = False
+        If ldlR.OtherSkinProblemFlags(2) = 1 Then
+            If ldlR.OpenLesionFootCode = 1 Then Item4bCheck1.Checked = True Else Item4bCheck1.Checked = False
+            If ldlR.OpenLesionNonFootCode = 1 Then Item4bCheck2.Checked = True Else Item4bCheck2.Checked = False
         End If
-        ChkDisplay(GetCheckBoxesByGroup("I5"), ldlR.ServiceScores)
+        ChkDisplay(GetCheckBoxesByGroup("I5"), ldlR.SkinTreatmentFlags)
 
         ' The I5d boxes follow service item 4, and the I5e boxes follow service item 5.
-        If ldlR.ServiceScores(4) = 1 Then
-            If ldlR.ServiceDayCode = 1 Then Item5dCheck1.Checked = True Else Item5dCheck1.Checked = False
-            If ldlR.ServiceDayNote = 1 Then chkI5d_2.Checked = True Else chkI5d_2.Checked = False
+        If ldlR.SkinTreatmentFlags(4) = 1 Then
+            If ldlR.UlcerDressingFootCode = 1 Then Item5dCheck1.Checked = True Else Item5dCheck1.Checked = False
+            If ldlR.UlcerDressingNonFootCode = 1 Then chkI5d_2.Checked = True Else chkI5d_2.Checked = False
         End If
-        If ldlR.ServiceScores(5) = 1 Then
-            If ldlR.ServiceEndCode = 1 Then chkI5e_1.Checked = True Else chkI5e_1.Checked = False
-            If ldlR.ServiceEndNote = 1 Then chkI5e_2.Checked = True Else chkI5e_2.Checked = False
+        If ldlR.SkinTreatmentFlags(5) = 1 Then
+            If ldlR.OtherDressingFootCode = 1 Then chkI5e_1.Checked = True Else chkI5e_1.Checked = False
+            If ldlR.OtherDressingNonFootCode = 1 Then chkI5e_2.Checked = True Else chkI5e_2.Checked = False
         End If
-        Opt("J1")(ldlR.DischargePlanCode).Checked = True
-        ChkDisplay(GetCheckBoxesByGroup("K1"), ldlR.ScoreRecords)
-        txtK2.Text = ldlR.SummaryCode
+        Opt("J1")(ldlR.InjectionFrequencyCode).Checked = True
+        ChkDisplay(GetCheckBoxesByGroup("K1"), ldlR.SpecialTreatmentFlags)
+        txtK2.Text = ldlR.RehabTherapyDays
         ' The return value is True only when Etc6 is "1".
         If Trim(ldlR.Etc6) = "1" Then rtn = True Else rtn = False
         txtChamgo.Text = ldlR.Etc8

@@ -65,13 +65,13 @@ Partial Public Class 환자평가표
 
             '1.Gubun
             .Gubun = RValue(Opt("A5"))
-            ' Stay and Career are read only for Gubun "1". Otherwise they keep their init values,
+            ' Stay and EducationLevelCode are read only for Gubun "1". Otherwise they keep their init values,
             ' matching GubunEnabled, which disables those groups.
             If Trim(.Gubun) = "1" Then
                 '입원경로
                 .Stay = RValue(Opt("A7"))
                 '근무경로
-                .Career = RValue(Opt("A8"))
+                .EducationLevelCode = RValue(Opt("A8"))
             End If
 
             '2.
@@ -93,32 +93,32 @@ Partial Public Class 환자평가표
             End If
 
             '3. B1
-            .DietCode = RValue(Opt("B1"))
-            ' The B2 and C fields are read only when DietCode is 0. optB1_1 clears and disables
+            .ComaCode = RValue(Opt("B1"))
+            ' The B2 and C fields are read only when ComaCode is 0. optB1_1 clears and disables
             ' the same controls, so otherwise they keep their init values.
-            If .DietCode = 0 Then
+            If .ComaCode = 0 Then
                 '3.1.B2
-                .DietNote = RValue(Opt("B2"))
+                .DeliriumCode = RValue(Opt("B2"))
 
                 '6.인지능력구매
-                .ComplaintCode = RValue(Opt("C1"))
-                .ComplaintNote = RValue(Opt("C2"))
-                .ComplaintDetail = RValue(Opt("C3"))
-                .ComplaintSummary = RValue(Opt("C4"))
+                .ShortTermMemoryCode = RValue(Opt("C1"))
+                .DecisionMakingCode = RValue(Opt("C2"))
+                .MakeUnderstoodCode = RValue(Opt("C3"))
+                .VerbalExpressionCode = RValue(Opt("C4"))
                 For ix As Integer = 1 To 14
                     ' Spread rows are 0-based and the record slots are 1-based, so row ix-1 fills
                     ' slot ix.
-                    .ComplaintItems(ix) = SpreadValue(sprC5, ix - 1, 1, 4)
+                    .BehaviorSymptomFrequencies(ix) = SpreadValue(sprC5, ix - 1, 1, 4)
                 Next
-                .SkinCode = RValue(Opt("C6A"))
-                If Trim(.SkinCode) = "1" Then
+                .KmmseTestedCode = RValue(Opt("C6A"))
+                If Trim(.KmmseTestedCode) = "1" Then
                     If Not IsNumeric(txtC6b_1.Text) Then
                         frmLtcDRG.ErrCheck("K-MMSE점수가 입력되지 않았습니다.!!", txtC6b_1, 1)
                         Return False
                     Else
-                        .SkinScore = txtC6b_1.Text
+                        .KmmseScore = txtC6b_1.Text
                     End If
-                    If .SkinScore < 0 Or .SkinScore > 99 Then
+                    If .KmmseScore < 0 Or .KmmseScore > 99 Then
                         frmLtcDRG.ErrCheck("K-MMSE점수가 유효값(0~99)을 벗어났습니다.!!", txtC6b_1, 1)
                         Return False
                     End If
@@ -127,7 +127,7 @@ Partial Public Class 환자평가표
                         Return False
                     End If
                     ' Removing the dashes leaves the date as eight digits, yyyyMMdd.
-                    .SkinNote = Replace(dtiC6b_2.Text, "-", "")
+                    .KmmseTestDate = Replace(dtiC6b_2.Text, "-", "")
                 End If
             End If
 
@@ -137,153 +137,153 @@ Partial Public Class 환자평가표
             Next
 
             .ActivityCode = RValue(Opt("D11"))
-            .TransferCode = RValue(Opt("D12A"))
-            .TransferScore = RValue(Opt("D12B"))
-            .TransferAid = RValue(Opt("D12C"))
+            .AdlImprovableCode = RValue(Opt("D12A"))
+            .AdlSlowButAbleCode = RValue(Opt("D12B"))
+            .AdlAmPmVariesCode = RValue(Opt("D12C"))
 
-            .CognitionCode = RValue(Opt("E1"))
-            .CognitionLevel = RValue(Opt("E2"))
-            .BehaviorScores = BuildCheckFlags(GetCheckBoxesByGroup("E3"), 8)
+            .BowelContinenceCode = RValue(Opt("E1"))
+            .BladderContinenceCode = RValue(Opt("E2"))
+            .ContinenceAidFlags = BuildCheckFlags(GetCheckBoxesByGroup("E3"), 8)
 
-            .MedicationScores = BuildCheckFlags(GetCheckBoxesByGroup("F1"), 23)
+            .DiseaseFlags = BuildCheckFlags(GetCheckBoxesByGroup("F1"), 23)
             ' ReDim Preserve keeps the flags already built and widens the upper bound to 28. Slots
             ' past those built hold the element default.
-            ReDim Preserve .MedicationScores(28)
-            If .MedicationScores(1) = 1 Then
-                .MedicationNameA = RValue(Opt("F1A1A"))
-                If .MedicationNameA = 1 Then
+            ReDim Preserve .DiseaseFlags(28)
+            If .DiseaseFlags(1) = 1 Then
+                .GlucoseTestCode = RValue(Opt("F1A1A"))
+                If .GlucoseTestCode = 1 Then
                     If Not IsNumeric(txtF1a1b_1.Text) Then
-                        .MedicationDoseA = 0
+                        .FastingGlucose = 0
                     Else
-                        .MedicationDoseA = txtF1a1b_1.Text
+                        .FastingGlucose = txtF1a1b_1.Text
                     End If
-                    If .MedicationDoseA < 0 Or .MedicationDoseA > 999 Then
+                    If .FastingGlucose < 0 Or .FastingGlucose > 999 Then
                         frmLtcDRG.ErrCheck("당뇨(공복시혈당)검사 결과값이 유효값(0~999)을 벗어났습니다.!!", txtF1a1b_1, 3)
                         Return False
                     End If
                     If Not IsNumeric(txtF1a1b_2.Text) Then
-                        .MedicationUnitA = 0
+                        .PostprandialGlucose = 0
                     Else
-                        .MedicationUnitA = txtF1a1b_2.Text
+                        .PostprandialGlucose = txtF1a1b_2.Text
                     End If
-                    If .MedicationUnitA < 0 Or .MedicationUnitA > 999 Then
+                    If .PostprandialGlucose < 0 Or .PostprandialGlucose > 999 Then
                         frmLtcDRG.ErrCheck("당뇨(식후2시간혈당)검사 결과값이 유효값(0~999)을 벗어났습니다.!!", txtF1a1b_2, 3)
                         Return False
                     End If
 
-                    If .MedicationDoseA = 0 And .MedicationUnitA = 0 Then
+                    If .FastingGlucose = 0 And .PostprandialGlucose = 0 Then
                         frmLtcDRG.ErrCheck("당뇨 `공복시혈당`이나 `식후2시간혈당`중 하나는 입력해야 합니다.!!", txtF1a1b_1, 3)
                         Return False
                     End If
                 End If
 
-                .MedicationNameB = RValue(Opt("F1A2A"))
-                If .MedicationNameB = 1 Then
+                .HbA1cTestCode = RValue(Opt("F1A2A"))
+                If .HbA1cTestCode = 1 Then
                     If Not IsNumeric(txtF1a2b_1.Text) Then
                         ' Unlike the glucose values, this result is required once F1A2A is 1.
                         frmLtcDRG.ErrCheck("당뇨(당화혈색소)검사 결과값이 잘못 되었습니다.!!", txtF1a2b_1, 3)
                         Return False
                     Else
-                        .MedicationDoseB = txtF1a2b_1.Text
+                        .HbA1cValue = txtF1a2b_1.Text
                     End If
-                    If .MedicationDoseB < 0.1 Or .MedicationDoseB > 99.9 Then
+                    If .HbA1cValue < 0.1 Or .HbA1cValue > 99.9 Then
                         frmLtcDRG.ErrCheck("당뇨(당화혈색소)검사 결과값이 유효값(0.1~99.9)을 벗어났습니다.!!", txtF1a2b_1, 3)
                         Return False
                     End If
-                    .MedicationUnitB = Replace(dtiF1a2b_2.Text, "-", "")
+                    .HbA1cTestDate = Replace(dtiF1a2b_2.Text, "-", "")
                     ' Format turns the eight digits back into a yyyy-MM-dd pattern so IsDate can
                     ' test them. A value that is not a full eight-digit date becomes an invalid
                     ' pattern and fails.
-                    If Not IsDate(Format(Val(.MedicationUnitB), "0000-00-00")) Then
+                    If Not IsDate(Format(Val(.HbA1cTestDate), "0000-00-00")) Then
                         frmLtcDRG.ErrCheck("당뇨(당화혈색소)검사 검사일자가 잘못 입력되었습니다.!!", dtiF1a2b_2, 3)
                         Return False
                     End If
                 End If
             End If
-            .MedicationFrequencies = BuildCheckFlags(GetCheckBoxesByGroup("F2"), 8)
+            .NutritionDisorderFlags = BuildCheckFlags(GetCheckBoxesByGroup("F2"), 8)
 
-            .NutritionScores = BuildCheckFlags(GetCheckBoxesByGroup("G1"), 5)
-            ReDim Preserve .NutritionScores(7)
+            .HealthProblemFlags = BuildCheckFlags(GetCheckBoxesByGroup("G1"), 5)
+            ReDim Preserve .HealthProblemFlags(7)
             .PainFrequencyCode = SpreadValue(sprG2, 0, 1, 3)
             .G2_b = SpreadValue(sprG2, 1, 1, 3)
             .PainReliefCode = SpreadValue(sprG2, 2, 1, 3)
-            .SkinRiskScore = RValue(Opt("G3A"))
-            .SkinRiskCode = RValue(Opt("G3B"))
-            .WoundCode = RValue(Opt("G4"))
-            .FallCode = RValue(Opt("H1"))
-            .FallHistoryCode = RValue(Opt("H21A"))
-            If .FallHistoryCode = 1 Then
+            .FallPast30DaysCode = RValue(Opt("G3A"))
+            .Fall31To180DaysCode = RValue(Opt("G3B"))
+            .TerminalIllnessCode = RValue(Opt("G4"))
+            .SwallowingDifficultyCode = RValue(Opt("H1"))
+            .WeightMeasuredCode = RValue(Opt("H21A"))
+            If .WeightMeasuredCode = 1 Then
                 If Not IsNumeric(txtH21b_1.Text) Then
                     frmLtcDRG.ErrCheck("체중 입력이 잘 못되었습니다.!!", txtH21b_1, 4)
                     Return False
                 Else
-                    .FallHistoryRate = (txtH21b_1.Text)
+                    .BodyWeight = (txtH21b_1.Text)
                 End If
-                If .FallHistoryRate < 0.1 Or .FallHistoryRate > 999.9 Then
+                If .BodyWeight < 0.1 Or .BodyWeight > 999.9 Then
                     frmLtcDRG.ErrCheck("체중이 유효값(0.1~999.9)을 벗어났습니다.!!", txtH21b_1, 4)
                     Return False
                 End If
-                .FallHistoryNote = Replace(dtiH21b_2.Text, "-", "")
-                If Not IsDate(Format(Val(.FallHistoryNote), "0000-00-00")) Then
+                .WeightMeasureDate = Replace(dtiH21b_2.Text, "-", "")
+                If Not IsDate(Format(Val(.WeightMeasureDate), "0000-00-00")) Then
                     frmLtcDRG.ErrCheck("체중측정일자가 잘 못 입력되었습니다.!!", dtiH21b_2, 4)
                     Return False
                 End If
             End If
 
-            .FallRiskCode = RValue(Opt("H22"))
-            .RestraintCode = RValue(Opt("H3A"))
-            .RestraintScore = RValue(Opt("H3B"))
+            .WeightLossCode = RValue(Opt("H22"))
+            .ParenteralNutritionCode = RValue(Opt("H3A"))
+            .TubeFeedingCode = RValue(Opt("H3B"))
             ' H4A and H4B are read only when H3A or H3B is 1.
-            If .RestraintCode = 1 Or .RestraintScore = 1 Then
-                .SafetyNoteA = RValue(Opt("H4A"))
-                .SafetyNoteB = RValue(Opt("H4B"))
+            If .ParenteralNutritionCode = 1 Or .TubeFeedingCode = 1 Then
+                .CalorieIntakeCode = RValue(Opt("H4A"))
+                .FluidIntakeCode = RValue(Opt("H4B"))
             End If
 
             ' Rows 0 and 1 of the first sheet, columns 1-4, fill slots 1-4 of each array.
-            .NeedsScores = RecordValue(Item1Spread.Sheets(0), 0, 1, 4, 4)
-            .NeedsDetails = RecordValue(Item1Spread.Sheets(0), 1, 1, 4, 4)
-            .CarerCode = RValue(Opt("I2A"))
-            If .CarerCode = 1 Then
-                .CarerNote = Replace(Item2bDateTime.Text, "-", "")
-                If Not IsDate(Format(Val(.CarerNote), "0000-00-00")) Then
+            .PressureUlcerCounts = RecordValue(Item1Spread.Sheets(0), 0, 1, 4, 4)
+            .VascularUlcerCounts = RecordValue(Item1Spread.Sheets(0), 1, 1, 4, 4)
+            .NewPressureUlcerCode = RValue(Opt("I2A"))
+            If .NewPressureUlcerCode = 1 Then
+                .NewPressureUlcerDate = Replace(Item2bDateTime.Text, "-", "")
+                If Not IsDate(Format(Val(.NewPressureUlcerDate), "0000-00-00")) Then
                     frmLtcDRG.ErrCheck("욕창 발생일자가 잘 못 입력되었습니다.!!", Item2bDateTime, 4)
                     Return False
                 End If
             End If
 
-            .FamilyCode = RValue(Opt("I3"))
-            .SupportScores = BuildCheckFlags(GetCheckBoxesByGroup("I4"), 5)
-            If .SupportScores(2) = 1 Then
-                .SupportRate = IIf(Item4bCheck1.Checked, 1, 0)
-                .SupportNote = IIf(Item4bCheck2.Checked, 1, 0)
+            .PressureUlcerHistoryCode = RValue(Opt("I3"))
+            .OtherSkinProblemFlags = BuildCheckFlags(GetCheckBoxesByGroup("I4"), 5)
+            If .OtherSkinProblemFlags(2) = 1 Then
+                .OpenLesionFootCode = IIf(Item4bCheck1.Checked, 1, 0)
+                .OpenLesionNonFootCode = IIf(Item4bCheck2.Checked, 1, 0)
                 ' Once this flag is set, at least one of the two location boxes must be checked.
-                If .SupportRate = 0 And .SupportNote = 0 Then
+                If .OpenLesionFootCode = 0 And .OpenLesionNonFootCode = 0 Then
                     frmLtcDRG.ErrCheck("개방성피부병변이 체크되었을때는 피부병변부위 1.발 2.발이외중 하나는 선택하여야 합니다.!!", Item4bCheck1, 4)
                     Return False
                 End If
             End If
 
-            .ServiceScores = BuildCheckFlags(GetCheckBoxesByGroup("I5"), 7)
+            .SkinTreatmentFlags = BuildCheckFlags(GetCheckBoxesByGroup("I5"), 7)
             ' Each of flags 4 and 5 needs at least one of its own two location boxes checked.
-            If .ServiceScores(4) = 1 Then
-                .ServiceDayCode = IIf(Item5dCheck1.Checked, 1, 0)
-                .ServiceDayNote = IIf(chkI5d_2.Checked, 1, 0)
-                If .ServiceDayCode = 0 And .ServiceDayNote = 0 Then
+            If .SkinTreatmentFlags(4) = 1 Then
+                .UlcerDressingFootCode = IIf(Item5dCheck1.Checked, 1, 0)
+                .UlcerDressingNonFootCode = IIf(chkI5d_2.Checked, 1, 0)
+                If .UlcerDressingFootCode = 0 And .UlcerDressingNonFootCode = 0 Then
                     frmLtcDRG.ErrCheck("피부궤양(욕창및울혈성궤양)이 체크되었을때는 드레싱부위 1.발 2.발이외중 하나는 선택하여야 합니다.!!", Item5dCheck1, 4)
                     Return False
                 End If
             End If
-            If .ServiceScores(5) = 1 Then
-                .ServiceEndCode = IIf(chkI5e_1.Checked, 1, 0)
-                .ServiceEndNote = IIf(chkI5e_2.Checked, 1, 0)
-                If .ServiceEndCode = 0 And .ServiceEndNote = 0 Then
+            If .SkinTreatmentFlags(5) = 1 Then
+                .OtherDressingFootCode = IIf(chkI5e_1.Checked, 1, 0)
+                .OtherDressingNonFootCode = IIf(chkI5e_2.Checked, 1, 0)
+                If .OtherDressingFootCode = 0 And .OtherDressingNonFootCode = 0 Then
                     frmLtcDRG.ErrCheck("피부궤양(욕창및울혈성궤양)이외가 체크되었을때는 드레싱부위 1.발 2.발이외중 하나는 선택하여야 합니다.!!", chkI5e_1, 4)
                     Return False
                 End If
             End If
 
-            .DischargePlanCode = RValue(Opt("J1"))
-            .ScoreRecords = BuildCheckFlags(GetCheckBoxesByGroup("K1"), 12)
+            .InjectionFrequencyCode = RValue(Opt("J1"))
+            .SpecialTreatmentFlags = BuildCheckFlags(GetCheckBoxesByGroup("K1"), 12)
 
             ' K-2.전문재활치료를 주당 20분 이상 실시일수
             If Trim(txtK2.Text) = "" Then
@@ -295,9 +295,9 @@ Partial Public Class 환자평가표
                 frmLtcDRG.ErrCheck("전문재활치료를 실시일수 입력이 잘 못되었습니다.!!", txtK2, 5)
                 Return False
             End If
-            .SummaryCode = txtK2.Text
+            .RehabTherapyDays = txtK2.Text
             ' The count is days per week, so it must be 0-7.
-            If .SummaryCode < 0 Or .SummaryCode > 7 Then
+            If .RehabTherapyDays < 0 Or .RehabTherapyDays > 7 Then
                 frmLtcDRG.ErrCheck("전문재활치료를 실시일수가 유효값(0~7)을 벗어났습니다.!!", txtK2, 5)
                 Return False
             End If

@@ -115,11 +115,11 @@ Partial Public Class 환자평가표090
 
             '경과평가
             .Gubun = RValue(optA5)
-            ' Stay and Career are read only for Gubun "1", and the same holds for the
+            ' Stay and EducationLevelCode are read only for Gubun "1", and the same holds for the
             ' consciousness-to-feeding block below.
             If Trim(.Gubun) = "1" Then
                 .Stay = RValue(optA7)
-                .Career = RValue(optA8)
+                .EducationLevelCode = RValue(optA8)
             End If
 
             If Not IsNumeric(txtA9H.Text) Then
@@ -145,62 +145,62 @@ Partial Public Class 환자평가표090
 
             If Trim(.Gubun) = "1" Then
                 ' The score arrays here are 1-based, and slot 0 is not written.
-                .ConsciousnessScores(1) = IIf(optA10a_1.Checked = True, 1, 0)
-                .ConsciousnessScores(2) = IIf(optA10b_1.Checked = True, 1, 0)
-                .ConsciousnessScores(3) = IIf(optA10c_1.Checked = True, 1, 0)
-                .ConsciousnessScores(4) = IIf(optA10d_1.Checked = True, 1, 0)
+                .HealthHabitFlags(1) = IIf(optA10a_1.Checked = True, 1, 0)
+                .HealthHabitFlags(2) = IIf(optA10b_1.Checked = True, 1, 0)
+                .HealthHabitFlags(3) = IIf(optA10c_1.Checked = True, 1, 0)
+                .HealthHabitFlags(4) = IIf(optA10d_1.Checked = True, 1, 0)
 
-                .OrientationCode = RValue(optA11)
-                ' Respiration is read only for OrientationCode "5", and swallowing only for "2" or
-                ' "4". SwallowingCode is only ever set to 1 here; otherwise it keeps its reset
+                .LtcGradeApplicationCode = RValue(optA11)
+                ' Respiration is read only for LtcGradeApplicationCode "5", and swallowing only for "2" or
+                ' "4". LtcServiceIntentCode is only ever set to 1 here; otherwise it keeps its reset
                 ' value.
-                If Trim(.OrientationCode) = "5" Then
-                    .RespirationCode = RValue(optA12a)
+                If Trim(.LtcGradeApplicationCode) = "5" Then
+                    .LtcGradeCode = RValue(optA12a)
                     For ix As Integer = 1 To 8
-                        .RespirationScores(ix) = IIf(A12bCheckGroup(ix).Checked = True, 1, 0)
+                        .LtcServiceFlags(ix) = IIf(A12bCheckGroup(ix).Checked = True, 1, 0)
                     Next
                 End If
 
-                Select Case Trim(.OrientationCode)
+                Select Case Trim(.LtcGradeApplicationCode)
                     Case "2", "4"
-                        If optA13_1.Checked = True Then .SwallowingCode = 1
+                        If optA13_1.Checked = True Then .LtcServiceIntentCode = 1
                 End Select
 
-                .FeedingScores(1) = IIf(chkA14_a.Checked = True, 1, 0)
-                .FeedingScores(2) = IIf(optA14b_1.Checked = True, 1, 0)
-                .FeedingScores(3) = IIf(optA14c_1.Checked = True, 1, 0)
-                .FeedingScores(4) = IIf(optA14d_1.Checked = True, 1, 0)
-                .FeedingScores(5) = IIf(optA14e_1.Checked = True, 1, 0)
-                .FeedingScores(6) = IIf(optA14f_1.Checked = True, 1, 0)
-                .FeedingScores(7) = IIf(optA14g_1.Checked = True, 1, 0)
+                .SocialScreeningFlags(1) = IIf(chkA14_a.Checked = True, 1, 0)
+                .SocialScreeningFlags(2) = IIf(optA14b_1.Checked = True, 1, 0)
+                .SocialScreeningFlags(3) = IIf(optA14c_1.Checked = True, 1, 0)
+                .SocialScreeningFlags(4) = IIf(optA14d_1.Checked = True, 1, 0)
+                .SocialScreeningFlags(5) = IIf(optA14e_1.Checked = True, 1, 0)
+                .SocialScreeningFlags(6) = IIf(optA14f_1.Checked = True, 1, 0)
+                .SocialScreeningFlags(7) = IIf(optA14g_1.Checked = True, 1, 0)
             End If
 
-            If optB1_1.Checked Then .DietCode = 1
+            If optB1_1.Checked Then .ComaCode = 1
 
             ' The whole C block, including the K-MMSE, CDR and GDS checks, is read only when
             ' optB1_1 is not checked. Otherwise those fields keep their reset values.
-            If .DietCode = 0 Then
-                .DietNote = RValue(optB2)
+            If .ComaCode = 0 Then
+                .DeliriumCode = RValue(optB2)
 
-                .ComplaintCode = RValue(optC1)
-                .ComplaintNote = RValue(optC2)
-                .ComplaintDetail = RValue(optC3)
-                .ComplaintSummary = IIf(optC4_1.Checked = True, "1", "0")
+                .ShortTermMemoryCode = RValue(optC1)
+                .DecisionMakingCode = RValue(optC2)
+                .MakeUnderstoodCode = RValue(optC3)
+                .VerbalExpressionCode = IIf(optC4_1.Checked = True, "1", "0")
                 For ix As Integer = 1 To 14
-                    .ComplaintItems(ix) = Func.SpreadValue(sprC5, ix - 1, 1, 4)
+                    .BehaviorSymptomFrequencies(ix) = Func.SpreadValue(sprC5, ix - 1, 1, 4)
                 Next
-                .SkinCode = IIf(optC6a_1.Checked = True, "1", "0")
-                If Trim(.SkinCode) = "1" Then
+                .KmmseTestedCode = IIf(optC6a_1.Checked = True, "1", "0")
+                If Trim(.KmmseTestedCode) = "1" Then
                     If Not IsNumeric(txtC6b_1.Text) Then
                         frmLtcDRG.ErrCheck("K-MMSE점수가 입력되지 않았습니다.!!", txtC6b_1, 1)
                         Return False
                     Else
                         ' IsNumeric accepts decimals, and CInt rounds half to even before the
                         ' range check: "22.5" is stored as 22 and "23.5" as 24.
-                        .SkinScore = CInt(txtC6b_1.Text)
+                        .KmmseScore = CInt(txtC6b_1.Text)
                     End If
 
-                    If .SkinScore < 0 Or .SkinScore > 99 Then
+                    If .KmmseScore < 0 Or .KmmseScore > 99 Then
                         frmLtcDRG.ErrCheck("K-MMSE점수가 유효값(0~99)을 벗어났습니다.!!", txtC6b_1, 1)
                         Return False
                     End If
@@ -209,12 +209,12 @@ Partial Public Class 환자평가표090
                         frmLtcDRG.ErrCheck("K-MMSE검사일자가 잘 못 입력되었습니다.!!", dtiC6b_2, 1)
                         Return False
                     Else
-                        .SkinNote = Replace(dtiC6b_2.Text, "-", "")
+                        .KmmseTestDate = Replace(dtiC6b_2.Text, "-", "")
                     End If
 
                     ' Both sides are 8-digit yyyyMMdd strings, so string order is date order. An
                     ' old or future test date only asks, and answering Yes keeps it.
-                    If .SkinNote < .Pymd6 Then
+                    If .KmmseTestDate < .Pymd6 Then
                         If Msg("K-MMSE검사일자가 6개월 이전으로 입력되었습니다.!!" & vbCrLf & vbCrLf &
                                "계속 진행하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = DialogResult.No Then
                             frmLtcDRG.ErrCheck("", dtiC6b_2, 1)
@@ -223,7 +223,7 @@ Partial Public Class 환자평가표090
                     End If
 
 
-                    If .SkinNote > .Ymd Then
+                    If .KmmseTestDate > .Ymd Then
                         If Msg("K-MMSE검사일자가 작성일자 이후로 입력되었습니다.!!" & vbCrLf & vbCrLf &
                         "계속 진행하시겠습니까?", MessageBoxButtons.YesNo, 2, "") = DialogResult.No Then
                             frmLtcDRG.ErrCheck("", dtiC6b_2, 1)
@@ -234,16 +234,16 @@ Partial Public Class 환자평가표090
 
                 End If
 
-                .ExcretionCode = IIf(optC7a_1.Checked = True, 1, 0)
-                If Trim(.ExcretionCode) = "1" Then
+                .CdrTestedCode = IIf(optC7a_1.Checked = True, 1, 0)
+                If Trim(.CdrTestedCode) = "1" Then
                     If Not IsNumeric(txtC7b_1.Text) Then
                         frmLtcDRG.ErrCheck("CDR점수가 입력되지 않았습니다.!!", txtC7b_1, 1)
                         Return False
                     Else
-                        .ExcretionRate = CSng(txtC7b_1.Text)
+                        .CdrScore = CSng(txtC7b_1.Text)
                     End If
 
-                    If .ExcretionRate < 0 Or .ExcretionRate > 9.9 Then
+                    If .CdrScore < 0 Or .CdrScore > 9.9 Then
                         frmLtcDRG.ErrCheck("CDR점수가 유효값(0~9.9)을 벗어났습니다.!!", txtC7b_1, 1)
                         Return False
                     End If
@@ -251,10 +251,10 @@ Partial Public Class 환자평가표090
                         frmLtcDRG.ErrCheck("CDR검사일자가 잘 못 입력되었습니다.!!", dtiC7b_2, 1)
                         Return False
                     Else
-                        .ExcretionNote = Replace(dtiC7b_2.Text, "-", "")
+                        .CdrTestDate = Replace(dtiC7b_2.Text, "-", "")
                     End If
 
-                    If .ExcretionNote < .Pymd6 Then
+                    If .CdrTestDate < .Pymd6 Then
                         If Msg("CDR검사일자가 6개월 이전으로 입력되었습니다.!!" & vbCrLf & vbCrLf &
                            "계속 진행하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = DialogResult.No Then
                             frmLtcDRG.ErrCheck("", dtiC7b_2, 1)
@@ -263,7 +263,7 @@ Partial Public Class 환자평가표090
                     End If
 
 
-                    If .ExcretionNote > .Ymd Then
+                    If .CdrTestDate > .Ymd Then
                         If Msg("CDR검사일자가 작성일자 이후로 입력되었습니다.!!" & vbCrLf & vbCrLf &
                                "계속 진행하시겠습니까?", MessageBoxButtons.YesNo, 2, "") = DialogResult.No Then
                             frmLtcDRG.ErrCheck("", dtiC7b_2, 1)
@@ -274,17 +274,17 @@ Partial Public Class 환자평가표090
 
                 End If
 
-                .ExcretionFrequency = IIf(optC7c_1.Checked = True, 1, 0)
-                If Trim(.ExcretionFrequency) = "1" Then
+                .GdsTestedCode = IIf(optC7c_1.Checked = True, 1, 0)
+                If Trim(.GdsTestedCode) = "1" Then
                     If Not IsNumeric(txtC7d_1.Text) Then
                         frmLtcDRG.ErrCheck("GDS점수가 입력되지 않았습니다.!!", txtC7d_1, 1)
                         Return False
                     Else
                         ' The same rounding goes through CSng then CInt, so "8.5" becomes 8.
-                        .ExcretionAid = CInt(CSng(txtC7d_1.Text))
+                        .GdsScore = CInt(CSng(txtC7d_1.Text))
                     End If
 
-                    If .ExcretionAid < 0 Or .ExcretionAid > 9 Then
+                    If .GdsScore < 0 Or .GdsScore > 9 Then
                         frmLtcDRG.ErrCheck("GDS점수가 유효값(0~9)을 벗어났습니다.!!", txtC7d_1, 1)
                         Return False
                     End If
@@ -292,10 +292,10 @@ Partial Public Class 환자평가표090
                         frmLtcDRG.ErrCheck("GDS검사일자가 잘 못 입력되었습니다.!!", dtiC7d_2, 1)
                         Return False
                     Else
-                        .ExcretionAidNote = Replace(dtiC7d_2.Text, "-", "")
+                        .GdsTestDate = Replace(dtiC7d_2.Text, "-", "")
                     End If
 
-                    If .ExcretionAidNote < .Pymd6 Then
+                    If .GdsTestDate < .Pymd6 Then
                         If Msg("GDS검사일자가 6개월 이전으로 입력되었습니다.!!" & vbCrLf & vbCrLf &
                                "계속 진행하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = DialogResult.No Then
                             frmLtcDRG.ErrCheck("", dtiC7d_2, 1)
@@ -304,7 +304,7 @@ Partial Public Class 환자평가표090
                     End If
 
 
-                    If .ExcretionAidNote > .Ymd Then
+                    If .GdsTestDate > .Ymd Then
                         If Msg("GDS검사일자가 작성일자 이후로 입력되었습니다.!!" & vbCrLf & vbCrLf &
                                "계속 진행하시겠습니까?", MessageBoxButtons.YesNo, 2, "") = DialogResult.No Then
                             frmLtcDRG.ErrCheck("", dtiC7d_2, 1)
@@ -329,31 +329,31 @@ Partial Public Class 환자평가표090
                 .Etc11 = .ADL
             End If
 
-            .CognitionCode = RValue(optE1)
-            .CognitionLevel = RValue(optE2)
+            .BowelContinenceCode = RValue(optE1)
+            .BladderContinenceCode = RValue(optE2)
 
             ' This pattern is used for every check group below. The slot after the last box is a
             ' "none" flag, set to 1 only when no box in the group is checked. Example: boxes 2 and
-            ' 7 checked gives BehaviorScores(8) = 0. bchk must be reset before each group.
+            ' 7 checked gives ContinenceAidFlags(8) = 0. bchk must be reset before each group.
             Dim bchk As Boolean = False
             For ix As Integer = 1 To 7
-                .BehaviorScores(ix) = IIf(E3CheckGroup(ix).Checked = True, 1, 0)
-                If .BehaviorScores(ix) = 1 Then bchk = True
+                .ContinenceAidFlags(ix) = IIf(E3CheckGroup(ix).Checked = True, 1, 0)
+                If .ContinenceAidFlags(ix) = 1 Then bchk = True
             Next
 
             If bchk = True Then
-                .BehaviorScores(8) = 0
+                .ContinenceAidFlags(8) = 0
                 ' The date is required only when box 7 is checked. Only a future date is
                 ' questioned; there is no lower bound.
-                If .BehaviorScores(7) = 1 Then
+                If .ContinenceAidFlags(7) = 1 Then
                     If Not IsDate(SectionE3DateInput1.Text) Then
                         frmLtcDRG.ErrCheck("유치도뇨관 삽입/교체일자가 잘 못 입력되었습니다.!!", SectionE3DateInput1, 2)
                         Return False
                     Else
-                        .BehaviorGroupNote = Replace(SectionE3DateInput1.Text, "-", "")
+                        .CatheterInsertDate = Replace(SectionE3DateInput1.Text, "-", "")
                     End If
 
-                    If .BehaviorGroupNote > .Ymd Then
+                    If .CatheterInsertDate > .Ymd Then
                         If Msg("유치도뇨관 삽입/교체일자가 작성일자 이후로 입력되었습니다.!!" & vbCrLf & vbCrLf &
                "계속 진행하시겠습니까?", MessageBoxButtons.YesNo, 2, "") = DialogResult.No Then
                             frmLtcDRG.ErrCheck("", SectionE3DateInput1, 2)
@@ -362,74 +362,74 @@ Partial Public Class 환자평가표090
                     End If
                 End If
             Else
-                .BehaviorScores(8) = 1
+                .ContinenceAidFlags(8) = 1
             End If
 
-            .MoodCode = IIf(optE4_1.Checked = True, 1, 0)
+            .VoidingDiaryCode090 = IIf(optE4_1.Checked = True, 1, 0)
 
             bchk = False
             For ix As Integer = 1 To 27
-                .MedicationScores(ix) = IIf(F1CheckGroup(ix).Checked = True, 1, 0)
-                If .MedicationScores(ix) = 1 Then bchk = True
+                .DiseaseFlags(ix) = IIf(F1CheckGroup(ix).Checked = True, 1, 0)
+                If .DiseaseFlags(ix) = 1 Then bchk = True
             Next
-            .MedicationScores(28) = IIf(bchk = True, 0, 1)
-            If .MedicationScores(1) = 1 Then
-                .MedicationNameA = IIf(optF1a1a_1.Checked = True, "1", "0")
-                If .MedicationNameA = 1 Then
+            .DiseaseFlags(28) = IIf(bchk = True, 0, 1)
+            If .DiseaseFlags(1) = 1 Then
+                .GlucoseTestCode = IIf(optF1a1a_1.Checked = True, "1", "0")
+                If .GlucoseTestCode = 1 Then
                     ' Each glucose value is optional on its own. Non-numeric text is skipped and
                     ' leaves 0, which passes the range check, but at least one of the two must be
                     ' non-zero below.
                     If IsNumeric(txtF1a1b_1.Text) Then
-                        .MedicationDoseA = CInt(txtF1a1b_1.Text)
+                        .FastingGlucose = CInt(txtF1a1b_1.Text)
                     End If
-                    If .MedicationDoseA < 0 Or .MedicationDoseA > 999 Then
+                    If .FastingGlucose < 0 Or .FastingGlucose > 999 Then
                         frmLtcDRG.ErrCheck("당뇨(공복시혈당)검사 결과값이 유효값(0~999)을 벗어났습니다.!!", txtF1a1b_1, 3)
                         Return False
                     End If
                     If IsNumeric(txtF1a1b_2.Text) Then
-                        .MedicationUnitA = CInt(txtF1a1b_2.Text)
+                        .PostprandialGlucose = CInt(txtF1a1b_2.Text)
                     End If
-                    If .MedicationUnitA < 0 Or .MedicationUnitA > 999 Then
+                    If .PostprandialGlucose < 0 Or .PostprandialGlucose > 999 Then
                         frmLtcDRG.ErrCheck("당뇨(식후2시간혈당)검사 결과값이 유효값(0~999)을 벗어났습니다.!!", txtF1a1b_2, 3)
                         Return False
                     End If
-                    If .MedicationDoseA = 0 And .MedicationUnitA = 0 Then
+                    If .FastingGlucose = 0 And .PostprandialGlucose = 0 Then
                         frmLtcDRG.ErrCheck("당뇨 `공복시혈당`이나 `식후2시간혈당`중 하나는 입력해야 합니다.!!", txtF1a1b_1, 3)
                         Return False
                     End If
                 End If
 
-                .MedicationNameB = IIf(optF1a2a_1.Checked = True, "1", "0")
-                If .MedicationNameB = 1 Then
+                .HbA1cTestCode = IIf(optF1a2a_1.Checked = True, "1", "0")
+                If .HbA1cTestCode = 1 Then
                     If Not IsNumeric(txtF1a2b_1.Text) Then
                         frmLtcDRG.ErrCheck("당뇨(당화혈색소)검사 결과값이 잘못 되었습니다.!!", txtF1a2b_1, 3)
                         Return False
                     Else
-                        .MedicationDoseB = CSng(txtF1a2b_1.Text)
+                        .HbA1cValue = CSng(txtF1a2b_1.Text)
                     End If
 
                     ' Both bounds are exclusive, so 0 and 99.9 are rejected.
-                    If Not (.MedicationDoseB > 0 And .MedicationDoseB < 99.9) Then
+                    If Not (.HbA1cValue > 0 And .HbA1cValue < 99.9) Then
                         frmLtcDRG.ErrCheck("당뇨(당화혈색소)검사 결과값이 유효값(0.1~99.8)을 벗어났습니다.!!", txtF1a2b_1, 3)
                         Return False
                     End If
                     ' The date is stored before it is checked. Val and the format rebuild
                     ' yyyy-MM-dd, so IsDate rejects an empty box ("0000-00-00") or an impossible
                     ' day such as 20240230.
-                    .MedicationUnitB = Replace(SectionF1DateInput2.Text, "-", "")
-                    If Not IsDate(Format(Val(.MedicationUnitB), "0000-00-00")) Then
+                    .HbA1cTestDate = Replace(SectionF1DateInput2.Text, "-", "")
+                    If Not IsDate(Format(Val(.HbA1cTestDate), "0000-00-00")) Then
                         frmLtcDRG.ErrCheck("당뇨(당화혈색소)검사 검사일자가 잘못 입력되었습니다.!!", SectionF1DateInput2, 3)
                         Return False
                     End If
                     ' HbA1c uses the 3-month cutoff, while K-MMSE, CDR and GDS use 6 months.
-                    If .MedicationUnitB < .Pymd3 Then
+                    If .HbA1cTestDate < .Pymd3 Then
                         If Msg("당뇨(당화혈색소)검사 검사일자가 3개월 이전으로 입력되었습니다.!!" & vbCrLf &
                            "계속 진행하시겠습니까?", MessageBoxButtons.YesNo, 2, "") = DialogResult.No Then
                             frmLtcDRG.ErrCheck("", SectionF1DateInput2, 3)
                             Return False
                         End If
                     End If
-                    If .MedicationUnitB > .Ymd Then
+                    If .HbA1cTestDate > .Ymd Then
                         If Msg("당뇨(당화혈색소)검사 검사일자가 작성일자 이후로 입력되었습니다.!!" & vbCrLf &
                            "계속 진행하시겠습니까?", MessageBoxButtons.YesNo, 2, "") = DialogResult.No Then
                             frmLtcDRG.ErrCheck("", SectionF1DateInput2, 3)
@@ -442,27 +442,27 @@ Partial Public Class 환자평가표090
 
             bchk = False
             For ix As Integer = 1 To 7
-                .MedicationFrequencies(ix) = IIf(F2CheckGroup(ix).Checked = True, 1, 0)
-                If .MedicationFrequencies(ix) = 1 Then bchk = True
+                .NutritionDisorderFlags(ix) = IIf(F2CheckGroup(ix).Checked = True, 1, 0)
+                If .NutritionDisorderFlags(ix) = 1 Then bchk = True
             Next
-            .MedicationFrequencies(8) = IIf(bchk = True, 0, 1)
+            .NutritionDisorderFlags(8) = IIf(bchk = True, 0, 1)
 
             bchk = False
             For ix As Integer = 1 To 6
-                .NutritionScores(ix) = IIf(G1CheckGroup(ix).Checked = True, 1, 0)
-                If .NutritionScores(ix) = 1 Then bchk = True
+                .HealthProblemFlags(ix) = IIf(G1CheckGroup(ix).Checked = True, 1, 0)
+                If .HealthProblemFlags(ix) = 1 Then bchk = True
             Next
-            .NutritionScores(7) = IIf(bchk = True, 0, 1)
-            If .NutritionScores(1) = 1 Then
+            .HealthProblemFlags(7) = IIf(bchk = True, 0, 1)
+            If .HealthProblemFlags(1) = 1 Then
                 If Not IsNumeric(txtG1a_1.Text) Then
                     frmLtcDRG.ErrCheck("체온 정보가 입력되지 않았습니다.!!", txtG1a_1, 3)
                     Return False
                 Else
-                    .NutritionRate = CSng(txtG1a_1.Text)
+                    .BodyTemperature = CSng(txtG1a_1.Text)
                 End If
                 ' The two questions run before the hard 0 to 99.8 range check. A value such as 120
                 ' first asks about 45 and over, and if accepted still fails the range check.
-                If .NutritionRate < 30 Then
+                If .BodyTemperature < 30 Then
                     If Msg("체온입력값이 30미만으로 입력되었습니다." & vbCrLf & vbCrLf &
                            " 계속 진행하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = DialogResult.No Then
                         frmLtcDRG.ErrCheck("", txtG1a_1, 3)
@@ -470,19 +470,19 @@ Partial Public Class 환자평가표090
                     End If
                 End If
 
-                If .NutritionRate >= 45 Then
+                If .BodyTemperature >= 45 Then
                     If Msg("체온입력값이 45이상으로 입력되었습니다." & vbCrLf & vbCrLf &
                            " 계속 진행하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = DialogResult.No Then
                         frmLtcDRG.ErrCheck("", txtG1a_1, 3)
                         Return False
                     End If
                 End If
-                If Not (.NutritionRate >= 0 And .NutritionRate < 99.9) Then
+                If Not (.BodyTemperature >= 0 And .BodyTemperature < 99.9) Then
                     frmLtcDRG.ErrCheck("체온 유효값(0~99.8)이 벗어났습니다.!!", txtG1a_1, 3)
                     Return False
                 End If
 
-                .NutritionCode = IIf(optG1a2_1.Checked = True, 1, 0)
+                .FeverWorkupCode = IIf(optG1a2_1.Checked = True, 1, 0)
             End If
 
 
@@ -531,42 +531,42 @@ Partial Public Class 환자평가표090
             End Select
 
 
-            .SkinRiskScore = RValue(optG3a)
-            .SkinRiskCode = RValue(optG3b)
-            .WoundCode = IIf(optG4_1.Checked = True, 1, 0)
+            .FallPast30DaysCode = RValue(optG3a)
+            .Fall31To180DaysCode = RValue(optG3b)
+            .TerminalIllnessCode = IIf(optG4_1.Checked = True, 1, 0)
 
-            .FallCode = IIf(optH1_1.Checked = True, 1, 0)
+            .SwallowingDifficultyCode = IIf(optH1_1.Checked = True, 1, 0)
 
-            .FallHistoryCode = IIf(optH21a_1.Checked = True, 1, 0)
-            If .FallHistoryCode = 1 Then
+            .WeightMeasuredCode = IIf(optH21a_1.Checked = True, 1, 0)
+            If .WeightMeasuredCode = 1 Then
                 If Not IsNumeric(txtH21b_1.Text) Then
                     frmLtcDRG.ErrCheck("체중 입력이 잘 못되었습니다.!!", txtH21b_1, 4)
                     Return False
                 Else
-                    .FallHistoryRate = CSng(txtH21b_1.Text)
+                    .BodyWeight = CSng(txtH21b_1.Text)
                 End If
                 ' The lower bound is exclusive and the upper bound inclusive, so 0 fails and 999.8
                 ' passes.
-                If Not (.FallHistoryRate > 0 And .FallHistoryRate <= 999.8) Then
+                If Not (.BodyWeight > 0 And .BodyWeight <= 999.8) Then
                     frmLtcDRG.ErrCheck("체중이 유효값(0.1~999.8)을 벗어났습니다.!!", txtH21b_1, 4)
                     Return False
                 End If
 
-                .FallHistoryNote = Replace(H21bDateTimeInput.Text, "-", "")
-                If Not IsDate(Format(Val(.FallHistoryNote), "0000-00-00")) Then
+                .WeightMeasureDate = Replace(H21bDateTimeInput.Text, "-", "")
+                If Not IsDate(Format(Val(.WeightMeasureDate), "0000-00-00")) Then
                     frmLtcDRG.ErrCheck("체중측정일자가 잘 못 입력되었습니다.!!", H21bDateTimeInput, 4)
                     Return False
                 End If
                 ' The weight date's lower bound is the start date, while the height date below
                 ' uses the first admission date Fibymd. Both only ask.
-                If .FallHistoryNote < .Startymd Then
+                If .WeightMeasureDate < .Startymd Then
                     If Msg("체중측정일자가 시작일자 이전으로 입력되었습니다.!!" & vbCrLf & vbCrLf &
                            "계속 진행하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = DialogResult.No Then
                         frmLtcDRG.ErrCheck("", H21bDateTimeInput, 4)
                         Return False
                     End If
                 End If
-                If .FallHistoryNote > .Ymd Then
+                If .WeightMeasureDate > .Ymd Then
                     If Msg("체중측정일자가 작성일자 이후로 입력되었습니다.!!" & vbCrLf & vbCrLf &
                            "계속 진행하시겠습니까?", MessageBoxButtons.YesNo, 2, "") = DialogResult.No Then
                         frmLtcDRG.ErrCheck("", H21bDateTimeInput, 4)
@@ -575,26 +575,26 @@ Partial Public Class 환자평가표090
                 End If
             End If
 
-            .FallRiskCode = RValue(optH22)
+            .WeightLossCode = RValue(optH22)
 
-            .FallEnvironmentCode = IIf(optH23a_1.Checked = True, 1, 0)
-            If .FallEnvironmentCode = 1 Then
+            .HeightMeasuredCode = IIf(optH23a_1.Checked = True, 1, 0)
+            If .HeightMeasuredCode = 1 Then
                 If Not IsNumeric(txtH23b_1.Text) Then
                     frmLtcDRG.ErrCheck("키 입력이 잘 못되었습니다.!!", txtH23b_1, 4)
                     Return False
                 Else
-                    .FallEnvironmentRate = CSng(txtH23b_1.Text)
+                    .BodyHeight = CSng(txtH23b_1.Text)
                 End If
-                If .FallEnvironmentRate < 20 Or .FallEnvironmentRate > 250 Then
+                If .BodyHeight < 20 Or .BodyHeight > 250 Then
                     frmLtcDRG.ErrCheck("키 유효값(20~250)을 벗어났습니다.!!", txtH23b_1, 4)
                     Return False
                 End If
-                .FallEnvironmentNote = Replace(H23bDateTimeInput.Text, "-", "")
-                If Not IsDate(Format(Val(.FallEnvironmentNote), "0000-00-00")) Then
+                .HeightMeasureDate = Replace(H23bDateTimeInput.Text, "-", "")
+                If Not IsDate(Format(Val(.HeightMeasureDate), "0000-00-00")) Then
                     frmLtcDRG.ErrCheck("키 측정일자가 잘 못 입력되었습니다.!!", H23bDateTimeInput, 4)
                     Return False
                 End If
-                If Trim(.FallEnvironmentNote) < Trim(.Fibymd) Then
+                If Trim(.HeightMeasureDate) < Trim(.Fibymd) Then
                     If Msg("키 측정일자가 최초입원일자 이전으로 입력되었습니다.!!" & vbCrLf &
                            "계속 진행하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = DialogResult.No Then
                         frmLtcDRG.ErrCheck("", H23bDateTimeInput, 4)
@@ -602,7 +602,7 @@ Partial Public Class 환자평가표090
                     End If
                 End If
 
-                If Trim(.FallEnvironmentNote) > Trim(.Ymd) Then
+                If Trim(.HeightMeasureDate) > Trim(.Ymd) Then
                     If Msg("키 측정일자가 작성일자 이후로 입력되었습니다.!!" & vbCrLf &
                            "계속 진행하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = DialogResult.No Then
                         frmLtcDRG.ErrCheck("", H23bDateTimeInput, 4)
@@ -611,29 +611,29 @@ Partial Public Class 환자평가표090
                 End If
             End If
 
-            .RestraintCode = IIf(optH3a_1.Checked = True, 1, 0)
-            .RestraintScore = IIf(optH3b_1.Checked = True, 1, 0)
+            .ParenteralNutritionCode = IIf(optH3a_1.Checked = True, 1, 0)
+            .TubeFeedingCode = IIf(optH3b_1.Checked = True, 1, 0)
 
             ' The safety notes are read when either restraint option is set.
-            If .RestraintCode = 1 Or .RestraintScore = 1 Then
-                .SafetyNoteA = RValue(optH4a)
-                .SafetyNoteB = RValue(optH4b)
+            If .ParenteralNutritionCode = 1 Or .TubeFeedingCode = 1 Then
+                .CalorieIntakeCode = RValue(optH4a)
+                .FluidIntakeCode = RValue(optH4b)
             End If
 
             ' Rows 0 and 1 of the first sheet, columns 1 to 4, land in slots 1 to 4 of 5-element
             ' arrays.
-            .NeedsScores = SpreadValue(sprI1.Sheets(0), 0, 1, 4, 4)
-            .NeedsDetails = SpreadValue(sprI1.Sheets(0), 1, 1, 4, 4)
+            .PressureUlcerCounts = SpreadValue(sprI1.Sheets(0), 0, 1, 4, 4)
+            .VascularUlcerCounts = SpreadValue(sprI1.Sheets(0), 1, 1, 4, 4)
 
-            .CarerCode = IIf(optI2a_1.Checked = True, 1, 0)
+            .NewPressureUlcerCode = IIf(optI2a_1.Checked = True, 1, 0)
             ' Only a future date is questioned; there is no lower bound.
-            If .CarerCode = 1 Then
-                .CarerNote = Replace(dtiI2b.Text, "-", "")
-                If Not IsDate(Format(Val(.CarerNote), "0000-00-00")) Then
+            If .NewPressureUlcerCode = 1 Then
+                .NewPressureUlcerDate = Replace(dtiI2b.Text, "-", "")
+                If Not IsDate(Format(Val(.NewPressureUlcerDate), "0000-00-00")) Then
                     frmLtcDRG.ErrCheck("욕창 발생일자가 잘 못 입력되었습니다.!!", dtiI2b, 4)
                     Return False
                 End If
-                If Trim(.CarerNote) > Trim(.Ymd) Then
+                If Trim(.NewPressureUlcerDate) > Trim(.Ymd) Then
                     If Msg("욕창 발생일자가 작성일자 이후로 입력되었습니다.!!" & vbCrLf & vbCrLf &
                            "계속 진행하시겠습니까?", MessageBoxButtons.YesNo, 2, "") = DialogResult.No Then
                         frmLtcDRG.ErrCheck("", dtiI2b, 4)
@@ -642,61 +642,61 @@ Partial Public Class 환자평가표090
                 End If
             End If
 
-            .FamilyCode = RValue(optI3)
+            .PressureUlcerHistoryCode = RValue(optI3)
 
             bchk = False
             For ix As Integer = 1 To 4
-                .SupportScores(ix) = IIf(I4CheckGroup(ix).Checked = True, 1, 0)
-                If .SupportScores(ix) = 1 Then bchk = True
+                .OtherSkinProblemFlags(ix) = IIf(I4CheckGroup(ix).Checked = True, 1, 0)
+                If .OtherSkinProblemFlags(ix) = 1 Then bchk = True
             Next
-            .SupportScores(5) = IIf(bchk = True, 0, 1)
+            .OtherSkinProblemFlags(5) = IIf(bchk = True, 0, 1)
 
             bchk = False
             For ix As Integer = 1 To 6
-                .ServiceScores(ix) = IIf(I5CheckGroup(ix).Checked = True, 1, 0)
-                If .ServiceScores(ix) = 1 Then bchk = True
+                .SkinTreatmentFlags(ix) = IIf(I5CheckGroup(ix).Checked = True, 1, 0)
+                If .SkinTreatmentFlags(ix) = 1 Then bchk = True
             Next
-            .ServiceScores(7) = IIf(bchk = True, 0, 1)
+            .SkinTreatmentFlags(7) = IIf(bchk = True, 0, 1)
 
-            ' When ServiceScores 4 or 5 is checked, it needs at least one of its own two site
+            ' When SkinTreatmentFlags 4 or 5 is checked, it needs at least one of its own two site
             ' boxes.
-            If .ServiceScores(4) = 1 Then
-                .ServiceDayCode = IIf(chkI5d_1.Checked = True, 1, 0)
-                .ServiceDayNote = IIf(chkI5d_2.Checked = True, 1, 0)
-                If .ServiceDayCode = 0 And .ServiceDayNote = 0 Then
+            If .SkinTreatmentFlags(4) = 1 Then
+                .UlcerDressingFootCode = IIf(chkI5d_1.Checked = True, 1, 0)
+                .UlcerDressingNonFootCode = IIf(chkI5d_2.Checked = True, 1, 0)
+                If .UlcerDressingFootCode = 0 And .UlcerDressingNonFootCode = 0 Then
                     frmLtcDRG.ErrCheck("피부궤양(욕창및울혈성궤양)이 체크되었을때는 드레싱부위 1.발 2.발이외중 하나는 선택하여야 합니다.!!", chkI5d_1, 4)
                     Return False
                 End If
             End If
 
-            If .ServiceScores(5) = 1 Then
-                .ServiceEndCode = IIf(chkI5e_1.Checked = True, 1, 0)
-                .ServiceEndNote = IIf(chkI5e_2.Checked = True, 1, 0)
-                If .ServiceEndCode = 0 And .ServiceEndNote = 0 Then
+            If .SkinTreatmentFlags(5) = 1 Then
+                .OtherDressingFootCode = IIf(chkI5e_1.Checked = True, 1, 0)
+                .OtherDressingNonFootCode = IIf(chkI5e_2.Checked = True, 1, 0)
+                If .OtherDressingFootCode = 0 And .OtherDressingNonFootCode = 0 Then
                     frmLtcDRG.ErrCheck("피부궤양(욕창및울혈성궤양)이외가 체크되었을때는 드레싱부위 1.발 2.발이외중 하나는 선택하여야 합니다.!!", chkI5e_1, 4)
                     Return False
                 End If
             End If
 
-            .DischargePlanCode = RValue(optJ1)
-            .DischargeReadiness = IIf(optJ2_1.Checked = True, 1, 0)
-            .DischargeTarget = IIf(optJ3_1.Checked = True, 1, 0)
-            .DischargeNotes = RValue(optJ4)
+            .InjectionFrequencyCode = RValue(optJ1)
+            .BpsdMedicationCode = IIf(optJ2_1.Checked = True, 1, 0)
+            .DementiaMedicationCode = IIf(optJ3_1.Checked = True, 1, 0)
+            .MedicationCountCode = RValue(optJ4)
 
             bchk = False
             For ix As Integer = 1 To 11
-                .ScoreRecords(ix) = IIf(K1CheckGroup(ix).Checked = True, 1, 0)
-                If .ScoreRecords(ix) = 1 Then bchk = True
+                .SpecialTreatmentFlags(ix) = IIf(K1CheckGroup(ix).Checked = True, 1, 0)
+                If .SpecialTreatmentFlags(ix) = 1 Then bchk = True
             Next
-            .ScoreRecords(12) = IIf(bchk = True, 0, 1)
+            .SpecialTreatmentFlags(12) = IIf(bchk = True, 0, 1)
 
-            If .ScoreRecords(5) = 1 Then
+            If .SpecialTreatmentFlags(5) = 1 Then
                 If Not IsNumeric(txtK1e_1.Text) Then
                     frmLtcDRG.ErrCheck("산소포화도 입력이 잘 못되었습니다.!!", txtK1e_1, 5)
                     Return False
                 End If
-                .ScoreRecordRate = CSng(txtK1e_1.Text)
-                If .ScoreRecordRate < 0 Or .ScoreRecordRate > 999.9 Then
+                .OxygenSaturation = CSng(txtK1e_1.Text)
+                If .OxygenSaturation < 0 Or .OxygenSaturation > 999.9 Then
                     frmLtcDRG.ErrCheck("산소포화도 유효값을 벗어났습니다.!!", txtK1e_1, 5)
                     Return False
                 End If
@@ -705,27 +705,27 @@ Partial Public Class 환자평가표090
                     frmLtcDRG.ErrCheck("산소투여일수 입력이 잘 못되었습니다.!!", txtK1e_2, 5)
                     Return False
                 Else
-                    .ScoreRecordNote = CSng(txtK1e_2.Text)
+                    .OxygenDays = CSng(txtK1e_2.Text)
                 End If
-                If .ScoreRecordNote < 0 Or .ScoreRecordNote > 99 Then
+                If .OxygenDays < 0 Or .OxygenDays > 99 Then
                     frmLtcDRG.ErrCheck("산소투여일수 유효값을 벗어났습니다.!!", txtK1e_2, 5)
                     Return False
                 End If
             End If
 
             ' When box 10 is checked, at least one of the two site options must be set.
-            If .ScoreRecords(10) = 1 Then
-                .ScoreRecordMark1 = IIf(optK1j1_1.Checked = True, 1, 0)
-                .ScoreRecordMark2 = IIf(optK1j2_1.Checked = True, 1, 0)
-                If .ScoreRecordMark1 = 0 And .ScoreRecordMark2 = 0 Then
+            If .SpecialTreatmentFlags(10) = 1 Then
+                .VentilatorPersonalCode090 = IIf(optK1j1_1.Checked = True, 1, 0)
+                .VentilatorHospitalCode090 = IIf(optK1j2_1.Checked = True, 1, 0)
+                If .VentilatorPersonalCode090 = 0 And .VentilatorHospitalCode090 = 0 Then
                     frmLtcDRG.ErrCheck("인공호흡기를 사용시 적어도 1개이상 부위값에 체크해야합니다.!!", pnlK1j_1, 5)
                     Return False
                 End If
             End If
 
             ' Val of an empty box is 0, which lies within 0 to 7, so this field may be left blank.
-            .SummaryCode = Val(txtK2.Text)
-            If .SummaryCode < 0 Or .SummaryCode > 7 Then
+            .RehabTherapyDays = Val(txtK2.Text)
+            If .RehabTherapyDays < 0 Or .RehabTherapyDays > 7 Then
                 frmLtcDRG.ErrCheck("전문재활치료를 실시일수가 유효값(0~7)을 벗어났습니다.!!", txtK2, 5)
                 Return False
             End If

@@ -168,14 +168,14 @@ Partial Public Class 환자평가표090
         ' and only when repeating. Orientation is forced to 1, and the medication flag at 23 moves
         ' to 28 and the nutrition flag at 5 moves to 7, so the old slots stay unchecked.
         If nRepeat And Trim(ldlR.Version) <> "090" Then
-            ldlR.OrientationCode = 1
-            If ldlR.MedicationScores(23) = 1 Then
-                ldlR.MedicationScores(28) = 1
-                ldlR.MedicationScores(23) = 0
+            ldlR.LtcGradeApplicationCode = 1
+            If ldlR.DiseaseFlags(23) = 1 Then
+                ldlR.DiseaseFlags(28) = 1
+                ldlR.DiseaseFlags(23) = 0
             End If
-            If ldlR.NutritionScores(5) = 1 Then
-                ldlR.NutritionScores(7) = 1
-                ldlR.NutritionScores(5) = 0
+            If ldlR.HealthProblemFlags(5) = 1 Then
+                ldlR.HealthProblemFlags(7) = 1
+                ldlR.HealthProblemFlags(5) = 0
             End If
         End If
         ' A compare load must not touch the parent form, so the change flag, begin date and end
@@ -193,7 +193,7 @@ Partial Public Class 환자평가표090
         optA5(CInt(Val(ldlR.Gubun))).Checked = True
         If Trim(ldlR.Gubun) = "1" Then
             optA7(CInt(Val(ldlR.Stay))).Checked = True
-            optA8(CInt(Val(ldlR.Career))).Checked = True
+            optA8(CInt(Val(ldlR.EducationLevelCode))).Checked = True
         End If
         txtA9H.Text = ldlR.BPHigh
         txtA9L.Text = ldlR.BPLow
@@ -201,52 +201,52 @@ Partial Public Class 환자평가표090
         ' Sections A10 to A14 are filled only for Gubun "1". For any other value they keep the
         ' defaults set by LtcDRGClear.
         If Trim(ldlR.Gubun) = "1" Then '신환자구분에 체크된경우 A10~
-            optA10a(ldlR.ConsciousnessScores(1)).Checked = True
-            optA10b(ldlR.ConsciousnessScores(2)).Checked = True
-            optA10c(ldlR.ConsciousnessScores(3)).Checked = True
-            optA10d(ldlR.ConsciousnessScores(4)).Checked = True
+            optA10a(ldlR.HealthHabitFlags(1)).Checked = True
+            optA10b(ldlR.HealthHabitFlags(2)).Checked = True
+            optA10c(ldlR.HealthHabitFlags(3)).Checked = True
+            optA10d(ldlR.HealthHabitFlags(4)).Checked = True
 
-            optA11(ldlR.OrientationCode).Checked = True
-            If Trim(ldlR.OrientationCode) = "5" Then
-                optA12a(ldlR.RespirationCode).Checked = True
+            optA11(ldlR.LtcGradeApplicationCode).Checked = True
+            If Trim(ldlR.LtcGradeApplicationCode) = "5" Then
+                optA12a(ldlR.LtcGradeCode).Checked = True
                 For i = 1 To 8
-                    If ldlR.RespirationScores(i) = 1 Then A12bCheckGroup(i).Checked = True
+                    If ldlR.LtcServiceFlags(i) = 1 Then A12bCheckGroup(i).Checked = True
                 Next
             End If
 
-            Select Case Trim(ldlR.OrientationCode)
+            Select Case Trim(ldlR.LtcGradeApplicationCode)
                 Case "2", "4"
-                    If ldlR.SwallowingCode = 1 Then optA13_1.Checked = True
+                    If ldlR.LtcServiceIntentCode = 1 Then optA13_1.Checked = True
             End Select
-            If ldlR.FeedingScores(1) = 1 Then chkA14_a.Checked = True
+            If ldlR.SocialScreeningFlags(1) = 1 Then chkA14_a.Checked = True
             ' The detail options A14b to A14g are filled only when item A14a is not flagged.
-            If ldlR.FeedingScores(1) <> 1 Then
-                optA14b(ldlR.FeedingScores(2)).Checked = True
-                optA14c(ldlR.FeedingScores(3)).Checked = True
-                optA14d(ldlR.FeedingScores(4)).Checked = True
-                optA14e(ldlR.FeedingScores(5)).Checked = True
-                optA14f(ldlR.FeedingScores(6)).Checked = True
-                optA14g(ldlR.FeedingScores(7)).Checked = True
+            If ldlR.SocialScreeningFlags(1) <> 1 Then
+                optA14b(ldlR.SocialScreeningFlags(2)).Checked = True
+                optA14c(ldlR.SocialScreeningFlags(3)).Checked = True
+                optA14d(ldlR.SocialScreeningFlags(4)).Checked = True
+                optA14e(ldlR.SocialScreeningFlags(5)).Checked = True
+                optA14f(ldlR.SocialScreeningFlags(6)).Checked = True
+                optA14g(ldlR.SocialScreeningFlags(7)).Checked = True
             End If
 
         End If
 
-        If ldlR.DietCode = 1 Then optB1_1.Checked = True
-        ' Only DietCode 0 fills B2 and the whole C section. DietCode 1 checks B1 only, and any
+        If ldlR.ComaCode = 1 Then optB1_1.Checked = True
+        ' Only ComaCode 0 fills B2 and the whole C section. ComaCode 1 checks B1 only, and any
         ' other value leaves B and C at their defaults.
-        If ldlR.DietCode = 0 Then
-            optB2(CInt(Val(ldlR.DietNote))).Checked = True
+        If ldlR.ComaCode = 0 Then
+            optB2(CInt(Val(ldlR.DeliriumCode))).Checked = True
 
-            optC1(CInt(Val(ldlR.ComplaintCode))).Checked = True
-            optC2(CInt(Val(ldlR.ComplaintNote))).Checked = True
-            optC3(CInt(Val(ldlR.ComplaintDetail))).Checked = True
-            optC4(CInt(Val(ldlR.ComplaintSummary))).Checked = True
+            optC1(CInt(Val(ldlR.ShortTermMemoryCode))).Checked = True
+            optC2(CInt(Val(ldlR.DecisionMakingCode))).Checked = True
+            optC3(CInt(Val(ldlR.MakeUnderstoodCode))).Checked = True
+            optC4(CInt(Val(ldlR.VerbalExpressionCode))).Checked = True
 
             With sprC5.Sheets(0)
                 ' Items are 1-based and grid rows are 0-based, so item i goes to row i-1. Any
                 ' value other than 1 to 3, including 0, marks column 1.
-                For i = 1 To UBound(ldlR.ComplaintItems)
-                    Select Case ldlR.ComplaintItems(i)
+                For i = 1 To UBound(ldlR.BehaviorSymptomFrequencies)
+                    Select Case ldlR.BehaviorSymptomFrequencies(i)
                         Case 1
                             .Cells(i - 1, 2).Value = True
                         Case 2
@@ -258,23 +258,23 @@ Partial Public Class 환자평가표090
                     End Select
                 Next
             End With
-            optC6a(CInt(Val(ldlR.SkinCode))).Checked = True
-            ' SkinCode is compared as the string "1", whereas the other codes in this section are
+            optC6a(CInt(Val(ldlR.KmmseTestedCode))).Checked = True
+            ' KmmseTestedCode is compared as the string "1", whereas the other codes in this section are
             ' compared as numbers.
-            If ldlR.SkinCode = "1" Then
-                txtC6b_1.Text = ldlR.SkinScore
-                dtiC6b_2.Text = Set_Date(ldlR.SkinNote)
+            If ldlR.KmmseTestedCode = "1" Then
+                txtC6b_1.Text = ldlR.KmmseScore
+                dtiC6b_2.Text = Set_Date(ldlR.KmmseTestDate)
             End If
-            optC7a(ldlR.ExcretionCode).Checked = True
-            If ldlR.ExcretionCode = 1 Then
-                txtC7b_1.Text = ldlR.ExcretionRate
-                dtiC7b_2.Text = Set_Date(ldlR.ExcretionNote)
+            optC7a(ldlR.CdrTestedCode).Checked = True
+            If ldlR.CdrTestedCode = 1 Then
+                txtC7b_1.Text = ldlR.CdrScore
+                dtiC7b_2.Text = Set_Date(ldlR.CdrTestDate)
             End If
 
-            optC7c(ldlR.ExcretionFrequency).Checked = True
-            If ldlR.ExcretionFrequency = 1 Then
-                txtC7d_1.Text = ldlR.ExcretionAid
-                dtiC7d_2.Text = Set_Date(ldlR.ExcretionAidNote)
+            optC7c(ldlR.GdsTestedCode).Checked = True
+            If ldlR.GdsTestedCode = 1 Then
+                txtC7d_1.Text = ldlR.GdsScore
+                dtiC7d_2.Text = Set_Date(ldlR.GdsTestDate)
             End If
         End If
 
@@ -298,42 +298,42 @@ Partial Public Class 환자평가표090
             Next
         End With
         optD11(ldlR.ActivityCode).Checked = True
-        optE1(ldlR.CognitionCode).Checked = True
-        optE2(ldlR.CognitionLevel).Checked = True
+        optE1(ldlR.BowelContinenceCode).Checked = True
+        optE2(ldlR.BladderContinenceCode).Checked = True
 
         For i = 1 To 8
-            If ldlR.BehaviorScores(i) = 1 Then E3CheckGroup(i).Checked = True
+            If ldlR.ContinenceAidFlags(i) = 1 Then E3CheckGroup(i).Checked = True
         Next
-        If ldlR.BehaviorScores(7) = 1 Then SectionE3DateInput1.Text = Set_Date(ldlR.BehaviorGroupNote)
+        If ldlR.ContinenceAidFlags(7) = 1 Then SectionE3DateInput1.Text = Set_Date(ldlR.CatheterInsertDate)
 
-        optE4(ldlR.MoodCode).Checked = True
+        optE4(ldlR.VoidingDiaryCode090).Checked = True
 
         For i = 1 To 28
-            If ldlR.MedicationScores(i) = 1 Then F1CheckGroup(i).Checked = True
+            If ldlR.DiseaseFlags(i) = 1 Then F1CheckGroup(i).Checked = True
         Next
-        If ldlR.MedicationScores(1) = 1 Then
-            optF1a1a(CInt(Val(ldlR.MedicationNameA))).Checked = True
-            If ldlR.MedicationNameA = 1 Then
-                txtF1a1b_1.Text = ldlR.MedicationDoseA
-                txtF1a1b_2.Text = ldlR.MedicationUnitA
+        If ldlR.DiseaseFlags(1) = 1 Then
+            optF1a1a(CInt(Val(ldlR.GlucoseTestCode))).Checked = True
+            If ldlR.GlucoseTestCode = 1 Then
+                txtF1a1b_1.Text = ldlR.FastingGlucose
+                txtF1a1b_2.Text = ldlR.PostprandialGlucose
             End If
-            optF1a2a(CInt(Val(ldlR.MedicationNameB))).Checked = True
-            If ldlR.MedicationNameB = 1 Then
-                txtF1a2b_1.Text = ldlR.MedicationDoseB
-                SectionF1DateInput2.Text = Set_Date(ldlR.MedicationUnitB)
+            optF1a2a(CInt(Val(ldlR.HbA1cTestCode))).Checked = True
+            If ldlR.HbA1cTestCode = 1 Then
+                txtF1a2b_1.Text = ldlR.HbA1cValue
+                SectionF1DateInput2.Text = Set_Date(ldlR.HbA1cTestDate)
             End If
         End If
 
         For i = 1 To 8
-            If ldlR.MedicationFrequencies(i) = 1 Then F2CheckGroup(i).Checked = True
+            If ldlR.NutritionDisorderFlags(i) = 1 Then F2CheckGroup(i).Checked = True
         Next
 
         For i = 1 To 7
-            If ldlR.NutritionScores(i) = 1 Then G1CheckGroup(i).Checked = True
+            If ldlR.HealthProblemFlags(i) = 1 Then G1CheckGroup(i).Checked = True
         Next
-        If ldlR.NutritionScores(1) = 1 Then
-            txtG1a_1.Text = ldlR.NutritionRate
-            optG1a2(ldlR.NutritionCode).Checked = True
+        If ldlR.HealthProblemFlags(1) = 1 Then
+            txtG1a_1.Text = ldlR.BodyTemperature
+            optG1a2(ldlR.FeverWorkupCode).Checked = True
         End If
         optG2a(ldlR.PainFrequencyCode).Checked = True
         ' The pain scales and the relief option are read only for frequency codes 1 and 2.
@@ -344,81 +344,81 @@ Partial Public Class 환자평가표090
                 txtG2b_3.Text = ldlR.FpsCode
                 optG2c(ldlR.PainReliefCode).Checked = True
         End Select
-        optG3a(ldlR.SkinRiskScore).Checked = True
-        optG3b(ldlR.SkinRiskCode).Checked = True
-        optG4(ldlR.WoundCode).Checked = True
+        optG3a(ldlR.FallPast30DaysCode).Checked = True
+        optG3b(ldlR.Fall31To180DaysCode).Checked = True
+        optG4(ldlR.TerminalIllnessCode).Checked = True
 
-        optH1(ldlR.FallCode).Checked = True
-        optH21a(ldlR.FallHistoryCode).Checked = True
+        optH1(ldlR.SwallowingDifficultyCode).Checked = True
+        optH21a(ldlR.WeightMeasuredCode).Checked = True
 
-        If ldlR.FallHistoryCode = 1 Then
-            txtH21b_1.Text = ldlR.FallHistoryRate
-            H21bDateTimeInput.Text = Set_Date(ldlR.FallHistoryNote)
+        If ldlR.WeightMeasuredCode = 1 Then
+            txtH21b_1.Text = ldlR.BodyWeight
+            H21bDateTimeInput.Text = Set_Date(ldlR.WeightMeasureDate)
         End If
-        optH22(ldlR.FallRiskCode).Checked = True
+        optH22(ldlR.WeightLossCode).Checked = True
 
-        optH23a(ldlR.FallEnvironmentCode).Checked = True
-        If ldlR.FallEnvironmentCode = 1 Then
-            txtH23b_1.Text = ldlR.FallEnvironmentRate
-            H23bDateTimeInput.Text = Set_Date(ldlR.FallEnvironmentNote)
+        optH23a(ldlR.HeightMeasuredCode).Checked = True
+        If ldlR.HeightMeasuredCode = 1 Then
+            txtH23b_1.Text = ldlR.BodyHeight
+            H23bDateTimeInput.Text = Set_Date(ldlR.HeightMeasureDate)
         End If
 
-        optH3a(ldlR.RestraintCode).Checked = True
-        optH3b(ldlR.RestraintScore).Checked = True
+        optH3a(ldlR.ParenteralNutritionCode).Checked = True
+        optH3b(ldlR.TubeFeedingCode).Checked = True
         ' H4 is filled when either restraint flag is 1.
-        If ldlR.RestraintCode = 1 Or ldlR.RestraintScore = 1 Then
-            optH4a(CInt(Val(ldlR.SafetyNoteA))).Checked = True
-            optH4b(CInt(Val(ldlR.SafetyNoteB))).Checked = True
+        If ldlR.ParenteralNutritionCode = 1 Or ldlR.TubeFeedingCode = 1 Then
+            optH4a(CInt(Val(ldlR.CalorieIntakeCode))).Checked = True
+            optH4b(CInt(Val(ldlR.FluidIntakeCode))).Checked = True
         End If
 
         For i = 0 To 1
             With sprI1.Sheets(0)
-                ' Row 0 comes from NeedsScores and row 1 from NeedsDetails. Elements 1 to 4 fill
+                ' Row 0 comes from PressureUlcerCounts and row 1 from VascularUlcerCounts. Elements 1 to 4 fill
                 ' columns 1 to 4 and element 0 is never read, so both arrays need at least five
                 ' elements.
-                .Cells(i, 1).Value = {ldlR.NeedsScores, ldlR.NeedsDetails}(i)(1)
-                .Cells(i, 2).Value = {ldlR.NeedsScores, ldlR.NeedsDetails}(i)(2)
-                .Cells(i, 3).Value = {ldlR.NeedsScores, ldlR.NeedsDetails}(i)(3)
-                .Cells(i, 4).Value = {ldlR.NeedsScores, ldlR.NeedsDetails}(i)(4)
+                .Cells(i, 1).Value = {ldlR.PressureUlcerCounts, ldlR.VascularUlcerCounts}(i)(1)
+                .Cells(i, 2).Value = {ldlR.PressureUlcerCounts, ldlR.VascularUlcerCounts}(i)(2)
+                .Cells(i, 3).Value = {ldlR.PressureUlcerCounts, ldlR.VascularUlcerCounts}(i)(3)
+                .Cells(i, 4).Value = {ldlR.PressureUlcerCounts, ldlR.VascularUlcerCounts}(i)(4)
             End With
         Next
-        optI2a(ldlR.CarerCode).Checked = True
-        If ldlR.CarerCode = 1 Then dtiI2b.Text = Set_Date(ldlR.CarerNote)
+        optI2a(ldlR.NewPressureUlcerCode).Checked = True
+        If ldlR.NewPressureUlcerCode = 1 Then dtiI2b.Text = Set_Date(ldlR.NewPressureUlcerDate)
 
-        optI3(ldlR.FamilyCode).Checked = True
+        optI3(ldlR.PressureUlcerHistoryCode).Checked = True
 
         For i = 1 To 5
-            If ldlR.SupportScores(i) = 1 Then I4CheckGroup(i).Checked = True
+            If ldlR.OtherSkinProblemFlags(i) = 1 Then I4CheckGroup(i).Checked = True
         Next
         For i = 1 To 7
-            If ldlR.ServiceScores(i) = 1 Then I5CheckGroup(i).Checked = True
+            If ldlR.SkinTreatmentFlags(i) = 1 Then I5CheckGroup(i).Checked = True
         Next
-        If ldlR.ServiceScores(4) = 1 Then
-            chkI5d_1.Checked = IIf(ldlR.ServiceDayCode = 1, True, False)
-            chkI5d_2.Checked = IIf(ldlR.ServiceDayNote = 1, True, False)
+        If ldlR.SkinTreatmentFlags(4) = 1 Then
+            chkI5d_1.Checked = IIf(ldlR.UlcerDressingFootCode = 1, True, False)
+            chkI5d_2.Checked = IIf(ldlR.UlcerDressingNonFootCode = 1, True, False)
         End If
-        If ldlR.ServiceScores(5) = 1 Then
-            chkI5e_1.Checked = IIf(ldlR.ServiceEndCode = 1, True, False)
-            chkI5e_2.Checked = IIf(ldlR.ServiceEndNote = 1, True, False)
+        If ldlR.SkinTreatmentFlags(5) = 1 Then
+            chkI5e_1.Checked = IIf(ldlR.OtherDressingFootCode = 1, True, False)
+            chkI5e_2.Checked = IIf(ldlR.OtherDressingNonFootCode = 1, True, False)
         End If
 
-        optJ1(ldlR.DischargePlanCode).Checked = True
-        optJ2(ldlR.DischargeReadiness).Checked = True
-        optJ3(ldlR.DischargeTarget).Checked = True
-        optJ4(ldlR.DischargeNotes).Checked = True
+        optJ1(ldlR.InjectionFrequencyCode).Checked = True
+        optJ2(ldlR.BpsdMedicationCode).Checked = True
+        optJ3(ldlR.DementiaMedicationCode).Checked = True
+        optJ4(ldlR.MedicationCountCode).Checked = True
 
         For i = 1 To 12
-            If ldlR.ScoreRecords(i) = 1 Then K1CheckGroup(i).Checked = True
+            If ldlR.SpecialTreatmentFlags(i) = 1 Then K1CheckGroup(i).Checked = True
         Next
-        If ldlR.ScoreRecords(5) = 1 Then
-            txtK1e_1.Text = ldlR.ScoreRecordRate
-            txtK1e_2.Text = ldlR.ScoreRecordNote
+        If ldlR.SpecialTreatmentFlags(5) = 1 Then
+            txtK1e_1.Text = ldlR.OxygenSaturation
+            txtK1e_2.Text = ldlR.OxygenDays
         End If
-        If ldlR.ScoreRecords(10) = 1 Then
-            optK1j1(ldlR.ScoreRecordMark1).Checked = True
-            optK1j2(ldlR.ScoreRecordMark2).Checked = True
+        If ldlR.SpecialTreatmentFlags(10) = 1 Then
+            optK1j1(ldlR.VentilatorPersonalCode090).Checked = True
+            optK1j2(ldlR.VentilatorHospitalCode090).Checked = True
         End If
-        txtK2.Text = ldlR.SummaryCode
+        txtK2.Text = ldlR.RehabTherapyDays
         ' This only ever sets chkEnd and never clears it. Clearing is left to the caller.
         If CompareLoad = False AndAlso nRepeat = False _
             And Trim(ldlR.Etc6) = "1" _

@@ -13,66 +13,66 @@ Partial Public Class 환자평가표092
         ' string comparison, so it depends on the version being a zero-padded three-digit code.
         ' VB's And evaluates both sides.
         If nRepeat And Trim(ldlR.Version) < "091" Then ''''(2) 2021.12.10 추가 
-            ldlR.NutritionScores(4) = 0
-            ldlR.ScoreRecords(9) = 0
+            ldlR.HealthProblemFlags(4) = 0
+            ldlR.SpecialTreatmentFlags(9) = 0
 
-            ldlR.RestraintDetail = ldlR.RestraintScore
+            ldlR.TubeFeedingDoneCode = ldlR.TubeFeedingCode
 
-            If ldlR.ServiceScores(7) = 1 Then ''(3) 2021.12.10 추가
-                ldlR.ServiceScores(8) = 1
-                ldlR.ServiceScores(7) = 0
+            If ldlR.SkinTreatmentFlags(7) = 1 Then ''(3) 2021.12.10 추가
+                ldlR.SkinTreatmentFlags(8) = 1
+                ldlR.SkinTreatmentFlags(7) = 0
             End If
 
             ' Slots 10 to 12 each move down one place, in ascending order, so a value moved into
             ' slot 10 is not moved again. Slot 9 was cleared above, so its old value is dropped.
-            If ldlR.ScoreRecords(10) = 1 Then
-                ldlR.ScoreRecords(9) = 1
-                ldlR.ScoreRecords(10) = 0
+            If ldlR.SpecialTreatmentFlags(10) = 1 Then
+                ldlR.SpecialTreatmentFlags(9) = 1
+                ldlR.SpecialTreatmentFlags(10) = 0
             End If
-            If ldlR.ScoreRecords(11) = 1 Then
+            If ldlR.SpecialTreatmentFlags(11) = 1 Then
 
-                ldlR.ScoreRecords(10) = 1
-                ldlR.ScoreRecords(11) = 0
+                ldlR.SpecialTreatmentFlags(10) = 1
+                ldlR.SpecialTreatmentFlags(11) = 0
             End If
-            If ldlR.ScoreRecords(12) = 1 Then
+            If ldlR.SpecialTreatmentFlags(12) = 1 Then
 
-                ldlR.ScoreRecords(11) = 1
-                ldlR.ScoreRecords(12) = 0
+                ldlR.SpecialTreatmentFlags(11) = 1
+                ldlR.SpecialTreatmentFlags(12) = 0
             End If
             ' The version is not trimmed here, so only an exact "090" takes this branch. Every
             ' other pre-091 version goes to Case Else.
             Select Case ldlR.Version
                 Case "090"
-                    ldlR.MoodScore = ldlR.MoodCode
-                    ldlR.PainReliefNote = ldlR.PainReliefCode
-                    ldlR.ScoreRecordFlag1 = ldlR.ScoreRecordMark1
-                    ldlR.ScoreRecordFlag2 = ldlR.ScoreRecordMark2
-                    If ldlR.NutritionScores(5) = 1 Then ''''2021.12.10 추가
-                        ldlR.NutritionScores(4) = 1
-                        ldlR.NutritionScores(5) = 0
+                    ldlR.VoidingDiaryCode = ldlR.VoidingDiaryCode090
+                    ldlR.CancerPainTreatmentCode = ldlR.PainReliefCode
+                    ldlR.VentilatorPersonalCode = ldlR.VentilatorPersonalCode090
+                    ldlR.VentilatorHospitalCode = ldlR.VentilatorHospitalCode090
+                    If ldlR.HealthProblemFlags(5) = 1 Then ''''2021.12.10 추가
+                        ldlR.HealthProblemFlags(4) = 1
+                        ldlR.HealthProblemFlags(5) = 0
                     End If
-                    If ldlR.NutritionScores(6) = 1 Then ''''2022.03.11 추가
-                        ldlR.NutritionScores(5) = 1
-                        ldlR.NutritionScores(6) = 0
+                    If ldlR.HealthProblemFlags(6) = 1 Then ''''2022.03.11 추가
+                        ldlR.HealthProblemFlags(5) = 1
+                        ldlR.HealthProblemFlags(6) = 0
                     End If
-                    If ldlR.NutritionScores(7) = 1 Then ''''2022.03.11
+                    If ldlR.HealthProblemFlags(7) = 1 Then ''''2022.03.11
 
-                        ldlR.NutritionScores(6) = 1
-                        ldlR.NutritionScores(7) = 0
+                        ldlR.HealthProblemFlags(6) = 1
+                        ldlR.HealthProblemFlags(7) = 0
                     End If
                 Case Else
                     ' All pre-091 records other than 090 get orientation code 1, replacing
                     ' whatever was stored.
-                    ldlR.OrientationCode = 1 ''''2022.02.18 추가
-                    If ldlR.MedicationScores(23) = 1 Then
-                        ldlR.MedicationScores(28) = 1
-                        ldlR.MedicationScores(23) = 0
+                    ldlR.LtcGradeApplicationCode = 1 ''''2022.02.18 추가
+                    If ldlR.DiseaseFlags(23) = 1 Then
+                        ldlR.DiseaseFlags(28) = 1
+                        ldlR.DiseaseFlags(23) = 0
                     End If
                     ' For non-090 versions, item 5 moves up to 6 instead of down. Slot 4 was
                     ' already cleared above.
-                    If ldlR.NutritionScores(5) = 1 Then ''''2021.12.10 추가
-                        ldlR.NutritionScores(6) = 1
-                        ldlR.NutritionScores(5) = 0
+                    If ldlR.HealthProblemFlags(5) = 1 Then ''''2021.12.10 추가
+                        ldlR.HealthProblemFlags(6) = 1
+                        ldlR.HealthProblemFlags(5) = 0
                     End If
             End Select
 
@@ -97,7 +97,7 @@ Partial Public Class 환자평가표092
         optA5(Val(ldlR.Gubun)).Checked = True
         If Trim(ldlR.Gubun) = "1" Then
             optA7(Val(ldlR.Stay)).Checked = True
-            optA8(Val(ldlR.Career)).Checked = True
+            optA8(Val(ldlR.EducationLevelCode)).Checked = True
         End If
 
         Dim nInx As Integer = 0
@@ -106,51 +106,51 @@ Partial Public Class 환자평가표092
         txtA9L.Text = ldlR.BPLow
 
         If Trim(ldlR.Gubun) = "1" Then
-            optA10a(ldlR.ConsciousnessScores(1)).Checked = True
-            optA10b(ldlR.ConsciousnessScores(2)).Checked = True
-            optA10c(ldlR.ConsciousnessScores(3)).Checked = True
-            optA10d(ldlR.ConsciousnessScores(4)).Checked = True
-            optA11(ldlR.OrientationCode).Checked = True
-            If Trim(ldlR.OrientationCode) = "5" Then
-                optA12a(ldlR.RespirationCode).Checked = True
+            optA10a(ldlR.HealthHabitFlags(1)).Checked = True
+            optA10b(ldlR.HealthHabitFlags(2)).Checked = True
+            optA10c(ldlR.HealthHabitFlags(3)).Checked = True
+            optA10d(ldlR.HealthHabitFlags(4)).Checked = True
+            optA11(ldlR.LtcGradeApplicationCode).Checked = True
+            If Trim(ldlR.LtcGradeApplicationCode) = "5" Then
+                optA12a(ldlR.LtcGradeCode).Checked = True
                 For nInx = 1 To 8
-                    If ldlR.RespirationScores(nInx) = 1 Then chkA12b(nInx).Checked = True
+                    If ldlR.LtcServiceFlags(nInx) = 1 Then chkA12b(nInx).Checked = True
                 Next
             End If
 
-            Select Case Trim(ldlR.OrientationCode)
+            Select Case Trim(ldlR.LtcGradeApplicationCode)
                 Case "2", "4"
-                    If ldlR.SwallowingCode = 1 Then optA13_1.Checked = True
+                    If ldlR.LtcServiceIntentCode = 1 Then optA13_1.Checked = True
 
             End Select
 
-            If ldlR.FeedingScores(1) = 1 Then SectionA14Check.Checked = True
+            If ldlR.SocialScreeningFlags(1) = 1 Then SectionA14Check.Checked = True
 
-            If Not ldlR.FeedingScores(1) = 1 Then
-                optA14b(ldlR.FeedingScores(2)).Checked = True
-                optA14c(ldlR.FeedingScores(3)).Checked = True
-                optA14d(ldlR.FeedingScores(4)).Checked = True
-                optA14e(ldlR.FeedingScores(5)).Checked = True
-                optA14f(ldlR.FeedingScores(6)).Checked = True
-                optA14g(ldlR.FeedingScores(7)).Checked = True
+            If Not ldlR.SocialScreeningFlags(1) = 1 Then
+                optA14b(ldlR.SocialScreeningFlags(2)).Checked = True
+                optA14c(ldlR.SocialScreeningFlags(3)).Checked = True
+                optA14d(ldlR.SocialScreeningFlags(4)).Checked = True
+                optA14e(ldlR.SocialScreeningFlags(5)).Checked = True
+                optA14f(ldlR.SocialScreeningFlags(6)).Checked = True
+                optA14g(ldlR.SocialScreeningFlags(7)).Checked = True
             End If
         End If
 
         'B1 체크하면 전체 않할수 있게 변경
-        If ldlR.DietCode = 1 Then optB1_1.Checked = True
+        If ldlR.ComaCode = 1 Then optB1_1.Checked = True
 
         'B1은 1이면 전체 다 않할 수 있도록 변경
-        If ldlR.DietCode = 0 Then
-            optB2(Val(ldlR.DietNote)).Checked = True
-            optC1(Val(ldlR.ComplaintCode)).Checked = True
-            optC2(Val(ldlR.ComplaintNote)).Checked = True
-            optC3(Val(ldlR.ComplaintDetail)).Checked = True
-            optC4(Val(ldlR.ComplaintSummary)).Checked = True
+        If ldlR.ComaCode = 0 Then
+            optB2(Val(ldlR.DeliriumCode)).Checked = True
+            optC1(Val(ldlR.ShortTermMemoryCode)).Checked = True
+            optC2(Val(ldlR.DecisionMakingCode)).Checked = True
+            optC3(Val(ldlR.MakeUnderstoodCode)).Checked = True
+            optC4(Val(ldlR.VerbalExpressionCode)).Checked = True
             ' Record items are 1-based and spread rows are 0-based. Values 1 to 3 go to columns 2
             ' to 4, and anything else, including 0, goes to column 1. For example, item 3 with
             ' value 2 checks row 2, column 3.
-            For nInx = 1 To UBound(ldlR.ComplaintItems)
-                Select Case ldlR.ComplaintItems(nInx)
+            For nInx = 1 To UBound(ldlR.BehaviorSymptomFrequencies)
+                Select Case ldlR.BehaviorSymptomFrequencies(nInx)
                     Case 1
                         SpreadC5.Sheets(0).Cells(nInx - 1, 2).Value = True
                     Case 2
@@ -161,21 +161,21 @@ Partial Public Class 환자평가표092
                         SpreadC5.Sheets(0).Cells(nInx - 1, 1).Value = True
                 End Select
             Next
-            optC6a(Val(ldlR.SkinCode)).Checked = True
-            If ldlR.SkinCode = "1" Then
-                txtC6b_1.Text = ldlR.SkinScore
-                dtiC6b_2.Text = Set_Date(ldlR.SkinNote)
+            optC6a(Val(ldlR.KmmseTestedCode)).Checked = True
+            If ldlR.KmmseTestedCode = "1" Then
+                txtC6b_1.Text = ldlR.KmmseScore
+                dtiC6b_2.Text = Set_Date(ldlR.KmmseTestDate)
             End If
 
-            optC7a(ldlR.ExcretionCode).Checked = True
-            If ldlR.ExcretionCode = 1 Then
-                txtC7b_1.Text = ldlR.ExcretionRate
-                dtiC7b_2.Text = Set_Date(ldlR.ExcretionNote)
+            optC7a(ldlR.CdrTestedCode).Checked = True
+            If ldlR.CdrTestedCode = 1 Then
+                txtC7b_1.Text = ldlR.CdrScore
+                dtiC7b_2.Text = Set_Date(ldlR.CdrTestDate)
             End If
-            optC7c(ldlR.ExcretionFrequency).Checked = True
-            If ldlR.ExcretionFrequency = 1 Then
-                txtC7d_1.Text = ldlR.ExcretionAid
-                dtiC7d_2.Text = Set_Date(ldlR.ExcretionAidNote)
+            optC7c(ldlR.GdsTestedCode).Checked = True
+            If ldlR.GdsTestedCode = 1 Then
+                txtC7d_1.Text = ldlR.GdsScore
+                dtiC7d_2.Text = Set_Date(ldlR.GdsTestDate)
             End If
         End If
 
@@ -199,54 +199,54 @@ Partial Public Class 환자평가표092
         Next
         optD11(ldlR.ActivityCode).Checked = True
 
-        optE1(ldlR.CognitionCode).Checked = True
-        optE2(ldlR.CognitionLevel).Checked = True
+        optE1(ldlR.BowelContinenceCode).Checked = True
+        optE2(ldlR.BladderContinenceCode).Checked = True
         For nInx = 1 To 8
-            If ldlR.BehaviorScores(nInx) = 1 Then chkE3(nInx).Checked = True
+            If ldlR.ContinenceAidFlags(nInx) = 1 Then chkE3(nInx).Checked = True
         Next
-        If ldlR.BehaviorScores(7) = 1 Then
+        If ldlR.ContinenceAidFlags(7) = 1 Then
             For nInx = 1 To 10
-                SectionE3DateInput1(nInx).Text = Set_Date(ldlR.BehaviorGroupNotes1(nInx))
-                dtiE3g_2(nInx).Text = Set_Date(ldlR.BehaviorGroupNotes2(nInx))
+                SectionE3DateInput1(nInx).Text = Set_Date(ldlR.CatheterInsertDates(nInx))
+                dtiE3g_2(nInx).Text = Set_Date(ldlR.CatheterRemoveDates(nInx))
             Next
-            txtE3g_11.Text = ldlR.BehaviorGroupCode
+            txtE3g_11.Text = ldlR.CatheterOtherDays
         End If
 
-        optE4a(ldlR.MoodScore).Checked = True
-        E4bIntegerInput.Value = CType(ldlR.MoodFrequency, Integer)
+        optE4a(ldlR.VoidingDiaryCode).Checked = True
+        E4bIntegerInput.Value = CType(ldlR.VoidingDiaryDays, Integer)
         ' The range runs to 28 so that item 28, which old item 23 is moved to, is displayed.
         For nInx = 1 To 28 ''''2022.02.18 추가
 
-            If ldlR.MedicationScores(nInx) = 1 Then chkF1(nInx).Checked = True
+            If ldlR.DiseaseFlags(nInx) = 1 Then chkF1(nInx).Checked = True
         Next
-        If ldlR.MedicationScores(1) = 1 Then
-            optF1a1a(Val(ldlR.MedicationNameA)).Checked = True
-            If ldlR.MedicationNameA = 1.0 Then
-                txtF1a1b_1.Text = ldlR.MedicationDoseA
-                txtF1a1b_2.Text = ldlR.MedicationUnitA
+        If ldlR.DiseaseFlags(1) = 1 Then
+            optF1a1a(Val(ldlR.GlucoseTestCode)).Checked = True
+            If ldlR.GlucoseTestCode = 1.0 Then
+                txtF1a1b_1.Text = ldlR.FastingGlucose
+                txtF1a1b_2.Text = ldlR.PostprandialGlucose
             End If
-            optF1a2a(Val(ldlR.MedicationNameB)).Checked = True
-            If ldlR.MedicationNameB = 1.0 Then
-                txtF1a2b_1.Text = ldlR.MedicationDoseB
-                SectionF1DateInput2.Text = Set_Date(ldlR.MedicationUnitB)
+            optF1a2a(Val(ldlR.HbA1cTestCode)).Checked = True
+            If ldlR.HbA1cTestCode = 1.0 Then
+                txtF1a2b_1.Text = ldlR.HbA1cValue
+                SectionF1DateInput2.Text = Set_Date(ldlR.HbA1cTestDate)
             End If
         End If
 
         '2021.10.07 F2 체크상태로 변경
         For nInx = 1 To 8
-            If ldlR.MedicationFrequencies(nInx) = 1 Then chkF2(nInx).Checked = True
+            If ldlR.NutritionDisorderFlags(nInx) = 1 Then chkF2(nInx).Checked = True
         Next
 
         ' Only items 1 to 6 are shown. Item 7 of a 090 record reaches the screen only because the
         ' upgrade moved it to 6.
         For nInx = 1 To 6
-            If ldlR.NutritionScores(nInx) = 1 Then chkG1(nInx).Checked = True
+            If ldlR.HealthProblemFlags(nInx) = 1 Then chkG1(nInx).Checked = True
         Next
 
-        If ldlR.NutritionScores(1) = 1 Then
-            txtG1a_1.Text = ldlR.NutritionRate
-            optG1a2(ldlR.NutritionCode).Checked = True
-            G1aIntegerInput.Value = ldlR.NutritionCount
+        If ldlR.HealthProblemFlags(1) = 1 Then
+            txtG1a_1.Text = ldlR.BodyTemperature
+            optG1a2(ldlR.FeverWorkupCode).Checked = True
+            G1aIntegerInput.Value = ldlR.FeverDays
         End If
         optG2a(ldlR.PainFrequencyCode).Checked = True
         Select Case ldlR.PainFrequencyCode
@@ -254,91 +254,91 @@ Partial Public Class 환자평가표092
                 txtG2b_1.Text = ldlR.VasCode
                 txtG2b_2.Text = ldlR.NrsCode
                 txtG2b_3.Text = ldlR.FpsCode
-                optG2c1(ldlR.PainReliefScore).Checked = True
-                optG2c2(ldlR.PainReliefNote).Checked = True
+                optG2c1(ldlR.PainTreatmentCode).Checked = True
+                optG2c2(ldlR.CancerPainTreatmentCode).Checked = True
 
         End Select
-        optG3a(ldlR.SkinRiskScore).Checked = True
-        optG3b(ldlR.SkinRiskCode).Checked = True
+        optG3a(ldlR.FallPast30DaysCode).Checked = True
+        optG3b(ldlR.Fall31To180DaysCode).Checked = True
 
-        optG4(ldlR.WoundCode).Checked = True
-        optH1(ldlR.FallCode).Checked = True
-        optH21a(ldlR.FallHistoryCode).Checked = True
-        If ldlR.FallHistoryCode = 1 Then
-            txtH21b_1.Text = ldlR.FallHistoryRate
-            H21bDateTimeInput.Text = Set_Date(ldlR.FallHistoryNote)
+        optG4(ldlR.TerminalIllnessCode).Checked = True
+        optH1(ldlR.SwallowingDifficultyCode).Checked = True
+        optH21a(ldlR.WeightMeasuredCode).Checked = True
+        If ldlR.WeightMeasuredCode = 1 Then
+            txtH21b_1.Text = ldlR.BodyWeight
+            H21bDateTimeInput.Text = Set_Date(ldlR.WeightMeasureDate)
         End If
-        optH22(ldlR.FallRiskCode).Checked = True
-        optH23a(ldlR.FallEnvironmentCode).Checked = True
-        If ldlR.FallEnvironmentCode = 1 Then
-            txtH23b_1.Text = ldlR.FallEnvironmentRate
-            H23bDateTimeInput.Text = Set_Date(ldlR.FallEnvironmentNote)
+        optH22(ldlR.WeightLossCode).Checked = True
+        optH23a(ldlR.HeightMeasuredCode).Checked = True
+        If ldlR.HeightMeasuredCode = 1 Then
+            txtH23b_1.Text = ldlR.BodyHeight
+            H23bDateTimeInput.Text = Set_Date(ldlR.HeightMeasureDate)
         End If
 
-        optH3a(ldlR.RestraintCode).Checked = True
-        optH3b1(ldlR.RestraintDetail).Checked = True
-        H3bInput.Value = ldlR.RestraintNote
+        optH3a(ldlR.ParenteralNutritionCode).Checked = True
+        optH3b1(ldlR.TubeFeedingDoneCode).Checked = True
+        H3bInput.Value = ldlR.TubeFeedingDays
 
         ''2022.02.04 욕창관련 추가
-        If ldlR.RestraintCode = 1 Or ldlR.RestraintDetail = 1 Then
-            optH4a(Val(ldlR.SafetyNoteA)).Checked = True
-            optH4b(Val(ldlR.SafetyNoteB)).Checked = True
+        If ldlR.ParenteralNutritionCode = 1 Or ldlR.TubeFeedingDoneCode = 1 Then
+            optH4a(Val(ldlR.CalorieIntakeCode)).Checked = True
+            optH4b(Val(ldlR.FluidIntakeCode)).Checked = True
         End If
-        ' Row 0 takes NeedsScores and row 1 takes NeedsDetails. Array indices 1 to 4 fill spread
+        ' Row 0 takes PressureUlcerCounts and row 1 takes VascularUlcerCounts. Array indices 1 to 4 fill spread
         ' columns 1 to 4.
         For nInx = 0 To 1
             Dim nSumryVal(1)() As Integer
-            nSumryVal(0) = ldlR.NeedsScores
-            nSumryVal(1) = ldlR.NeedsDetails
+            nSumryVal(0) = ldlR.PressureUlcerCounts
+            nSumryVal(1) = ldlR.VascularUlcerCounts
             For i As Integer = 1 To 4
                 SpreadI1.Sheets(0).Cells(nInx, i).Value = nSumryVal(nInx)(i)
             Next
         Next
-        optI2a(ldlR.CarerCode).Checked = True
-        If ldlR.CarerCode = 1 Then
-            dtiI2b.Text = Set_Date(ldlR.CarerNote)
+        optI2a(ldlR.NewPressureUlcerCode).Checked = True
+        If ldlR.NewPressureUlcerCode = 1 Then
+            dtiI2b.Text = Set_Date(ldlR.NewPressureUlcerDate)
         End If
-        optI3(ldlR.FamilyCode).Checked = True
+        optI3(ldlR.PressureUlcerHistoryCode).Checked = True
         For nInx = 1 To 5
-            If ldlR.SupportScores(nInx) = 1 Then chkI4(nInx).Checked = True
+            If ldlR.OtherSkinProblemFlags(nInx) = 1 Then chkI4(nInx).Checked = True
         Next
         For nInx = 1 To 8
-            If ldlR.ServiceScores(nInx) = 1 Then chkI5(nInx).Checked = True
+            If ldlR.SkinTreatmentFlags(nInx) = 1 Then chkI5(nInx).Checked = True
         Next
 
-        If ldlR.ServiceScores(4) = 1 Then
-            chkI5d_1.Checked = IIf(ldlR.ServiceDayCode = 1, True, False)
-            chkI5d_2.Checked = IIf(ldlR.ServiceDayNote = 1, True, False)
+        If ldlR.SkinTreatmentFlags(4) = 1 Then
+            chkI5d_1.Checked = IIf(ldlR.UlcerDressingFootCode = 1, True, False)
+            chkI5d_2.Checked = IIf(ldlR.UlcerDressingNonFootCode = 1, True, False)
         End If
-        If ldlR.ServiceScores(5) = 1 Then
-            chkI5e_1.Checked = IIf(ldlR.ServiceEndCode = 1, True, False)
-            chkI5e_2.Checked = IIf(ldlR.ServiceEndNote = 1, True, False)
+        If ldlR.SkinTreatmentFlags(5) = 1 Then
+            chkI5e_1.Checked = IIf(ldlR.OtherDressingFootCode = 1, True, False)
+            chkI5e_2.Checked = IIf(ldlR.OtherDressingNonFootCode = 1, True, False)
         End If
 
 
-        optJ1(ldlR.DischargePlanCode).Checked = True
-        optJ2(ldlR.DischargeReadiness).Checked = True
-        optJ3(ldlR.DischargeTarget).Checked = True
-        optJ4(ldlR.DischargeNotes).Checked = True
+        optJ1(ldlR.InjectionFrequencyCode).Checked = True
+        optJ2(ldlR.BpsdMedicationCode).Checked = True
+        optJ3(ldlR.DementiaMedicationCode).Checked = True
+        optJ4(ldlR.MedicationCountCode).Checked = True
         ' Only items 1 to 11 are shown. The upgrade moved old item 12 into 11.
         For nInx = 1 To 11
-            If ldlR.ScoreRecords(nInx) = 1 Then
+            If ldlR.SpecialTreatmentFlags(nInx) = 1 Then
                 If nInx = 1 Then
-                    K1aIntegerInput.Value = ldlR.ScoreRecordCode
+                    K1aIntegerInput.Value = ldlR.IvMedicationDays
                 End If
                 chkK1(nInx).Checked = True
             End If
         Next
-        If ldlR.ScoreRecords(5) = 1 Then
-            txtK1e_1.Text = ldlR.ScoreRecordRate
-            txtK1e_2.Text = ldlR.ScoreRecordNote
+        If ldlR.SpecialTreatmentFlags(5) = 1 Then
+            txtK1e_1.Text = ldlR.OxygenSaturation
+            txtK1e_2.Text = ldlR.OxygenDays
         End If
-        If ldlR.ScoreRecords(9) = 1 Then
-            optK1i1(ldlR.ScoreRecordFlag1).Checked = True
-            optK1i2(ldlR.ScoreRecordFlag2).Checked = True
+        If ldlR.SpecialTreatmentFlags(9) = 1 Then
+            optK1i1(ldlR.VentilatorPersonalCode).Checked = True
+            optK1i2(ldlR.VentilatorHospitalCode).Checked = True
         End If
 
-        txtK2.Text = ldlR.SummaryCode
+        txtK2.Text = ldlR.RehabTherapyDays
 
         If CompareLoad = False Then
             ' The end flag is restored only on a normal load, not on repeat or comparison loads.

@@ -90,11 +90,11 @@ Partial Public Class 환자평가표092
             .Pymd3 = Format(lsD1.AddMonths(-3), "yyyyMMdd")
 
             .Gubun = RValue(optA5)
-            ' Gubun "1" is the only case that reads Stay, Career and the A10 to A14 answers.
+            ' Gubun "1" is the only case that reads Stay, EducationLevelCode and the A10 to A14 answers.
             ' Otherwise those fields keep their init values.
             If Trim(.Gubun) = "1" Then
                 .Stay = RValue(optA7)
-                .Career = RValue(optA8)
+                .EducationLevelCode = RValue(optA8)
             End If
 
             ' IsNumeric runs first because Val would quietly turn bad text into 0.
@@ -106,91 +106,91 @@ Partial Public Class 환자평가표092
 
 
             If Trim(.Gubun) = "1" Then
-                .ConsciousnessScores(1) = IIf(optA10a_1.Checked = True, 1, 0)
-                .ConsciousnessScores(2) = IIf(optA10b_1.Checked = True, 1, 0)
-                .ConsciousnessScores(3) = IIf(optA10c_1.Checked = True, 1, 0)
-                .ConsciousnessScores(4) = IIf(optA10d_1.Checked = True, 1, 0)
+                .HealthHabitFlags(1) = IIf(optA10a_1.Checked = True, 1, 0)
+                .HealthHabitFlags(2) = IIf(optA10b_1.Checked = True, 1, 0)
+                .HealthHabitFlags(3) = IIf(optA10c_1.Checked = True, 1, 0)
+                .HealthHabitFlags(4) = IIf(optA10d_1.Checked = True, 1, 0)
 
-                .OrientationCode = RValue(optA11)
+                .LtcGradeApplicationCode = RValue(optA11)
                 ' Respiration answers are read only for orientation code "5", and swallowing only
                 ' for "2" or "4".
-                If Trim(.OrientationCode) = "5" Then
-                    .RespirationCode = RValue(optA12a)
+                If Trim(.LtcGradeApplicationCode) = "5" Then
+                    .LtcGradeCode = RValue(optA12a)
                     For I = 1 To 8
-                        .RespirationScores(I) = IIf(chkA12b(I).Checked = True, 1, 0)
+                        .LtcServiceFlags(I) = IIf(chkA12b(I).Checked = True, 1, 0)
                     Next
                 End If
-                Select Case Trim(.OrientationCode)
+                Select Case Trim(.LtcGradeApplicationCode)
                     Case "2", "4"
-                        If optA13_1.Checked = True Then .SwallowingCode = 1
+                        If optA13_1.Checked = True Then .LtcServiceIntentCode = 1
                 End Select
-                .FeedingScores(1) = IIf(SectionA14Check.Checked = True, 1, 0)
-                .FeedingScores(2) = IIf(optA14b_1.Checked = True, 1, 0)
-                .FeedingScores(3) = IIf(optA14c_1.Checked = True, 1, 0)
-                .FeedingScores(4) = IIf(optA14d_1.Checked = True, 1, 0)
-                .FeedingScores(5) = IIf(optA14e_1.Checked = True, 1, 0)
-                .FeedingScores(6) = IIf(optA14f_1.Checked = True, 1, 0)
-                .FeedingScores(7) = IIf(optA14g_1.Checked = True, 1, 0)
+                .SocialScreeningFlags(1) = IIf(SectionA14Check.Checked = True, 1, 0)
+                .SocialScreeningFlags(2) = IIf(optA14b_1.Checked = True, 1, 0)
+                .SocialScreeningFlags(3) = IIf(optA14c_1.Checked = True, 1, 0)
+                .SocialScreeningFlags(4) = IIf(optA14d_1.Checked = True, 1, 0)
+                .SocialScreeningFlags(5) = IIf(optA14e_1.Checked = True, 1, 0)
+                .SocialScreeningFlags(6) = IIf(optA14f_1.Checked = True, 1, 0)
+                .SocialScreeningFlags(7) = IIf(optA14g_1.Checked = True, 1, 0)
             End If
 
-            ' DietCode 1 skips the whole B2 to C7 block, including the cognition test scores and
+            ' ComaCode 1 skips the whole B2 to C7 block, including the cognition test scores and
             ' dates.
-            If optB1_1.Checked = True Then .DietCode = 1
-            If .DietCode = 0 Then
-                .DietNote = RValue(optB2)
-                .ComplaintCode = RValue(optC1)
-                .ComplaintNote = RValue(optC2)
-                .ComplaintDetail = RValue(optC3)
-                .ComplaintSummary = IIf(optC4_1.Checked = True, "1", "0")
+            If optB1_1.Checked = True Then .ComaCode = 1
+            If .ComaCode = 0 Then
+                .DeliriumCode = RValue(optB2)
+                .ShortTermMemoryCode = RValue(optC1)
+                .DecisionMakingCode = RValue(optC2)
+                .MakeUnderstoodCode = RValue(optC3)
+                .VerbalExpressionCode = IIf(optC4_1.Checked = True, "1", "0")
 
                 For I = 1 To 14
-                    .ComplaintItems(I) = SpreadValue(SpreadC5, I - 1, 1, 4)
+                    .BehaviorSymptomFrequencies(I) = SpreadValue(SpreadC5, I - 1, 1, 4)
                 Next
 
-                .SkinCode = IIf(optC6a_1.Checked = True, "1", "0")
-                If Trim(.SkinCode) = "1" Then
+                .KmmseTestedCode = IIf(optC6a_1.Checked = True, "1", "0")
+                If Trim(.KmmseTestedCode) = "1" Then
                     If Not IsNumeric(txtC6b_1.Text) Then _mainForm.ErrCheck("K-MMSE점수가 입력되지 않았습니다.!!", txtC6b_1, 1) : Return False
-                    .SkinScore = txtC6b_1.Text
-                    If .SkinScore < 0 Or .SkinScore > 99 Then _mainForm.ErrCheck("K-MMSE점수가 유효값(0~99)을 벗어났습니다.!!", txtC6b_1, 1) : Return False
+                    .KmmseScore = txtC6b_1.Text
+                    If .KmmseScore < 0 Or .KmmseScore > 99 Then _mainForm.ErrCheck("K-MMSE점수가 유효값(0~99)을 벗어났습니다.!!", txtC6b_1, 1) : Return False
                     If Not IsDate(dtiC6b_2.Text) Then _mainForm.ErrCheck("K-MMSE검사일자가 잘 못 입력되었습니다.!!", dtiC6b_2, 1) : Return False
-                    .SkinNote = Replace(dtiC6b_2.Text, "-", "")
+                    .KmmseTestDate = Replace(dtiC6b_2.Text, "-", "")
                     ' A test older than the cut-off, or dated after the form date, only asks for
                     ' confirmation. Answering No focuses the date field and stops. Answering Yes
                     ' keeps the date.
-                    If .SkinNote < .Pymd6 Then
+                    If .KmmseTestDate < .Pymd6 Then
                         If Msg("K-MMSE검사일자가 6개월 이전으로 입력되었습니다.!!" & vbCrLf & vbCrLf & "계속 진행하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = DialogResult.No Then _mainForm.ErrCheck("", dtiC6b_2, 1) : Return False
                     End If
-                    If .SkinNote > .Ymd Then
+                    If .KmmseTestDate > .Ymd Then
                         If Msg("K-MMSE검사일자가 작성일자 이후로 입력되었습니다.!!" & vbCrLf & vbCrLf & "계속 진행하시겠습니까?", MessageBoxButtons.YesNo, 2, "") = DialogResult.No Then _mainForm.ErrCheck("", dtiC6b_2, 1) : Return False
                     End If
                 End If
 
-                .ExcretionCode = IIf(optC7a_1.Checked = True, 1, 0)
-                If Trim(.ExcretionCode) = "1" Then
+                .CdrTestedCode = IIf(optC7a_1.Checked = True, 1, 0)
+                If Trim(.CdrTestedCode) = "1" Then
                     If Not IsNumeric(txtC7b_1.Text) Then _mainForm.ErrCheck("CDR점수가 입력되지 않았습니다.!!", txtC7b_1, 1) : Return False
-                    .ExcretionRate = txtC7b_1.Text
-                    If .ExcretionRate < 0 Or .ExcretionRate > 9.9 Then _mainForm.ErrCheck("CDR점수가 유효값(0~9.9)을 벗어났습니다.!!", txtC7b_1, 1) : Return False
+                    .CdrScore = txtC7b_1.Text
+                    If .CdrScore < 0 Or .CdrScore > 9.9 Then _mainForm.ErrCheck("CDR점수가 유효값(0~9.9)을 벗어났습니다.!!", txtC7b_1, 1) : Return False
                     If Not IsDate(dtiC7b_2.Text) Then _mainForm.ErrCheck("CDR검사일자가 잘 못 입력되었습니다.!!", dtiC7b_2, 1) : Return False
-                    .ExcretionNote = Replace(dtiC7b_2.Text, "-", "")
-                    If .ExcretionNote < lsD12 Then
+                    .CdrTestDate = Replace(dtiC7b_2.Text, "-", "")
+                    If .CdrTestDate < lsD12 Then
                         If Msg("CDR검사일자가 12개월 이전으로 입력되었습니다.!!" & vbCrLf & vbCrLf & "계속 진행하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = DialogResult.No Then _mainForm.ErrCheck("", dtiC7b_2, 1) : Return False
                     End If
-                    If .ExcretionNote > .Ymd Then
+                    If .CdrTestDate > .Ymd Then
                         If Msg("CDR검사일자가 작성일자 이후로 입력되었습니다.!!" & vbCrLf & vbCrLf & "계속 진행하시겠습니까?", MessageBoxButtons.YesNo, 2, "") = DialogResult.No Then _mainForm.ErrCheck("", dtiC7b_2, 1) : Return False
                     End If
                 End If
 
-                .ExcretionFrequency = IIf(optC7c_1.Checked = True, 1, 0)
-                If Trim(.ExcretionFrequency) = "1" Then
+                .GdsTestedCode = IIf(optC7c_1.Checked = True, 1, 0)
+                If Trim(.GdsTestedCode) = "1" Then
                     If Not IsNumeric(txtC7d_1.Text) Then _mainForm.ErrCheck("GDS점수가 입력되지 않았습니다.!!", txtC7d_1, 1) : Return False
-                    .ExcretionAid = CSng(txtC7d_1.Text)
-                    If .ExcretionAid < 0 Or .ExcretionAid > 9 Then _mainForm.ErrCheck("GDS점수가 유효값(0~9)을 벗어났습니다.!!", txtC7d_1, 1) : Return False
+                    .GdsScore = CSng(txtC7d_1.Text)
+                    If .GdsScore < 0 Or .GdsScore > 9 Then _mainForm.ErrCheck("GDS점수가 유효값(0~9)을 벗어났습니다.!!", txtC7d_1, 1) : Return False
                     If Not IsDate(dtiC7d_2.Text) Then _mainForm.ErrCheck("GDS검사일자가 잘 못 입력되었습니다.!!", dtiC7d_2, 1) : Return False
-                    .ExcretionAidNote = Replace(dtiC7d_2.Text, "-", "")
-                    If .ExcretionAidNote < lsD12 Then
+                    .GdsTestDate = Replace(dtiC7d_2.Text, "-", "")
+                    If .GdsTestDate < lsD12 Then
                         If Msg("GDS검사일자가 12개월 이전으로 입력되었습니다.!!" & vbCrLf & vbCrLf & "계속 진행하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = DialogResult.No Then _mainForm.ErrCheck("", dtiC7d_2, 1) : Return False
                     End If
-                    If .ExcretionAidNote > .Ymd Then
+                    If .GdsTestDate > .Ymd Then
                         If Msg("GDS검사일자가 작성일자 이후로 입력되었습니다.!!" & vbCrLf & vbCrLf & "계속 진행하시겠습니까?", MessageBoxButtons.YesNo, 2, "") = DialogResult.No Then _mainForm.ErrCheck("", dtiC7d_2, 1) : Return False
                     End If
                 End If
@@ -205,29 +205,29 @@ Partial Public Class 환자평가표092
             ' values.
             If IsNumeric(txtADL.Text) Then .ADL = txtADL.Text : .Etc11 = .ADL
 
-            .CognitionCode = RValue(optE1) : .CognitionLevel = RValue(optE2)
+            .BowelContinenceCode = RValue(optE1) : .BladderContinenceCode = RValue(optE2)
 
             ' lsE3ku_1 is reused below as the "any box checked" flag for each checkbox group, so
             ' each section resets it first.
             Dim lsE3ku_1 As Boolean = False
             For I = 1 To 7
-                .BehaviorScores(I) = IIf(chkE3(I).Checked = True, 1, 0)
-                If .BehaviorScores(I) = 1 Then lsE3ku_1 = True
+                .ContinenceAidFlags(I) = IIf(chkE3(I).Checked = True, 1, 0)
+                If .ContinenceAidFlags(I) = 1 Then lsE3ku_1 = True
             Next
             ' Etc12 stays "0" unless item 7 is checked and is14DayOver returns True.
             .Etc12 = "0"
             If lsE3ku_1 = True Then
                 ' Item 7 needs up to ten date pairs. Text that is not a date is stored as "".
-                If .BehaviorScores(7) = 1 Then
+                If .ContinenceAidFlags(7) = 1 Then
                     lsE3ku_1 = False
                     For I = 1 To 10
-                        .BehaviorGroupNotes1(I) = If(IsDate(SectionE3DateInput1(I).Text) = True, Replace(SectionE3DateInput1(I).Text, "-", ""), "")
-                        .BehaviorGroupNotes2(I) = If(IsDate(dtiE3g_2(I).Text) = True, Replace(dtiE3g_2(I).Text, "-", ""), "")
+                        .CatheterInsertDates(I) = If(IsDate(SectionE3DateInput1(I).Text) = True, Replace(SectionE3DateInput1(I).Text, "-", ""), "")
+                        .CatheterRemoveDates(I) = If(IsDate(dtiE3g_2(I).Text) = True, Replace(dtiE3g_2(I).Text, "-", ""), "")
 
                         Dim lsEk As Boolean = False
 
 
-                        If E3GCheck(.BehaviorGroupNotes1(I), .BehaviorGroupNotes2(I), .Ibymd, .Ymd, .prevMonthStart, lsEk, False, I) = False Then _mainForm.ErrCheck("", SectionE3DateInput1(I), 2) : Return False
+                        If E3GCheck(.CatheterInsertDates(I), .CatheterRemoveDates(I), .Ibymd, .Ymd, .prevMonthStart, lsEk, False, I) = False Then _mainForm.ErrCheck("", SectionE3DateInput1(I), 2) : Return False
 
                         ' After the loop, lsE3ku_1 is False only if E3GCheck left lsEk True for
                         ' all ten rows. That case asks the user to confirm before going on.
@@ -236,62 +236,62 @@ Partial Public Class 환자평가표092
                     If lsE3ku_1 = False Then
                         If MsgBox("유치도뇨관 삽입/제거일자가 입력되지 않았습니다.!!" & vbCrLf & vbCrLf & "그래도, 계속하시겠습니까?", MsgBoxStyle.YesNo, "누 리 시 스 템") = MsgBoxResult.No Then _mainForm.ErrCheck("", SectionE3DateInput1(1), 2) : Return False
                     End If
-                    .BehaviorGroupCode = Val(txtE3g_11.Text)
+                    .CatheterOtherDays = Val(txtE3g_11.Text)
 
                     Dim ldE As Boolean
-                    ldE = is14DayOver(.BehaviorGroupNotes1, .BehaviorGroupNotes2, .Ibymd, .Ymd, .prevMonthStart)
+                    ldE = is14DayOver(.CatheterInsertDates, .CatheterRemoveDates, .Ibymd, .Ymd, .prevMonthStart)
                     .Etc12 = If(ldE = True, "1", "0")
 
                 End If
                 ' Slot 8 is the "none checked" flag. It is 1 only when none of items 1 to 7 are
                 ' checked.
-                .BehaviorScores(8) = 0
+                .ContinenceAidFlags(8) = 0
             Else
-                .BehaviorScores(8) = 1
+                .ContinenceAidFlags(8) = 1
             End If
 
 
-            .MoodScore = If(optE4a_1.Checked = True, 1, 0)
-            If .MoodScore = 1 Then
-                .MoodFrequency = E4bIntegerInput.Value
-                ' When MoodScore is 1, the day count must be positive.
-                If .MoodFrequency <= 0 Then _mainForm.ErrCheck("배뇨일지 작성일수를 입력하세요.!!", E4bIntegerInput, 2) : Return False
+            .VoidingDiaryCode = If(optE4a_1.Checked = True, 1, 0)
+            If .VoidingDiaryCode = 1 Then
+                .VoidingDiaryDays = E4bIntegerInput.Value
+                ' When VoidingDiaryCode is 1, the day count must be positive.
+                If .VoidingDiaryDays <= 0 Then _mainForm.ErrCheck("배뇨일지 작성일수를 입력하세요.!!", E4bIntegerInput, 2) : Return False
             End If
 
             lsE3ku_1 = False
             For I = 1 To 27
-                .MedicationScores(I) = IIf(chkF1(I).Checked = True, 1, 0)
-                If .MedicationScores(I) = 1 Then lsE3ku_1 = True
+                .DiseaseFlags(I) = IIf(chkF1(I).Checked = True, 1, 0)
+                If .DiseaseFlags(I) = 1 Then lsE3ku_1 = True
             Next
             ' The last slot is 1 only when no box in the group is checked. The F2, G1, I4, I5 and
             ' K1 groups below follow the same rule.
-            .MedicationScores(28) = IIf(lsE3ku_1 = True, 0, 1)
-            If .MedicationScores(1) = 1 Then
-                .MedicationNameA = IIf(optF1a1a_1.Checked = True, "1", "0")
-                If .MedicationNameA = 1 Then
+            .DiseaseFlags(28) = IIf(lsE3ku_1 = True, 0, 1)
+            If .DiseaseFlags(1) = 1 Then
+                .GlucoseTestCode = IIf(optF1a1a_1.Checked = True, "1", "0")
+                If .GlucoseTestCode = 1 Then
                     ' A non-numeric entry is not stored, so the range check tests the init value.
                     ' At least one of the two glucose values must be non-zero.
-                    If IsNumeric(txtF1a1b_1.Text) Then .MedicationDoseA = txtF1a1b_1.Text
-                    If .MedicationDoseA < 0 Or .MedicationDoseA > 999 Then _mainForm.ErrCheck("당뇨(공복시혈당)검사 결과값이 유효값(0~999)을 벗어났습니다.!!", txtF1a1b_1, 3) : Return False
-                    If IsNumeric(txtF1a1b_2.Text) Then .MedicationUnitA = txtF1a1b_2.Text
-                    If .MedicationUnitA < 0 Or .MedicationUnitA > 999 Then _mainForm.ErrCheck("당뇨(식후2시간혈당)검사 결과값이 유효값(0~999)을 벗어났습니다.!!", txtF1a1b_2, 3) : Return False
-                    If .MedicationDoseA = 0 And .MedicationUnitA = 0 Then _mainForm.ErrCheck("당뇨 `공복시혈당`이나 `식후2시간혈당`중 하나는 입력해야 합니다.!!", txtF1a1b_1, 3) : Return False
+                    If IsNumeric(txtF1a1b_1.Text) Then .FastingGlucose = txtF1a1b_1.Text
+                    If .FastingGlucose < 0 Or .FastingGlucose > 999 Then _mainForm.ErrCheck("당뇨(공복시혈당)검사 결과값이 유효값(0~999)을 벗어났습니다.!!", txtF1a1b_1, 3) : Return False
+                    If IsNumeric(txtF1a1b_2.Text) Then .PostprandialGlucose = txtF1a1b_2.Text
+                    If .PostprandialGlucose < 0 Or .PostprandialGlucose > 999 Then _mainForm.ErrCheck("당뇨(식후2시간혈당)검사 결과값이 유효값(0~999)을 벗어났습니다.!!", txtF1a1b_2, 3) : Return False
+                    If .FastingGlucose = 0 And .PostprandialGlucose = 0 Then _mainForm.ErrCheck("당뇨 `공복시혈당`이나 `식후2시간혈당`중 하나는 입력해야 합니다.!!", txtF1a1b_1, 3) : Return False
                 End If
 
-                .MedicationNameB = IIf(optF1a2a_1.Checked = True, "1", "0")
-                If .MedicationNameB = 1 Then
+                .HbA1cTestCode = IIf(optF1a2a_1.Checked = True, "1", "0")
+                If .HbA1cTestCode = 1 Then
                     If Not IsNumeric(txtF1a2b_1.Text) Then _mainForm.ErrCheck("당뇨(당화혈색소)검사 결과값이 잘못 되었습니다.!!", txtF1a2b_1, 3) : Return False
-                    .MedicationDoseB = txtF1a2b_1.Text
+                    .HbA1cValue = txtF1a2b_1.Text
                     ' The strict bounds accept 0.1 to 99.8 for one-decimal input.
-                    If Not (.MedicationDoseB > 0 And .MedicationDoseB < 99.9) Then _mainForm.ErrCheck("당뇨(당화혈색소)검사 결과값이 유효값(0.1~99.8)을 벗어났습니다.!!", txtF1a2b_1, 3) : Return False
-                    .MedicationUnitB = Replace(SectionF1DateInput2.Text, "-", "")
+                    If Not (.HbA1cValue > 0 And .HbA1cValue < 99.9) Then _mainForm.ErrCheck("당뇨(당화혈색소)검사 결과값이 유효값(0.1~99.8)을 벗어났습니다.!!", txtF1a2b_1, 3) : Return False
+                    .HbA1cTestDate = Replace(SectionF1DateInput2.Text, "-", "")
                     ' Empty text becomes Val 0 and then "0000-00-00", which fails IsDate and is
                     ' reported as a bad date.
-                    If Not IsDate(Format(Val(.MedicationUnitB), "0000-00-00")) Then _mainForm.ErrCheck("당뇨(당화혈색소)검사 검사일자가 잘못 입력되었습니다.!!", SectionF1DateInput2, 3) : Return False
-                    If .MedicationUnitB < .Pymd3 Then
+                    If Not IsDate(Format(Val(.HbA1cTestDate), "0000-00-00")) Then _mainForm.ErrCheck("당뇨(당화혈색소)검사 검사일자가 잘못 입력되었습니다.!!", SectionF1DateInput2, 3) : Return False
+                    If .HbA1cTestDate < .Pymd3 Then
                         If Msg("당뇨(당화혈색소)검사 검사일자가 3개월 이전으로 입력되었습니다.!!" & vbCrLf & "계속 진행하시겠습니까?", MessageBoxButtons.YesNo, 2, "") = DialogResult.No Then _mainForm.ErrCheck("", SectionF1DateInput2, 3) : Return False
                     End If
-                    If .MedicationUnitB > .Ymd Then
+                    If .HbA1cTestDate > .Ymd Then
                         If Msg("당뇨(당화혈색소)검사 검사일자가 작성일자 이후로 입력되었습니다.!!" & vbCrLf & "계속 진행하시겠습니까?", MessageBoxButtons.YesNo, 2, "") = DialogResult.No Then _mainForm.ErrCheck("", SectionF1DateInput2, 3) : Return False
                     End If
                 End If
@@ -299,34 +299,34 @@ Partial Public Class 환자평가표092
 
             lsE3ku_1 = False
             For I = 1 To 7
-                .MedicationFrequencies(I) = IIf(chkF2(I).Checked = True, 1, 0)
-                If .MedicationFrequencies(I) = 1 Then lsE3ku_1 = True
+                .NutritionDisorderFlags(I) = IIf(chkF2(I).Checked = True, 1, 0)
+                If .NutritionDisorderFlags(I) = 1 Then lsE3ku_1 = True
             Next
-            .MedicationFrequencies(8) = IIf(lsE3ku_1 = True, 0, 1)
+            .NutritionDisorderFlags(8) = IIf(lsE3ku_1 = True, 0, 1)
 
             lsE3ku_1 = False
             For I = 1 To 5
-                .NutritionScores(I) = IIf(chkG1(I).Checked = True, 1, 0)
-                If .NutritionScores(I) = 1 Then lsE3ku_1 = True
+                .HealthProblemFlags(I) = IIf(chkG1(I).Checked = True, 1, 0)
+                If .HealthProblemFlags(I) = 1 Then lsE3ku_1 = True
             Next
-            .NutritionScores(6) = IIf(lsE3ku_1 = True, 0, 1)
+            .HealthProblemFlags(6) = IIf(lsE3ku_1 = True, 0, 1)
 
-            If .NutritionScores(1) = 1 Then
+            If .HealthProblemFlags(1) = 1 Then
                 If Not IsNumeric(txtG1a_1.Text) Then _mainForm.ErrCheck("체온 정보가 입력되지 않았습니다.!!", txtG1a_1, 3) : Return False
-                .NutritionRate = txtG1a_1.Text
+                .BodyTemperature = txtG1a_1.Text
                 ' The soft warnings for values under 30 or at 45 and above come before the hard 0
                 ' to 99.8 limit. A value of 120 therefore warns first and is then rejected even if
                 ' the user answers Yes.
-                If .NutritionRate < 30 Then
+                If .BodyTemperature < 30 Then
                     If Msg("체온입력값이 30미만으로 입력되었습니다." & vbCrLf & vbCrLf & " 계속 진행하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = DialogResult.No Then _mainForm.ErrCheck("", txtG1a_1, 3) : Return False
                 End If
-                If .NutritionRate >= 45 Then
+                If .BodyTemperature >= 45 Then
                     If Msg("체온입력값이 45이상으로 입력되었습니다." & vbCrLf & vbCrLf & " 계속 진행하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = DialogResult.No Then _mainForm.ErrCheck("", txtG1a_1, 3) : Return False
                 End If
-                If Not (.NutritionRate >= 0 And .NutritionRate < 99.9) Then _mainForm.ErrCheck("체온 유효값(0~99.8)이 벗어났습니다.!!", txtG1a_1, 3) : Return False
-                .NutritionCode = If(optG1a2_1.Checked = True, 1, 0)
-                .NutritionCount = G1aIntegerInput.Value
-                If .NutritionCount <= 0 Then _mainForm.ErrCheck("발열 일수를 입력하세요.!!", G1aIntegerInput, 3) : Return False
+                If Not (.BodyTemperature >= 0 And .BodyTemperature < 99.9) Then _mainForm.ErrCheck("체온 유효값(0~99.8)이 벗어났습니다.!!", txtG1a_1, 3) : Return False
+                .FeverWorkupCode = If(optG1a2_1.Checked = True, 1, 0)
+                .FeverDays = G1aIntegerInput.Value
+                If .FeverDays <= 0 Then _mainForm.ErrCheck("발열 일수를 입력하세요.!!", G1aIntegerInput, 3) : Return False
             End If
 
             .PainFrequencyCode = RValue(optG2a)
@@ -348,138 +348,138 @@ Partial Public Class 환자평가표092
                     If .NrsCode > 0 Then V = V + 1
                     If .FpsCode > 0 Then V = V + 1
                     If V > 1 Then _mainForm.ErrCheck("통증 강도는 셋중 하나만 입력해야합니다.!!", txtG2b_1, 3) : Return False
-                    .PainReliefScore = If(optG2c1_1.Checked = True, 1, 0)
-                    .PainReliefNote = If(optG2c2_1.Checked = True, 1, 0)
+                    .PainTreatmentCode = If(optG2c1_1.Checked = True, 1, 0)
+                    .CancerPainTreatmentCode = If(optG2c2_1.Checked = True, 1, 0)
 
             End Select
 
-            .SkinRiskScore = RValue(optG3a)
-            .SkinRiskCode = RValue(optG3b)
-            .WoundCode = IIf(optG4_1.Checked = True, 1, 0)
+            .FallPast30DaysCode = RValue(optG3a)
+            .Fall31To180DaysCode = RValue(optG3b)
+            .TerminalIllnessCode = IIf(optG4_1.Checked = True, 1, 0)
 
-            .FallCode = IIf(optH1_1.Checked = True, 1, 0)
+            .SwallowingDifficultyCode = IIf(optH1_1.Checked = True, 1, 0)
 
-            .FallHistoryCode = IIf(optH21a_1.Checked = True, 1, 0)
-            If .FallHistoryCode = 1 Then
+            .WeightMeasuredCode = IIf(optH21a_1.Checked = True, 1, 0)
+            If .WeightMeasuredCode = 1 Then
                 If Not IsNumeric(txtH21b_1.Text) Then _mainForm.ErrCheck("체중 입력이 잘 못되었습니다.!!", txtH21b_1, 4) : Return False
-                .FallHistoryRate = txtH21b_1.Text
-                If Not (.FallHistoryRate > 0 And .FallHistoryRate <= 999.8) Then _mainForm.ErrCheck("체중이 유효값(0.1~999.8)을 벗어났습니다.!!", txtH21b_1, 4) : Return False
-                .FallHistoryNote = Replace(H21bDateTimeInput.Text, "-", "")
-                If Not IsDate(Format(Val(.FallHistoryNote), "0000-00-00")) Then _mainForm.ErrCheck("체중측정일자가 잘 못 입력되었습니다.!!", H21bDateTimeInput, 4) : Return False
+                .BodyWeight = txtH21b_1.Text
+                If Not (.BodyWeight > 0 And .BodyWeight <= 999.8) Then _mainForm.ErrCheck("체중이 유효값(0.1~999.8)을 벗어났습니다.!!", txtH21b_1, 4) : Return False
+                .WeightMeasureDate = Replace(H21bDateTimeInput.Text, "-", "")
+                If Not IsDate(Format(Val(.WeightMeasureDate), "0000-00-00")) Then _mainForm.ErrCheck("체중측정일자가 잘 못 입력되었습니다.!!", H21bDateTimeInput, 4) : Return False
                 ' A weight date before Startymd, or a height date before Fibymd, only asks for
                 ' confirmation. A date after the form date does the same.
-                If .FallHistoryNote < .Startymd Then
+                If .WeightMeasureDate < .Startymd Then
                     If Msg("체중측정일자가 시작일자 이전으로 입력되었습니다.!!" & vbCrLf & vbCrLf & "계속 진행하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = DialogResult.No Then _mainForm.ErrCheck("", H21bDateTimeInput, 4) : Return False
                 End If
-                If .FallHistoryNote > .Ymd Then
+                If .WeightMeasureDate > .Ymd Then
                     If Msg("체중측정일자가 작성일자 이후로 입력되었습니다.!!" & vbCrLf & vbCrLf & "계속 진행하시겠습니까?", MessageBoxButtons.YesNo, 2, "") = DialogResult.No Then _mainForm.ErrCheck("", H21bDateTimeInput, 4) : Return False
                 End If
             End If
 
-            .FallRiskCode = RValue(optH22)
+            .WeightLossCode = RValue(optH22)
 
-            .FallEnvironmentCode = IIf(optH23a_1.Checked = True, 1, 0)
-            If .FallEnvironmentCode = 1 Then
+            .HeightMeasuredCode = IIf(optH23a_1.Checked = True, 1, 0)
+            If .HeightMeasuredCode = 1 Then
 
                 If Not IsNumeric(txtH23b_1.Text) Then _mainForm.ErrCheck("키 입력이 잘 못되었습니다.!!", txtH23b_1, 4) : Return False
-                .FallEnvironmentRate = txtH23b_1.Text
-                If .FallEnvironmentRate < 20 Or .FallEnvironmentRate > 250 Then _mainForm.ErrCheck("키 유효값(20~250)을 벗어났습니다.!!", txtH23b_1, 4) : Return False
-                .FallEnvironmentNote = Replace(H23bDateTimeInput.Text, "-", "")
-                If Not IsDate(Format(Val(.FallEnvironmentNote), "0000-00-00")) Then _mainForm.ErrCheck("키 측정일자가 잘 못 입력되었습니다.!!", H23bDateTimeInput, 4) : Return False
-                If Trim(.FallEnvironmentNote) < Trim(.Fibymd) Then
+                .BodyHeight = txtH23b_1.Text
+                If .BodyHeight < 20 Or .BodyHeight > 250 Then _mainForm.ErrCheck("키 유효값(20~250)을 벗어났습니다.!!", txtH23b_1, 4) : Return False
+                .HeightMeasureDate = Replace(H23bDateTimeInput.Text, "-", "")
+                If Not IsDate(Format(Val(.HeightMeasureDate), "0000-00-00")) Then _mainForm.ErrCheck("키 측정일자가 잘 못 입력되었습니다.!!", H23bDateTimeInput, 4) : Return False
+                If Trim(.HeightMeasureDate) < Trim(.Fibymd) Then
                     If Msg("키 측정일자가 최초입원일자 이전으로 입력되었습니다.!!" & vbCrLf & "계속 진행하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = DialogResult.No Then _mainForm.ErrCheck("", H23bDateTimeInput, 4) : Return False
                 End If
-                If Trim(.FallEnvironmentNote) > Trim(.Ymd) Then
+                If Trim(.HeightMeasureDate) > Trim(.Ymd) Then
                     If Msg("키 측정일자가 작성일자 이후로 입력되었습니다.!!" & vbCrLf & "계속 진행하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = DialogResult.No Then _mainForm.ErrCheck("", H23bDateTimeInput, 4) : Return False
                 End If
             End If
 
-            .RestraintCode = IIf(optH3a_1.Checked = True, 1, 0)
-            .RestraintDetail = If(optH3b1_1.Checked = True, 1, 0)
-            If .RestraintDetail = 1 Then
-                .RestraintNote = H3bInput.Value
-                If .RestraintNote <= 0 Then _mainForm.ErrCheck("경관영양 실시일수를 입력하세요.!!", H3bInput, 4) : Return False
+            .ParenteralNutritionCode = IIf(optH3a_1.Checked = True, 1, 0)
+            .TubeFeedingDoneCode = If(optH3b1_1.Checked = True, 1, 0)
+            If .TubeFeedingDoneCode = 1 Then
+                .TubeFeedingDays = H3bInput.Value
+                If .TubeFeedingDays <= 0 Then _mainForm.ErrCheck("경관영양 실시일수를 입력하세요.!!", H3bInput, 4) : Return False
             End If
             ' The H4 answers are read when either H3 answer is 1.
-            If .RestraintCode = 1 Or .RestraintDetail = 1 Then
-                .SafetyNoteA = RValue(optH4a)
-                .SafetyNoteB = RValue(optH4b)
+            If .ParenteralNutritionCode = 1 Or .TubeFeedingDoneCode = 1 Then
+                .CalorieIntakeCode = RValue(optH4a)
+                .FluidIntakeCode = RValue(optH4b)
             End If
 
             ' Sheet rows 0 and 1, columns 1 to 4, land in slots 1 to 4. Slot 0 stays 0.
-            .NeedsScores = sheetRowValues(SpreadI1.Sheets(0), 0, 1, 4, 4)
-            .NeedsDetails = sheetRowValues(SpreadI1.Sheets(0), 1, 1, 4, 4)
+            .PressureUlcerCounts = sheetRowValues(SpreadI1.Sheets(0), 0, 1, 4, 4)
+            .VascularUlcerCounts = sheetRowValues(SpreadI1.Sheets(0), 1, 1, 4, 4)
 
-            .CarerCode = IIf(optI2a_1.Checked = True, 1, 0)
-            If .CarerCode = 1 Then
-                .CarerNote = Replace(dtiI2b.Text, "-", "")
-                If Not IsDate(Format(Val(.CarerNote), "0000-00-00")) Then _mainForm.ErrCheck("욕창 발생일자가 잘 못 입력되었습니다.!!", dtiI2b, 4) : Return False
+            .NewPressureUlcerCode = IIf(optI2a_1.Checked = True, 1, 0)
+            If .NewPressureUlcerCode = 1 Then
+                .NewPressureUlcerDate = Replace(dtiI2b.Text, "-", "")
+                If Not IsDate(Format(Val(.NewPressureUlcerDate), "0000-00-00")) Then _mainForm.ErrCheck("욕창 발생일자가 잘 못 입력되었습니다.!!", dtiI2b, 4) : Return False
                 ' This date is checked only against the form date; there is no lower bound.
-                If Trim(.CarerNote) > Trim(.Ymd) Then
+                If Trim(.NewPressureUlcerDate) > Trim(.Ymd) Then
                     If Msg("욕창 발생일자가 작성일자 이후로 입력되었습니다.!!" & vbCrLf & vbCrLf & "계속 진행하시겠습니까?", MessageBoxButtons.YesNo, 2, "") = DialogResult.No Then _mainForm.ErrCheck("", dtiI2b, 4) : Return False
                 End If
             End If
 
-            .FamilyCode = RValue(optI3)
+            .PressureUlcerHistoryCode = RValue(optI3)
 
             lsE3ku_1 = False
             For I = 1 To 4
-                .SupportScores(I) = IIf(chkI4(I).Checked = True, 1, 0)
-                If .SupportScores(I) = 1 Then lsE3ku_1 = True
+                .OtherSkinProblemFlags(I) = IIf(chkI4(I).Checked = True, 1, 0)
+                If .OtherSkinProblemFlags(I) = 1 Then lsE3ku_1 = True
             Next
-            .SupportScores(5) = IIf(lsE3ku_1 = True, 0, 1)
+            .OtherSkinProblemFlags(5) = IIf(lsE3ku_1 = True, 0, 1)
 
             lsE3ku_1 = False
             For I = 1 To 7
-                .ServiceScores(I) = IIf(chkI5(I).Checked = True, 1, 0)
-                If .ServiceScores(I) = 1 Then lsE3ku_1 = True
+                .SkinTreatmentFlags(I) = IIf(chkI5(I).Checked = True, 1, 0)
+                If .SkinTreatmentFlags(I) = 1 Then lsE3ku_1 = True
             Next
-            .ServiceScores(8) = IIf(lsE3ku_1 = True, 0, 1)
+            .SkinTreatmentFlags(8) = IIf(lsE3ku_1 = True, 0, 1)
 
             ' Items 4 and 5 each require at least one of their two site checkboxes.
-            If .ServiceScores(4) = 1 Then
-                .ServiceDayCode = IIf(chkI5d_1.Checked = True, 1, 0)
-                .ServiceDayNote = IIf(chkI5d_2.Checked = True, 1, 0)
-                If .ServiceDayCode = 0 And .ServiceDayNote = 0 Then _mainForm.ErrCheck("피부궤양(욕창및울혈성궤양)이 체크되었을때는 드레싱부위 1.발 2.발이외중 하나는 선택하여야 합니다.!!", chkI5d_1, 4) : Return False
+            If .SkinTreatmentFlags(4) = 1 Then
+                .UlcerDressingFootCode = IIf(chkI5d_1.Checked = True, 1, 0)
+                .UlcerDressingNonFootCode = IIf(chkI5d_2.Checked = True, 1, 0)
+                If .UlcerDressingFootCode = 0 And .UlcerDressingNonFootCode = 0 Then _mainForm.ErrCheck("피부궤양(욕창및울혈성궤양)이 체크되었을때는 드레싱부위 1.발 2.발이외중 하나는 선택하여야 합니다.!!", chkI5d_1, 4) : Return False
             End If
-            If .ServiceScores(5) = 1 Then
-                .ServiceEndCode = IIf(chkI5e_1.Checked = True, 1, 0)
-                .ServiceEndNote = IIf(chkI5e_2.Checked = True, 1, 0)
-                If .ServiceEndCode = 0 And .ServiceEndNote = 0 Then _mainForm.ErrCheck("피부궤양(욕창및울혈성궤양)이외가 체크되었을때는 드레싱부위 1.발 2.발이외중 하나는 선택하여야 합니다.!!", chkI5e_1, 4) : Return False
+            If .SkinTreatmentFlags(5) = 1 Then
+                .OtherDressingFootCode = IIf(chkI5e_1.Checked = True, 1, 0)
+                .OtherDressingNonFootCode = IIf(chkI5e_2.Checked = True, 1, 0)
+                If .OtherDressingFootCode = 0 And .OtherDressingNonFootCode = 0 Then _mainForm.ErrCheck("피부궤양(욕창및울혈성궤양)이외가 체크되었을때는 드레싱부위 1.발 2.발이외중 하나는 선택하여야 합니다.!!", chkI5e_1, 4) : Return False
             End If
 
-            .DischargePlanCode = RValue(optJ1)
-            .DischargeReadiness = IIf(optJ2_1.Checked = True, 1, 0)
-            .DischargeTarget = IIf(optJ3_1.Checked = True, 1, 0)
-            .DischargeNotes = RValue(optJ4)
+            .InjectionFrequencyCode = RValue(optJ1)
+            .BpsdMedicationCode = IIf(optJ2_1.Checked = True, 1, 0)
+            .DementiaMedicationCode = IIf(optJ3_1.Checked = True, 1, 0)
+            .MedicationCountCode = RValue(optJ4)
 
             lsE3ku_1 = False
             For I = 1 To 10
-                .ScoreRecords(I) = IIf(chkK1(I).Checked = True, 1, 0)
-                If .ScoreRecords(I) = 1 Then lsE3ku_1 = True
+                .SpecialTreatmentFlags(I) = IIf(chkK1(I).Checked = True, 1, 0)
+                If .SpecialTreatmentFlags(I) = 1 Then lsE3ku_1 = True
             Next
-            .ScoreRecords(11) = IIf(lsE3ku_1 = True, 0, 1)
-            If .ScoreRecords(1) = 1 Then
-                .ScoreRecordCode = K1aIntegerInput.Value
-                If .ScoreRecordCode <= 0 Then _mainForm.ErrCheck("정맥주사 투여일수를 입력하세요.!!", K1aIntegerInput, 5) : Return False
+            .SpecialTreatmentFlags(11) = IIf(lsE3ku_1 = True, 0, 1)
+            If .SpecialTreatmentFlags(1) = 1 Then
+                .IvMedicationDays = K1aIntegerInput.Value
+                If .IvMedicationDays <= 0 Then _mainForm.ErrCheck("정맥주사 투여일수를 입력하세요.!!", K1aIntegerInput, 5) : Return False
             End If
-            If .ScoreRecords(5) = 1 Then
+            If .SpecialTreatmentFlags(5) = 1 Then
                 If Not IsNumeric(txtK1e_1.Text) Then _mainForm.ErrCheck("산소포화도 입력이 잘 못되었습니다.!!", txtK1e_1, 5) : Return False
-                .ScoreRecordRate = txtK1e_1.Text
-                If .ScoreRecordRate < 0 Or .ScoreRecordRate > 999.9 Then _mainForm.ErrCheck("산소포화도 유효값을 벗어났습니다.!!", txtK1e_1, 5) : Return False
+                .OxygenSaturation = txtK1e_1.Text
+                If .OxygenSaturation < 0 Or .OxygenSaturation > 999.9 Then _mainForm.ErrCheck("산소포화도 유효값을 벗어났습니다.!!", txtK1e_1, 5) : Return False
                 If Not IsNumeric(txtK1e_2.Text) Then _mainForm.ErrCheck("산소투여일수 입력이 잘 못되었습니다.!!", txtK1e_2, 5) : Return False
-                .ScoreRecordNote = CSng(txtK1e_2.Text)
-                If .ScoreRecordNote < 0 Or .ScoreRecordNote > 99 Then _mainForm.ErrCheck("산소투여일수 유효값을 벗어났습니다.!!", txtK1e_2, 5) : Return False
+                .OxygenDays = CSng(txtK1e_2.Text)
+                If .OxygenDays < 0 Or .OxygenDays > 99 Then _mainForm.ErrCheck("산소투여일수 유효값을 벗어났습니다.!!", txtK1e_2, 5) : Return False
             End If
-            If .ScoreRecords(9) = 1 Then
-                .ScoreRecordFlag1 = IIf(optK1i1_1.Checked = True, 1, 0)
-                .ScoreRecordFlag2 = IIf(optK1i2_1.Checked = True, 1, 0)
+            If .SpecialTreatmentFlags(9) = 1 Then
+                .VentilatorPersonalCode = IIf(optK1i1_1.Checked = True, 1, 0)
+                .VentilatorHospitalCode = IIf(optK1i2_1.Checked = True, 1, 0)
                 ' With item 9, at least one of the two options must be chosen.
-                If .ScoreRecordFlag1 = 0 And .ScoreRecordFlag2 = 0 Then _mainForm.ErrCheck("인공호흡기를 사용시 적어도 1개이상 부위값에 체크해야합니다.!!", K1iSub1Panel, 5) : Return False
+                If .VentilatorPersonalCode = 0 And .VentilatorHospitalCode = 0 Then _mainForm.ErrCheck("인공호흡기를 사용시 적어도 1개이상 부위값에 체크해야합니다.!!", K1iSub1Panel, 5) : Return False
             End If
             ' Val makes an empty box 0, which passes the 0 to 7 range.
-            .SummaryCode = Val(txtK2.Text)
-            If .SummaryCode < 0 Or .SummaryCode > 7 Then _mainForm.ErrCheck("전문재활치료를 실시일수가 유효값(0~7)을 벗어났습니다.!!", txtK2, 5) : Return False
+            .RehabTherapyDays = Val(txtK2.Text)
+            If .RehabTherapyDays < 0 Or .RehabTherapyDays > 7 Then _mainForm.ErrCheck("전문재활치료를 실시일수가 유효값(0~7)을 벗어났습니다.!!", txtK2, 5) : Return False
 
             .Etc8 = GetStr(Trim(txtChamgo.Text), 0)
             .inSign = Trim(picNurseSign.Tag)
