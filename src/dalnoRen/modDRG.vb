@@ -221,7 +221,7 @@ Module modDRG
 
         Dim dirR As DRGInterfaceRecord
         Dim dr As DRGReportRecord
-        Dim intfPath As String
+        Dim groupCode As String
         Dim eYmd As String
         Dim ilsu As Integer
 
@@ -383,15 +383,15 @@ Module modDRG
                     dirR.Weight = RSet(.Weight, 5)
 
                     dirR.Respiration = RSet(.Respiration, 5)
-                    intfPath = makingDRGFile(dirR, errMessage)
+                    groupCode = makingDRGFile(dirR, errMessage)
                     drgName = ""
-                    ' intfPath holds the group code from makingDRGFile, and is blank on any
+                    ' groupCode holds the group code from makingDRGFile, and is blank on any
                     ' failure.
-                    If Trim(intfPath) <> "" Then
-                        drgName = drgNameSeek(intfPath, Startymd)
+                    If Trim(groupCode) <> "" Then
+                        drgName = drgNameSeek(groupCode, Startymd)
                     End If
 
-                    Return intfPath
+                    Return groupCode
                 End With
         End Select
 
@@ -908,20 +908,20 @@ Module modDRG
 
         intStart = intStart - 1
 
-        Dim chars As Byte() = System.Text.Encoding.Default.GetBytes(src)
+        Dim bytes As Byte() = System.Text.Encoding.Default.GetBytes(src)
 
         If intStart < 0 Then
             Return cutString
         End If
 
-        If chars.Length < intLen + intStart Then
-            intLen = chars.Length - intStart
+        If bytes.Length < intLen + intStart Then
+            intLen = bytes.Length - intStart
             If intLen <= 0 Then
                 Return ""
             End If
         End If
 
-        cutString = System.Text.Encoding.Default.GetString(chars, intStart, intLen)
+        cutString = System.Text.Encoding.Default.GetString(bytes, intStart, intLen)
         Return cutString
     End Function
 
@@ -1071,11 +1071,11 @@ Module modDRG
             dt = My_SELECT(myCon, mySql, WSREC.DBDir)
 
             If dt.Rows.Count > 0 Then
-                For Each lp As DataRow In dt.Rows
+                For Each row As DataRow In dt.Rows
 
-                    Dim yCode As String = UCase(Trim(lp("yscode") & ""))
-                    Dim hCode As String = Trim(lp("jy_hcode") & "")
-                    Dim mCode As String = Trim(lp("jy_mcode") & "")
+                    Dim yCode As String = UCase(Trim(row("yscode") & ""))
+                    Dim hCode As String = Trim(row("jy_hcode") & "")
+                    Dim mCode As String = Trim(row("jy_mcode") & "")
 
                     ' Drug rows are routed by jy_hcode. 04, and 08 with mcode 31/32, go to jCodes;
                     ' 05 to mCodes; 09 to lCodes; 10 to xCodes. Each of these holds 5 distinct
