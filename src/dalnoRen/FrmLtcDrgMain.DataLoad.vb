@@ -66,26 +66,26 @@ Partial Public Class FrmLtcDrgMain
             Dt = Nothing
             Return ""
         Else
-            Dim tdm As String = ""
-            For Columni = 0 To Dt.Rows.Count - 1
-                Dim tRow As DataRow = Dt.Rows(Columni)
+            Dim foundStartYmd As String = ""
+            For rowIndex = 0 To Dt.Rows.Count - 1
+                Dim tRow As DataRow = Dt.Rows(rowIndex)
                 Dim tStartYmd As String = Trim(tRow.Item("startymd") & "")
                 Dim tIbYmd As String = Trim(tRow.Item("ibymd") & "")
                 Dim tYuhyung As String = Trim(tRow.Item("yuhyung") & "")
                 If tStartYmd = ADKey.Startymd And tIbYmd = ADKey.Ibymd Then
-                    tdm = ""
+                    foundStartYmd = ""
                     ibYmd = ""
                     Yuhyung = ""
                     Exit For
                 End If
-                If Columni = 0 Then
-                    tdm = tStartYmd
+                If rowIndex = 0 Then
+                    foundStartYmd = tStartYmd
                     ibYmd = tIbYmd
                     Yuhyung = tYuhyung
                 End If
             Next
             Dt = Nothing
-            Return tdm
+            Return foundStartYmd
         End If
 
     End Function
@@ -125,25 +125,25 @@ Partial Public Class FrmLtcDrgMain
         If SelectedADRGKey(Me.sprIbList, pSheet.ActiveRowIndex, Me.sprIbList.ActiveSheetIndex) Then
             pSheet = Nothing
             Me.btnSave.Enabled = True
-            Dim YH As String = ""
             Dim ibYmd As String = ""
+            Dim yuhyung As String = ""
 
-            Dim YmdttonCrt As String = ""
-            Dim DtonCrt As Boolean = False
+            Dim monthStartYmd As String = ""
+            Dim repeat As Boolean = False
             If Me.tabDRG.SelectedTabIndex = 0 _
                         And Not Me.sprIbList.ActiveSheet.Cells(e.Row, 1).ForeColor = Color.Blue Then
-                YmdttonCrt = ThisMonthStartYmd(YH, ibYmd)
-                If YmdttonCrt <> "" AndAlso YmdttonCrt <> ADKey.Startymd Then
-                    If Msg(ADKey.Suname & "(" & ADKey.Chart & ")님의 시작일자(" & Format(Val(YmdttonCrt), "0000-00-00") & ")에 해당월 점검표가 존재합니다.!! 해당 데이터를 불러오겠습니까?", MessageBoxButtons.YesNo, 1, "") = DialogResult.No Then
-                        YmdttonCrt = ""
-                        YH = ""
+                monthStartYmd = ThisMonthStartYmd(ibYmd, yuhyung)
+                If monthStartYmd <> "" AndAlso monthStartYmd <> ADKey.Startymd Then
+                    If Msg(ADKey.Suname & "(" & ADKey.Chart & ")님의 시작일자(" & Format(Val(monthStartYmd), "0000-00-00") & ")에 해당월 점검표가 존재합니다.!! 해당 데이터를 불러오겠습니까?", MessageBoxButtons.YesNo, 1, "") = DialogResult.No Then
+                        monthStartYmd = ""
                         ibYmd = ""
+                        yuhyung = ""
                     Else
-                        DtonCrt = True
+                        repeat = True
                     End If
                 End If
             End If
-            Call DataLoad(YH, YmdttonCrt, ibYmd, DtonCrt)
+            Call DataLoad(ibYmd, monthStartYmd, yuhyung, repeat)
 
             Call HistoryLoadQuery(ADKey)
             Call chkCompare_CheckedChanged(Nothing, Nothing)
@@ -356,33 +356,33 @@ Partial Public Class FrmLtcDrgMain
 
         Dim lpLtcDRG As New ClsDRG
         Dim LtcLine As String = ""
-        Dim lpBoolean As Boolean = True
+        Dim recordFound As Boolean = True
         If Trim(Format(Val(cmbYy.Text), "0000") & Format(Val(cmbMm.Text), "00")) >= "202407" Then
             If frmCompare Is Nothing Then
                 Call Me.UserControlAdd(Yuhyung)
             End If
         End If
 
-        Dim lpStr As String = " SELECT *, " & Decryptsql("ldl_jumin", "ldljumin") & " FROM ltcdrglist "
-        lpStr = lpStr & " WHERE ldl_saup = '" & aKEY.Saup & "' "
-        lpStr = lpStr & " AND ldl_chart = '" & aKEY.Chart & "' "
+        Dim sSql As String = " SELECT *, " & Decryptsql("ldl_jumin", "ldljumin") & " FROM ltcdrglist "
+        sSql = sSql & " WHERE ldl_saup = '" & aKEY.Saup & "' "
+        sSql = sSql & " AND ldl_chart = '" & aKEY.Chart & "' "
         If frmCompare Is Nothing Then
-            lpStr = lpStr & " AND ldl_yuhyung = '" & Yuhyung & "' "
+            sSql = sSql & " AND ldl_yuhyung = '" & Yuhyung & "' "
         End If
-        lpStr = lpStr & " AND ldl_ibymd = '" & IbYmd & "' "  'Added 2022-02-22-표수정.
+        sSql = sSql & " AND ldl_ibymd = '" & IbYmd & "' "  'Added 2022-02-22-표수정.
         If BaseListR.점검표작성기준.사용 Then
-            lpStr = lpStr & " AND ldl_startymd LIKE '" & Microsoft.VisualBasic.Left(StartYmd, 6) & "%' "
+            sSql = sSql & " AND ldl_startymd LIKE '" & Microsoft.VisualBasic.Left(StartYmd, 6) & "%' "
         Else
-            lpStr = lpStr & " AND ldl_startymd = '" & StartYmd & "' "
+            sSql = sSql & " AND ldl_startymd = '" & StartYmd & "' "
         End If
-        lpStr = lpStr & " AND ldl_index = '0' "
-        lpStr = lpStr & " AND ldl_dc <> '1' "
+        sSql = sSql & " AND ldl_index = '0' "
+        sSql = sSql & " AND ldl_dc <> '1' "
         If BaseListR.점검표작성기준.사용 Then
-            lpStr = lpStr & " ORDER BY ldl_startymd ASC "
+            sSql = sSql & " ORDER BY ldl_startymd ASC "
         End If
-        Dim Dt As DataTable = My_SELECT(myCon, lpStr, WSREC.DBDir)
+        Dim Dt As DataTable = My_SELECT(myCon, sSql, WSREC.DBDir)
         If Dt.Rows.Count = 0 Then
-            lpBoolean = False
+            recordFound = False
             If frmCompare Is Nothing Then
                 If Trim(aKEY.Ibymd) = Trim(aKEY.Startymd) Then
                     Call Me.user평가표.CheckToOptA5_1()
@@ -390,9 +390,9 @@ Partial Public Class FrmLtcDrgMain
             End If
         End If
         If MainVersion >= "090" Then
-            Me.user평가표.AutoDataSetting(Not lpBoolean)
+            Me.user평가표.AutoDataSetting(Not recordFound)
         End If
-        If lpBoolean = False Then
+        If recordFound = False Then
             '환자 기존 데이타 없음
             Dt.Dispose()
             Dt = Nothing
