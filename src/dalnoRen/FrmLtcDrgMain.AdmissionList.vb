@@ -361,9 +361,9 @@ Partial Public Class FrmLtcDrgMain
         With ListSheet
             .RowCount = myDt.Rows.Count
             For Each R As DataRow In myDt.Rows
-                Dim lp As Structures.ADRGKey = New Structures.ADRGKey
+                Dim rowKey As Structures.ADRGKey = New Structures.ADRGKey
 
-                With lp
+                With rowKey
                     .Index = CStr(tabInx)
                     .Chart = Trim(R.Item("it_chart") & "")
                     .Saup = Trim(R.Item("ch_saup") & "")
@@ -406,14 +406,14 @@ Partial Public Class FrmLtcDrgMain
                     ' Special-start tabs use the per-row colouring. Otherwise the shared colouring
                     ' receives ChangeCheck, which is true only for the first row written.
                     If BaseListR.점검표작성기준.사용 And tabInx <> 0 Then
-                        Call ListColorSettingOne(ListIdx, lp)
+                        Call ListColorSettingOne(ListIdx, rowKey)
                         ChangeCheck = False
                     Else
-                        Call ListColorSetting(ListIdx, ChangeCheck, Ym, lp, "입원리스트")
+                        Call ListColorSetting(ListIdx, ChangeCheck, Ym, rowKey, "입원리스트")
                         ChangeCheck = False
                     End If
 
-                    CellX(ListSheet, ListIdx, 0).Tag = lp
+                    CellX(ListSheet, ListIdx, 0).Tag = rowKey
 
                     CellX(ListSheet, ListIdx, "차트번호").Value = .Chart
                     CellX(ListSheet, ListIdx, "유형").Value = CodeMyungSeek("유형", .Yuhyung, False, "", False)
@@ -459,17 +459,17 @@ Partial Public Class FrmLtcDrgMain
                 ' Earlier colours are cleared first, so rows without a key tag end up uncoloured.
                 .Cells(i, 0, i, .ColumnCount - 1).ForeColor = Nothing
                 If TypeOf .Cells(i, 0).Tag Is Structures.ADRGKey Then
-                    Dim lp As Structures.ADRGKey = CType(.Cells(i, 0).Tag, Structures.ADRGKey)
-                    If BaseListR.점검표작성기준.사용 And Trim(lp.Index) <> "0" Then
-                        Call ListColorSettingOne(i, lp)
+                    Dim rowKey As Structures.ADRGKey = CType(.Cells(i, 0).Tag, Structures.ADRGKey)
+                    If BaseListR.점검표작성기준.사용 And Trim(rowKey.Index) <> "0" Then
+                        Call ListColorSettingOne(i, rowKey)
                         ' The key is stored back in the tag after colouring, so the tag holds the
                         ' key as it stands after the colour routine has run.
-                        .Cells(i, 0).Tag = lp
+                        .Cells(i, 0).Tag = rowKey
                     Else
                         ' The first row is marked as the start. The month is taken from the row's
                         ' own start date, not from the combo boxes.
-                        Call ListColorSetting(i, IIf(i = 0, True, False), Strings.Left(lp.Startymd, 6), lp, .SheetName)
-                        .Cells(i, 0).Tag = lp
+                        Call ListColorSetting(i, IIf(i = 0, True, False), Strings.Left(rowKey.Startymd, 6), rowKey, .SheetName)
+                        .Cells(i, 0).Tag = rowKey
                     End If
                 End If
             Next

@@ -22,25 +22,25 @@ Partial Public Class FrmLtcDrgMain
         drgR.Endd = 0
         If _dataTable Is Nothing Then Exit Sub
 
-        Dim tmp As String
-        tmp = " chart = '" & drgR.Chart & "' "
-        tmp = tmp & " AND yuhyung = '" & drgR.Yuhyung & "' "
-        tmp = tmp & " AND ibymd = '" & drgR.Ibymd & "' "
-        tmp = tmp & " AND startymd = '" & drgR.Startymd & "' "
+        Dim rowFilter As String
+        rowFilter = " chart = '" & drgR.Chart & "' "
+        rowFilter = rowFilter & " AND yuhyung = '" & drgR.Yuhyung & "' "
+        rowFilter = rowFilter & " AND ibymd = '" & drgR.Ibymd & "' "
+        rowFilter = rowFilter & " AND startymd = '" & drgR.Startymd & "' "
         If Me.tabDRG.SelectedTabIndex = 0 Then
-            tmp = tmp & " AND saup = '" & drgR.Saup & "' "
+            rowFilter = rowFilter & " AND saup = '" & drgR.Saup & "' "
         End If
 
-        Dim sfM() As System.Data.DataRow
-        sfM = _dataTable.Select(tmp)
+        Dim matches() As System.Data.DataRow
+        matches = _dataTable.Select(rowFilter)
 
-        If sfM.Length > 0 Then
-            drgR.Endd = Val(sfM(0).Item("end") & "")
-            drgR.Gubun = Trim(sfM(0).Item("gubun") & "")
+        If matches.Length > 0 Then
+            drgR.Endd = Val(matches(0).Item("end") & "")
+            drgR.Gubun = Trim(matches(0).Item("gubun") & "")
             If Index = 0 Then
-                drgR.ADL = Val(Trim(sfM(0).Item("ldl_etc11") & ""))
-                drgR.ysCode = Trim(sfM(0).Item("ldl_etc4") & "")
-                drgR.ysMyung = Trim(sfM(0).Item("ldl_etc5") & "")
+                drgR.ADL = Val(Trim(matches(0).Item("ldl_etc11") & ""))
+                drgR.ysCode = Trim(matches(0).Item("ldl_etc4") & "")
+                drgR.ysMyung = Trim(matches(0).Item("ldl_etc5") & "")
 
                 Get_GubunName(drgR.ADL, drgR.Startymd, drgR.ysCode, drgR.ysMyung, drgR.gubunName, drgR.sGubunName)
             End If
@@ -58,9 +58,9 @@ Partial Public Class FrmLtcDrgMain
 
     Private Sub ListColorSettingOne(Row As Integer, ByRef drgR As ADRGKey)
         Dim RS As System.Data.DataTable
-        Dim tmp As String = ""
+        Dim SqlQuery As String = ""
 
-        tmp = " SELECT * FROM ltcdrglist
+        SqlQuery = " SELECT * FROM ltcdrglist
                 WHERE ldl_saup = '" & drgR.Saup & "'
                 AND ldl_chart = '" & drgR.Chart & "'  
                 AND ldl_ibymd = '" & drgR.Ibymd & "'
@@ -69,7 +69,7 @@ Partial Public Class FrmLtcDrgMain
                 AND ldl_index = '" & drgR.Index & "'
                 AND ldl_dc <> '1'
                 ORDER BY ldl_startymd DESC "
-        RS = My_SELECT(myCon, tmp, WSREC.DBDir)
+        RS = My_SELECT(myCon, SqlQuery, WSREC.DBDir)
 
         If RS.Rows.Count < 1 Then
             RS.Dispose() : RS = Nothing
@@ -214,7 +214,7 @@ L_3:
         Dim nRow As Integer
         Dim RS As System.Data.DataTable
         Dim SqlQuery As String = ""
-        Dim ColVal As System.Collections.Generic.Dictionary(Of String, String) = SetWardStation_Dictionary()
+        Dim wardStationDic As System.Collections.Generic.Dictionary(Of String, String) = SetWardStation_Dictionary()
         Dim Chart As String = ""
 
         Dim sp As FarPoint.Win.Spread.SheetView = Me.sprIbList.Sheets(1)
@@ -351,7 +351,7 @@ L_3:
             CellX(sp, nRow, "수진자").Value = drgR.Suname
             CellX(sp, nRow, "성").Value = drgR.Sex
             CellX(sp, nRow, "나이").Value = Val(drgR.Nai)
-            CellX(sp, nRow, "병실").Value = WardStationSeek(drgR.Byungsil, ColVal)
+            CellX(sp, nRow, "병실").Value = WardStationSeek(drgR.Byungsil, wardStationDic)
             CellX(sp, nRow, "시작일자").Value = vbFormat(drgR.Startymd, "0000-00-00")
             CellX(sp, nRow, "입원일자").Value = vbFormat(drgR.Ibymd, "0000-00-00")
             CellX(sp, nRow, "주민번호").Value = vbFormat(drgR.Jumin, "000000-0000000")

@@ -91,17 +91,17 @@ Partial Public Class FrmLtcDrgMain
     End Sub
 
     Private Function GetControlTuple(yuhyung As String) As (myCtrl As Control, version As String)
-        Dim strYuhyungYd As String
-        strYuhyungYd = cmbYy.Text & cmbMm.Text
+        Dim ym As String
+        ym = cmbYy.Text & cmbMm.Text
         ' yyyyMM strings are compared as text, which matches date order only while the month has
         ' two digits, as the constructor sets it with "MM". Patient type "07" stays on the 091
         ' form until 202412. Example: 202410 with type "07" gives 091, and with type "01" gives
         ' 092.
-        If strYuhyungYd >= "202407" AndAlso Not (Trim(yuhyung) = "07" And strYuhyungYd < "202501") Then
+        If ym >= "202407" AndAlso Not (Trim(yuhyung) = "07" And ym < "202501") Then
             Return (user환자평가표092, "092")
-        ElseIf strYuhyungYd >= "202105" Then
+        ElseIf ym >= "202105" Then
             Return (user환자평가표091, "091")
-        ElseIf strYuhyungYd >= "201911" Then
+        ElseIf ym >= "201911" Then
             Return (user환자평가표090, "090")
         Else
             Return (user환자평가표, "")
