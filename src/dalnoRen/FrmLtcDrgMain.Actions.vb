@@ -24,7 +24,7 @@ Partial Public Class FrmLtcDrgMain
         Dim strQuery As String = ""
         Dim myData As DataTable
         Dim myDoc As String
-        Dim myInUser As String
+        Dim myRole As String
         Dim myTabIndex As Integer = tabDRG.SelectedTabIndex
 
         If Trim(ADKey.Chart) = "" Then Exit Sub
@@ -70,7 +70,7 @@ ORDER BY ldl_ibymd DESC, ldl_startymd DESC ", MySqlHelper.EscapeString(ADKey.Cha
                     ' Fields read here are overwritten below with trimmed values; ActivityScores
                     ' is kept as read.
                     Dim ldlR As Structures.emrLtcDrgListRecord = ldlReadFromRs(myRow)
-                    myInUser = ""
+                    myRole = ""
                     ldlR.Version = Trim(myRow("ldl_version") & "")
                     ldlR.Index = Trim(myRow("ldl_index") & "")
                     ldlR.Ymd = Trim(myRow("ldl_ymd") & "")
@@ -103,7 +103,7 @@ ORDER BY ldl_ibymd DESC, ldl_startymd DESC ", MySqlHelper.EscapeString(ADKey.Cha
                         .Cells(i, .Columns("ADL").Index).Value = Trim(myRow("ADL") & "")
                         .Cells(i, hd("총점수")).Value = modLtcDRG.GetAdlSum(ldlR.ActivityScores)
                     Else
-                        myInUser = Trim(myRow("ldl_doctor") & "")
+                        myRole = Trim(myRow("ldl_doctor") & "")
                     End If
                     ldlR.Tester = Trim(myRow("ldl_tester") & "")
                     .Cells(i, 0).Tag = ldlR
@@ -113,24 +113,24 @@ ORDER BY ldl_ibymd DESC, ldl_startymd DESC ", MySqlHelper.EscapeString(ADKey.Cha
                     .Cells(i, hd("유형")).Value = vbFormat(ldlR.Yuhyung, "00")
                     ' Dates are fixed-width yyyymmdd strings, so string comparison orders them
                     ' correctly. Checklist rows starting before 20191101 use the opposite meaning
-                    ' of codes 0 and 1. On the evaluation tab myInUser stays empty and no role is
+                    ' of codes 0 and 1. On the evaluation tab myRole stays empty and no role is
                     ' shown.
                     If ldlR.Index > "0" AndAlso ldlR.Startymd < "20191101" Then
-                        Select Case Trim(myInUser)
+                        Select Case Trim(myRole)
                             Case "0"
-                                myInUser = "의사"
+                                myRole = "의사"
                             Case "1"
-                                myInUser = "간호사"
+                                myRole = "간호사"
                         End Select
                     Else
-                        Select Case Trim(myInUser)
+                        Select Case Trim(myRole)
                             Case "0"
-                                myInUser = "간호사"
+                                myRole = "간호사"
                             Case "1"
-                                myInUser = "의사"
+                                myRole = "의사"
                         End Select
                     End If
-                    .Cells(i, hd("담당")).Value = myInUser
+                    .Cells(i, hd("담당")).Value = myRole
                     .Cells(i, hd("측정자")).Value = ldlR.Tester
                     i = i + 1
                 Next

@@ -337,23 +337,23 @@ Partial Public Class FrmLtcDrgMain
         End If
     End Sub
 
-    Private Sub Compare_LtcDRG(ByVal ADKey2 As ADRGKey)
+    Private Sub Compare_LtcDRG(ByVal compareKey As ADRGKey)
 
         ' The constructor receives the version so the comparison form matches the layout of the
         ' earlier assessment.
-        Dim frmC As New FrmLtcDRGComp(ADKey2.Version)
+        Dim frmC As New FrmLtcDRGComp(compareKey.Version)
 
         With frmC
 
-            .dtpYmd.Text = Set_Date(ADKey2.Ymd)
-            .lblIbymd.Text = vbFormat(ADKey2.Ibymd, "0000-00-00")
-            .lblStartYmd.Text = vbFormat(ADKey2.Startymd, "0000-00-00")
-            .lblChart.Text = ADKey2.Chart
-            .lblSuname.Text = ADKey2.Suname
-            .lblSex.Text = ADKey2.Sex
-            .lblNai.Text = ADKey2.Nai
-            .lblByungSil.Text = vbFormat(ADKey2.Byungsil, "000/0000/00")
-            .lblYuhyung.Text = CodeMyungSeek("유형", ADKey2.Yuhyung, False, "", False)
+            .dtpYmd.Text = Set_Date(compareKey.Ymd)
+            .lblIbymd.Text = vbFormat(compareKey.Ibymd, "0000-00-00")
+            .lblStartYmd.Text = vbFormat(compareKey.Startymd, "0000-00-00")
+            .lblChart.Text = compareKey.Chart
+            .lblSuname.Text = compareKey.Suname
+            .lblSex.Text = compareKey.Sex
+            .lblNai.Text = compareKey.Nai
+            .lblByungSil.Text = vbFormat(compareKey.Byungsil, "000/0000/00")
+            .lblYuhyung.Text = CodeMyungSeek("유형", compareKey.Yuhyung, False, "", False)
 
             .tabDRG.SelectedTabIndex = Me.tabDRG.SelectedTabIndex
 
@@ -361,7 +361,7 @@ Partial Public Class FrmLtcDrgMain
                 Case "환자평가표"
                     ' Versions 092, 091 and 090 each have their own control. Any other version
                     ' falls back to the base control.
-                    Select Case ADKey2.Version
+                    Select Case compareKey.Version
                         Case "092"
                             .user환자평가표092 = New 환자평가표092(False)
                             .user환자평가표092.Dock = DockStyle.Fill
@@ -387,7 +387,7 @@ Partial Public Class FrmLtcDrgMain
 
                     ' On a failed load the new window is discarded and any older comparison closes
                     ' too. If user평가표 is Nothing, the window is still shown.
-                    If LtcDRGLoad(ADKey2, ADKey2.Ibymd, ADKey2.Startymd, ADKey2.Yuhyung, frmC, False) = False Then
+                    If LtcDRGLoad(compareKey, compareKey.Ibymd, compareKey.Startymd, compareKey.Yuhyung, frmC, False) = False Then
                         If .user평가표 Is Nothing Then Exit Select
                         frmC.Close()
                         frmC.Dispose()
@@ -400,14 +400,14 @@ Partial Public Class FrmLtcDrgMain
                     .user폐렴점검표.Dock = DockStyle.Fill
                     .pnl폐렴점검표.Controls.Add(.user폐렴점검표)
                     .user폐렴점검표.PNEClear(False)
-                    .user폐렴점검표.ADKey = ADKey2
+                    .user폐렴점검표.ADKey = compareKey
 
                     ' From the start-date cutoff onward, checklists load through specifyLoad.
                     ' Earlier ones use the checklist's own loader.
-                    If ADKey2.Startymd >= "20191101" Then
-                        Call specifyLoad(ADKey2, ADKey2.Ibymd, ADKey2.Startymd, ADKey2.Yuhyung, Me.tabDRG.SelectedTab.Text, False, "", 0, "", False, frmC)
+                    If compareKey.Startymd >= "20191101" Then
+                        Call specifyLoad(compareKey, compareKey.Ibymd, compareKey.Startymd, compareKey.Yuhyung, Me.tabDRG.SelectedTab.Text, False, "", 0, "", False, frmC)
                     Else
-                        .user폐렴점검표.PNELoad(ADKey2, ADKey2.Ibymd, ADKey2.Startymd, ADKey2.Yuhyung)
+                        .user폐렴점검표.PNELoad(compareKey, compareKey.Ibymd, compareKey.Startymd, compareKey.Yuhyung)
                     End If
                 Case "패혈증점검표"
                     .user패혈증점검표 = New 패혈증점검표
@@ -415,12 +415,12 @@ Partial Public Class FrmLtcDrgMain
                     .user패혈증점검표.Dock = DockStyle.Fill
                     .pnl패혈증점검표.Controls.Add(.user패혈증점검표)
                     .user패혈증점검표.SEPClear(False)
-                    .user패혈증점검표.ADKey = ADKey2
+                    .user패혈증점검표.ADKey = compareKey
 
-                    If ADKey2.Startymd >= "20191101" Then
-                        Call specifyLoad(ADKey2, ADKey2.Ibymd, ADKey2.Startymd, ADKey2.Yuhyung, Me.tabDRG.SelectedTab.Text, False, "", 0, "", False, frmC)
+                    If compareKey.Startymd >= "20191101" Then
+                        Call specifyLoad(compareKey, compareKey.Ibymd, compareKey.Startymd, compareKey.Yuhyung, Me.tabDRG.SelectedTab.Text, False, "", 0, "", False, frmC)
                     Else
-                        .user패혈증점검표.SEPLoad(ADKey2, ADKey2.Ibymd, ADKey2.Startymd, ADKey2.Yuhyung)
+                        .user패혈증점검표.SEPLoad(compareKey, compareKey.Ibymd, compareKey.Startymd, compareKey.Yuhyung)
                     End If
                 Case "체내출혈점검표"
                     .user체내출혈점검표 = New 체내출혈점검표
@@ -428,12 +428,12 @@ Partial Public Class FrmLtcDrgMain
                     .user체내출혈점검표.Dock = DockStyle.Fill
                     .pnl체내출혈점검표.Controls.Add(.user체내출혈점검표)
                     .user체내출혈점검표.HemClear(False)
-                    .user체내출혈점검표.ADKey = ADKey2
+                    .user체내출혈점검표.ADKey = compareKey
 
                     ' The hemorrhage checklist has no older loader, so before the cutoff it stays
                     ' cleared.
-                    If ADKey2.Startymd >= "20191101" Then
-                        Call specifyLoad(ADKey2, ADKey2.Ibymd, ADKey2.Startymd, ADKey2.Yuhyung, Me.tabDRG.SelectedTab.Text, False, "", 0, "", False, frmC)
+                    If compareKey.Startymd >= "20191101" Then
+                        Call specifyLoad(compareKey, compareKey.Ibymd, compareKey.Startymd, compareKey.Yuhyung, Me.tabDRG.SelectedTab.Text, False, "", 0, "", False, frmC)
                     End If
 
             End Select
@@ -621,14 +621,14 @@ Partial Public Class FrmLtcDrgMain
             Exit Sub
         End If
 
-        Dim sKeyR As emrLtcDrgListRecord = New emrLtcDrgListRecord
-        sKeyR.init()
+        Dim ldlR As emrLtcDrgListRecord = New emrLtcDrgListRecord
+        ldlR.init()
 
-        ' patRecordSetting fills sKeyR from the current assessment. A False result means no check
+        ' patRecordSetting fills ldlR from the current assessment. A False result means no check
         ' runs.
-        If user평가표.patRecordSetting(sKeyR) Then
-            sKeyR.Version = MainVersion
-            Call LtcDRGCheck(sKeyR)
+        If user평가표.patRecordSetting(ldlR) Then
+            ldlR.Version = MainVersion
+            Call LtcDRGCheck(ldlR)
         Else
             Exit Sub
         End If
