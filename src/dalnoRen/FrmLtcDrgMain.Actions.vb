@@ -280,7 +280,7 @@ ORDER BY ldl_ibymd DESC, ldl_startymd DESC ", MySqlHelper.EscapeString(ADKey.Cha
             End If
         End If
 
-        ldlAuto = ldlAutoSeek(aKey.Saup, aKey.Chart, aKey.Yuhyung, aKey.Ibymd, aKey.Startymd, CInt(CStr(Index)), "", "", "")
+        ldlAuto = ldlAutoSeek(aKey.Saup, aKey.Chart, aKey.Yuhyung, aKey.Ibymd, aKey.Startymd, Index, "", "", "")
         ' 0 means no matching record, and the function returns quietly.
         If ldlAuto = 0 Then
             Return False
@@ -361,11 +361,10 @@ ORDER BY ldl_ibymd DESC, ldl_startymd DESC ", MySqlHelper.EscapeString(ADKey.Cha
     End Function
 
     ''' <summary>
-    ''' A signature is needed only when Setup240 is "Y" and NOSIGN is false. And evaluates both
-    ''' sides, so NOSIGN must always hold a value CBool accepts, whatever Setup240 is.
+    ''' A signature is needed only when Setup240 is "Y" and NOSIGN is false.
     ''' </summary>
     Private Function LtcDRGSign_OK(Ymd As String) As Boolean
-        If UCase(WSREC.Setup240) = "Y" And Not CBool(NOSIGN) Then
+        If UCase(WSREC.Setup240) = "Y" And Not NOSIGN Then
             If WSREC.LtcEMRLoginSign Then
                 ' With login signing, an existing numeric sign value above 0 is enough and no
                 ' prompt is shown.

@@ -27,7 +27,7 @@ Partial Public Class FrmLtcDrgPrint
         Dim sStr As String
         ' ftTitle is used for question titles and also for the tick marks in the pain grid, so
         ' changing it changes both.
-        Dim ftTitle As New System.Drawing.Font("돋움", 9, ((CType(FontStyle.Bold, System.Drawing.FontStyle))))
+        Dim ftTitle As New System.Drawing.Font("돋움", 9, FontStyle.Bold)
         Dim ftData As New System.Drawing.Font("돋움", 9)
         Dim mf As SheetView
         mf = sprList.ActiveSheet
@@ -39,7 +39,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(106, 1).Value = "G. 건 강 상 태"
         mf.Cells(106, 1).VerticalAlignment = CellVerticalAlignment.Center
         mf.Cells(106, 1).HorizontalAlignment = CellHorizontalAlignment.Left
-        mf.Cells(106, 1).Font = New System.Drawing.Font("돋움", 11, ((CType(FontStyle.Bold, System.Drawing.FontStyle))))
+        mf.Cells(106, 1).Font = New System.Drawing.Font("돋움", 11, FontStyle.Bold)
         Call BorderSet(sprList.ActiveSheet, 106, 1, 107, 48, Nothing, True, True, True, True)
 
 
@@ -426,7 +426,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(119, 1).Value = " H. 영 양 상 태"
         mf.Cells(119, 1).VerticalAlignment = CellVerticalAlignment.Center
         mf.Cells(119, 1).HorizontalAlignment = CellHorizontalAlignment.Left
-        mf.Cells(119, 1).Font = New System.Drawing.Font("돋움", 11, ((CType(FontStyle.Bold, System.Drawing.FontStyle))))
+        mf.Cells(119, 1).Font = New System.Drawing.Font("돋움", 11, FontStyle.Bold)
         Call BorderSet(sprList.ActiveSheet, 119, 1, 120, 48, Nothing, True, True, True, True)
 
         mf.AddSpanCell(122, 1, 1, 28)
@@ -927,7 +927,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(134, 1).Value = " I. 피 부 상 태"
         mf.Cells(134, 1).VerticalAlignment = CellVerticalAlignment.Center
         mf.Cells(134, 1).HorizontalAlignment = CellHorizontalAlignment.Left
-        mf.Cells(134, 1).Font = New System.Drawing.Font("돋움", 11, ((CType(FontStyle.Bold, System.Drawing.FontStyle))))
+        mf.Cells(134, 1).Font = New System.Drawing.Font("돋움", 11, FontStyle.Bold)
         Call BorderSet(sprList.ActiveSheet, 134, 1, 135, 48, Nothing, True, True, True, True)
 
         mf.AddSpanCell(137, 1, 1, 48)
@@ -1229,7 +1229,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(146, 19).VerticalAlignment = CellVerticalAlignment.Center
         mf.Cells(146, 19).HorizontalAlignment = CellHorizontalAlignment.Center
         ' The site prompt uses its own underlined 9-point font instead of ftData.
-        mf.Cells(146, 19).Font = New System.Drawing.Font("돋움", 9, ((CType(FontStyle.Underline, System.Drawing.FontStyle))))
+        mf.Cells(146, 19).Font = New System.Drawing.Font("돋움", 9, FontStyle.Underline)
 
         sStr = "□"
         ' The open-lesion site boxes come from OpenLesionFootCode (foot) and OpenLesionNonFootCode (other than
@@ -1414,7 +1414,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(150, 19).Value = "☞ 드레싱 부위"
         mf.Cells(150, 19).VerticalAlignment = CellVerticalAlignment.Center
         mf.Cells(150, 19).HorizontalAlignment = CellHorizontalAlignment.Center
-        mf.Cells(150, 19).Font = New System.Drawing.Font("돋움", 9, ((CType(FontStyle.Underline, System.Drawing.FontStyle))))
+        mf.Cells(150, 19).Font = New System.Drawing.Font("돋움", 9, FontStyle.Underline)
 
         sStr = "□"
         ' The dressing sites for item d come from UlcerDressingFootCode (foot) and UlcerDressingNonFootCode (other
@@ -1485,7 +1485,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(151, 19).Value = "☞ 드레싱 부위"
         mf.Cells(151, 19).VerticalAlignment = CellVerticalAlignment.Center
         mf.Cells(151, 19).HorizontalAlignment = CellHorizontalAlignment.Center
-        mf.Cells(151, 19).Font = New System.Drawing.Font("돋움", 9, ((CType(FontStyle.Underline, System.Drawing.FontStyle))))
+        mf.Cells(151, 19).Font = New System.Drawing.Font("돋움", 9, FontStyle.Underline)
 
         sStr = "□"
         ' The dressing sites for item e come from OtherDressingFootCode and OtherDressingNonFootCode, with the same
@@ -1568,7 +1568,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(154, 1).Value = " J. 투 약"
         mf.Cells(154, 1).VerticalAlignment = CellVerticalAlignment.Center
         mf.Cells(154, 1).HorizontalAlignment = CellHorizontalAlignment.Left
-        mf.Cells(154, 1).Font = New System.Drawing.Font("돋움", 11, ((CType(FontStyle.Bold, System.Drawing.FontStyle))))
+        mf.Cells(154, 1).Font = New System.Drawing.Font("돋움", 11, FontStyle.Bold)
         Call BorderSet(sprList.ActiveSheet, 154, 1, 155, 48, Nothing, True, True, True, True)
 
         mf.AddSpanCell(157, 1, 1, 9)
@@ -1635,7 +1635,7 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(159, 1).Value = " K. 특수 처치 및 전문재활 치료"
         mf.Cells(159, 1).VerticalAlignment = CellVerticalAlignment.Center
         mf.Cells(159, 1).HorizontalAlignment = CellHorizontalAlignment.Left
-        mf.Cells(159, 1).Font = New System.Drawing.Font("돋움", 11, ((CType(FontStyle.Bold, System.Drawing.FontStyle))))
+        mf.Cells(159, 1).Font = New System.Drawing.Font("돋움", 11, FontStyle.Bold)
         Call BorderSet(sprList.ActiveSheet, 159, 1, 160, 48, Nothing, True, True, True, True)
 
         '1. 특수처치
