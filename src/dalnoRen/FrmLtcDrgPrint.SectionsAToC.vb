@@ -5,7 +5,7 @@ Partial Public Class FrmLtcDrgPrint
     Inherits System.Windows.Forms.Form
 
     Private Sub ldlListFormDisplayPage1(ByVal oldlR As Structures.emrLtcDrgListRecord)
-        Dim i As String
+        Dim glyph As String
         Dim fontB09 As Font
         Dim fontN09 As Font
 
@@ -122,18 +122,18 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(8, 1).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
             .Cells(8, 1).Font = fontB09
 
-            ' i holds the glyph for one box at a time and is reset to the empty box before every
+            ' glyph holds one box, □ or ▣, at a time and is reset to the empty box before every
             ' test. Without a reset, a checked ▣ from the previous option would carry into the
             ' next cell.
-            i = "□"
+            glyph = "□"
             ' The stored code is compared as text after Trim, so " 1" matches but "01" does not.
             ' VB's Trim turns Nothing into an empty string, so a missing value leaves every box
             ' empty instead of throwing. Only one field is tested per question, so at most one box
             ' ends up checked. Every check-box question below follows this pattern.
-            If Trim(oldlR.Gubun) = "1" Then i = "▣"
+            If Trim(oldlR.Gubun) = "1" Then glyph = "▣"
 
             .AddSpanCell(8, 7, 1, 1)
-            .Cells(8, 7).Value = i
+            .Cells(8, 7).Value = glyph
             .Cells(8, 7).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
             .Cells(8, 7).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
             .Cells(8, 7).Font = fontN09
@@ -144,11 +144,11 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(8, 8).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
             .Cells(8, 8).Font = fontN09
 
-            i = "□"
-            If Trim(oldlR.Gubun) = "2" Then i = "▣"
+            glyph = "□"
+            If Trim(oldlR.Gubun) = "2" Then glyph = "▣"
 
             .AddSpanCell(8, 14, 1, 1)
-            .Cells(8, 14).Value = i
+            .Cells(8, 14).Value = glyph
             .Cells(8, 14).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
             .Cells(8, 14).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
             .Cells(8, 14).Font = fontN09
@@ -159,11 +159,11 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(8, 15).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
             .Cells(8, 15).Font = fontN09
 
-            i = "□"
-            If Trim(oldlR.Gubun) = "3" Then i = "▣"
+            glyph = "□"
+            If Trim(oldlR.Gubun) = "3" Then glyph = "▣"
 
             .AddSpanCell(8, 25, 1, 1)
-            .Cells(8, 25).Value = i
+            .Cells(8, 25).Value = glyph
             .Cells(8, 25).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
             .Cells(8, 25).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
             .Cells(8, 25).Font = fontN09
@@ -195,13 +195,13 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(10, 1).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
             .Cells(10, 1).Font = fontB09
 
-            i = "□"
+            glyph = "□"
             ' Stay codes "1"–"7" are spread over two rows: "1" and "2" on row 11, "3" to "7" on
             ' row 12.
-            If Trim(oldlR.Stay) = "1" Then i = "▣"
+            If Trim(oldlR.Stay) = "1" Then glyph = "▣"
 
             .AddSpanCell(11, 2, 1, 1)
-            .Cells(11, 2).Value = i
+            .Cells(11, 2).Value = glyph
             .Cells(11, 2).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
             .Cells(11, 2).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
             .Cells(11, 2).Font = fontN09
@@ -212,11 +212,11 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(11, 3).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
             .Cells(11, 3).Font = fontN09
 
-            i = "□"
-            If Trim(oldlR.Stay) = "2" Then i = "▣"
+            glyph = "□"
+            If Trim(oldlR.Stay) = "2" Then glyph = "▣"
 
             .AddSpanCell(11, 25, 1, 1)
-            .Cells(11, 25).Value = i
+            .Cells(11, 25).Value = glyph
             .Cells(11, 25).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
             .Cells(11, 25).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
             .Cells(11, 25).Font = fontN09
@@ -227,11 +227,11 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(11, 26).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
             .Cells(11, 26).Font = fontN09
 
-            i = "□"
-            If Trim(oldlR.Stay) = "3" Then i = "▣"
+            glyph = "□"
+            If Trim(oldlR.Stay) = "3" Then glyph = "▣"
 
             .AddSpanCell(12, 2, 1, 1)
-            .Cells(12, 2).Value = i
+            .Cells(12, 2).Value = glyph
             .Cells(12, 2).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
             .Cells(12, 2).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
             .Cells(12, 2).Font = fontN09
@@ -242,11 +242,11 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(12, 3).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
             .Cells(12, 3).Font = fontN09
 
-            i = "□"
-            If Trim(oldlR.Stay) = "4" Then i = "▣"
+            glyph = "□"
+            If Trim(oldlR.Stay) = "4" Then glyph = "▣"
 
             .AddSpanCell(12, 11, 1, 1)
-            .Cells(12, 11).Value = i
+            .Cells(12, 11).Value = glyph
             .Cells(12, 11).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
             .Cells(12, 11).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
             .Cells(12, 11).Font = fontN09
@@ -257,11 +257,11 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(12, 12).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
             .Cells(12, 12).Font = fontN09
 
-            i = "□"
-            If Trim(oldlR.Stay) = "5" Then i = "▣"
+            glyph = "□"
+            If Trim(oldlR.Stay) = "5" Then glyph = "▣"
 
             .AddSpanCell(12, 18, 1, 1)
-            .Cells(12, 18).Value = i
+            .Cells(12, 18).Value = glyph
             .Cells(12, 18).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
             .Cells(12, 18).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
             .Cells(12, 18).Font = fontN09
@@ -272,11 +272,11 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(12, 19).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
             .Cells(12, 19).Font = fontN09
 
-            i = "□"
-            If Trim(oldlR.Stay) = "6" Then i = "▣"
+            glyph = "□"
+            If Trim(oldlR.Stay) = "6" Then glyph = "▣"
 
             .AddSpanCell(12, 25, 1, 1)
-            .Cells(12, 25).Value = i
+            .Cells(12, 25).Value = glyph
             .Cells(12, 25).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
             .Cells(12, 25).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
             .Cells(12, 25).Font = fontN09
@@ -287,11 +287,11 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(12, 26).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
             .Cells(12, 26).Font = fontN09
 
-            i = "□"
-            If Trim(oldlR.Stay) = "7" Then i = "▣"
+            glyph = "□"
+            If Trim(oldlR.Stay) = "7" Then glyph = "▣"
 
             .AddSpanCell(12, 35, 1, 1)
-            .Cells(12, 35).Value = i
+            .Cells(12, 35).Value = glyph
             .Cells(12, 35).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
             .Cells(12, 35).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
             .Cells(12, 35).Font = fontN09
@@ -310,12 +310,12 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(13, 1).Font = fontB09
 
 
-            i = "□"
+            glyph = "□"
             ' EducationLevelCode codes "1"–"6" all sit on row 14, with "6" as the 확인불가 box.
-            If Trim(oldlR.EducationLevelCode) = "1" Then i = "▣"
+            If Trim(oldlR.EducationLevelCode) = "1" Then glyph = "▣"
 
             .AddSpanCell(14, 2, 1, 1)
-            .Cells(14, 2).Value = i
+            .Cells(14, 2).Value = glyph
             .Cells(14, 2).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
             .Cells(14, 2).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
             .Cells(14, 2).Font = fontN09
@@ -326,11 +326,11 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(14, 3).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
             .Cells(14, 3).Font = fontN09
 
-            i = "□"
-            If Trim(oldlR.EducationLevelCode) = "2" Then i = "▣"
+            glyph = "□"
+            If Trim(oldlR.EducationLevelCode) = "2" Then glyph = "▣"
 
             .AddSpanCell(14, 7, 1, 1)
-            .Cells(14, 7).Value = i
+            .Cells(14, 7).Value = glyph
             .Cells(14, 7).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
             .Cells(14, 7).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
             .Cells(14, 7).Font = fontN09
@@ -341,11 +341,11 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(14, 8).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
             .Cells(14, 8).Font = fontN09
 
-            i = "□"
-            If Trim(oldlR.EducationLevelCode) = "3" Then i = "▣"
+            glyph = "□"
+            If Trim(oldlR.EducationLevelCode) = "3" Then glyph = "▣"
 
             .AddSpanCell(14, 13, 1, 1)
-            .Cells(14, 13).Value = i
+            .Cells(14, 13).Value = glyph
             .Cells(14, 13).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
             .Cells(14, 13).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
             .Cells(14, 13).Font = fontN09
@@ -356,11 +356,11 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(14, 14).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
             .Cells(14, 14).Font = fontN09
 
-            i = "□"
-            If Trim(oldlR.EducationLevelCode) = "4" Then i = "▣"
+            glyph = "□"
+            If Trim(oldlR.EducationLevelCode) = "4" Then glyph = "▣"
 
             .AddSpanCell(14, 19, 1, 1)
-            .Cells(14, 19).Value = i
+            .Cells(14, 19).Value = glyph
             .Cells(14, 19).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
             .Cells(14, 19).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
             .Cells(14, 19).Font = fontN09
@@ -371,11 +371,11 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(14, 20).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
             .Cells(14, 20).Font = fontN09
 
-            i = "□"
-            If Trim(oldlR.EducationLevelCode) = "5" Then i = "▣"
+            glyph = "□"
+            If Trim(oldlR.EducationLevelCode) = "5" Then glyph = "▣"
 
             .AddSpanCell(14, 25, 1, 1)
-            .Cells(14, 25).Value = i
+            .Cells(14, 25).Value = glyph
             .Cells(14, 25).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
             .Cells(14, 25).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
             .Cells(14, 25).Font = fontN09
@@ -386,11 +386,11 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(14, 26).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
             .Cells(14, 26).Font = fontN09
 
-            i = "□"
-            If Trim(oldlR.EducationLevelCode) = "6" Then i = "▣"
+            glyph = "□"
+            If Trim(oldlR.EducationLevelCode) = "6" Then glyph = "▣"
 
             .AddSpanCell(14, 33, 1, 1)
-            .Cells(14, 33).Value = i
+            .Cells(14, 33).Value = glyph
             .Cells(14, 33).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
             .Cells(14, 33).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
             .Cells(14, 33).Font = fontN09
@@ -466,12 +466,12 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(21, 1).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
             .Cells(21, 1).Font = fontB09
 
-            i = "□"
+            glyph = "□"
             ' The 혼수 answer is read from ComaCode: "0" checks 아니오 and "1" checks 예.
-            If Trim(oldlR.ComaCode) = "0" Then i = "▣"
+            If Trim(oldlR.ComaCode) = "0" Then glyph = "▣"
 
             .AddSpanCell(21, 5, 1, 1)
-            .Cells(21, 5).Value = i
+            .Cells(21, 5).Value = glyph
             .Cells(21, 5).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
             .Cells(21, 5).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
             .Cells(21, 5).Font = fontN09
@@ -482,11 +482,11 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(21, 6).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
             .Cells(21, 6).Font = fontN09
 
-            i = "□"
-            If Trim(oldlR.ComaCode) = "1" Then i = "▣"
+            glyph = "□"
+            If Trim(oldlR.ComaCode) = "1" Then glyph = "▣"
 
             .AddSpanCell(21, 11, 1, 1)
-            .Cells(21, 11).Value = i
+            .Cells(21, 11).Value = glyph
             .Cells(21, 11).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
             .Cells(21, 11).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
             .Cells(21, 11).Font = fontN09
@@ -511,13 +511,13 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(22, 1).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
             .Cells(22, 1).Font = fontB09
 
-            i = "□"
+            glyph = "□"
             ' DeliriumCode codes run "0"–"2". The label sits on row 22 and the boxes on rows 23 and
             ' 24, with "2" alone on row 24 because its text spans 40 columns.
-            If Trim(oldlR.DeliriumCode) = "0" Then i = "▣"
+            If Trim(oldlR.DeliriumCode) = "0" Then glyph = "▣"
 
             .AddSpanCell(23, 2, 1, 1)
-            .Cells(23, 2).Value = i
+            .Cells(23, 2).Value = glyph
             .Cells(23, 2).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
             .Cells(23, 2).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
             .Cells(23, 2).Font = fontN09
@@ -528,11 +528,11 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(23, 3).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
             .Cells(23, 3).Font = fontN09
 
-            i = "□"
-            If Trim(oldlR.DeliriumCode) = "1" Then i = "▣"
+            glyph = "□"
+            If Trim(oldlR.DeliriumCode) = "1" Then glyph = "▣"
 
             .AddSpanCell(23, 25, 1, 1)
-            .Cells(23, 25).Value = i
+            .Cells(23, 25).Value = glyph
             .Cells(23, 25).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
             .Cells(23, 25).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
             .Cells(23, 25).Font = fontN09
@@ -543,11 +543,11 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(23, 26).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
             .Cells(23, 26).Font = fontN09
 
-            i = "□"
-            If Trim(oldlR.DeliriumCode) = "2" Then i = "▣"
+            glyph = "□"
+            If Trim(oldlR.DeliriumCode) = "2" Then glyph = "▣"
 
             .AddSpanCell(24, 2, 1, 1)
-            .Cells(24, 2).Value = i
+            .Cells(24, 2).Value = glyph
             .Cells(24, 2).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
             .Cells(24, 2).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
             .Cells(24, 2).Font = fontN09
@@ -573,12 +573,12 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(29, 1).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
             .Cells(29, 1).Font = fontB09
 
-            i = "□"
+            glyph = "□"
             ' ShortTermMemoryCode codes "0"–"2" all sit on row 29.
-            If Trim(oldlR.ShortTermMemoryCode) = "0" Then i = "▣"
+            If Trim(oldlR.ShortTermMemoryCode) = "0" Then glyph = "▣"
 
             .AddSpanCell(29, 7, 1, 1)
-            .Cells(29, 7).Value = i
+            .Cells(29, 7).Value = glyph
             .Cells(29, 7).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
             .Cells(29, 7).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
             .Cells(29, 7).Font = fontN09
@@ -589,11 +589,11 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(29, 8).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
             .Cells(29, 8).Font = fontN09
 
-            i = "□"
-            If Trim(oldlR.ShortTermMemoryCode) = "1" Then i = "▣"
+            glyph = "□"
+            If Trim(oldlR.ShortTermMemoryCode) = "1" Then glyph = "▣"
 
             .AddSpanCell(29, 12, 1, 1)
-            .Cells(29, 12).Value = i
+            .Cells(29, 12).Value = glyph
             .Cells(29, 12).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
             .Cells(29, 12).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
             .Cells(29, 12).Font = fontN09
@@ -604,11 +604,11 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(29, 13).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
             .Cells(29, 13).Font = fontN09
 
-            i = "□"
-            If Trim(oldlR.ShortTermMemoryCode) = "2" Then i = "▣"
+            glyph = "□"
+            If Trim(oldlR.ShortTermMemoryCode) = "2" Then glyph = "▣"
 
             .AddSpanCell(29, 18, 1, 1)
-            .Cells(29, 18).Value = i
+            .Cells(29, 18).Value = glyph
             .Cells(29, 18).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
             .Cells(29, 18).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
             .Cells(29, 18).Font = fontN09
@@ -625,13 +625,13 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(30, 1).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
             .Cells(30, 1).Font = fontB09
 
-            i = "□"
+            glyph = "□"
             ' DecisionMakingCode codes run "0"–"3", two per row, with boxes at columns 2 and 25: "0"
             ' and "1" on row 31, "2" and "3" on row 32.
-            If Trim(oldlR.DecisionMakingCode) = "0" Then i = "▣"
+            If Trim(oldlR.DecisionMakingCode) = "0" Then glyph = "▣"
 
             .AddSpanCell(31, 2, 1, 1)
-            .Cells(31, 2).Value = i
+            .Cells(31, 2).Value = glyph
             .Cells(31, 2).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
             .Cells(31, 2).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
             .Cells(31, 2).Font = fontN09
@@ -642,11 +642,11 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(31, 3).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
             .Cells(31, 3).Font = fontN09
 
-            i = "□"
-            If Trim(oldlR.DecisionMakingCode) = "1" Then i = "▣"
+            glyph = "□"
+            If Trim(oldlR.DecisionMakingCode) = "1" Then glyph = "▣"
 
             .AddSpanCell(31, 25, 1, 1)
-            .Cells(31, 25).Value = i
+            .Cells(31, 25).Value = glyph
             .Cells(31, 25).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
             .Cells(31, 25).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
             .Cells(31, 25).Font = fontN09
@@ -657,11 +657,11 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(31, 26).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
             .Cells(31, 26).Font = fontN09
 
-            i = "□"
-            If Trim(oldlR.DecisionMakingCode) = "2" Then i = "▣"
+            glyph = "□"
+            If Trim(oldlR.DecisionMakingCode) = "2" Then glyph = "▣"
 
             .AddSpanCell(32, 2, 1, 1)
-            .Cells(32, 2).Value = i
+            .Cells(32, 2).Value = glyph
             .Cells(32, 2).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
             .Cells(32, 2).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
             .Cells(32, 2).Font = fontN09
@@ -672,11 +672,11 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(32, 3).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
             .Cells(32, 3).Font = fontN09
 
-            i = "□"
-            If Trim(oldlR.DecisionMakingCode) = "3" Then i = "▣"
+            glyph = "□"
+            If Trim(oldlR.DecisionMakingCode) = "3" Then glyph = "▣"
 
             .AddSpanCell(32, 25, 1, 1)
-            .Cells(32, 25).Value = i
+            .Cells(32, 25).Value = glyph
             .Cells(32, 25).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
             .Cells(32, 25).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
             .Cells(32, 25).Font = fontN09
@@ -694,12 +694,12 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(33, 1).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
             .Cells(33, 1).Font = fontB09
 
-            i = "□"
+            glyph = "□"
             ' MakeUnderstoodCode codes "0"–"3" all sit on row 33.
-            If Trim(oldlR.MakeUnderstoodCode) = "0" Then i = "▣"
+            If Trim(oldlR.MakeUnderstoodCode) = "0" Then glyph = "▣"
 
             .AddSpanCell(33, 9, 1, 1)
-            .Cells(33, 9).Value = i
+            .Cells(33, 9).Value = glyph
             .Cells(33, 9).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
             .Cells(33, 9).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
             .Cells(33, 9).Font = fontN09
@@ -710,11 +710,11 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(33, 10).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
             .Cells(33, 10).Font = fontN09
 
-            i = "□"
-            If Trim(oldlR.MakeUnderstoodCode) = "1" Then i = "▣"
+            glyph = "□"
+            If Trim(oldlR.MakeUnderstoodCode) = "1" Then glyph = "▣"
 
             .AddSpanCell(33, 15, 1, 1)
-            .Cells(33, 15).Value = i
+            .Cells(33, 15).Value = glyph
             .Cells(33, 15).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
             .Cells(33, 15).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
             .Cells(33, 15).Font = fontN09
@@ -725,11 +725,11 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(33, 16).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
             .Cells(33, 16).Font = fontN09
 
-            i = "□"
-            If Trim(oldlR.MakeUnderstoodCode) = "2" Then i = "▣"
+            glyph = "□"
+            If Trim(oldlR.MakeUnderstoodCode) = "2" Then glyph = "▣"
 
             .AddSpanCell(33, 23, 1, 1)
-            .Cells(33, 23).Value = i
+            .Cells(33, 23).Value = glyph
             .Cells(33, 23).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
             .Cells(33, 23).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
             .Cells(33, 23).Font = fontN09
@@ -740,11 +740,11 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(33, 24).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
             .Cells(33, 24).Font = fontN09
 
-            i = "□"
-            If Trim(oldlR.MakeUnderstoodCode) = "3" Then i = "▣"
+            glyph = "□"
+            If Trim(oldlR.MakeUnderstoodCode) = "3" Then glyph = "▣"
 
             .AddSpanCell(33, 31, 1, 1)
-            .Cells(33, 31).Value = i
+            .Cells(33, 31).Value = glyph
             .Cells(33, 31).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
             .Cells(33, 31).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
             .Cells(33, 31).Font = fontN09
@@ -762,12 +762,12 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(34, 1).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
             .Cells(34, 1).Font = fontB09
 
-            i = "□"
+            glyph = "□"
             ' VerbalExpressionCode has two codes: "0" for 아니오 and "1" for 예.
-            If Trim(oldlR.VerbalExpressionCode) = "0" Then i = "▣"
+            If Trim(oldlR.VerbalExpressionCode) = "0" Then glyph = "▣"
 
             .AddSpanCell(34, 13, 1, 1)
-            .Cells(34, 13).Value = i
+            .Cells(34, 13).Value = glyph
             .Cells(34, 13).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
             .Cells(34, 13).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
             .Cells(34, 13).Font = fontN09
@@ -778,11 +778,11 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(34, 14).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
             .Cells(34, 14).Font = fontN09
 
-            i = "□"
-            If Trim(oldlR.VerbalExpressionCode) = "1" Then i = "▣"
+            glyph = "□"
+            If Trim(oldlR.VerbalExpressionCode) = "1" Then glyph = "▣"
 
             .AddSpanCell(34, 19, 1, 1)
-            .Cells(34, 19).Value = i
+            .Cells(34, 19).Value = glyph
             .Cells(34, 19).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
             .Cells(34, 19).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
             .Cells(34, 19).Font = fontN09
@@ -1000,12 +1000,12 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(52, 2).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
             .Cells(52, 2).Font = fontN09
 
-            i = "□"
+            glyph = "□"
             ' KmmseTestedCode holds the K-MMSE yes/no answer: "0" for 아니오 and "1" for 예.
-            If Trim(oldlR.KmmseTestedCode) = "0" Then i = "▣"
+            If Trim(oldlR.KmmseTestedCode) = "0" Then glyph = "▣"
 
             .AddSpanCell(52, 29, 1, 1)
-            .Cells(52, 29).Value = i
+            .Cells(52, 29).Value = glyph
             .Cells(52, 29).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
             .Cells(52, 29).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
             .Cells(52, 29).Font = fontN09
@@ -1016,11 +1016,11 @@ Partial Public Class FrmLtcDrgPrint
             .Cells(52, 30).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
             .Cells(52, 30).Font = fontN09
 
-            i = "□"
-            If Trim(oldlR.KmmseTestedCode) = "1" Then i = "▣"
+            glyph = "□"
+            If Trim(oldlR.KmmseTestedCode) = "1" Then glyph = "▣"
 
             .AddSpanCell(52, 35, 1, 1)
-            .Cells(52, 35).Value = i
+            .Cells(52, 35).Value = glyph
             .Cells(52, 35).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
             .Cells(52, 35).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
             .Cells(52, 35).Font = fontN09

@@ -52,42 +52,42 @@ Partial Public Class FrmLtcDrgPrint
             .AddSpanCell(69, 1, 1, 10) : .Cells(69, 1).Value = "  9. 방밖으로 나오기" : .Cells(69, 1).VerticalAlignment = 2 : .Cells(69, 1).HorizontalAlignment = 1 : .Cells(69, 1).Font = FontNormal
             .AddSpanCell(70, 1, 1, 10) : .Cells(70, 1).Value = "  10. 화장실 사용하기" : .Cells(70, 1).VerticalAlignment = 2 : .Cells(70, 1).HorizontalAlignment = 1 : .Cells(70, 1).Font = FontNormal
 
-            ' tCol holds a row number despite its name. m runs from 1 to 10 alongside it, so
-            ' ActivityScores(m) is read as m = tCol - 60. Row 61 uses index 1 and row 70 uses
+            ' itemRow is the sheet row of each ADL item. m runs from 1 to 10 alongside it, so
+            ' ActivityScores(m) is read as m = itemRow - 60. Row 61 uses index 1 and row 70 uses
             ' index 10, and index 0 is never read. The array must therefore reach index 10.
-            m = 0 : Dim tCol As Long
-            For tCol = 61 To 70
+            m = 0 : Dim itemRow As Long
+            For itemRow = 61 To 70
                 m = m + 1
                 ' All six 5-column spans are added on every row, even where no tick goes, so the
                 ' grid lines drawn later fall on the same merged cells in every row.
-                .AddSpanCell(tCol, 11, 1, 5)
+                .AddSpanCell(itemRow, 11, 1, 5)
                 ' The score picks at most one column per row: 0 ticks column 11, 1 ticks 16, 2
                 ' ticks 21, 3 ticks 26 and 4 ticks 31. Any score outside 0 to 4 and 8 leaves the
                 ' whole row blank.
                 If oldlR.ActivityScores(m) = 0 Then
-                    .Cells(tCol, 11).Value = "√" : .Cells(tCol, 11).VerticalAlignment = 2 : .Cells(tCol, 11).HorizontalAlignment = 2 : .Cells(tCol, 11).Font = FontBold
+                    .Cells(itemRow, 11).Value = "√" : .Cells(itemRow, 11).VerticalAlignment = 2 : .Cells(itemRow, 11).HorizontalAlignment = 2 : .Cells(itemRow, 11).Font = FontBold
                 End If
-                .AddSpanCell(tCol, 16, 1, 5)
+                .AddSpanCell(itemRow, 16, 1, 5)
                 If oldlR.ActivityScores(m) = 1 Then
-                    .Cells(tCol, 16).Value = "√" : .Cells(tCol, 16).VerticalAlignment = 2 : .Cells(tCol, 16).HorizontalAlignment = 2 : .Cells(tCol, 16).Font = FontBold
+                    .Cells(itemRow, 16).Value = "√" : .Cells(itemRow, 16).VerticalAlignment = 2 : .Cells(itemRow, 16).HorizontalAlignment = 2 : .Cells(itemRow, 16).Font = FontBold
                 End If
-                .AddSpanCell(tCol, 21, 1, 5)
+                .AddSpanCell(itemRow, 21, 1, 5)
                 If oldlR.ActivityScores(m) = 2 Then
-                    .Cells(tCol, 21).Value = "√" : .Cells(tCol, 21).VerticalAlignment = 2 : .Cells(tCol, 21).HorizontalAlignment = 2 : .Cells(tCol, 21).Font = FontBold
+                    .Cells(itemRow, 21).Value = "√" : .Cells(itemRow, 21).VerticalAlignment = 2 : .Cells(itemRow, 21).HorizontalAlignment = 2 : .Cells(itemRow, 21).Font = FontBold
                 End If
-                .AddSpanCell(tCol, 26, 1, 5)
+                .AddSpanCell(itemRow, 26, 1, 5)
                 If oldlR.ActivityScores(m) = 3 Then
-                    .Cells(tCol, 26).Value = "√" : .Cells(tCol, 26).VerticalAlignment = 2 : .Cells(tCol, 26).HorizontalAlignment = 2 : .Cells(tCol, 26).Font = FontBold
+                    .Cells(itemRow, 26).Value = "√" : .Cells(itemRow, 26).VerticalAlignment = 2 : .Cells(itemRow, 26).HorizontalAlignment = 2 : .Cells(itemRow, 26).Font = FontBold
                 End If
-                .AddSpanCell(tCol, 31, 1, 5)
+                .AddSpanCell(itemRow, 31, 1, 5)
                 If oldlR.ActivityScores(m) = 4 Then
-                    .Cells(tCol, 31).Value = "√" : .Cells(tCol, 31).VerticalAlignment = 2 : .Cells(tCol, 31).HorizontalAlignment = 2 : .Cells(tCol, 31).Font = FontBold
+                    .Cells(itemRow, 31).Value = "√" : .Cells(itemRow, 31).VerticalAlignment = 2 : .Cells(itemRow, 31).HorizontalAlignment = 2 : .Cells(itemRow, 31).Font = FontBold
                 End If
-                .AddSpanCell(tCol, 36, 1, 5)
+                .AddSpanCell(itemRow, 36, 1, 5)
                 ' Score 8, not 5, ticks the last column ("행위 발생안함"). The gap from 4 to 8 is part
                 ' of the stored coding, so renumbering it would move ticks.
                 If oldlR.ActivityScores(m) = 8 Then
-                    .Cells(tCol, 36).Value = "√" : .Cells(tCol, 36).VerticalAlignment = 2 : .Cells(tCol, 36).HorizontalAlignment = 2 : .Cells(tCol, 36).Font = FontBold
+                    .Cells(itemRow, 36).Value = "√" : .Cells(itemRow, 36).VerticalAlignment = 2 : .Cells(itemRow, 36).HorizontalAlignment = 2 : .Cells(itemRow, 36).Font = FontBold
                 End If
             Next
             ' The outer box covers the whole ADL table, rows 59 to 70 and columns 1 to 40. Every
@@ -100,8 +100,8 @@ Partial Public Class FrmLtcDrgPrint
             ' span and not the merged "항 목" cell.
             BorderSet(sprList.ActiveSheet, 59, 11, 59, 40,, False, False, False, True)
 
-            Dim tempRow() As Integer = {15, 20, 25, 30, 35}
-            For Each bCol In tempRow
+            Dim borderCols() As Integer = {15, 20, 25, 30, 35}
+            For Each bCol In borderCols
                 BorderSet(sprList.ActiveSheet, 60, bCol, 70, bCol,, False, False, True, False)
             Next
             ' A line goes under each row from 60 to 70, giving every item its own row inside the

@@ -20,10 +20,10 @@ Partial Public Class FrmLtcDrgPrint
     ''' ticked and a grid cell that gets no tick keep whatever value they already held.
     ''' </summary>
     Private Sub ldlListFormDisplayPage3(ByVal oldlR As Structures.emrLtcDrgListRecord)
-        ' kk1 indexes PainScores (1 to 3) and kk2 is the matching sheet row (112 to 114). The two
+        ' painItem indexes PainScores (1 to 3) and painRow is the matching sheet row (112 to 114). The two
         ' advance together in the pain loop.
-        Dim kk1 As Long
-        Dim kk2 As Long
+        Dim painItem As Long
+        Dim painRow As Long
         Dim sStr As String
         ' ftTitle is used for question titles and also for the tick marks in the pain grid, so
         ' changing it changes both.
@@ -198,42 +198,42 @@ Partial Public Class FrmLtcDrgPrint
         mf.Cells(114, 1).HorizontalAlignment = CellHorizontalAlignment.Left
         mf.Cells(114, 1).Font = ftData
 
-        ' The loop tests at the bottom, so the body runs for rows 112, 113 and 114 with kk1 = 1, 2
+        ' The loop tests at the bottom, so the body runs for rows 112, 113 and 114 with painItem = 1, 2
         ' and 3, exactly three passes. PainScores must have an element at index 3.
-        kk1 = 0
-        kk2 = 112
+        painItem = 0
+        painRow = 112
         Do
-            kk1 = kk1 + 1
+            painItem = painItem + 1
             ' Each block is merged even when it gets no tick, so the grid keeps its shape for the
             ' borders drawn after the loop.
-            mf.AddSpanCell(kk2, 13, 1, 9)
+            mf.AddSpanCell(painRow, 13, 1, 9)
             ' A score of 0, 1 or 2 ticks the block at column 13, 22 or 31. Any other score leaves
             ' the whole row blank.
-            If oldlR.PainScores(kk1) = 0 Then
-                mf.Cells(kk2, 13).Value = "√"
-                mf.Cells(kk2, 13).VerticalAlignment = CellVerticalAlignment.Center
-                mf.Cells(kk2, 13).HorizontalAlignment = CellHorizontalAlignment.Center
-                mf.Cells(kk2, 13).Font = ftTitle
+            If oldlR.PainScores(painItem) = 0 Then
+                mf.Cells(painRow, 13).Value = "√"
+                mf.Cells(painRow, 13).VerticalAlignment = CellVerticalAlignment.Center
+                mf.Cells(painRow, 13).HorizontalAlignment = CellHorizontalAlignment.Center
+                mf.Cells(painRow, 13).Font = ftTitle
             End If
 
-            mf.AddSpanCell(kk2, 22, 1, 9)
-            If oldlR.PainScores(kk1) = 1 Then
-                mf.Cells(kk2, 22).Value = "√"
-                mf.Cells(kk2, 22).VerticalAlignment = CellVerticalAlignment.Center
-                mf.Cells(kk2, 22).HorizontalAlignment = CellHorizontalAlignment.Center
-                mf.Cells(kk2, 22).Font = ftTitle
+            mf.AddSpanCell(painRow, 22, 1, 9)
+            If oldlR.PainScores(painItem) = 1 Then
+                mf.Cells(painRow, 22).Value = "√"
+                mf.Cells(painRow, 22).VerticalAlignment = CellVerticalAlignment.Center
+                mf.Cells(painRow, 22).HorizontalAlignment = CellHorizontalAlignment.Center
+                mf.Cells(painRow, 22).Font = ftTitle
             End If
 
-            mf.AddSpanCell(kk2, 31, 1, 9)
-            If oldlR.PainScores(kk1) = 2 Then
-                mf.Cells(kk2, 31).Value = "√"
-                mf.Cells(kk2, 31).VerticalAlignment = CellVerticalAlignment.Center
-                mf.Cells(kk2, 31).HorizontalAlignment = CellHorizontalAlignment.Center
-                mf.Cells(kk2, 31).Font = ftTitle
+            mf.AddSpanCell(painRow, 31, 1, 9)
+            If oldlR.PainScores(painItem) = 2 Then
+                mf.Cells(painRow, 31).Value = "√"
+                mf.Cells(painRow, 31).VerticalAlignment = CellVerticalAlignment.Center
+                mf.Cells(painRow, 31).HorizontalAlignment = CellHorizontalAlignment.Center
+                mf.Cells(painRow, 31).Font = ftTitle
             End If
 
-            kk2 = kk2 + 1
-        Loop Until kk2 > 114
+            painRow = painRow + 1
+        Loop Until painRow > 114
 
         ' The outer box covers rows 111 to 114 and columns 1 to 39; 39 is the last column of the
         ' block at 31 (31 + 9 - 1).
