@@ -45,7 +45,7 @@ Partial Public Class FrmLtcDRGComp
         Me.Dispose()
     End Sub
 
-    Private Sub frmLtcDRGPre_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub FrmLtcDRGComp_Load(sender As Object, e As EventArgs) Handles Me.Load
         For I As Integer = 0 To tabDRG.Tabs.Count - 1
             ' Only the tab whose position in tabDRG.Tabs equals LtcDrgTagIndex stays visible, so
             ' it must be set before Load; the order is 환자평가표, 폐렴, 패혈증, 체내출혈.

@@ -157,7 +157,7 @@ Public Class FrmLtcDRGResultSeek
         Dim sSql As String = ""
         Dim dt As DataTable
         Dim ymd As String
-        Dim ymdTemp As String = ""
+        Dim lastYmd As String = ""
         Dim chTime As String
         Dim R As Integer
         Dim spr As SheetView
@@ -206,13 +206,13 @@ Public Class FrmLtcDRGResultSeek
 
             ymd = Trim(dr.Item("vs_ymd") & "")
             chTime = Trim(dr.Item("vs_time") & "")
-            If Trim(ymdTemp) <> Trim(ymd) Then
+            If Trim(lastYmd) <> Trim(ymd) Then
                 If R > 0 Then
                     spr.Rows(R - 1).Border = New ComplexBorder(Nothing, Nothing, Nothing, New ComplexBorderSide(CType(6, ComplexBorderSideStyle), Color.Blue))
                 End If
 
                 spr.Cells(R, 0).Value = vbFormat(ymd, "0000-00-00")
-                ymdTemp = Trim(ymd)
+                lastYmd = Trim(ymd)
             End If
             ' Tag holds the date on every row, because Value is blank on all but the group's first
             ' row. The double-click handler reads Tag for that reason.
@@ -285,8 +285,8 @@ Public Class FrmLtcDRGResultSeek
         Dim R As Long
         Dim Value As String
         Dim JungSang As String
-        Dim ymdTemp As String = ""
-        Dim ymdTemp2 As String = ""
+        Dim lastYm As String = ""
+        Dim lastYmd As String = ""
 
         ddTable = ddTableSeek(Chart, False)
 
@@ -325,7 +325,7 @@ Public Class FrmLtcDRGResultSeek
 
             ' Detail tables are split by month ("ch" or "la" plus yyyyMM). Table names are rebuilt
             ' only when the month changes, which relies on the query's ORDER BY dd_ymd ASC.
-            If Trim(ymdTemp) <> Strings.Left(ddR.Ymd, 6) Then
+            If Trim(lastYm) <> Strings.Left(ddR.Ymd, 6) Then
                 chTable = "ch" & Strings.Left(ddR.Ymd, 6)
                 TableExist(myCon, "support", WSREC.DBDir, chTable, True)
 
@@ -334,7 +334,7 @@ Public Class FrmLtcDRGResultSeek
                     TableExist(myCon, "support", WSREC.DBDir, laTable, True)
                 End If
 
-                ymdTemp = Strings.Left(ddR.Ymd, 6)
+                lastYm = Strings.Left(ddR.Ymd, 6)
             End If
 
             Value = ""
@@ -349,10 +349,10 @@ Public Class FrmLtcDRGResultSeek
                     spr.RowCount += 100
                 End If
 
-                If Trim(ymdTemp2) <> Trim(ddR.Ymd) Then
+                If Trim(lastYmd) <> Trim(ddR.Ymd) Then
                     spr.Cells(R, 0).Value = Set_Date(ddR.Ymd)
 
-                    ymdTemp2 = Trim(ddR.Ymd)
+                    lastYmd = Trim(ddR.Ymd)
                 End If
 
                 spr.Cells(R, 0).Tag = ddR.Ymd

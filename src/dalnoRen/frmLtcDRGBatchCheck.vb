@@ -429,9 +429,9 @@ Public Class frmLtcDRGBatchCheck
                 If e.Button = MouseButtons.Left And e.Column = .Columns("C").Index Then
                     ' The header Tag alternates between "1" and "", so each click on the C header
                     ' flips between checking and unchecking every row.
-                    Dim tmpStr As String = Trim(.ColumnHeader.Cells(0, e.Column).Tag)
-                    .ColumnHeader.Cells(0, e.Column).Tag = IIf(tmpStr = "1", "", "1")
-                    CheckEvent(IIf(tmpStr = "1", False, True), True)
+                    Dim headerTag As String = Trim(.ColumnHeader.Cells(0, e.Column).Tag)
+                    .ColumnHeader.Cells(0, e.Column).Tag = IIf(headerTag = "1", "", "1")
+                    CheckEvent(IIf(headerTag = "1", False, True), True)
                 ElseIf e.Button = MouseButtons.Left Then
                     SpreadSort(sprList, e)
                 ElseIf e.Button = MouseButtons.Right Then

@@ -123,28 +123,28 @@ Public Class frmLtcDRGNsSelectKeword
                 With sprList.Sheets(0)
                     If .RowCount = 0 Or e.ColumnHeader = True Then Exit Sub
                     Dim cbCtl As New Spread.CellType.ComboBoxCellType
-                    Dim test As New List(Of String)
+                    Dim days As New List(Of String)
                     For i As Integer = 0 To .RowCount - 1 '날자
                         ' Counts distinct days from the Tag, because the visible date is only
                         ' written on the first row of each day.
                         Dim day As String = Trim(.Cells(i, .Columns("일자").Index).Tag)
-                        If test.Contains(day) = False Then
-                            test.Add(day)
+                        If days.Contains(day) = False Then
+                            days.Add(day)
                         End If
                     Next
                     With sprMenu.Sheets(0)
-                        Dim iCount As Integer = 0
+                        Dim score As Integer = 0
                         ' Score by the number of distinct matched days: 1 day gives 1, 2 to 6 days
                         ' give 2, and 7 or more give 3. Zero rows never reach here.
-                        Select Case test.Count
+                        Select Case days.Count
                             Case 1
-                                iCount = 1
+                                score = 1
                             Case 2, 3, 4, 5, 6
-                                iCount = 2
+                                score = 2
                             Case Is >= 7
-                                iCount = 3
+                                score = 3
                         End Select
-                        .GetCellFromTag(Nothing, Code + "_cmb").Value = iCount
+                        .GetCellFromTag(Nothing, Code + "_cmb").Value = score
                     End With
                 End With
             Case "D1-10"
@@ -236,16 +236,16 @@ Public Class frmLtcDRGNsSelectKeword
         ' aligned with SelectionStart.
         mainText = Replace(mainText, vbCr, "") '글자수 일치.
         For j As Integer = 0 To UBound(SearchText)
-            Dim arrSearchText As String = SearchText(j)
+            Dim searchWord As String = SearchText(j)
             Dim mainTextLen As Integer = mainText.Length
             Dim pos As Integer = 1
             Dim i As Integer
             While pos <= mainTextLen
-                i = InStr(pos, mainText, arrSearchText, CompareMethod.Text)
+                i = InStr(pos, mainText, searchWord, CompareMethod.Text)
                 If i <= 0 Then Exit While
                 ' InStr is 1-based and SelectionStart is 0-based, hence i - 1.
                 TempTextBoxRTF.SelectionStart = i - 1
-                TempTextBoxRTF.SelectionLength = arrSearchText.Length
+                TempTextBoxRTF.SelectionLength = searchWord.Length
                 TempTextBoxRTF.SelectionBackColor = Color.Aqua
                 ' Moving on by one character also finds overlapping matches.
                 pos = i + 1
@@ -293,7 +293,7 @@ Public Class frmLtcDRGNsSelectKeword
         Me.Close()
     End Sub
 
-    Private Sub ButtonX1_Click(sender As Object, e As EventArgs) Handles btnKeywordSetting.Click
+    Private Sub btnKeywordSetting_Click(sender As Object, e As EventArgs) Handles btnKeywordSetting.Click
         KeywordSettingLoad()
     End Sub
 
