@@ -326,12 +326,12 @@ Public Class ClsDRG
     Public Sub pneToLdlTableInsert(Saup As String, Chart As String)
         Dim Query As String
         Dim pneR As emrPneListRecord
-        Dim RR As New Structures.emrLtcDrgListRecord
+        Dim ldlR As New Structures.emrLtcDrgListRecord
         Dim nRows As Integer
 
-        ' RR is initialised once and reused for every row. Each field set below is overwritten per
+        ' ldlR is initialised once and reused for every row. Each field set below is overwritten per
         ' row, and any other field keeps its init value.
-        RR.init()
+        ldlR.init()
         Query = " SELECT *, " & cspModCommon.modCommon.Decryptsql("pne_jumin", "pnejumin") & " FROM pnelist "
         Query &= " WHERE pne_chart = '" & MySqlHelper.EscapeString(If(Chart, "")) & "' "
         Query &= " AND pne_etc3 <> '1' "
@@ -346,54 +346,54 @@ Public Class ClsDRG
 
         For Each dr As DataRow In mRs.Rows
             pneR = modLtcDRG.pneReadFromRs(dr)
-            RR.Ymd = pneR.Ymd
+            ldlR.Ymd = pneR.Ymd
             ' Saup is overwritten by the first row's lookup. Every later row of this chart then
             ' reuses that value instead of looking it up again.
-            If Saup = "" Then Saup = modLtcDRGSeek.Get_Saup(Chart, Microsoft.VisualBasic.Left(RR.Ymd, 6))
-            RR.Saup = Saup
+            If Saup = "" Then Saup = modLtcDRGSeek.Get_Saup(Chart, Microsoft.VisualBasic.Left(ldlR.Ymd, 6))
+            ldlR.Saup = Saup
             ' WKSREC is indexed by Val(Saup), so Saup must be numeric and within the array's
             ' bounds. A blank Saup gives index 0.
-            RR.YoyangKiho = WKSREC(Val(RR.Saup)).Yoyangno
-            RR.Chart = pneR.Chart
-            RR.Yuhyung = pneR.Yuhyung
-            RR.Ibymd = pneR.Ibymd
-            RR.Startymd = pneR.Startymd
-            RR.Jinchal = ""
-            RR.Index = "1"
-            RR.Beginymd = ""
-            RR.Suname = pneR.Suname
-            RR.Sex = pneR.Sex
-            RR.Nai = pneR.Nai
-            RR.Jumin = pneR.Jumin
-            RR.Byungsil = pneR.Byungsil
+            ldlR.YoyangKiho = WKSREC(Val(ldlR.Saup)).Yoyangno
+            ldlR.Chart = pneR.Chart
+            ldlR.Yuhyung = pneR.Yuhyung
+            ldlR.Ibymd = pneR.Ibymd
+            ldlR.Startymd = pneR.Startymd
+            ldlR.Jinchal = ""
+            ldlR.Index = "1"
+            ldlR.Beginymd = ""
+            ldlR.Suname = pneR.Suname
+            ldlR.Sex = pneR.Sex
+            ldlR.Nai = pneR.Nai
+            ldlR.Jumin = pneR.Jumin
+            ldlR.Byungsil = pneR.Byungsil
             ' When no first admission date is found, the admission date itself is used.
-            RR.Fibymd = itFIbymdSeek(RR.Chart, RR.Ibymd)
-            If Microsoft.VisualBasic.Trim(RR.Fibymd) = "" Then
-                RR.Fibymd = RR.Ibymd
+            ldlR.Fibymd = itFIbymdSeek(ldlR.Chart, ldlR.Ibymd)
+            If Microsoft.VisualBasic.Trim(ldlR.Fibymd) = "" Then
+                ldlR.Fibymd = ldlR.Ibymd
             End If
             ' The first two characters of strData are Jinchal and the trimmed rest is the room.
             ' For example, "AB 12" gives Jinchal "AB" and Byungsil "12", replacing the room read
             ' from pnelist.
-            Dim strData As String = ibwonJinchalSeek(RR.Chart, RR.Ibymd, RR.Startymd)
-            RR.Jinchal = Microsoft.VisualBasic.Left(strData, 2)
-            RR.Byungsil = Microsoft.VisualBasic.Trim(Microsoft.VisualBasic.Mid(strData, 3))
-            RR.SagoYmd = ""
-            RR.End_ = pneR.Etc1
-            RR.Doctor = pneR.Doctor
-            RR.Tester = pneR.Tester
-            RR.inSign = pneR.inSign
-            RR.upSign = pneR.upSign
-            RR.dcSign = pneR.dcSign
-            RR.Etc6 = RR.End_
-            RR.Etc7 = pneR.Etc2
+            Dim strData As String = ibwonJinchalSeek(ldlR.Chart, ldlR.Ibymd, ldlR.Startymd)
+            ldlR.Jinchal = Microsoft.VisualBasic.Left(strData, 2)
+            ldlR.Byungsil = Microsoft.VisualBasic.Trim(Microsoft.VisualBasic.Mid(strData, 3))
+            ldlR.SagoYmd = ""
+            ldlR.End_ = pneR.Etc1
+            ldlR.Doctor = pneR.Doctor
+            ldlR.Tester = pneR.Tester
+            ldlR.inSign = pneR.inSign
+            ldlR.upSign = pneR.upSign
+            ldlR.dcSign = pneR.dcSign
+            ldlR.Etc6 = ldlR.End_
+            ldlR.Etc7 = pneR.Etc2
             ' Six Y/N flags joined by "/", then the Ymd. For example, Q1=1 with the rest 0 gives
             ' "Y/N/N/N/N/N/" followed by Ymd.
-            RR.lineText = IIf(pneR.Q1 = 1, "Y", "N") & "/" & IIf(pneR.Q2 = 1, "Y", "N") & "/" & IIf(pneR.Q3 = 1, "Y", "N") & "/" & IIf(pneR.Q4 = 1, "Y", "N") & "/" & IIf(pneR.Q5 = 1, "Y", "N") & "/" & IIf(pneR.Q6 = 1, "Y", "N") & "/" & RR.Ymd
+            ldlR.lineText = IIf(pneR.Q1 = 1, "Y", "N") & "/" & IIf(pneR.Q2 = 1, "Y", "N") & "/" & IIf(pneR.Q3 = 1, "Y", "N") & "/" & IIf(pneR.Q4 = 1, "Y", "N") & "/" & IIf(pneR.Q5 = 1, "Y", "N") & "/" & IIf(pneR.Q6 = 1, "Y", "N") & "/" & ldlR.Ymd
             ' A row is inserted only when none exists for this key with index 1. An existing
             ' checklist row is never overwritten.
-            RR.Auto = ldlAutoSeek(RR.Saup, RR.Chart, RR.Yuhyung, RR.Ibymd, RR.Startymd, 1, "", "", "")
-            If RR.Auto = 0 Then
-                LtcDRGDataSet(RR, "insert", True)
+            ldlR.Auto = ldlAutoSeek(ldlR.Saup, ldlR.Chart, ldlR.Yuhyung, ldlR.Ibymd, ldlR.Startymd, 1, "", "", "")
+            If ldlR.Auto = 0 Then
+                LtcDRGDataSet(ldlR, "insert", True)
             End If
 
             ' The source row is marked whether or not it was inserted. The etc3 <> '1' filter then
@@ -411,9 +411,9 @@ Public Class ClsDRG
 
     Public Sub sepToLdlTableInsert(Saup As String, Chart As String)
         Dim Query As String
-        Dim RR As New Structures.emrLtcDrgListRecord
+        Dim ldlR As New Structures.emrLtcDrgListRecord
 
-        RR.init()
+        ldlR.init()
         Query = " SELECT *, " & cspModCommon.modCommon.Decryptsql("sep_jumin", "sepjumin") & " FROM seplist "
         Query &= " WHERE sep_chart = '" & MySqlHelper.EscapeString(If(Chart, "")) & "' "
         Query &= " AND sep_etc3 <> '1' "
@@ -429,43 +429,43 @@ Public Class ClsDRG
         ' Same migration as pnelist, but with index 2 and the sepsis question fields.
         For Each dr As DataRow In mRs.Rows
             Dim sepR As emrSepListRecord = sepReadFromRs(dr)
-            RR.Ymd = sepR.Ymd
-            If Saup = "" Then Saup = modLtcDRGSeek.Get_Saup(Chart, Microsoft.VisualBasic.Left(RR.Ymd, 6))
-            RR.Saup = Saup
-            RR.YoyangKiho = WKSREC(Val(RR.Saup)).Yoyangno
-            RR.Chart = sepR.Chart
-            RR.Yuhyung = sepR.Yuhyung
-            RR.Ibymd = sepR.Ibymd
-            RR.Startymd = sepR.Startymd
-            RR.Jinchal = ""
-            RR.Index = "2"
-            RR.Beginymd = ""
-            RR.Suname = sepR.Suname
-            RR.Sex = sepR.Sex
-            RR.Nai = sepR.Nai
-            RR.Jumin = sepR.Jumin
-            RR.Byungsil = sepR.Byungsil
-            RR.Fibymd = itFIbymdSeek(RR.Chart, RR.Ibymd)
-            If Microsoft.VisualBasic.Trim(RR.Fibymd) = "" Then
-                RR.Fibymd = RR.Ibymd
+            ldlR.Ymd = sepR.Ymd
+            If Saup = "" Then Saup = modLtcDRGSeek.Get_Saup(Chart, Microsoft.VisualBasic.Left(ldlR.Ymd, 6))
+            ldlR.Saup = Saup
+            ldlR.YoyangKiho = WKSREC(Val(ldlR.Saup)).Yoyangno
+            ldlR.Chart = sepR.Chart
+            ldlR.Yuhyung = sepR.Yuhyung
+            ldlR.Ibymd = sepR.Ibymd
+            ldlR.Startymd = sepR.Startymd
+            ldlR.Jinchal = ""
+            ldlR.Index = "2"
+            ldlR.Beginymd = ""
+            ldlR.Suname = sepR.Suname
+            ldlR.Sex = sepR.Sex
+            ldlR.Nai = sepR.Nai
+            ldlR.Jumin = sepR.Jumin
+            ldlR.Byungsil = sepR.Byungsil
+            ldlR.Fibymd = itFIbymdSeek(ldlR.Chart, ldlR.Ibymd)
+            If Microsoft.VisualBasic.Trim(ldlR.Fibymd) = "" Then
+                ldlR.Fibymd = ldlR.Ibymd
             End If
-            Dim strData As String = ibwonJinchalSeek(RR.Chart, RR.Ibymd, RR.Startymd)
-            RR.Jinchal = Microsoft.VisualBasic.Left(strData, 2)
-            RR.Byungsil = Microsoft.VisualBasic.Trim(Microsoft.VisualBasic.Mid(strData, 3))
-            RR.SagoYmd = ""
-            RR.End_ = sepR.Etc1
-            RR.Doctor = sepR.Doctor
-            RR.Tester = sepR.Tester
-            RR.inSign = sepR.inSign
-            RR.upSign = sepR.upSign
-            RR.dcSign = sepR.dcSign
-            RR.Etc6 = RR.End_
-            RR.Etc7 = sepR.Etc2
-            RR.lineText = IIf(sepR.Q1 = 1, "Y", "N") & "/" & IIf(sepR.Q21 = 1, "Y", "N") & "/" & IIf(sepR.Q22 = 1, "Y", "N") & "/" & IIf(sepR.Q23 = 1, "Y", "N") & "/" & IIf(sepR.Q24 = 1, "Y", "N") & "/" & RR.Ymd
+            Dim strData As String = ibwonJinchalSeek(ldlR.Chart, ldlR.Ibymd, ldlR.Startymd)
+            ldlR.Jinchal = Microsoft.VisualBasic.Left(strData, 2)
+            ldlR.Byungsil = Microsoft.VisualBasic.Trim(Microsoft.VisualBasic.Mid(strData, 3))
+            ldlR.SagoYmd = ""
+            ldlR.End_ = sepR.Etc1
+            ldlR.Doctor = sepR.Doctor
+            ldlR.Tester = sepR.Tester
+            ldlR.inSign = sepR.inSign
+            ldlR.upSign = sepR.upSign
+            ldlR.dcSign = sepR.dcSign
+            ldlR.Etc6 = ldlR.End_
+            ldlR.Etc7 = sepR.Etc2
+            ldlR.lineText = IIf(sepR.Q1 = 1, "Y", "N") & "/" & IIf(sepR.Q21 = 1, "Y", "N") & "/" & IIf(sepR.Q22 = 1, "Y", "N") & "/" & IIf(sepR.Q23 = 1, "Y", "N") & "/" & IIf(sepR.Q24 = 1, "Y", "N") & "/" & ldlR.Ymd
             ' A row is inserted only when none exists for this key with index 2.
-            RR.Auto = ldlAutoSeek(RR.Saup, RR.Chart, RR.Yuhyung, RR.Ibymd, RR.Startymd, 2, "", "", "")
-            If RR.Auto = 0 Then
-                LtcDRGDataSet(RR, "insert", True)
+            ldlR.Auto = ldlAutoSeek(ldlR.Saup, ldlR.Chart, ldlR.Yuhyung, ldlR.Ibymd, ldlR.Startymd, 2, "", "", "")
+            If ldlR.Auto = 0 Then
+                LtcDRGDataSet(ldlR, "insert", True)
             End If
 
             ' Marked regardless of insert so the sep_etc3 filter excludes it on later runs.
