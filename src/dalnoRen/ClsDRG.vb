@@ -327,7 +327,6 @@ Public Class ClsDRG
         Dim Query As String
         Dim pneR As emrPneListRecord
         Dim ldlR As New Structures.emrLtcDrgListRecord
-        Dim nRows As Integer
 
         ' ldlR is initialised once and reused for every row. Each field set below is overwritten per
         ' row, and any other field keeps its init value.
@@ -337,8 +336,7 @@ Public Class ClsDRG
         Query &= " AND pne_etc3 <> '1' "
         Query &= " AND pne_dc <> '1' "
         Dim mRs As DataTable = cspModCommon.modCommon.My_SELECT(cspModCommon.modCommon.myCon, Query, cspModCommon.modCommon.WSREC.DBDir)
-        nRows = mRs.Rows.Count
-        If nRows = 0 Then
+        If mRs.Rows.Count = 0 Then
             mRs.Dispose()
             mRs = Nothing
             Exit Sub
@@ -418,10 +416,8 @@ Public Class ClsDRG
         Query &= " WHERE sep_chart = '" & MySqlHelper.EscapeString(If(Chart, "")) & "' "
         Query &= " AND sep_etc3 <> '1' "
         Query &= " AND sep_dc <> '1' "
-        Dim nRows As Integer
         Dim mRs As DataTable = cspModCommon.modCommon.My_SELECT(cspModCommon.modCommon.myCon, Query, cspModCommon.modCommon.WSREC.DBDir)
-        nRows = mRs.Rows.Count
-        If nRows = 0 Then
+        If mRs.Rows.Count = 0 Then
             mRs.Dispose()
             mRs = Nothing
             Exit Sub

@@ -365,7 +365,6 @@ Public Class frmLtcDRGBatchCheck
             .SmartPrintRules = smartPrintRules
             .UseSmartPrint = True
             .ShowPrintDialog = Dialog
-            Dim Header As String
             Dim cfTitle As String = "/fn""돋움""/fz""16""/fb1/fi0/fu1/fk0/fs1"
             Dim cfSub1 As String = "/fn""돋움""/fz""10""/fb1/fi0/fu0/fk0/fs2"
             Dim sc0 As String = "/c/f1" & cfTitle & pTitle & "/n/n"
@@ -376,9 +375,8 @@ Public Class frmLtcDRGBatchCheck
                                 "    사업자 : " & cmbSaup.Text &
                                 "    처리여부 : " & pProcess &
                                 "/r" & cfSub1 & "Page: /p///pc/n"
-            Header = sc0 & sc1
 
-            .Header = Header
+            .Header = sc0 & sc1
             sprList.PrintSheet(0)
         End With
     End Sub

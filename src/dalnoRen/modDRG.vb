@@ -820,7 +820,6 @@ Module modDRG
 
     End Function
     Private Function JoinDRGRecord(dirR As DRGInterfaceRecord) As String
-        Dim aRecord As String
         Dim lp As Integer
 
         For lp = 1 To 10
@@ -852,7 +851,7 @@ Module modDRG
 
         ' Fixed-width record with no separators. Every field must keep its padded width, or every
         ' later offset shifts. With all-ASCII content the total is 305 bytes.
-        aRecord = dirR.Yoyangkiho & dirR.Jumin & dirR.Startymd & dirR.Ilsu & dirR.Result _
+        Return dirR.Yoyangkiho & dirR.Jumin & dirR.Startymd & dirR.Ilsu & dirR.Result _
             & dirR.skCodes(1) & dirR.skCodes(2) & dirR.skCodes(3) & dirR.skCodes(4) & dirR.skCodes(5) _
             & dirR.skCodes(6) & dirR.skCodes(7) & dirR.skCodes(8) & dirR.skCodes(9) & dirR.skCodes(10) _
             & dirR.sCodes(1) & dirR.sCodes(2) & dirR.sCodes(3) & dirR.sCodes(4) & dirR.sCodes(5) _
@@ -865,8 +864,6 @@ Module modDRG
             & dirR.addCode(1) & dirR.addCode(2) & dirR.addCode(3) & dirR.addCode(4) & dirR.addCode(5) _
             & dirR.Weight & dirR.Respiration & dirR.MDC & dirR.ADRG & dirR.PCCL _
             & dirR.drgCode & dirR.Version
-
-        Return aRecord
 
     End Function
     ''' <summary>
