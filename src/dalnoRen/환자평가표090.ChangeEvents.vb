@@ -44,11 +44,11 @@ Partial Public Class 환자평가표090
             ' medication loading, in any letter case. A setting with fewer than three fields keeps
             ' loading on. Vital signs load either way.
             Dim tJusa() As String = Split(ServerSetupRead("00", "111"), ",")
-            Dim tAutoCheck As Boolean = True
+            Dim tTreatmentLoad As Boolean = True
             If UBound(tJusa) >= 2 Then
-                If UCase(tJusa(2)) = "Y" Then tAutoCheck = False
+                If UCase(tJusa(2)) = "Y" Then tTreatmentLoad = False
             End If
-            If tAutoCheck Then
+            If tTreatmentLoad Then
                 userInfo.JinryoLoad(tSDate, tEDate, {"인슐린주사", "행동심리증상", "치매약제", "정맥주사"}, AutoCheck, ADKey)
                 userInfo.InMedLoad(tSDate, tEDate, AutoCheck, ADKey)
             End If

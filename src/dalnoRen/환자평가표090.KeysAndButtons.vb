@@ -572,20 +572,20 @@ Namespace dalnoRen
                     Case "C5"
                         ' Index 0 is unused. Indices 1 to 14 hold grid rows 0 to 13, seeded from
                         ' the grid's current values before the lookup.
-                        Dim strKWArr(14) As Integer
+                        Dim answers(14) As Integer
                         Dim checkCol As Integer
                         For i As Integer = 1 To 14
                             ' Reads rows 0 to 13 of sprC5.
-                            strKWArr(i) = Func.SpreadValue(sprC5, i - 1, 1, 4)
+                            answers(i) = Func.SpreadValue(sprC5, i - 1, 1, 4)
                         Next
                         ' The array is passed to Ns_SelectKeyWord. The grid is only changed when
                         ' the call returns True.
-                        If sClsDRG.Ns_SelectKeyWord(Me, "C5", Code, strKWArr, ADKey.Saup, ADKey.Chart, ADKey.Startymd, ToDate, Row) = True Then
+                        If sClsDRG.Ns_SelectKeyWord(Me, "C5", Code, answers, ADKey.Saup, ADKey.Chart, ADKey.Startymd, ToDate, Row) = True Then
                             ' Every row gets a check, including rows whose value matches no case,
-                            ' which land in column 1. Example: strKWArr(3) = 2 checks row 2,
+                            ' which land in column 1. Example: answers(3) = 2 checks row 2,
                             ' column 3.
-                            For i As Integer = 1 To UBound(strKWArr)
-                                Select Case strKWArr(i)
+                            For i As Integer = 1 To UBound(answers)
+                                Select Case answers(i)
                                     ' Answers 1 to 3 map to columns 2 to 4, and any other value
                                     ' maps to column 1.
                                     Case 1 : checkCol = 2
@@ -602,18 +602,18 @@ Namespace dalnoRen
                         sClsDRG = Nothing
                     Case "D1-10"
                         ' Index 0 is unused. Indices 1 to 10 hold grid rows 0 to 9.
-                        Dim strKWArr(10) As Integer
+                        Dim answers(10) As Integer
                         Dim checkCol As Integer
                         For i As Integer = 1 To 10
-                            strKWArr(i) = Func.SpreadValue(AssessmentSpread, i - 1, 1, 6)
+                            answers(i) = Func.SpreadValue(AssessmentSpread, i - 1, 1, 6)
                         Next
                         ' When the call returns False, the grid is left as it was.
-                        If sClsDRG.Ns_SelectKeyWord(Me, "D1-10", Code, strKWArr, ADKey.Saup, ADKey.Chart, ADKey.Startymd, ToDate, Row) = True Then
+                        If sClsDRG.Ns_SelectKeyWord(Me, "D1-10", Code, answers, ADKey.Saup, ADKey.Chart, ADKey.Startymd, ToDate, Row) = True Then
                             ' Values 1 to 4 map to columns 2 to 5 and value 8 maps to column 6.
-                            ' Any other value checks column 1. Example: strKWArr(1) = 8 checks row
+                            ' Any other value checks column 1. Example: answers(1) = 8 checks row
                             ' 0, column 6.
-                            For i As Integer = 1 To UBound(strKWArr)
-                                Select Case strKWArr(i)
+                            For i As Integer = 1 To UBound(answers)
+                                Select Case answers(i)
                                     Case 1 : checkCol = 2
                                     Case 2 : checkCol = 3
                                     Case 3 : checkCol = 4

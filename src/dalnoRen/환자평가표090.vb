@@ -150,8 +150,8 @@ Partial Public Class 환자평가표090
         LusrR.certSave = False
         tabPatient.SelectedTabIndex = 0
         ' All section buttons are reset to the default colour on every clear.
-        For Each DotNetBar As DevComponents.DotNetBar.ButtonX In New DevComponents.DotNetBar.ButtonX() {btnA9, btnC6b, btnC7b, btnC7d, btnE3_g, btnF1a1b_1, btnF1a1b_2, btnF1a2a, btnG1a_1, btnG2b, btnG3a, btnG3b, btnH21b, btnH23b, btnH3a, BtnJ1, BtnJ2, BtnJ3, BtnJ4, btnK1_a, btnK1e_1, btnK1e_2}
-            DotNetBar.BackColor = Color.DarkGoldenrod
+        For Each btn As DevComponents.DotNetBar.ButtonX In New DevComponents.DotNetBar.ButtonX() {btnA9, btnC6b, btnC7b, btnC7d, btnE3_g, btnF1a1b_1, btnF1a1b_2, btnF1a2a, btnG1a_1, btnG2b, btnG3a, btnG3b, btnH21b, btnH23b, btnH3a, BtnJ1, BtnJ2, BtnJ3, BtnJ4, btnK1_a, btnK1e_1, btnK1e_2}
+            btn.BackColor = Color.DarkGoldenrod
         Next
         ' The automatic EMR signature is kept only when login signing is enabled.
         If WSREC.LtcEMRLoginSign = False Then EMRSignAuto = Nothing
