@@ -5,7 +5,7 @@ Partial Public Class 환자평가표091
     Inherits System.Windows.Forms.UserControl
 
     Public Sub AutoDataSetting(Optional AutoCheck As Boolean = False) Implements ILtcDrgFuns.AutoDataSetting
-        Dim tmpDate As Date
+        Dim FirstDay As Date
         Dim StartDate As String
         Dim EndDate As Date
 
@@ -14,13 +14,13 @@ Partial Public Class 환자평가표091
         StartDate = Format(Val(ADKey.Startymd), "0000-00-00")
         If Not IsDate(StartDate) Then Return
 
-        tmpDate = CDate(StartDate)
+        FirstDay = CDate(StartDate)
         ' The load window is seven days: the start day plus the six days after it.
-        EndDate = tmpDate.AddDays(6)
+        EndDate = FirstDay.AddDays(6)
 
         ' When AutoCheck is False, this method only checks the start date and changes nothing.
         If AutoCheck Then
-            Dim Temp() As String
+            Dim SetupValues() As String
 
             Select Case LusrR.Bu
                 ' For this user group only the doctor field is filled; the nurse field is left as
@@ -37,24 +37,24 @@ Partial Public Class 환자평가표091
 
             ' Split returns at least one item even for an empty reading, so UBound below is 0 or
             ' more.
-            Temp = Split(cspModCommon.modCommon.ServerSetupRead("00", "111"), ",")
+            SetupValues = Split(cspModCommon.modCommon.ServerSetupRead("00", "111"), ",")
             Dim jinryo As Boolean = True
 
             ' The setting is read as a comma list. Only a third item equal to "Y", in any case,
             ' turns off the treatment and medication loads. With fewer than three items, both
             ' loads run.
-            If Val(UBound(Temp)) >= 2 Then
-                If UCase(Temp(2)) = "Y" Then
+            If Val(UBound(SetupValues)) >= 2 Then
+                If UCase(SetupValues(2)) = "Y" Then
                     jinryo = False
                 End If
             End If
 
             If jinryo = True Then
-                userInfo.JinryoLoad(tmpDate, EndDate, {"인슐린주사", "행동심리증상", "치매약제", "정맥주사"}, AutoCheck, ADKey)
-                userInfo.InMedLoad(tmpDate, EndDate, AutoCheck, ADKey)
+                userInfo.JinryoLoad(FirstDay, EndDate, {"인슐린주사", "행동심리증상", "치매약제", "정맥주사"}, AutoCheck, ADKey)
+                userInfo.InMedLoad(FirstDay, EndDate, AutoCheck, ADKey)
             End If
             ' Vital signs load whenever AutoCheck is set, whatever the server setting says.
-            userInfo.VitalSignData_Matching(ADKey.Chart, tmpDate, EndDate)
+            userInfo.VitalSignData_Matching(ADKey.Chart, FirstDay, EndDate)
         End If
     End Sub
 
@@ -94,7 +94,7 @@ Partial Public Class 환자평가표091
 
     Private Sub txtG2b_123_TextChanged(ByVal sender As System.Object, e As EventArgs) Handles txtG2b_3.TextChanged, txtG2b_2.TextChanged, txtG2b_1.TextChanged
         Dim ctl As DevComponents.DotNetBar.Controls.TextBoxX, I As Integer
-        Dim chk() As DevComponents.DotNetBar.Controls.TextBoxX
+        Dim g2bBoxes() As DevComponents.DotNetBar.Controls.TextBoxX
 
         ctl = sender
         ' Only the box the user is typing in acts. When this handler writes "0" into the other two
@@ -102,13 +102,13 @@ Partial Public Class 환자평가표091
         ' a cascade, and loaded values are never zeroed.
         If ctl.Focused = False Then Exit Sub
 
-        chk = New DevComponents.DotNetBar.Controls.TextBoxX() {txtG2b_1, txtG2b_2, txtG2b_3}
+        g2bBoxes = New DevComponents.DotNetBar.Controls.TextBoxX() {txtG2b_1, txtG2b_2, txtG2b_3}
 
-        For I = 0 To UBound(chk)
+        For I = 0 To UBound(g2bBoxes)
             ' A value above zero in one box forces the other two to "0", so at most one of the
             ' three holds a positive number. For example, typing 3 into txtG2b_2 sets txtG2b_1 and
             ' txtG2b_3 to "0". Typing 0 or clearing the box leaves the others as they are.
-            If Val(ctl.Text) > 0 AndAlso ctl.Name <> chk(I).Name Then chk(I).Text = "0"
+            If Val(ctl.Text) > 0 AndAlso ctl.Name <> g2bBoxes(I).Name Then g2bBoxes(I).Text = "0"
         Next I
     End Sub
 

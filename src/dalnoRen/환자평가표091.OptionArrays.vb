@@ -859,7 +859,7 @@ Partial Public Class 환자평가표091
 
 #Region "성상"
     Private Sub KeyWord_Load(ByVal Gubun As String, ByVal Code As String, ByVal Row As Integer)
-        Dim dt As ClsDRG
+        Dim drg As ClsDRG
 
         ' With no chart number, the lookup is skipped and both grids are left unchanged.
         If ADKey.Chart = "" Then Exit Sub
@@ -871,36 +871,36 @@ Partial Public Class 환자평가표091
         userInfo.drgForm = frmLtcDRG
         userInfo.GetYmd_Search(Gubun, Nothing, endDate, ADKey)
 
-        dt = New ClsDRG
+        drg = New ClsDRG
 
         Select Case Gubun
             Case "C5"
                 ' Declared with upper bound 14, so it has 15 elements. Index 0 is never used, and
                 ' element i stands for grid row i - 1.
-                Dim lngTemp(14) As Integer
+                Dim answers(14) As Integer
                 Dim j, k, intNo As Integer
 
                 ' Reads row i - 1 of the symptom grid into element i.
                 For i As Integer = 1 To 14
-                    lngTemp(i) = Func.SpreadValue(sprC5, i - 1, 1, 4)
+                    answers(i) = Func.SpreadValue(sprC5, i - 1, 1, 4)
                 Next
 
                 ' The grid is rewritten only when this returns True. Arrays are passed by
-                ' reference, so values the call stores in lngTemp are what the loop below reads.
-                If dt.Ns_SelectKeyWord(Me, "C5", Code, lngTemp, ADKey.Saup, ADKey.Chart, ADKey.Startymd, endDate, Row) Then
+                ' reference, so values the call stores in answers are what the loop below reads.
+                If drg.Ns_SelectKeyWord(Me, "C5", Code, answers, ADKey.Saup, ADKey.Chart, ADKey.Startymd, endDate, Row) Then
 
-                    ' UBound(lngTemp) is 14, so the loop covers all 14 grid rows, not just the
+                    ' UBound(answers) is 14, so the loop covers all 14 grid rows, not just the
                     ' clicked one. Every row is rewritten from the lookup result, including rows
                     ' the user had already marked.
-                    j = UBound(lngTemp)
+                    j = UBound(answers)
 
                     For i As Integer = 1 To j
 
-                        intNo = lngTemp(i)
+                        intNo = answers(i)
 
                         ' Maps a looked-up value to a grid column. 1 goes to column 2, 2 to column
                         ' 3 and 3 to column 4. Any other value, including 0 for a row the lookup
-                        ' left alone, goes to column 1. For example, lngTemp(3) = 2 marks row 2 in
+                        ' left alone, goes to column 1. For example, answers(3) = 2 marks row 2 in
                         ' column 3.
                         Select Case intNo
                             Case 1
@@ -921,30 +921,30 @@ Partial Public Class 환자평가표091
                     Next
                 End If
 
-                dt = Nothing
+                drg = Nothing
             Case "D1-10"
                 ' Upper bound 10 gives elements 0 to 10. Element i stands for grid row i - 1 and
                 ' index 0 is unused.
-                Dim Temp(10) As Integer
+                Dim answers(10) As Integer
                 Dim j, intNo, k As Integer
 
                 ' Reads row i - 1 of the daily-living grid into element i.
                 For i As Integer = 1 To 10
-                    Temp(i) = Func.SpreadValue(DetailSpread, i - 1, 1, 6)
+                    answers(i) = Func.SpreadValue(DetailSpread, i - 1, 1, 6)
                 Next
 
                 ' Same contract as the C5 branch. On False the grid keeps its current marks.
-                If dt.Ns_SelectKeyWord(Me, "D1-10", Code, Temp, ADKey.Saup, ADKey.Chart, ADKey.Startymd, endDate, Row) Then
+                If drg.Ns_SelectKeyWord(Me, "D1-10", Code, answers, ADKey.Saup, ADKey.Chart, ADKey.Startymd, endDate, Row) Then
 
-                    j = UBound(Temp)
+                    j = UBound(answers)
 
                     For i As Integer = 1 To j
 
-                        intNo = Temp(i)
+                        intNo = answers(i)
 
                         ' Maps a looked-up value to a grid column. 1 to 4 go to columns 2 to 5 and
                         ' 8 goes to column 6. Any other value goes to column 1. For example,
-                        ' Temp(10) = 8 marks row 9 in column 6, while a value of 5, 6 or 7 lands
+                        ' answers(10) = 8 marks row 9 in column 6, while a value of 5, 6 or 7 lands
                         ' in column 1.
                         Select Case intNo
                             Case 1
@@ -967,16 +967,16 @@ Partial Public Class 환자평가표091
                     Call ADLSet()
                 End If
 
-                dt = Nothing
+                drg = Nothing
 
             Case "G2"
-                Dim Temp(0) As Integer
+                Dim answers(0) As Integer
 
                 ' The G2 lookup passes a one-element array and row 0. Its result is not checked,
                 ' and no grid on this screen is written afterwards.
-                dt.Ns_SelectKeyWord(Me, "G2", Code, Temp, ADKey.Saup, ADKey.Chart, ADKey.Startymd, endDate, 0)
+                drg.Ns_SelectKeyWord(Me, "G2", Code, answers, ADKey.Saup, ADKey.Chart, ADKey.Startymd, endDate, 0)
 
-                dt = Nothing
+                drg = Nothing
         End Select
 
     End Sub

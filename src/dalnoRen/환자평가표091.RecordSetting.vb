@@ -17,7 +17,7 @@ Partial Public Class 환자평가표091
         ' Copies cells sCol..eCol of one row into elements 1 onward; element 0 stays 0. With sCol
         ' 1, eCol 4 and arrLength 4, the array has 5 slots and only slots 1 to 4 are filled. More
         ' columns than arrLength overruns the array. Non-numeric cells become 0 through Val.
-        Dim sPos = Function(Sv As SheetView, Row As Integer, sCol As Integer, eCol As Integer, arrLength As Integer) As Integer()
+        Dim sheetRowValues = Function(Sv As SheetView, Row As Integer, sCol As Integer, eCol As Integer, arrLength As Integer) As Integer()
                        Dim cnt As Integer
                        Dim values(arrLength) As Integer
                        With Sv
@@ -673,8 +673,8 @@ Partial Public Class 환자평가표091
                 '-----------------------------------
                 '[환자평가표 I영역 기록 셋팅]
                 '-----------------------------------
-                ldlR.PressureUlcerCounts = sPos.Invoke(sprI1.Sheets(0), 0, 1, 4, 4)
-                ldlR.VascularUlcerCounts = sPos.Invoke(sprI1.Sheets(0), 1, 1, 4, 4)
+                ldlR.PressureUlcerCounts = sheetRowValues.Invoke(sprI1.Sheets(0), 0, 1, 4, 4)
+                ldlR.VascularUlcerCounts = sheetRowValues.Invoke(sprI1.Sheets(0), 1, 1, 4, 4)
 
                 ldlR.NewPressureUlcerCode = IIf(optI2a_1.Checked, 1, 0)
                 ' This block runs only when optI2a_1 is checked. The date is rejected if invalid
