@@ -21,15 +21,15 @@ Partial Public Class 환자평가표092
 
         ' If either H3a or H3b1 is on its _1 option, the H4 fields open; they close only when both
         ' are on _0. Both groups are read each time, so a change in one cannot override the other.
-        Dim 욕창위험여부 As Boolean = optH3a_1.Checked Or optH3b1_1.Checked
+        Dim 정맥경관영양여부 As Boolean = optH3a_1.Checked Or optH3b1_1.Checked
 
-        pnlH4a.Enabled = 욕창위험여부
-        pnlH4b.Enabled = 욕창위험여부
-        btnH4.Enabled = 욕창위험여부
+        pnlH4a.Enabled = 정맥경관영양여부
+        pnlH4b.Enabled = 정맥경관영양여부
+        btnH4.Enabled = 정맥경관영양여부
 
         ' Closing H4 also forces H4a and H4b back to _0, so no answer stays recorded behind a
         ' disabled panel. Setting these raises their own CheckedChanged events.
-        If 욕창위험여부 = False Then
+        If 정맥경관영양여부 = False Then
             optH4a_0.Checked = True
             optH4b_0.Checked = True
         End If
@@ -679,24 +679,24 @@ Partial Public Class 환자평가표092
         Dim drg As New ClsDRG
 
         Select Case Gubun
-            Case "C5"   '투약중인 약물
+            Case "C5"   '행동심리증상
                 ' Fifteen slots with index 0 unused. Slot i holds row i-1, read by SpreadValue
                 ' with arguments 1 and 4, so rows 0 to 13 are covered and the grid needs at least
                 ' 14 rows.
-                Dim 약복용 = New Integer(14) {}
+                Dim 행동심리증상 = New Integer(14) {}
                 For i As Integer = 1 To 14
-                    약복용(i) = SpreadValue(SpreadC5, i - 1, 1, 4)
+                    행동심리증상(i) = SpreadValue(SpreadC5, i - 1, 1, 4)
                 Next
 
                 ' Ns_SelectKeyWord receives the array itself, so element changes it makes are read
                 ' back in the loop below. On False the grid is left as it was.
-                If drg.Ns_SelectKeyWord(Me, "C5", Code, 약복용, ADKey.Saup, ADKey.Chart, ADKey.Startymd, 작성시점, Row) = True Then
-                    For i As Integer = 1 To UBound(약복용)
+                If drg.Ns_SelectKeyWord(Me, "C5", Code, 행동심리증상, ADKey.Saup, ADKey.Chart, ADKey.Startymd, 작성시점, Row) = True Then
+                    For i As Integer = 1 To UBound(행동심리증상)
                         Dim jj As Integer
 
                         ' Answers 1 to 3 check columns 2 to 4, and any other value, including 0,
                         ' checks column 1. A slot answered 2 sets its row in column 3.
-                        Select Case 약복용(i)
+                        Select Case 행동심리증상(i)
                             Case 1 : jj = 2
                             Case 2 : jj = 3
                             Case 3 : jj = 4

@@ -287,11 +287,11 @@ Partial Public Class 환자평가표092
         ' Row 0 takes PressureUlcerCounts and row 1 takes VascularUlcerCounts. Array indices 1 to 4 fill spread
         ' columns 1 to 4.
         For nInx = 0 To 1
-            Dim nSumryVal(1)() As Integer
-            nSumryVal(0) = ldlR.PressureUlcerCounts
-            nSumryVal(1) = ldlR.VascularUlcerCounts
+            Dim ulcerCounts(1)() As Integer
+            ulcerCounts(0) = ldlR.PressureUlcerCounts
+            ulcerCounts(1) = ldlR.VascularUlcerCounts
             For i As Integer = 1 To 4
-                SpreadI1.Sheets(0).Cells(nInx, i).Value = nSumryVal(nInx)(i)
+                SpreadI1.Sheets(0).Cells(nInx, i).Value = ulcerCounts(nInx)(i)
             Next
         Next
         optI2a(ldlR.NewPressureUlcerCode).Checked = True

@@ -33,10 +33,10 @@ Partial Public Class 환자평가표092
                 ' the treatment and medication loads. With fewer than three items they still load.
                 ' Vital signs load in every case.
                 Dim SetupValues As String() = Split(ServerSetupRead("00", "111"), ",")
-                Dim ExrayLoad As Boolean = True
-                If UBound(SetupValues) >= 2 Then If UCase(SetupValues(2)) = "Y" Then ExrayLoad = False
+                Dim TreatmentLoad As Boolean = True
+                If UBound(SetupValues) >= 2 Then If UCase(SetupValues(2)) = "Y" Then TreatmentLoad = False
 
-                If ExrayLoad Then
+                If TreatmentLoad Then
                     userInfo.JinryoLoad(Sdate, fDate, New String() {"인슐린주사", "행동심리증상", "치매약제", "정맥주사"}, AutoCheck, ADKey)
                     userInfo.InMedLoad(Sdate, fDate, AutoCheck, ADKey)
                 End If
@@ -376,7 +376,7 @@ Partial Public Class 환자평가표092
         If sender.Checked = False Then Exit Sub
         ' Both branches reset every dependent answer to its "0" option; only the Enabled state
         ' differs. SpreadC5 is enabled or disabled but not cleared here.
-        Dim Based As Action(Of Boolean) = Sub(tEnabled As Boolean)
+        Dim SetSectionBCEnabled As Action(Of Boolean) = Sub(tEnabled As Boolean)
                                               SectionB2Panel.Enabled = tEnabled
                                               optB2_0.Checked = True
 
@@ -398,9 +398,9 @@ Partial Public Class 환자평가표092
                                           End Sub
         Select Case sender.Name
             Case optB1_0.Name
-                Based.Invoke(True)
+                SetSectionBCEnabled.Invoke(True)
             Case optB1_1.Name
-                Based.Invoke(False)
+                SetSectionBCEnabled.Invoke(False)
                 ' The tab jumps only when the user picked option 1, not when the code sets it.
                 If sender.Focused Then tabPatient.SelectedTab = tabiDE
         End Select
@@ -483,11 +483,11 @@ Partial Public Class 환자평가표092
     ''' and d(10) is row 9.
     ''' </summary>
     Private Sub ADLSet()
-        Dim intDRGS As Integer() = New Integer(10) {}
+        Dim ADL As Integer() = New Integer(10) {}
         For i = 1 To 10
-            intDRGS(i) = Func.SpreadValue(SpreadD, i - 1, 1, 6)
+            ADL(i) = Func.SpreadValue(SpreadD, i - 1, 1, 6)
         Next
-        SetAdlTextBoxes(intDRGS)
+        SetAdlTextBoxes(ADL)
     End Sub
 
     Private Sub SetAdlTextBoxes(d As Integer())

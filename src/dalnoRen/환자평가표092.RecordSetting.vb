@@ -207,33 +207,33 @@ Partial Public Class 환자평가표092
 
             .BowelContinenceCode = RValue(optE1) : .BladderContinenceCode = RValue(optE2)
 
-            ' lsE3ku_1 is reused below as the "any box checked" flag for each checkbox group, so
+            ' anyChecked is reused below as the "any box checked" flag for each checkbox group, so
             ' each section resets it first.
-            Dim lsE3ku_1 As Boolean = False
+            Dim anyChecked As Boolean = False
             For I = 1 To 7
                 .ContinenceAidFlags(I) = IIf(chkE3(I).Checked = True, 1, 0)
-                If .ContinenceAidFlags(I) = 1 Then lsE3ku_1 = True
+                If .ContinenceAidFlags(I) = 1 Then anyChecked = True
             Next
             ' Etc12 stays "0" unless item 7 is checked and is14DayOver returns True.
             .Etc12 = "0"
-            If lsE3ku_1 = True Then
+            If anyChecked = True Then
                 ' Item 7 needs up to ten date pairs. Text that is not a date is stored as "".
                 If .ContinenceAidFlags(7) = 1 Then
-                    lsE3ku_1 = False
+                    anyChecked = False
                     For I = 1 To 10
                         .CatheterInsertDates(I) = If(IsDate(SectionE3DateInput1(I).Text) = True, Replace(SectionE3DateInput1(I).Text, "-", ""), "")
                         .CatheterRemoveDates(I) = If(IsDate(dtiE3g_2(I).Text) = True, Replace(dtiE3g_2(I).Text, "-", ""), "")
 
-                        Dim lsEk As Boolean = False
+                        Dim bothDatesEmpty As Boolean = False
 
 
-                        If E3GCheck(.CatheterInsertDates(I), .CatheterRemoveDates(I), .Ibymd, .Ymd, .prevMonthStart, lsEk, False, I) = False Then _mainForm.ErrCheck("", SectionE3DateInput1(I), 2) : Return False
+                        If E3GCheck(.CatheterInsertDates(I), .CatheterRemoveDates(I), .Ibymd, .Ymd, .prevMonthStart, bothDatesEmpty, False, I) = False Then _mainForm.ErrCheck("", SectionE3DateInput1(I), 2) : Return False
 
-                        ' After the loop, lsE3ku_1 is False only if E3GCheck left lsEk True for
+                        ' After the loop, anyChecked is False only if E3GCheck left bothDatesEmpty True for
                         ' all ten rows. That case asks the user to confirm before going on.
-                        If lsEk = False Then lsE3ku_1 = True
+                        If bothDatesEmpty = False Then anyChecked = True
                     Next
-                    If lsE3ku_1 = False Then
+                    If anyChecked = False Then
                         If MsgBox("유치도뇨관 삽입/제거일자가 입력되지 않았습니다.!!" & vbCrLf & vbCrLf & "그래도, 계속하시겠습니까?", MsgBoxStyle.YesNo, "누 리 시 스 템") = MsgBoxResult.No Then _mainForm.ErrCheck("", SectionE3DateInput1(1), 2) : Return False
                     End If
                     .CatheterOtherDays = Val(txtE3g_11.Text)
@@ -258,14 +258,14 @@ Partial Public Class 환자평가표092
                 If .VoidingDiaryDays <= 0 Then _mainForm.ErrCheck("배뇨일지 작성일수를 입력하세요.!!", E4bIntegerInput, 2) : Return False
             End If
 
-            lsE3ku_1 = False
+            anyChecked = False
             For I = 1 To 27
                 .DiseaseFlags(I) = IIf(chkF1(I).Checked = True, 1, 0)
-                If .DiseaseFlags(I) = 1 Then lsE3ku_1 = True
+                If .DiseaseFlags(I) = 1 Then anyChecked = True
             Next
             ' The last slot is 1 only when no box in the group is checked. The F2, G1, I4, I5 and
             ' K1 groups below follow the same rule.
-            .DiseaseFlags(28) = IIf(lsE3ku_1 = True, 0, 1)
+            .DiseaseFlags(28) = IIf(anyChecked = True, 0, 1)
             If .DiseaseFlags(1) = 1 Then
                 .GlucoseTestCode = IIf(optF1a1a_1.Checked = True, "1", "0")
                 If .GlucoseTestCode = 1 Then
@@ -297,19 +297,19 @@ Partial Public Class 환자평가표092
                 End If
             End If
 
-            lsE3ku_1 = False
+            anyChecked = False
             For I = 1 To 7
                 .NutritionDisorderFlags(I) = IIf(chkF2(I).Checked = True, 1, 0)
-                If .NutritionDisorderFlags(I) = 1 Then lsE3ku_1 = True
+                If .NutritionDisorderFlags(I) = 1 Then anyChecked = True
             Next
-            .NutritionDisorderFlags(8) = IIf(lsE3ku_1 = True, 0, 1)
+            .NutritionDisorderFlags(8) = IIf(anyChecked = True, 0, 1)
 
-            lsE3ku_1 = False
+            anyChecked = False
             For I = 1 To 5
                 .HealthProblemFlags(I) = IIf(chkG1(I).Checked = True, 1, 0)
-                If .HealthProblemFlags(I) = 1 Then lsE3ku_1 = True
+                If .HealthProblemFlags(I) = 1 Then anyChecked = True
             Next
-            .HealthProblemFlags(6) = IIf(lsE3ku_1 = True, 0, 1)
+            .HealthProblemFlags(6) = IIf(anyChecked = True, 0, 1)
 
             If .HealthProblemFlags(1) = 1 Then
                 If Not IsNumeric(txtG1a_1.Text) Then _mainForm.ErrCheck("체온 정보가 입력되지 않았습니다.!!", txtG1a_1, 3) : Return False
@@ -422,19 +422,19 @@ Partial Public Class 환자평가표092
 
             .PressureUlcerHistoryCode = RValue(optI3)
 
-            lsE3ku_1 = False
+            anyChecked = False
             For I = 1 To 4
                 .OtherSkinProblemFlags(I) = IIf(chkI4(I).Checked = True, 1, 0)
-                If .OtherSkinProblemFlags(I) = 1 Then lsE3ku_1 = True
+                If .OtherSkinProblemFlags(I) = 1 Then anyChecked = True
             Next
-            .OtherSkinProblemFlags(5) = IIf(lsE3ku_1 = True, 0, 1)
+            .OtherSkinProblemFlags(5) = IIf(anyChecked = True, 0, 1)
 
-            lsE3ku_1 = False
+            anyChecked = False
             For I = 1 To 7
                 .SkinTreatmentFlags(I) = IIf(chkI5(I).Checked = True, 1, 0)
-                If .SkinTreatmentFlags(I) = 1 Then lsE3ku_1 = True
+                If .SkinTreatmentFlags(I) = 1 Then anyChecked = True
             Next
-            .SkinTreatmentFlags(8) = IIf(lsE3ku_1 = True, 0, 1)
+            .SkinTreatmentFlags(8) = IIf(anyChecked = True, 0, 1)
 
             ' Items 4 and 5 each require at least one of their two site checkboxes.
             If .SkinTreatmentFlags(4) = 1 Then
@@ -453,12 +453,12 @@ Partial Public Class 환자평가표092
             .DementiaMedicationCode = IIf(optJ3_1.Checked = True, 1, 0)
             .MedicationCountCode = RValue(optJ4)
 
-            lsE3ku_1 = False
+            anyChecked = False
             For I = 1 To 10
                 .SpecialTreatmentFlags(I) = IIf(chkK1(I).Checked = True, 1, 0)
-                If .SpecialTreatmentFlags(I) = 1 Then lsE3ku_1 = True
+                If .SpecialTreatmentFlags(I) = 1 Then anyChecked = True
             Next
-            .SpecialTreatmentFlags(11) = IIf(lsE3ku_1 = True, 0, 1)
+            .SpecialTreatmentFlags(11) = IIf(anyChecked = True, 0, 1)
             If .SpecialTreatmentFlags(1) = 1 Then
                 .IvMedicationDays = K1aIntegerInput.Value
                 If .IvMedicationDays <= 0 Then _mainForm.ErrCheck("정맥주사 투여일수를 입력하세요.!!", K1aIntegerInput, 5) : Return False
