@@ -43,7 +43,7 @@ Partial Public Class 환자평가표091
             ' The setting is read as a comma list. Only a third item equal to "Y", in any case,
             ' turns off the treatment and medication loads. With fewer than three items, both
             ' loads run.
-            If Val(UBound(SetupValues)) >= 2 Then
+            If UBound(SetupValues) >= 2 Then
                 If UCase(SetupValues(2)) = "Y" Then
                     jinryo = False
                 End If

@@ -213,7 +213,7 @@ Partial Public Class 환자평가표092
         End If
 
         optE4a(ldlR.VoidingDiaryCode).Checked = True
-        E4bIntegerInput.Value = CType(ldlR.VoidingDiaryDays, Integer)
+        E4bIntegerInput.Value = ldlR.VoidingDiaryDays
         ' The range runs to 28 so that item 28, which old item 23 is moved to, is displayed.
         For nInx = 1 To 28 ''''2022.02.18 추가
 
