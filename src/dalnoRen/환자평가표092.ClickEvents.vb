@@ -558,8 +558,7 @@ Partial Public Class 환자평가표092
 
     Private Sub btnE3_g_Click(sender As Object, e As EventArgs) Handles btnE3_g.Click
         '유치도뇨관삽입기간 끼워맞추기
-        Dim T As String = Format(_mainForm.dtpYmd.Value, "yyyyMMdd")
-        userInfo.ShowData(ADKey, "유치도뇨관삽입기간", pnlMain_DE, T)
+        userInfo.ShowData(ADKey, "유치도뇨관삽입기간", pnlMain_DE, Format(_mainForm.dtpYmd.Value, "yyyyMMdd"))
     End Sub
 
     Private Sub btnA9_Click(sender As Object, e As EventArgs) Handles btnA9.Click

@@ -467,9 +467,7 @@ Partial Public Class 환자평가표092
             If Trim(tStartymd) = "" Then tStartymd = prevStartymd
             If Trim(tEndymd) = "" Then tEndymd = Startymd
 
-            Dim yyyy As Integer = insDayCalculate(tStartymd, tEndymd, True)
-
-            over14Day = yyyy > 14
+            over14Day = insDayCalculate(tStartymd, tEndymd, True) > 14
 
         End If
 

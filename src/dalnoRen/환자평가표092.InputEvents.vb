@@ -499,8 +499,7 @@ Partial Public Class 환자평가표092
 
     Private Sub ChkE3_CheckedChanged(sender As Object, e As EventArgs) Handles CheckE3_h.CheckedChanged, ChkE3_g.CheckedChanged, ChkE3_f.CheckedChanged, ChkE3_e.CheckedChanged, ChkE3_d.CheckedChanged, ChkE3_c.CheckedChanged, ChkE3_b.CheckedChanged, ChkE3_a.CheckedChanged
         If FormLoadChk = False Then Exit Sub
-        Dim tNameIndex() As CheckBox = New CheckBox() {ChkE3_a, ChkE3_b, ChkE3_c, ChkE3_d, ChkE3_e, ChkE3_f, ChkE3_g, CheckE3_h}
-        Func.ChkBoxEvent(sender, tNameIndex)
+        Func.ChkBoxEvent(sender, New CheckBox() {ChkE3_a, ChkE3_b, ChkE3_c, ChkE3_d, ChkE3_e, ChkE3_f, ChkE3_g, CheckE3_h})
 
         ' Of the E3 boxes, only the one tagged "G" drives the E3g panel and its label.
         Select Case UCase(sender.tag)
@@ -540,8 +539,7 @@ Partial Public Class 환자평가표092
         FormOneCheckG.CheckedChanged, FormOneCheckF.CheckedChanged, chkF1_e.CheckedChanged, chkF1_d.CheckedChanged, chkF1_c.CheckedChanged, chkF1_b.CheckedChanged,
         CheckF1_ab.CheckedChanged, chkF1_aa.CheckedChanged, chkF1_z.CheckedChanged, chkF1_y.CheckedChanged, chkF1_x.CheckedChanged
         If FormLoadChk = False Then Exit Sub
-        Dim tNameIndex() As CheckBox = New CheckBox() {chkF1_a, chkF1_b, chkF1_c, chkF1_d, chkF1_e, FormOneCheckF, FormOneCheckG, FormOneCheckH, FormOneCheckI, FormOneCheckJ, FormOneCheckK, FormOneCheckL, FormOneCheckM, FormOneCheckN, FormOneCheckO, FormOneCheckP, FormOneCheckQ, FormOneCheckR, FormOneCheckS, FormOneCheckT, FormOneCheckU, FormOneCheckV, FormOneCheckW, chkF1_x, chkF1_y, chkF1_z, chkF1_aa, CheckF1_ab}
-        Func.ChkBoxEvent(sender, tNameIndex)
+        Func.ChkBoxEvent(sender, New CheckBox() {chkF1_a, chkF1_b, chkF1_c, chkF1_d, chkF1_e, FormOneCheckF, FormOneCheckG, FormOneCheckH, FormOneCheckI, FormOneCheckJ, FormOneCheckK, FormOneCheckL, FormOneCheckM, FormOneCheckN, FormOneCheckO, FormOneCheckP, FormOneCheckQ, FormOneCheckR, FormOneCheckS, FormOneCheckT, FormOneCheckU, FormOneCheckV, FormOneCheckW, chkF1_x, chkF1_y, chkF1_z, chkF1_aa, CheckF1_ab})
         ' Only chkF1_a controls the F1a sub-panels. The other boxes stop after ChkBoxEvent.
         If sender.Name <> chkF1_a.Name Then Exit Sub
         If chkF1_a.Checked Then
@@ -592,14 +590,12 @@ Partial Public Class 환자평가표092
 
     Private Sub chkF2_CheckedChanged(sender As Object, e As EventArgs) Handles CheckF2_h.CheckedChanged, FormTwoCheckG.CheckedChanged, FormTwoCheckF.CheckedChanged, FormTwoCheckE.CheckedChanged, FormTwoCheckD.CheckedChanged, FormTwoCheckC.CheckedChanged, FormTwoCheckB.CheckedChanged, FormTwoCheckA.CheckedChanged
         If FormLoadChk = False Then Exit Sub
-        Dim tNameIndex() As CheckBox = New CheckBox() {FormTwoCheckA, FormTwoCheckB, FormTwoCheckC, FormTwoCheckD, FormTwoCheckE, FormTwoCheckF, FormTwoCheckG, CheckF2_h}
-        Func.ChkBoxEvent(sender, tNameIndex)
+        Func.ChkBoxEvent(sender, New CheckBox() {FormTwoCheckA, FormTwoCheckB, FormTwoCheckC, FormTwoCheckD, FormTwoCheckE, FormTwoCheckF, FormTwoCheckG, CheckF2_h})
     End Sub
 
     Private Sub chkG1_CheckedChanged(sender As Object, e As EventArgs) Handles GroupOneCheckD.CheckedChanged, GroupOneCheckC.CheckedChanged, GroupOneCheckB.CheckedChanged, CheckG1A.CheckedChanged, CheckG1_f.CheckedChanged, chkG1_e.CheckedChanged
         If FormLoadChk = False Then Exit Sub
-        Dim tNameIndex() As CheckBox = New CheckBox() {CheckG1A, GroupOneCheckB, GroupOneCheckC, GroupOneCheckD, chkG1_e, CheckG1_f}
-        Func.ChkBoxEvent(sender, tNameIndex)
+        Func.ChkBoxEvent(sender, New CheckBox() {CheckG1A, GroupOneCheckB, GroupOneCheckC, GroupOneCheckD, chkG1_e, CheckG1_f})
         Dim tEnabled As Boolean = CheckG1A.Checked
         G1aIntegerInput.Enabled = tEnabled
         txtG1a_1.Enabled = tEnabled

@@ -238,9 +238,7 @@ Partial Public Class 환자평가표092
                     End If
                     .CatheterOtherDays = Val(txtE3g_11.Text)
 
-                    Dim ldE As Boolean
-                    ldE = is14DayOver(.CatheterInsertDates, .CatheterRemoveDates, .Ibymd, .Ymd, .prevMonthStart)
-                    .Etc12 = If(ldE = True, "1", "0")
+                    .Etc12 = If(is14DayOver(.CatheterInsertDates, .CatheterRemoveDates, .Ibymd, .Ymd, .prevMonthStart) = True, "1", "0")
 
                 End If
                 ' Slot 8 is the "none checked" flag. It is 1 only when none of items 1 to 7 are
