@@ -116,7 +116,7 @@ Partial Public Class 환자평가표090
             '경과평가
             .Gubun = RValue(optA5)
             ' Stay and EducationLevelCode are read only for Gubun "1", and the same holds for the
-            ' consciousness-to-feeding block below.
+            ' A10-to-A14 block below.
             If Trim(.Gubun) = "1" Then
                 .Stay = RValue(optA7)
                 .EducationLevelCode = RValue(optA8)
@@ -151,9 +151,9 @@ Partial Public Class 환자평가표090
                 .HealthHabitFlags(4) = IIf(optA10d_1.Checked = True, 1, 0)
 
                 .LtcGradeApplicationCode = RValue(optA11)
-                ' Respiration is read only for LtcGradeApplicationCode "5", and swallowing only for "2" or
-                ' "4". LtcServiceIntentCode is only ever set to 1 here; otherwise it keeps its reset
-                ' value.
+                ' The A12 grade and services are read only for LtcGradeApplicationCode "5", and the A13
+                ' service intent only for "2" or "4". LtcServiceIntentCode is only ever set to 1 here;
+                ' otherwise it keeps its reset value.
                 If Trim(.LtcGradeApplicationCode) = "5" Then
                     .LtcGradeCode = RValue(optA12a)
                     For ix As Integer = 1 To 8
@@ -614,7 +614,7 @@ Partial Public Class 환자평가표090
             .ParenteralNutritionCode = IIf(optH3a_1.Checked = True, 1, 0)
             .TubeFeedingCode = IIf(optH3b_1.Checked = True, 1, 0)
 
-            ' The safety notes are read when either restraint option is set.
+            ' The calorie and fluid intake codes are read when either nutrition option is set.
             If .ParenteralNutritionCode = 1 Or .TubeFeedingCode = 1 Then
                 .CalorieIntakeCode = RValue(optH4a)
                 .FluidIntakeCode = RValue(optH4b)

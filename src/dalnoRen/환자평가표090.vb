@@ -165,8 +165,8 @@ Partial Public Class 환자평가표090
     Public Function LtcDRGDisplay(ldlR As emrLtcDrgListRecord, Optional nRepeat As Boolean = False, Optional CompareLoad As Boolean = False) As Boolean Implements ILtcDrgFuns.LtcDRGDisplay
         Dim i As Integer
         ' Records saved under a version other than "090" are remapped before any control is set,
-        ' and only when repeating. Orientation is forced to 1, and the medication flag at 23 moves
-        ' to 28 and the nutrition flag at 5 moves to 7, so the old slots stay unchecked.
+        ' and only when repeating. LtcGradeApplicationCode is forced to 1, and the disease flag at
+        ' 23 moves to 28 and the health-problem flag at 5 moves to 7, so the old slots stay unchecked.
         If nRepeat And Trim(ldlR.Version) <> "090" Then
             ldlR.LtcGradeApplicationCode = 1
             If ldlR.DiseaseFlags(23) = 1 Then
@@ -365,7 +365,7 @@ Partial Public Class 환자평가표090
 
         optH3a(ldlR.ParenteralNutritionCode).Checked = True
         optH3b(ldlR.TubeFeedingCode).Checked = True
-        ' H4 is filled when either restraint flag is 1.
+        ' H4 is filled when either nutrition code (H3a parenteral, H3b tube feeding) is 1.
         If ldlR.ParenteralNutritionCode = 1 Or ldlR.TubeFeedingCode = 1 Then
             optH4a(CInt(Val(ldlR.CalorieIntakeCode))).Checked = True
             optH4b(CInt(Val(ldlR.FluidIntakeCode))).Checked = True

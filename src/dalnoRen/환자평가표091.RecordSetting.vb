@@ -131,8 +131,8 @@ Partial Public Class 환자평가표091
                     Exit Function
                 End If
 
-                ' The whole consciousness, orientation and feeding group is recorded only when
-                ' Gubun is "1".
+                ' The whole A10-to-A14 group, health habits to social screening, is recorded only
+                ' when Gubun is "1".
                 If Trim(ldlR.Gubun) = "1" Then
                     ldlR.HealthHabitFlags(1) = IIf(optA10a_1.Checked, 1, 0)
                     ldlR.HealthHabitFlags(2) = IIf(optA10b_1.Checked, 1, 0)
@@ -140,7 +140,7 @@ Partial Public Class 환자평가표091
                     ldlR.HealthHabitFlags(4) = IIf(optA10d_1.Checked, 1, 0)
 
                     ldlR.LtcGradeApplicationCode = RValue(optA11)
-                    ' The respiration answers are read only when the orientation answer is "5".
+                    ' The A12 grade and service answers are read only when the A11 answer is "5".
                     If Trim(ldlR.LtcGradeApplicationCode) = "5" Then
                         ldlR.LtcGradeCode = RValue(optA12a)
                         For ix As Integer = 1 To 8
@@ -148,7 +148,7 @@ Partial Public Class 환자평가표091
                         Next
                     End If
 
-                    ' LtcServiceIntentCode is only ever set to 1 here, for orientation "2" or "4". In
+                    ' LtcServiceIntentCode is only ever set to 1 here, for A11 answer "2" or "4". In
                     ' every other case it keeps its init() value.
                     Select Case Trim(ldlR.LtcGradeApplicationCode)
                         Case "2", "4"

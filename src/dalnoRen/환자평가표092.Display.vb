@@ -61,7 +61,7 @@ Partial Public Class 환자평가표092
                         ldlR.HealthProblemFlags(7) = 0
                     End If
                 Case Else
-                    ' All pre-091 records other than 090 get orientation code 1, replacing
+                    ' All pre-091 records other than 090 get LtcGradeApplicationCode 1, replacing
                     ' whatever was stored.
                     ldlR.LtcGradeApplicationCode = 1 ''''2022.02.18 추가
                     If ldlR.DiseaseFlags(23) = 1 Then

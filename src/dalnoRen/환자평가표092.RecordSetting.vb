@@ -112,8 +112,8 @@ Partial Public Class 환자평가표092
                 .HealthHabitFlags(4) = IIf(optA10d_1.Checked = True, 1, 0)
 
                 .LtcGradeApplicationCode = RValue(optA11)
-                ' Respiration answers are read only for orientation code "5", and swallowing only
-                ' for "2" or "4".
+                ' The A12 grade and service answers are read only for LtcGradeApplicationCode "5",
+                ' and the A13 service intent only for "2" or "4".
                 If Trim(.LtcGradeApplicationCode) = "5" Then
                     .LtcGradeCode = RValue(optA12a)
                     For I = 1 To 8
