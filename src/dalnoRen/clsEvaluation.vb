@@ -1015,8 +1015,8 @@ GROUP BY ldl_saup, ldl_chart, ldl_yuhyung, ldl_ibymd "
         Dim eDay As String = DateTime.DaysInMonth(Val(eYear), Val(eMonth))
 
         Dim result As New DataTable
-        Dim totalBoonja As Integer = 0
         Dim totalBoonmo As Integer = 0
+        Dim totalBoonja As Integer = 0
 
         Dim ymd = GetYmdRangeByYm(eYm)
 
@@ -1109,8 +1109,8 @@ GROUP BY ldl_saup, ldl_chart, ldl_yuhyung, ldl_ibymd "
                         result.Rows.Add(chart, suname, ibymd, bscode, teymd, $"{fymd}~{eitymd}",
                             hdDft,
                             hdNow, lastLdlR)
-                        totalBoonmo += hdDft
-                        totalBoonja += hdNow
+                        totalBoonja += hdDft
+                        totalBoonmo += hdNow
 
                     End If
                 End If
@@ -1122,7 +1122,7 @@ GROUP BY ldl_saup, ldl_chart, ldl_yuhyung, ldl_ibymd "
             Next
         End If
 
-        If clsCell Is Nothing = False Then clsCell.ProgressEnd(totalBoonmo, totalBoonja)
+        If clsCell Is Nothing = False Then clsCell.ProgressEnd(totalBoonja, totalBoonmo)
 
         Return result
     End Function
