@@ -118,17 +118,17 @@ Partial Public Class frmLtcEvaluation
                     Dim sBuwonYmd As String = Trim(dr.Item("입원일자") & "")
                     Dim sFloor As String = Trim(dr.Item("병동") & "")
 
-                    Dim preYmd As String = Trim(dr.Item("작성일자") & "")
+                    Dim curYmd As String = Trim(dr.Item("작성일자") & "")
                     Dim befYmd As String = Trim(dr.Item("이전작성일자") & "")
 
-                    Dim preYmdChuk As String = Trim(dr.Item("체중측정일자") & "")
+                    Dim curYmdChuk As String = Trim(dr.Item("체중측정일자") & "")
                     Dim befYmdChuk As String = Trim(dr.Item("이전체중측정일자") & "")
 
-                    Dim preStartYmd As String = Trim(dr.Item("시작일자") & "")
+                    Dim curStartYmd As String = Trim(dr.Item("시작일자") & "")
                     Dim befStartYmd As String = Trim(dr.Item("이전시작일자") & "")
 
                     ' Val returns 0 for an empty value, so a missing weight shows as 0.
-                    Dim preChuk As Single = Val(dr.Item("체중") & "")
+                    Dim curChuk As Single = Val(dr.Item("체중") & "")
                     Dim befChuk As Single = Val(dr.Item("이전체중") & "")
                     Dim cmpChuk As Single = Val(dr.Item("체중감소율") & "")
                     Dim sBmi As String = Trim(dr.Item("BMI") & "")
@@ -152,10 +152,10 @@ Partial Public Class frmLtcEvaluation
                     .Cells(nCnt, .Columns("전월시작일자").Index).Value = Set_Date(befStartYmd)
                     .Cells(nCnt, .Columns("전월측정일자").Index).Value = Set_Date(befYmdChuk)
                     .Cells(nCnt, .Columns("전월체중").Index).Value = befChuk
-                    .Cells(nCnt, .Columns("해당월작성일자").Index).Value = Set_Date(preYmd)
-                    .Cells(nCnt, .Columns("해당월시작일자").Index).Value = Set_Date(preStartYmd)
-                    .Cells(nCnt, .Columns("해당월측정일자").Index).Value = Set_Date(preYmdChuk)
-                    .Cells(nCnt, .Columns("해당월체중").Index).Value = preChuk
+                    .Cells(nCnt, .Columns("해당월작성일자").Index).Value = Set_Date(curYmd)
+                    .Cells(nCnt, .Columns("해당월시작일자").Index).Value = Set_Date(curStartYmd)
+                    .Cells(nCnt, .Columns("해당월측정일자").Index).Value = Set_Date(curYmdChuk)
+                    .Cells(nCnt, .Columns("해당월체중").Index).Value = curChuk
                     ' The rate is rounded to two places and given a percent sign. For example,
                     ' 5.456 shows as "5.46%".
                     .Cells(nCnt, .Columns("체중감소비율").Index).Value = RoundD(cmpChuk, 2, False, "") & "%"
@@ -170,7 +170,7 @@ Partial Public Class frmLtcEvaluation
                     .Cells(nCnt, .Columns("유형").Index).Value = CodeMyungSeek("유형", rec.Yuhyung, False, "", False)
                     ' The doctor's name is looked up as of this month's start date, not the
                     ' previous month's.
-                    .Cells(nCnt, .Columns("진료실").Index).Value = rec.Jinchal & " " & DoctorData.Find.GetModel(rec.Jinchal, preStartYmd).myung
+                    .Cells(nCnt, .Columns("진료실").Index).Value = rec.Jinchal & " " & DoctorData.Find.GetModel(rec.Jinchal, curStartYmd).myung
                     .Cells(nCnt, .Columns("환자군분류").Index).Value = rec.pBunryu
                 Next
                 .RowCount = .GetLastNonEmptyRow(NonEmptyItemFlag.Data) + 1
