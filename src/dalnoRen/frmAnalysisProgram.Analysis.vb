@@ -313,11 +313,11 @@ Partial Public Class frmAnalysisProgram
 
 
         'I1 전월 비교 분석
-        SavedDrgListRecord = Get_DrgData_prevMonth(1)
-        LoadedDrgListRecord = Get_DrgData_prevMonth(6)
+        PrevMonthRecord = Get_DrgData_prevMonth(1)
+        SixMonthsAgoRecord = Get_DrgData_prevMonth(6)
         ' A record with an empty Chart is treated as no earlier assessment, and the one-month
         ' checks are skipped.
-        If SavedDrgListRecord.Chart <> "" Then
+        If PrevMonthRecord.Chart <> "" Then
             Dim bI1_Enable As Boolean = False
             Dim bI1_Enable_1 As Boolean = False
             For ii As Integer = 1 To 4
@@ -326,7 +326,7 @@ Partial Public Class frmAnalysisProgram
                 If DrgListRecord.PressureUlcerCounts(ii) > 0 Or DrgListRecord.VascularUlcerCounts(ii) > 0 Then
                     bI1_Enable = True
                 End If
-                If SavedDrgListRecord.PressureUlcerCounts(ii) > 0 Or SavedDrgListRecord.VascularUlcerCounts(ii) > 0 Then
+                If PrevMonthRecord.PressureUlcerCounts(ii) > 0 Or PrevMonthRecord.VascularUlcerCounts(ii) > 0 Then
                     bI1_Enable_1 = True
                 End If
             Next
@@ -337,11 +337,11 @@ Partial Public Class frmAnalysisProgram
             End If
             '2021-08-06
             If ExceptList.Contains("M_H22_0001") = False Then
-                If ((DrgListRecord.BodyWeight > 0 And SavedDrgListRecord.BodyWeight > 0) And (DrgListRecord.BodyWeight < SavedDrgListRecord.BodyWeight)) Then
+                If ((DrgListRecord.BodyWeight > 0 And PrevMonthRecord.BodyWeight > 0) And (DrgListRecord.BodyWeight < PrevMonthRecord.BodyWeight)) Then
                     ' The drop is a percentage of the earlier value. For example, 60 to 57 Kg
                     ' gives 3 / 60 * 100 = 5%, which is flagged unless WeightLossCode is 1. Both
                     ' values must be above 0, which also rules out division by zero.
-                    If ((SavedDrgListRecord.BodyWeight - DrgListRecord.BodyWeight) / SavedDrgListRecord.BodyWeight * 100 >= 5) And (DrgListRecord.WeightLossCode <> 1) Then
+                    If ((PrevMonthRecord.BodyWeight - DrgListRecord.BodyWeight) / PrevMonthRecord.BodyWeight * 100 >= 5) And (DrgListRecord.WeightLossCode <> 1) Then
                         DicCode.Add("M_H22_0001", "선택")
                     End If
                 End If
@@ -350,11 +350,11 @@ Partial Public Class frmAnalysisProgram
 
         '6개월전 데이터 비교
         If ExceptList.Contains("M_H22_0001") = False Then
-            If LoadedDrgListRecord.Chart <> "" Then
-                If ((DrgListRecord.BodyWeight > 0 And LoadedDrgListRecord.BodyWeight > 0) And (DrgListRecord.BodyWeight < LoadedDrgListRecord.BodyWeight)) Then
+            If SixMonthsAgoRecord.Chart <> "" Then
+                If ((DrgListRecord.BodyWeight > 0 And SixMonthsAgoRecord.BodyWeight > 0) And (DrgListRecord.BodyWeight < SixMonthsAgoRecord.BodyWeight)) Then
                     ' Same test against six months earlier, with a 10% threshold. For example, 70
                     ' to 63 Kg gives 7 / 70 * 100 = 10%, which is flagged.
-                    If ((LoadedDrgListRecord.BodyWeight - DrgListRecord.BodyWeight) / LoadedDrgListRecord.BodyWeight * 100 >= 10) And (DrgListRecord.WeightLossCode <> 1) Then
+                    If ((SixMonthsAgoRecord.BodyWeight - DrgListRecord.BodyWeight) / SixMonthsAgoRecord.BodyWeight * 100 >= 10) And (DrgListRecord.WeightLossCode <> 1) Then
                         ' The one-month check may already have added this code. Without this
                         ' guard, Add would throw.
                         If DicCode.Keys.Contains("M_H22_0001") = False Then
@@ -453,8 +453,8 @@ Partial Public Class frmAnalysisProgram
                 End If
             Next
             For ii As Integer = 1 To 4
-                .GetCellFromTag(Nothing, "M_I1_0001_p_a" & ii).Value = SavedDrgListRecord.PressureUlcerCounts(ii)
-                .GetCellFromTag(Nothing, "M_I1_0001_p_b" & ii).Value = SavedDrgListRecord.VascularUlcerCounts(ii)
+                .GetCellFromTag(Nothing, "M_I1_0001_p_a" & ii).Value = PrevMonthRecord.PressureUlcerCounts(ii)
+                .GetCellFromTag(Nothing, "M_I1_0001_p_b" & ii).Value = PrevMonthRecord.VascularUlcerCounts(ii)
                 .GetCellFromTag(Nothing, "M_I1_0001_a" & ii).Value = DrgListRecord.PressureUlcerCounts(ii)
                 .GetCellFromTag(Nothing, "M_I1_0001_b" & ii).Value = DrgListRecord.VascularUlcerCounts(ii)
             Next
@@ -463,14 +463,14 @@ Partial Public Class frmAnalysisProgram
             ' unrounded.
             If DrgListRecord.BodyWeight > 0 Then
                 .GetCellFromTag(Nothing, "M_H22_0001_현재몸무게").Value = DrgListRecord.BodyWeight & "Kg"
-                If LoadedDrgListRecord.BodyWeight > 0 Then
-                    .GetCellFromTag(Nothing, "M_H22_0001_6개월전몸무게").Value = LoadedDrgListRecord.BodyWeight & "Kg"
-                    .GetCellFromTag(Nothing, "M_H22_0001_6개월전감소비율").Value = (LoadedDrgListRecord.BodyWeight - DrgListRecord.BodyWeight) / LoadedDrgListRecord.BodyWeight * 100 & "%"
+                If SixMonthsAgoRecord.BodyWeight > 0 Then
+                    .GetCellFromTag(Nothing, "M_H22_0001_6개월전몸무게").Value = SixMonthsAgoRecord.BodyWeight & "Kg"
+                    .GetCellFromTag(Nothing, "M_H22_0001_6개월전감소비율").Value = (SixMonthsAgoRecord.BodyWeight - DrgListRecord.BodyWeight) / SixMonthsAgoRecord.BodyWeight * 100 & "%"
                 End If
 
-                If SavedDrgListRecord.BodyWeight > 0 Then
-                    .GetCellFromTag(Nothing, "M_H22_0001_전월몸무게").Value = SavedDrgListRecord.BodyWeight & "Kg"
-                    .GetCellFromTag(Nothing, "M_H22_0001_전월감소비율").Value = (SavedDrgListRecord.BodyWeight - DrgListRecord.BodyWeight) / SavedDrgListRecord.BodyWeight * 100 & "%"
+                If PrevMonthRecord.BodyWeight > 0 Then
+                    .GetCellFromTag(Nothing, "M_H22_0001_전월몸무게").Value = PrevMonthRecord.BodyWeight & "Kg"
+                    .GetCellFromTag(Nothing, "M_H22_0001_전월감소비율").Value = (PrevMonthRecord.BodyWeight - DrgListRecord.BodyWeight) / PrevMonthRecord.BodyWeight * 100 & "%"
                 End If
             End If
 

@@ -35,7 +35,7 @@ Partial Public Class frmAnalysisProgram
     Friend DrgListRecord As Structures.emrLtcDrgListRecord
 
     Dim DicCode As Dictionary(Of String, String)
-    Private SavedDrgListRecord As Structures.emrLtcDrgListRecord
-    Private LoadedDrgListRecord As Structures.emrLtcDrgListRecord
+    Private PrevMonthRecord As Structures.emrLtcDrgListRecord
+    Private SixMonthsAgoRecord As Structures.emrLtcDrgListRecord
 End Class
 End Namespace
