@@ -253,11 +253,11 @@ Partial Public Class user평가표정보조회
                     If Not modCommon.Msg("`정맥주사에 의한 투약` 항목에 체크하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = DialogResult.Yes Then Exit Select
 
                     _controls.ChecklistK1ItemA.Checked = True
-                    Dim fii As Double = Val(.Cells(0, 1).Tag)
+                    Dim ivDays As Double = Val(.Cells(0, 1).Tag)
                     ' This input may be absent, so only the checkbox is set in that case.
                     If _controls.iiK1a_1 IsNot Nothing Then
                         ' CInt rounds halves to even, so 2.5 becomes 2.
-                        _controls.iiK1a_1.Value = CInt(fii)
+                        _controls.iiK1a_1.Value = CInt(ivDays)
                     End If
 
                 Case "전문재활치료"
@@ -270,12 +270,12 @@ Partial Public Class user평가표정보조회
                     _controls.iiE4_b.Value = CInt(Val(.Cells(0, 0).Tag))
 
                 Case "유치도뇨관삽입기간"
-                    ' Cell (0,1) carries the catheter record list and cell (0,0) carries the row
-                    ' offset passed along with it.
-                    Dim pOBJ As List(Of catheterListRecord) = .Cells(0, 1).Tag
-                    Dim nRowOffset As Integer = Val(.Cells(0, 0).Tag)
+                    ' Cell (0,1) carries the catheter record list and cell (0,0) carries the days
+                    ' counted after the tenth period.
+                    Dim catheters As List(Of catheterListRecord) = .Cells(0, 1).Tag
+                    Dim otherDays As Integer = Val(.Cells(0, 0).Tag)
 
-                    Call 유치도뇨관삽입기간_Setting(pOBJ, nRowOffset)
+                    Call 유치도뇨관삽입기간_Setting(catheters, otherDays)
 
             End Select
 

@@ -72,10 +72,10 @@ Partial Public Class user평가표정보조회
             .RowCount = res.Count
 
             For Each ds In res
-                Dim lll = ds.Group.ToList
-                Dim gubun As String = lll.Find(Function(x) x.gubun <> "")?.gubun
-                Dim s_time As String = lll.Find(Function(x) x.time <> "")?.time
-                Dim e_ymd As String = lll.Find(Function(x) x.eYmd <> "")?.eYmd
+                Dim groupRows = ds.Group.ToList
+                Dim gubun As String = groupRows.Find(Function(x) x.gubun <> "")?.gubun
+                Dim s_time As String = groupRows.Find(Function(x) x.time <> "")?.time
+                Dim e_ymd As String = groupRows.Find(Function(x) x.eYmd <> "")?.eYmd
 
                 .Cells(ct, .Columns("측정일자").Index).Tag = ds.ymd
                 .Cells(ct, .Columns("결과").Index).Value = ds.score

@@ -71,21 +71,21 @@ Partial Public Class user평가표정보조회
                 ' current-weight column then shows 미입력.
                 Dim currentWeight As Double = If(IsNumeric(strWeight), CDbl(strWeight), 0)
                 For Each DR As DataRow In DT.Rows
-                    Dim WT = ldlReadFromRs(DR)
+                    Dim ldlR = ldlReadFromRs(DR)
                     Dim changeWt As Single
                     Dim rowCell As Cell
                     Dim rowCell2 As Cell
                     ' Change is measured against the queried weight: queried 60 and current 57
                     ' give (60-57)/60*100 = 5, so changeWt is -5 and the row shows red with ↓.
-                    Dim weightLoss = If(currentWeight = 0, 0, (WT.BodyWeight - currentWeight) / WT.BodyWeight * 100)
+                    Dim weightLoss = If(currentWeight = 0, 0, (ldlR.BodyWeight - currentWeight) / ldlR.BodyWeight * 100)
 
                     weightLoss = RoundD(weightLoss, 2)
                     changeWt = -(weightLoss)
 
                     rowIdx += 1
 
-                    .Cells(rowIdx, .Columns("조회시작일자").Index).Value = sFormat(WT.Startymd, "0000-00-00")
-                    .Cells(rowIdx, .Columns("조회체중").Index).Value = WT.BodyWeight
+                    .Cells(rowIdx, .Columns("조회시작일자").Index).Value = sFormat(ldlR.Startymd, "0000-00-00")
+                    .Cells(rowIdx, .Columns("조회체중").Index).Value = ldlR.BodyWeight
                     .Cells(rowIdx, .Columns("현재체중").Index).Value = If(currentWeight = 0, "미입력", CObj(currentWeight))
                     .Cells(rowIdx, .Columns("체중변경률").Index).Value = changeWt
 

@@ -11,7 +11,7 @@ Partial Public Class user평가표정보조회
         Dim sheetView As FarPoint.Win.Spread.SheetView = sprInfo.Sheets("영양섭취방법")
         sheetView.ColumnHeader.Visible = False
 
-        Dim daysOver10 As New List(Of String)
+        Dim tubeFeedDays As New List(Of String)
         Dim ioRec As New 영양관리
         ' Clears old rows. Row 0 then takes the header captions, because the real column header is
         ' hidden.
@@ -34,61 +34,61 @@ Partial Public Class user평가표정보조회
             Dim avgSumKcal = 0.0 : Dim sum_kcal = 0.0
             sheetView.RowCount = ioSheets.Count + 1
             For i = 0 To ioSheets.Count - 1
-                Dim sheet = ioSheets.Item(i)
-                If sheet.In_fluid > 0 Then
+                Dim ioRow = ioSheets.Item(i)
+                If ioRow.In_fluid > 0 Then
                     ioRec.FluidExists = True
                 End If
                 ' Kinds O and N never mark a day. Any other kind with diet or etc kcal marks its
                 ' date. Repeated dates are merged by Distinct below.
-                Select Case UCase(sheet.In_index)
+                Select Case UCase(ioRow.In_index)
                     Case "O", "N"
                         ' 영양제주입이 null이면 카운트하지않는다
                     Case Else
-                        If sheet.In_dietcal > 0 Or sheet.In_etccal > 0 Then
-                            daysOver10.Add(sheet.Ymd)
+                        If ioRow.In_dietcal > 0 Or ioRow.In_etccal > 0 Then
+                            tubeFeedDays.Add(ioRow.Ymd)
                         End If
                 End Select
 
                 rIdx += 1
                 ' Shift, time and nurse are shown again on a new day. Within a day, a repeated
                 ' value is left blank.
-                If befDay <> sheet.Ymd Then
+                If befDay <> ioRow.Ymd Then
                     befShift = "" : befTime = "" : befNurse = ""
-                    sheetView.Cells(rIdx, sheetView.Columns("일자").Index).Value = Format(Val(sheet.Ymd), "0000-00-00")
+                    sheetView.Cells(rIdx, sheetView.Columns("일자").Index).Value = Format(Val(ioRow.Ymd), "0000-00-00")
                 End If
-                If befShift <> sheet.Shift Then sheetView.Cells(rIdx, sheetView.Columns("구분").Index).Value = sheet.Shift
+                If befShift <> ioRow.Shift Then sheetView.Cells(rIdx, sheetView.Columns("구분").Index).Value = ioRow.Shift
                 ' Time is read as HHMM, so 0930 shows as 09:30.
-                If befTime <> sheet.Time Then sheetView.Cells(rIdx, sheetView.Columns("시간").Index).Value = Microsoft.VisualBasic.Left(sheet.Time, 2) & ":" & Mid(sheet.Time, 3, 2)
-                If befNurse <> sheet.Nurse Then sheetView.Cells(rIdx, sheetView.Columns("간호사").Index).Value = sheet.Nurse
-                sheetView.Cells(rIdx, sheetView.Columns("종류").Index).Value = sheet.In_index
-                sheetView.Cells(rIdx, sheetView.Columns("Water").Index).Value = sheet.In_water
-                Dim c1 = CellX(sheetView, rIdx, "Diet.cc") : c1.Value = sheet.In_dietcc
-                sheetView.Cells(rIdx, sheetView.Columns("Diet.kcal").Index).Value = sheet.In_dietcal
-                sheetView.Cells(rIdx, sheetView.Columns("Etc.cc").Index).Value = sheet.In_etccc
-                sheetView.Cells(rIdx, sheetView.Columns("Etc.kcal").Index).Value = sheet.In_etccal
-                sheetView.Cells(rIdx, sheetView.Columns("Fluid.cc").Index).Value = sheet.In_fluidcc
-                sheetView.Cells(rIdx, sheetView.Columns("Fluid.kcal").Index).Value = sheet.In_fluid
-                befDay = sheet.Ymd : befShift = sheet.Shift : befTime = sheet.Time : befNurse = sheet.Nurse
+                If befTime <> ioRow.Time Then sheetView.Cells(rIdx, sheetView.Columns("시간").Index).Value = Microsoft.VisualBasic.Left(ioRow.Time, 2) & ":" & Mid(ioRow.Time, 3, 2)
+                If befNurse <> ioRow.Nurse Then sheetView.Cells(rIdx, sheetView.Columns("간호사").Index).Value = ioRow.Nurse
+                sheetView.Cells(rIdx, sheetView.Columns("종류").Index).Value = ioRow.In_index
+                sheetView.Cells(rIdx, sheetView.Columns("Water").Index).Value = ioRow.In_water
+                Dim c1 = CellX(sheetView, rIdx, "Diet.cc") : c1.Value = ioRow.In_dietcc
+                sheetView.Cells(rIdx, sheetView.Columns("Diet.kcal").Index).Value = ioRow.In_dietcal
+                sheetView.Cells(rIdx, sheetView.Columns("Etc.cc").Index).Value = ioRow.In_etccc
+                sheetView.Cells(rIdx, sheetView.Columns("Etc.kcal").Index).Value = ioRow.In_etccal
+                sheetView.Cells(rIdx, sheetView.Columns("Fluid.cc").Index).Value = ioRow.In_fluidcc
+                sheetView.Cells(rIdx, sheetView.Columns("Fluid.kcal").Index).Value = ioRow.In_fluid
+                befDay = ioRow.Ymd : befShift = ioRow.Shift : befTime = ioRow.Time : befNurse = ioRow.Nurse
 
                 ' Only kinds L, G, P, F and J add water (plus Etc.cc and Diet.cc when those
                 ' columns are enabled) and diet and etc kcal to the numerator. Fluid is added for
                 ' every kind.
-                Select Case UCase(sheet.In_index)
+                Select Case UCase(ioRow.In_index)
                     Case "L", "G", "P", "F", "J"
-                        sum_cc += sheet.In_water
-                        If chkEtcCc.Checked Then sum_cc += sheet.In_etccc
+                        sum_cc += ioRow.In_water
+                        If chkEtcCc.Checked Then sum_cc += ioRow.In_etccc
                         If BaseListData.병동.Dietcc추가 = True Then
-                            sum_cc += sheet.In_dietcc
+                            sum_cc += ioRow.In_dietcc
                         End If
-                        sum_kcal += (sheet.In_dietcal + sheet.In_etccal)
+                        sum_kcal += (ioRow.In_dietcal + ioRow.In_etccal)
                 End Select
 
-                sum_cc += sheet.In_fluidcc
-                sum_kcal += sheet.In_fluid
+                sum_cc += ioRow.In_fluidcc
+                sum_kcal += ioRow.In_fluid
 
                 ' The denominator takes diet, etc and fluid kcal from every kind, including O and
                 ' N.
-                avgSumKcal += sheet.In_dietcal + sheet.In_etccal + sheet.In_fluid
+                avgSumKcal += ioRow.In_dietcal + ioRow.In_etccal + ioRow.In_fluid
 
                 ' Each day adds one ratio to avgSumPercent: the kcal of the counted kinds over the
                 ' kcal of all kinds. The day closes at the last row or when the next row's Ymd
@@ -100,7 +100,7 @@ Partial Public Class user평가표정보조회
                     End If
 
                     sum_kcal = 0.0 : avgSumKcal = 0.0
-                ElseIf sheet.Ymd <> ioSheets.Item(i + 1).Ymd Then
+                ElseIf ioRow.Ymd <> ioSheets.Item(i + 1).Ymd Then
                     If avgSumKcal <> 0.0 Then
                         avgSumPercent += (sum_kcal / avgSumKcal)
                     End If
@@ -110,8 +110,8 @@ Partial Public Class user평가표정보조회
             Next
         End If
 
-        ioRec.LTubeExists = daysOver10.Count > 0
-        ioRec.LTubeDayCount = daysOver10.Distinct.Count
+        ioRec.LTubeExists = tubeFeedDays.Count > 0
+        ioRec.LTubeDayCount = tubeFeedDays.Distinct.Count
         ' The divisor is always 6, whatever the number of days found. Six days at a ratio of 0.9
         ' give 5.4 / 6 * 100 = 90%.
         ioRec.KCal6DayAveragePercent = Math.Round(((avgSumPercent / 6) * 100), 2)
@@ -352,8 +352,8 @@ Partial Public Class user평가표정보조회
         If myTab.Rows.Count > 0 Then
             Dim rIdx As Integer = -1
             Dim sjRec As New catheterListRecord
-            Dim jsjCnt = 0 : Dim tmpCnt = 0
-            Dim tmpRecs As New List(Of catheterListRecord)
+            Dim jsjCnt = 0 : Dim overTenDays = 0
+            Dim firstTenRecs As New List(Of catheterListRecord)
 
 
             sheetView.RowCount = myTab.Rows.Count
@@ -388,19 +388,19 @@ Partial Public Class user평가표정보조회
                         ' Eymd is reshaped to 0000-00-00 text so that DateAdd can parse it.
                         sjRec.remYmd = Format(DateAdd("d", -1, Format(Val(Eymd), "0000-00-00")), "yyyyMMdd")
                     End If
-                    tmpCnt += modLtcDRG.insDayCalculate(sjRec.insYmd, sjRec.remYmd, False)
+                    overTenDays += modLtcDRG.insDayCalculate(sjRec.insYmd, sjRec.remYmd, False)
                 Else
-                    tmpRecs.Add(sjRec)
+                    firstTenRecs.Add(sjRec)
                 End If
             Next
             sheetView.AddRows(0, 1)
             ' The Tag holds the day count after the tenth period.
-            sheetView.Cells(0, 0).Tag = tmpCnt
+            sheetView.Cells(0, 0).Tag = overTenDays
 
             sheetView.Cells(0, 0).Value = "10회이후 일수:"
-            sheetView.Cells(0, 1).Value = tmpCnt & "일"
+            sheetView.Cells(0, 1).Value = overTenDays & "일"
             ' The Tag holds the records of the first ten periods.
-            sheetView.Cells(0, 1).Tag = tmpRecs
+            sheetView.Cells(0, 1).Tag = firstTenRecs
             sheetView.Cells(0, 0, 0, 1).Font = New Font(sheetView.FpSpread.Font, FontStyle.Bold)
             sheetView.Cells(0, 0, 0, 1).ForeColor = Color.Blue
         End If

@@ -302,8 +302,8 @@ Partial Public Class user평가표정보조회
         Dim lstNutrition As List(Of NsIoSheetModel) = NsIoSheetRepository.GetList영양섭취(ADKey.Chart, symd, eymd)
         Dim shYoungyang As SheetView = sprInfo.Sheets("영양실시")
         ' Any positive fluid volume marks intravenous nutrition for that record.
-        Dim fnCheck33 As Func(Of Double, Boolean) = Function(inFluid As Double) inFluid > 0
-        Dim fnCheck34 As Func(Of NsIoSheetModel, Boolean) = Function(io As NsIoSheetModel)
+        Dim hasFluid As Func(Of Double, Boolean) = Function(inFluid As Double) inFluid > 0
+        Dim hasTubeFeeding As Func(Of NsIoSheetModel, Boolean) = Function(io As NsIoSheetModel)
                                                                 ' Records indexed "O" or "N" (either case) never
                                                                 ' count as tube feeding. Otherwise, diet or other
                                                                 ' calories above zero count.
@@ -321,21 +321,21 @@ Partial Public Class user평가표정보조회
         ' The sheet has already been cleared, so an empty list returns False and leaves no rows.
         If lstNutrition.Count = 0 Then Return False
 
-        Dim ltcCnt As New 영양관리
+        Dim summary As New 영양관리
         ' A HashSet counts a day once, however many tube-feeding records it has.
-        Dim lstNs As New HashSet(Of String)
+        Dim tubeFeedDays As New HashSet(Of String)
 
         For Each item As NsIoSheetModel In lstNutrition
-            Dim isExistFluid As Boolean = fnCheck33(item.In_fluid)
-            Dim isExistNgTube As Boolean = fnCheck34(item)
+            Dim isExistFluid As Boolean = hasFluid(item.In_fluid)
+            Dim isExistNgTube As Boolean = hasTubeFeeding(item)
 
             If isExistFluid Then
-                ltcCnt.FluidExists = True
+                summary.FluidExists = True
             End If
 
             If isExistNgTube Then
-                lstNs.Add(item.Ymd)
-                ltcCnt.LTubeExists = True
+                tubeFeedDays.Add(item.Ymd)
+                summary.LTubeExists = True
             End If
 
             CellX(shYoungyang, r, "일자").Value = item.Ymd
@@ -344,10 +344,10 @@ Partial Public Class user평가표정보조회
             r += 1
         Next
 
-        ltcCnt.LTubeDayCount = lstNs.Count
+        summary.LTubeDayCount = tubeFeedDays.Count
 
         ' The summary is stored in the Tag of cell (0, 0) for callers to read.
-        shYoungyang.Cells(0, 0).Tag = ltcCnt
+        shYoungyang.Cells(0, 0).Tag = summary
 
         Return True
     End Function
