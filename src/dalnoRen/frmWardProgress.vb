@@ -33,8 +33,8 @@ Public Class frmWardProgress
         Dim ymd As String
         Dim Dept As String
         Dim uSer As String
-        Dim Riqx As String
-        Dim Docn As String
+        Dim writerName As String
+        Dim writeTime As String
 
         With Me.sprProgress.Sheets(0)
             .RowCount = 0
@@ -70,20 +70,20 @@ Public Class frmWardProgress
 
                     ' The first four characters of prog_time hold the time. When they are blank,
                     ' characters 9 to 12 of prog_indate are used instead.
-                    Docn = Microsoft.VisualBasic.Left(Trim$(myRow.Item("prog_time") & ""), 4)
-                    If Trim(Docn) = "" Then
-                        Docn = Mid(Trim$(myRow.Item("prog_indate") & ""), 9, 4)
+                    writeTime = Microsoft.VisualBasic.Left(Trim$(myRow.Item("prog_time") & ""), 4)
+                    If Trim(writeTime) = "" Then
+                        writeTime = Mid(Trim$(myRow.Item("prog_indate") & ""), 9, 4)
                     End If
 
                     ' Fall back to the attending doctor for that department and day when no author
                     ' name is found.
                     If uSer <> "" Then
-                        Riqx = userNameSeek(uSer)
-                        If Trim(Riqx) = "" Then
-                            Riqx = doctorNameSeek(Dept, ymd)
+                        writerName = userNameSeek(uSer)
+                        If Trim(writerName) = "" Then
+                            writerName = doctorNameSeek(Dept, ymd)
                         End If
                     Else
-                        Riqx = doctorNameSeek(Dept, ymd)
+                        writerName = doctorNameSeek(Dept, ymd)
                     End If
 
                     ' Rows arrive newest date first, so only the first row of each date (lowest
@@ -92,13 +92,13 @@ Public Class frmWardProgress
                     If predate <> ymd Then
                         ' Digits are padded and split by Format, e.g. 12345678 becomes
                         ' "1234-56-78" and "930" becomes "09:30".
-                        .Cells(i, .Columns("작성일자").Index).Value = Format(Val(ymd), "0000-00-00") & " " & Format(Val(Docn), "00:00")
+                        .Cells(i, .Columns("작성일자").Index).Value = Format(Val(ymd), "0000-00-00") & " " & Format(Val(writeTime), "00:00")
                         predate = ymd
                     End If
 
                     ' Rich text is shown when present. Plain progress text is the fallback.
                     .Cells(i, .Columns("경과기록").Index).Value = IIf(Trim$(myRow.Item("prog_rtf") & "") = "", Trim$(myRow.Item("prog_progress") & ""), Trim$(myRow.Item("prog_rtf") & ""))
-                    .Cells(i, .Columns("작성자").Index).Value = Riqx
+                    .Cells(i, .Columns("작성자").Index).Value = writerName
                     .Cells(i, .Columns("일자").Index).Value = Format(Val(ymd), "0000-00-00")
                     .Cells(i, .Columns("Auto").Index).Value = myRow.Item("prog_auto")
                     .Cells(i, .Columns("dup").Index).Value = myRow.Item("prog_dup")
