@@ -154,7 +154,7 @@ Partial Public Class frmAnalysisProgramList
         End If
         Dim ym As String = Format(dtiYm.Value, "yyyyMM")
         Dim ver As String = GetVersionFromYm(ym)
-        Dim b6 = If(ver >= "091", "ldl_h3_b1", "ldl_h3_b")
+        Dim tubeFeedingColumn = If(ver >= "091", "ldl_h3_b1", "ldl_h3_b")
 
         Dim strSQL = " SELECT *, " & Decryptsql("ldl_jumin", "ldljumin")
         ' BscodeJinchal is the latest room record of the same admission dated on or before the
@@ -180,10 +180,10 @@ Partial Public Class frmAnalysisProgramList
             Case "발열 환자 리스트"
                 strSQL &= " AND ldl_g1_a = 1 "
             Case "정맥/경관 영양 환자 리스트"
-                strSQL &= $" AND (ldl_h3_a = 1 OR {b6} = 1)"
+                strSQL &= $" AND (ldl_h3_a = 1 OR {tubeFeedingColumn} = 1)"
             Case "혼수인 환자의 정맥/경관 영양 리스트"
                 strSQL &= " AND ldl_b1 = 1 "
-                strSQL &= $" AND (ldl_h3_a = 1 OR {b6} = 1)"
+                strSQL &= $" AND (ldl_h3_a = 1 OR {tubeFeedingColumn} = 1)"
             Case "소변 조절 가능 하나 배뇨 훈련 시행 중인 환자 리스트"
                 strSQL &= " AND ldl_e2 = 0 "
                 strSQL &= " AND ldl_e3_b = 1"
@@ -234,9 +234,9 @@ Partial Public Class frmAnalysisProgramList
                     Add_CheckString(record.HealthProblemFlags(3) = 1, .Cells(contentRowIdx, .Columns("구토").Index))
                     Add_CheckString(record.WeightLossCode = 1, .Cells(contentRowIdx, .Columns("체중감소").Index))
 
-                    Dim b6Bool As Boolean = If(ver >= "091", record.TubeFeedingDoneCode = 1, record.TubeFeedingCode = 1)
+                    Dim tubeFeeding As Boolean = If(ver >= "091", record.TubeFeedingDoneCode = 1, record.TubeFeedingCode = 1)
                     Add_CheckString(record.ParenteralNutritionCode = 1, .Cells(contentRowIdx, .Columns("정맥영양").Index))
-                    Add_CheckString(b6Bool, .Cells(contentRowIdx, .Columns("경관영양").Index))
+                    Add_CheckString(tubeFeeding, .Cells(contentRowIdx, .Columns("경관영양").Index))
                     Add_CheckString(record.ContinenceAidFlags(2) = 1, .Cells(contentRowIdx, .Columns("방광 훈련").Index))
 
                     ' Code 1 means pain that is not daily, and any higher code means daily pain.
