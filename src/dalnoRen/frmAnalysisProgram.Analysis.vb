@@ -318,19 +318,19 @@ Partial Public Class frmAnalysisProgram
         ' A record with an empty Chart is treated as no earlier assessment, and the one-month
         ' checks are skipped.
         If PrevMonthRecord.Chart <> "" Then
-            Dim bI1_Enable As Boolean = False
-            Dim bI1_Enable_1 As Boolean = False
+            Dim hasUlcerNow As Boolean = False
+            Dim hadUlcerLastMonth As Boolean = False
             For ii As Integer = 1 To 4
                 ' M_I1_0001 is raised when any of items 1 to 4 was nonzero last month and all are
                 ' zero now.
                 If DrgListRecord.PressureUlcerCounts(ii) > 0 Or DrgListRecord.VascularUlcerCounts(ii) > 0 Then
-                    bI1_Enable = True
+                    hasUlcerNow = True
                 End If
                 If PrevMonthRecord.PressureUlcerCounts(ii) > 0 Or PrevMonthRecord.VascularUlcerCounts(ii) > 0 Then
-                    bI1_Enable_1 = True
+                    hadUlcerLastMonth = True
                 End If
             Next
-            If (bI1_Enable_1 = True And bI1_Enable = False) Then
+            If (hadUlcerLastMonth = True And hasUlcerNow = False) Then
                 If ExceptList.Contains("M_I1_0001") = False Then
                     DicCode.Add("M_I1_0001", "선택")
                 End If
@@ -390,14 +390,14 @@ Partial Public Class frmAnalysisProgram
     End Function
     '차트번호/기간/차수 동일. 입원일자 동일. 퇴원일자 틀리다. 다른 데이터 정보를 취득해온다
     Private Function Get_DrgData_prevMonth(PrevMonth As Integer) As Structures.emrLtcDrgListRecord
-        Dim TMP As Structures.emrLtcDrgListRecord
-        TMP = New Structures.emrLtcDrgListRecord
-        Call TMP.init()
+        Dim record As Structures.emrLtcDrgListRecord
+        record = New Structures.emrLtcDrgListRecord
+        Call record.init()
         ' An eight-digit yyyymmdd value becomes yyyy-mm-dd. If that is not a valid date, the empty
         ' initialized record is returned.
         Dim STR As String = Format(Val(DrgListRecord.Startymd), "0000-00-00")
         If IsDate(STR) = False Then
-            Return TMP
+            Return record
         End If
         '시작일자
         Dim SYMD As Date = CDate(STR).AddMonths(-PrevMonth)
@@ -413,33 +413,33 @@ Partial Public Class frmAnalysisProgram
         SQL &= " ORDER BY ldl_startymd DESC "
         Dim dt As DataTable = modCommon.My_SELECT(modCommon.myCon, SQL, modCommon.WSREC.DBDir)
         If dt.Rows.Count > 0 Then
-            TMP = ldlReadFromRs(dt.Rows.Item(0))
+            record = ldlReadFromRs(dt.Rows.Item(0))
         End If
         dt.Dispose()
         dt = Nothing
-        Return TMP
+        Return record
 
     End Function
     Private Sub sprDisplay()
         ' Clears values from an earlier run before the new ones are written.
         CLEAR()
-        Dim fstDate As Action(Of String, String) = Sub(CellTag As String, Value As String)
+        Dim SetTagValue As Action(Of String, String) = Sub(CellTag As String, Value As String)
                                                        ' GetCellFromTag returns Nothing for an unknown tag,
                                                        ' and setting Value on it would throw.
                                                        Spread.Sheets(0).GetCellFromTag(Nothing, CellTag).Value = Value
                                                    End Sub
-        fstDate("차트번호", DrgListRecord.Chart)
-        fstDate("수진자명", DrgListRecord.Suname)
-        fstDate("성/나이", DrgListRecord.Sex & "/" & Val(DrgListRecord.Nai))
-        fstDate("작성일자", Format(Val(DrgListRecord.Ymd), "0000-00-00"))
-        fstDate("입원일자", Format(Val(DrgListRecord.Ibymd), "0000-00-00"))
-        fstDate("시작일자", Format(Val(DrgListRecord.Startymd), "0000-00-00"))
+        SetTagValue("차트번호", DrgListRecord.Chart)
+        SetTagValue("수진자명", DrgListRecord.Suname)
+        SetTagValue("성/나이", DrgListRecord.Sex & "/" & Val(DrgListRecord.Nai))
+        SetTagValue("작성일자", Format(Val(DrgListRecord.Ymd), "0000-00-00"))
+        SetTagValue("입원일자", Format(Val(DrgListRecord.Ibymd), "0000-00-00"))
+        SetTagValue("시작일자", Format(Val(DrgListRecord.Startymd), "0000-00-00"))
         If DrgListRecord.Byungsil <> "" Then
             ' The ward/room/bed text is split 3/4/2 characters. For example, "ABC1234XY" becomes
             ' "ABC/1234/XY".
-            fstDate("병동", Strings.Left(DrgListRecord.Byungsil, 3) & "/" & Mid(DrgListRecord.Byungsil, 4, 4) & "/" & Mid(DrgListRecord.Byungsil, 8, 2))
+            SetTagValue("병동", Strings.Left(DrgListRecord.Byungsil, 3) & "/" & Mid(DrgListRecord.Byungsil, 4, 4) & "/" & Mid(DrgListRecord.Byungsil, 8, 2))
         End If
-        fstDate("ADL점수", DrgListRecord.ADL)
+        SetTagValue("ADL점수", DrgListRecord.ADL)
 
         With Spread.Sheets(0)
             Dim cell As FarPoint.Win.Spread.Cell
@@ -474,13 +474,13 @@ Partial Public Class frmAnalysisProgram
                 End If
             End If
 
-            Dim fstArray As Action(Of String) = Sub(St As String)
-                                                    fstNursering(.GetCellFromTag(Nothing, St))
+            Dim ShowFlagged As Action(Of String) = Sub(St As String)
+                                                    ShowFlaggedSection(.GetCellFromTag(Nothing, St))
                                                 End Sub
 
             ' Each flagged code is passed on as the tag of its own worksheet cell.
             For Each key As String In DicCode.Keys
-                fstArray(key)
+                ShowFlagged(key)
             Next
         End With
 

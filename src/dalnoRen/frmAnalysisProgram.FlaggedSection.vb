@@ -7,7 +7,7 @@ Partial Public Class frmAnalysisProgram
     ' Shows the section of a flagged code (its rows S_code..E_code; the ADL codes also the ADL grid
     ' S_D..E_D) and opens its answer cells (예/아니오, check boxes, this month's I-1 values). The
     ' number cells and the 칼로리/수분량 answers stay locked until spr_ButtonClicked opens them.
-    Private Sub fstNursering(cell As FarPoint.Win.Spread.Cell)
+    Private Sub ShowFlaggedSection(cell As FarPoint.Win.Spread.Cell)
         If cell Is Nothing Then Exit Sub
         Dim code As String = Trim(cell.Tag & "")
         Dim sections As New List(Of String) From {code}

@@ -58,14 +58,14 @@ Partial Public Class frmAnalysisProgram
                             If Me.DrgListRecord.Version = "090" Then
                                 .TubeFeedingCode = 1
                             Else
-                                Dim GatherNo As FarPoint.Win.Spread.Cell = sView.GetCellFromTag(Nothing, "B1_0003_경관영양일수")
+                                Dim daysCell As FarPoint.Win.Spread.Cell = sView.GetCellFromTag(Nothing, "B1_0003_경관영양일수")
                                 .TubeFeedingDoneCode = 1
                                 ' Val turns a blank or non-numeric cell into 0, so an empty day
                                 ' count fails the check below instead of throwing.
-                                .TubeFeedingDays = CInt(Val(GatherNo.Value))
+                                .TubeFeedingDays = CInt(Val(daysCell.Value))
 
                                 If .TubeFeedingDays <= 0 Then
-                                    ShowCellError(GatherNo, "경관영양일수를 입력하세요.!!")
+                                    ShowCellError(daysCell, "경관영양일수를 입력하세요.!!")
                                     ' Leaving here skips every key not yet enumerated and the
                                     ' analysis, but fields already written to DrgListRecord in
                                     ' this loop stay changed. The screen stays open for
@@ -117,14 +117,14 @@ Partial Public Class frmAnalysisProgram
                             If Me.DrgListRecord.Version = "090" Then
                                 .VoidingDiaryCode090 = 1
                             Else
-                                Dim GatherNo As FarPoint.Win.Spread.Cell = sView.GetCellFromTag(Nothing, "E3_0002_배뇨일지작성일수")
+                                Dim daysCell As FarPoint.Win.Spread.Cell = sView.GetCellFromTag(Nothing, "E3_0002_배뇨일지작성일수")
                                 .VoidingDiaryCode = 1
                                 ' Unlike the tube-feeding count, this converts without Val. A
                                 ' cleared cell (Nothing) becomes 0 and fails the check below.
-                                .VoidingDiaryDays = CInt(GatherNo.Value)
+                                .VoidingDiaryDays = CInt(daysCell.Value)
 
                                 If .VoidingDiaryDays <= 0 Then
-                                    ShowCellError(GatherNo, "배뇨일지 작성일수를 입력하세요.!!")
+                                    ShowCellError(daysCell, "배뇨일지 작성일수를 입력하세요.!!")
                                     Exit Sub
                                 End If
                             End If
@@ -282,16 +282,16 @@ Partial Public Class frmAnalysisProgram
             ' re-evaluates that section's dependent cells.
             Case sView.Rows("S_B1_0003").Index To sView.Rows("E_B1_0003").Index
                 '//영양
-                Dim YK As Boolean = (sView.GetCellFromTag(Nothing, "B1_0003_정맥영양").Text = "예")
-                Dim KV As Boolean = (sView.GetCellFromTag(Nothing, "B1_0003_경관영양").Text = "예")
-                If YK Or KV Then
+                Dim parenteral As Boolean = (sView.GetCellFromTag(Nothing, "B1_0003_정맥영양").Text = "예")
+                Dim tubeFeeding As Boolean = (sView.GetCellFromTag(Nothing, "B1_0003_경관영양").Text = "예")
+                If parenteral Or tubeFeeding Then
                     sView.GetCellFromTag(Nothing, "B1_0003_칼로리").Locked = False
                     sView.GetCellFromTag(Nothing, "B1_0003_수분량").Locked = False
 
                 Else
                     ' With neither feeding route chosen, calorie and water are zeroed and locked,
                     ' so stale amounts are not coded later.
-                    If YK = False And KV = False Then
+                    If parenteral = False And tubeFeeding = False Then
                         sView.GetCellFromTag(Nothing, "B1_0003_칼로리").Value = CType(0, Object)
                         sView.GetCellFromTag(Nothing, "B1_0003_칼로리").Locked = True
                         sView.GetCellFromTag(Nothing, "B1_0003_수분량").Value = CType(0, Object)
@@ -300,19 +300,19 @@ Partial Public Class frmAnalysisProgram
 
                     End If
                 End If
-                Dim GatherNo As FarPoint.Win.Spread.Cell = sView.GetCellFromTag(Nothing, "B1_0003_경관영양일수")
-                GatherNo.Locked = Not KV
+                Dim daysCell As FarPoint.Win.Spread.Cell = sView.GetCellFromTag(Nothing, "B1_0003_경관영양일수")
+                daysCell.Locked = Not tubeFeeding
                 ' The day count is editable only while tube feeding is 예, and it is emptied
                 ' otherwise.
-                If KV = False Then GatherNo.Value = Nothing
+                If tubeFeeding = False Then daysCell.Value = Nothing
 
 
             Case sView.Rows("S_E3_0002").Index To sView.Rows("E_E3_0002").Index
                 '//유치도뇨
-                Dim sea As Boolean = (sView.GetCellFromTag(Nothing, "E3_0002_배뇨일지작성여부").Text = "예")
-                Dim GatherNo As FarPoint.Win.Spread.Cell = sView.GetCellFromTag(Nothing, "E3_0002_배뇨일지작성일수")
-                GatherNo.Locked = Not sea
-                If sea = False Then GatherNo.Value = Nothing
+                Dim diaryWritten As Boolean = (sView.GetCellFromTag(Nothing, "E3_0002_배뇨일지작성여부").Text = "예")
+                Dim daysCell As FarPoint.Win.Spread.Cell = sView.GetCellFromTag(Nothing, "E3_0002_배뇨일지작성일수")
+                daysCell.Locked = Not diaryWritten
+                If diaryWritten = False Then daysCell.Value = Nothing
 
             Case sView.Rows("S_D").Index To sView.Rows("E_D").Index
                 Call SpreadCheck("D", e.Row, e.Column)
