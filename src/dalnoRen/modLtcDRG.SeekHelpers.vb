@@ -433,10 +433,10 @@ Partial Module modLtcDRG
         Return strWard
     End Function
 
-    Friend Sub ProcStart(ByVal FileName As String, Optional ByVal Agu As String = "")
+    Friend Sub ProcStart(ByVal FileName As String, Optional ByVal Arguments As String = "")
         Dim Pro As New Process
         Pro.StartInfo.FileName = FileName
-        Pro.StartInfo.Arguments = Agu
+        Pro.StartInfo.Arguments = Arguments
         Pro.StartInfo.WindowStyle = ProcessWindowStyle.Normal
         Pro.Start()
     End Sub
@@ -601,22 +601,22 @@ Partial Module modLtcDRG
     ''' none of them does.
     ''' </summary>
     Friend Function adlCheck(ByVal D() As Integer, ByVal checkValue As Integer, Optional ByVal Equal As Boolean = False) As Boolean
-        Dim X As Boolean = True
+        Dim result As Boolean = True
         For i As Integer = 1 To 10
             If Equal Then
 
                 If D(i) = checkValue Then
-                    X = False
+                    result = False
                 End If
 
             Else
 
                 If D(i) <> checkValue Then
-                    X = False
+                    result = False
                 End If
             End If
         Next
-        Return X
+        Return result
     End Function
 End Module
 End Namespace

@@ -9,7 +9,7 @@ Module modLtcDRGSeek
 
     Friend Sub DongComboSet(cmb As DevComponents.DotNetBar.Controls.ComboBoxEx)
         Dim SQL As String = ""
-        Dim DR As DataTable = Nothing
+        Dim Dt As DataTable = Nothing
         Dim nowVal As String = ""
 
         With cmb
@@ -21,13 +21,13 @@ Module modLtcDRGSeek
             SQL = " SELECT bsb_station, bsb_stationname FROM bsbase "
             SQL = SQL & " WHERE bsb_index = '1' "
             SQL = SQL & " ORDER BY bsb_station ASC "
-            DR = My_SELECT(myCon, SQL, WSREC.DBDir)
-            If DR.Rows.Count > 0 Then
-                For Each DROW As DataRow In DR.Rows
+            Dt = My_SELECT(myCon, SQL, WSREC.DBDir)
+            If Dt.Rows.Count > 0 Then
+                For Each DROW As DataRow In Dt.Rows
                     cmb.Items.Add(Trim(DROW("bsb_station") & "") & " " & Trim(DROW("bsb_stationname") & ""))
                 Next
             End If
-            DR = Nothing
+            Dt = Nothing
         End With
     End Sub
 
@@ -74,12 +74,12 @@ Module modLtcDRGSeek
                     End With
                 Case TypeOf oCtl Is FarPoint.Win.Spread.FpSpread
                     With DirectCast(oCtl, FarPoint.Win.Spread.FpSpread)
-                        Dim TrySheet As FarPoint.Win.Spread.SheetView = .ActiveSheet
-                        For TrR As Integer = 0 To TrySheet.RowCount - 1
-                            For TrC As Integer = 0 To TrySheet.ColumnCount - 1
-                                Dim cText As String = TrySheet.Cells(TrR, TrC).Text
+                        Dim sheet As FarPoint.Win.Spread.SheetView = .ActiveSheet
+                        For row As Integer = 0 To sheet.RowCount - 1
+                            For col As Integer = 0 To sheet.ColumnCount - 1
+                                Dim cText As String = sheet.Cells(row, col).Text
                                 If IsNumeric(cText) = True Or UCase(cText) = "TRUE" Then
-                                    TrySheet.Cells(TrR, TrC).BackColor = Color.SkyBlue
+                                    sheet.Cells(row, col).BackColor = Color.SkyBlue
                                 End If
                             Next
                         Next
@@ -92,7 +92,7 @@ Module modLtcDRGSeek
 
     Friend Function LtcDrgData(Auto As Integer, Index As Integer, Ymd As String, Chart As String, Yuhyung As String, Ibymd As String, Startymd As String, Optional Version As String = "") As Structures.emrLtcDrgListRecord
         Dim SQL As String = ""
-        Dim DR As DataTable = Nothing
+        Dim Dt As DataTable = Nothing
         Dim ldlR As New Structures.emrLtcDrgListRecord
 
         ldlR.init()
@@ -113,12 +113,12 @@ Module modLtcDRGSeek
         End If
 
         SQL = SQL & " AND ldl_dc <> '1' "
-        DR = My_SELECT(myCon, SQL, WSREC.DBDir)
-        If DR.Rows.Count > 0 Then
-            ldlR = ldlReadFromRs(DR.Rows(0))
+        Dt = My_SELECT(myCon, SQL, WSREC.DBDir)
+        If Dt.Rows.Count > 0 Then
+            ldlR = ldlReadFromRs(Dt.Rows(0))
         End If
-        DR.Dispose()
-        DR = Nothing
+        Dt.Dispose()
+        Dt = Nothing
 
         LtcDrgData = ldlR
     End Function
@@ -486,18 +486,18 @@ Module modLtcDRGSeek
     Friend Sub LogSave_ltcdrglist(logGubun As String, ldlAuto As Integer, ID As String, SignAuto As String)
         Dim SQL As String = ""
         Dim fields As String = Nothing
-        Dim DR As DataTable = Nothing
+        Dim Dt As DataTable = Nothing
 
         SQL = " SELECT GROUP_CONCAT(DISTINCT COLUMN_NAME) fields FROM information_schema.COLUMNS "
         SQL = SQL & " WHERE `TABLE_SCHEMA` = '" & WSREC.DBDir & "'"
         SQL = SQL & " AND `TABLE_NAME` = 'ltcdrglist'"
 
-        DR = My_SELECT(myCon, SQL, WSREC.DBDir)
-        If DR.Rows.Count > 0 Then
-            fields = Trim(DR.Rows(0)("fields") & "")
+        Dt = My_SELECT(myCon, SQL, WSREC.DBDir)
+        If Dt.Rows.Count > 0 Then
+            fields = Trim(Dt.Rows(0)("fields") & "")
         End If
-        DR.Dispose()
-        DR = Nothing
+        Dt.Dispose()
+        Dt = Nothing
 
         SQL = "INSERT INTO ltcdrglistlog(ldl_loggubun, ldl_loguser, ldl_logcomputer, ldl_logsign, " & fields & ") "
         SQL = SQL & " SELECT '" & logGubun & "', '" & ID & "', '" _
@@ -508,7 +508,7 @@ Module modLtcDRGSeek
 
     Friend Function Get_Saup(Chart As String, Ym As String) As String
         Dim SQL As String = ""
-        Dim DR As DataTable = Nothing
+        Dim Dt As DataTable = Nothing
         Dim saup As String = ""
         SQL = " SELECT ch_saup FROM it, ich "
         SQL = SQL & " WHERE it_chart = ch_chart "
@@ -521,12 +521,12 @@ Module modLtcDRGSeek
         SQL = SQL & " AND ch_kwamok < '80' "
         SQL = SQL & " ORDER BY it_chart ASC, ch_startymd ASC "
 
-        DR = My_SELECT(myCon, SQL, WSREC.DBDir)
-        If DR.Rows.Count > 0 Then
-            saup = DR.Rows(0)("ch_saup")
+        Dt = My_SELECT(myCon, SQL, WSREC.DBDir)
+        If Dt.Rows.Count > 0 Then
+            saup = Dt.Rows(0)("ch_saup")
         End If
-        DR.Dispose()
-        DR = Nothing
+        Dt.Dispose()
+        Dt = Nothing
 
         Get_Saup = saup
     End Function
