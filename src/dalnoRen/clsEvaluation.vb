@@ -295,8 +295,8 @@ Public Class clsEvaluation
                 End If
 
                 If Val(bmi) < 25 Then
-                    Dim ms = (weight_prev - weight_now) / weight_prev * 100
-                    Dim 분자 = If(ms >= 5, "1", "0")
+                    Dim weightLossRate = (weight_prev - weight_now) / weight_prev * 100
+                    Dim 분자 = If(weightLossRate >= 5, "1", "0")
 
                     result.Rows.Add(
                         분자,
@@ -306,7 +306,7 @@ Public Class clsEvaluation
                         ymd_now, ymd_prev,
                         weightymd_now, weightymd_prev,
                         startymd_now, startymd_prev,
-                        weight_now, weight_prev, ms * -1, bmi, h22,
+                        weight_now, weight_prev, weightLossRate * -1, bmi, h22,
                         ldlR
                     )
                 End If
@@ -381,25 +381,25 @@ Public Class clsEvaluation
 
                 Dim isLinked As Boolean = True
                 If ldlR.Ibymd <> p_ldlR.Ibymd Then
-                    Dim fymd As String = Format(Val(clsIt.TeymdSeek(ldlR.Chart, p_ldlR.Ibymd)), "0000-00-00")
-                    If IsDate(fymd) Then
-                        If ldlR.Ibymd > Format(CDate(fymd).AddDays(1), "yyyyMMdd") Then isLinked = False
+                    Dim prevTeymd As String = Format(Val(clsIt.TeymdSeek(ldlR.Chart, p_ldlR.Ibymd)), "0000-00-00")
+                    If IsDate(prevTeymd) Then
+                        If ldlR.Ibymd > Format(CDate(prevTeymd).AddDays(1), "yyyyMMdd") Then isLinked = False
                     End If
                 End If
 
                 If isLinked Then
-                    Dim ohCharge As Boolean
-                    Dim preOhCharge As Boolean
+                    Dim hasUlcer As Boolean
+                    Dim prevHasUlcer As Boolean
                     Dim bunja As String
                     If Trim(Ym) >= "202407" Then
                         '2024.07월 9번지표 항목(I-1항목) d·e번 항목은 욕창소견(3, 4단계)을 제거하고 1~4단계만 적용
-                        ohCharge = ldlR.PressureUlcerCounts.Skip(2).Any(Function(x) x > 0)
-                        preOhCharge = p_ldlR.PressureUlcerCounts.Skip(2).Any(Function(x) x > 0)
+                        hasUlcer = ldlR.PressureUlcerCounts.Skip(2).Any(Function(x) x > 0)
+                        prevHasUlcer = p_ldlR.PressureUlcerCounts.Skip(2).Any(Function(x) x > 0)
                     Else
-                        ohCharge = ldlR.PressureUlcerCounts.Any(Function(x) x > 0)
-                        preOhCharge = p_ldlR.PressureUlcerCounts.Any(Function(x) x > 0)
+                        hasUlcer = ldlR.PressureUlcerCounts.Any(Function(x) x > 0)
+                        prevHasUlcer = p_ldlR.PressureUlcerCounts.Any(Function(x) x > 0)
                     End If
-                    bunja = If(preOhCharge = False AndAlso ohCharge, "1", "0")
+                    bunja = If(prevHasUlcer = False AndAlso hasUlcer, "1", "0")
 
                     result.Rows.Add(
                         bunja,
