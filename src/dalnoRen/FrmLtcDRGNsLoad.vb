@@ -121,7 +121,7 @@ Namespace dalnoRen
         ''' tab. An unmatched tab text leaves the body empty and runs no search.
         ''' </summary>
         Private Sub FormAdd()
-            Dim fType As Form = Nothing
+            Dim subForm As Form = Nothing
 		
 		    'tabPage 세부화면 모두소멸
 
@@ -164,37 +164,37 @@ Namespace dalnoRen
 
                 Case "간호기록"
                     frmWardNs = New frmWardNs
-                    fType = (Me.frmWardNs)
+                    subForm = (Me.frmWardNs)
 
                 Case "VITAL"
                     frmWardVital = New frmWardVital
-                    fType = (Me.frmWardVital)
+                    subForm = (Me.frmWardVital)
 
                 Case "임상관찰"
                     Me.frmWardNtpr = New frmWardNtpr
-                    fType = (Me.frmWardNtpr)
+                    subForm = (Me.frmWardNtpr)
 
                 Case "I/O SHEET"
                     frmWardIOSheetNew = New frmWardIOSheet
-                    fType = (Me.frmWardIOSheetNew)
+                    subForm = (Me.frmWardIOSheetNew)
 
                 Case "경과기록"
                     Me.frmWardProgress = New frmWardProgress
-                    fType = (Me.frmWardProgress)
+                    subForm = (Me.frmWardProgress)
                 Case "투약주사기록"
                     Me.frmMedication = New ComPublic.frmMedication(True)
-                    fType = (Me.frmMedication)
+                    subForm = (Me.frmMedication)
 
             End Select
 
-            If fType IsNot Nothing Then
+            If subForm IsNot Nothing Then
                 ' A form must stop being top-level before it can be added to a panel's Controls.
-                fType.TopLevel = False
-                fType.FormBorderStyle = FormBorderStyle.None
-                fType.Dock = DockStyle.Fill
-                Me.pnlBody.Controls.Add(fType)
+                subForm.TopLevel = False
+                subForm.FormBorderStyle = FormBorderStyle.None
+                subForm.Dock = DockStyle.Fill
+                Me.pnlBody.Controls.Add(subForm)
 
-                fType.Show()
+                subForm.Show()
 
                 Call SearchProc()
 

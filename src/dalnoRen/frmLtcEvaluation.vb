@@ -126,7 +126,7 @@ Partial Public Class frmLtcEvaluation
                     Dim bunryu As String = Trim(dr1.Item("분류") & "")
                     Dim inymd As String = Trim(dr1.Item("입원일자") & "")
                     Dim inward As String = Trim(dr1.Item("병동") & "")
-                    Dim lt As Structures.emrLtcDrgListRecord = dr1.Item("ldl")
+                    Dim rec As Structures.emrLtcDrgListRecord = dr1.Item("ldl")
                     ' A color of Nothing is Color.Empty, which resets rows outside the numerator
                     ' to the default color.
                     .Cells(Cnt, 0, Cnt, .ColumnCount - 1).ForeColor = If(bunja = "1", Color.Blue, Nothing)
@@ -139,9 +139,9 @@ Partial Public Class frmLtcEvaluation
                     .Cells(Cnt, .Columns("분류").Index).Value = bunryu
                     ' Any 분류 other than 고위험군 shows green.
                     .Cells(Cnt, .Columns("분류").Index).ForeColor = If(bunryu = "고위험군", Color.Red, Color.Green)
-                    .Cells(Cnt, .Columns("유형").Index).Value = modCommon.CodeMyungSeek("유형", lt.Yuhyung, False, "", False)
-                    .Cells(Cnt, .Columns("진료실").Index).Value = lt.Jinchal & " " & DoctorData.Find.GetModel(lt.Jinchal, lt.Startymd).myung
-                    .Cells(Cnt, .Columns("환자군분류").Index).Value = lt.pBunryu
+                    .Cells(Cnt, .Columns("유형").Index).Value = modCommon.CodeMyungSeek("유형", rec.Yuhyung, False, "", False)
+                    .Cells(Cnt, .Columns("진료실").Index).Value = rec.Jinchal & " " & DoctorData.Find.GetModel(rec.Jinchal, rec.Startymd).myung
+                    .Cells(Cnt, .Columns("환자군분류").Index).Value = rec.pBunryu
 
 
                     ' Only "1" marks a cell, and all other cells stay blank because the sheet was

@@ -477,14 +477,14 @@ Public Class frmLtcEvaluationList
     End Sub
 
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
-        Dim dt As String = Format(Date.Now, "yyyy-MM-dd")
+        Dim printDate As String = Format(Date.Now, "yyyy-MM-dd")
         Dim font As String = clsSpreadPrint.TitleFont
         Dim font_head As String = clsSpreadPrint.HeaderFont
 
         Dim title = $"/c{font}{clsEvaluation.GetTitle(GetYear())}/n /n "
         ' In the print header and footer, /l, /c and /r align left, centre and right, /p is the
         ' page number and /n is a new line.
-        Dim footer As String = "/l" & font_head & "출력일자 : " & dt & "/c" & font_head & "조회년도: " & GetYear() & "/r#Page : /p/n "
+        Dim footer As String = "/l" & font_head & "출력일자 : " & printDate & "/c" & font_head & "조회년도: " & GetYear() & "/r#Page : /p/n "
 
         clsSpreadPrint.SpreadPrint(spr, spr.ActiveSheetIndex, title, footer, True, PrintHeader.Show, PrintHeader.Show)
     End Sub

@@ -105,7 +105,7 @@ Public Class frmWardIOSheet
         Dim dt As DataTable
 
         Dim queryString As String
-        Dim readString As String = ""
+        Dim blockYmd As String = ""
 
         Dim spread As FarPoint.Win.Spread.SheetView
 
@@ -207,7 +207,7 @@ Public Class frmWardIOSheet
 
             ' A new date starts a block of rows: D, D, E, E, N, N, then Total. Each shift has two
             ' rows.
-            If readString <> nsio.Ymd Then      'First Day
+            If blockYmd <> nsio.Ymd Then      'First Day
                 spread.RowCount += 7
                 ' For the first block this is -1 + 1 = 0. For later blocks, the previous Total row
                 ' is the last row with data because it holds the "Total" label, so the new block
@@ -242,7 +242,7 @@ Public Class frmWardIOSheet
                             End If
                     End Select
                 Next
-                readString = nsio.Ymd
+                blockYmd = nsio.Ymd
 
                 ' Dashed blue separators on columns 3, 15 and 21 for all seven rows of the block.
                 For Each tc As Integer In New Integer() {3, 15, 21}
