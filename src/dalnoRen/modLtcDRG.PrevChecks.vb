@@ -348,9 +348,7 @@ Partial Module modLtcDRG
         Dim insYmd As Date = Format(Val(insertYmd), "0000-00-00")
         Dim delYmd As Date = Format(Val(removeYmd), "0000-00-00")
 
-        Dim sec = delYmd - insYmd
-
-        Return sec.Days + If(isOneDayAdd = True, 1, 0)
+        Return (delYmd - insYmd).Days + If(isOneDayAdd = True, 1, 0)
 
     End Function
 

@@ -48,9 +48,7 @@ Partial Module modLtcDRG
 
         If ldlR.LtcGradeApplicationCode = 5 Then
             For [iN] As Integer = 1 To 8
-                ' CInt throws if a respiration score is not numeric.
-                Dim hA12 As Integer = CInt(ldlR.LtcServiceFlags([iN]).ToString())
-                LineStr += hLeft(hA12, 1) '72-79
+                LineStr += hLeft(ldlR.LtcServiceFlags([iN]), 1) '72-79
             Next
         Else
             LineStr += Space(8)

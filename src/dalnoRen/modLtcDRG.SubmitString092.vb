@@ -57,8 +57,7 @@ Partial Module modLtcDRG
 
         If ldlR.LtcGradeApplicationCode = 5 Then
             For index As Integer = 1 To 8
-                Dim Num As Integer = ldlR.LtcServiceFlags(index).ToString()
-                returnValue += hLeft(Num, 1)
+                returnValue += hLeft(ldlR.LtcServiceFlags(index), 1)
             Next
         Else
             returnValue += Space(8)

@@ -26,7 +26,6 @@ Partial Module modLtcDRG
         Dim Code1 As String
         Dim Code2 As String
 
-        Dim Temp As String
         Code1 = ""
         Code2 = ""
 
@@ -40,15 +39,13 @@ Partial Module modLtcDRG
         rs = My_SELECT(myCon, SQL, WSREC.DBDir)
 
         If rs.Rows.Count > 0 Then
-            Code1 = Trim$(CStr(rs.Rows(0)!bsh_jinchal & ""))
-            Code2 = Trim$(CStr(rs.Rows(0)!bsh_bscode & ""))
+            Code1 = Trim$(rs.Rows(0)!bsh_jinchal & "")
+            Code2 = Trim$(rs.Rows(0)!bsh_bscode & "")
         End If
         rs = Nothing
 
         ' Empty when no row matches.
-        Temp = Code1 & Code2
-
-        Return Temp
+        Return Code1 & Code2
     End Function
 
     Private Function EscapeSql(ByVal Value As String) As String

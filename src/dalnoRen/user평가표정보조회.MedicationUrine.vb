@@ -62,7 +62,7 @@ Partial Public Class user평가표정보조회
                 If befNurse <> ioRow.Nurse Then sheetView.Cells(rIdx, sheetView.Columns("간호사").Index).Value = ioRow.Nurse
                 sheetView.Cells(rIdx, sheetView.Columns("종류").Index).Value = ioRow.In_index
                 sheetView.Cells(rIdx, sheetView.Columns("Water").Index).Value = ioRow.In_water
-                Dim c1 = CellX(sheetView, rIdx, "Diet.cc") : c1.Value = ioRow.In_dietcc
+                CellX(sheetView, rIdx, "Diet.cc").Value = ioRow.In_dietcc
                 sheetView.Cells(rIdx, sheetView.Columns("Diet.kcal").Index).Value = ioRow.In_dietcal
                 sheetView.Cells(rIdx, sheetView.Columns("Etc.cc").Index).Value = ioRow.In_etccc
                 sheetView.Cells(rIdx, sheetView.Columns("Etc.kcal").Index).Value = ioRow.In_etccal
