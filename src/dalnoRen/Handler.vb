@@ -246,10 +246,10 @@ Partial Public Class user평가표정보조회
             ' Location = cursor in parent coordinates − (grab offset + label position). For
             ' example, a grab at (10,5) on a label at (20,0) with the cursor at (300,200) puts the
             ' panel at (270,195).
-            Dim currentScreenPoint As Point = Parent.PointToClient(MousePosition)
-            Dim labelCenterPoint As Integer = dragStartPoint.X + lblinfoTitle.Left
-            Dim labeltopCenterPoint As Integer = dragStartPoint.Y + lblinfoTitle.Top
-            Me.Location = New System.Drawing.Point(currentScreenPoint.X - labelCenterPoint, currentScreenPoint.Y - labeltopCenterPoint)
+            Dim cursorInParent As Point = Parent.PointToClient(MousePosition)
+            Dim grabX As Integer = dragStartPoint.X + lblinfoTitle.Left
+            Dim grabY As Integer = dragStartPoint.Y + lblinfoTitle.Top
+            Me.Location = New System.Drawing.Point(cursorInParent.X - grabX, cursorInParent.Y - grabY)
         End If
     End Sub
 

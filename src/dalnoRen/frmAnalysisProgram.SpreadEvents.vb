@@ -9,7 +9,7 @@ Partial Public Class frmAnalysisProgram
 
         ' True when any element from index 1 upward equals exactly 1. Index 0 is never examined,
         ' so arrays here are used 1-based.
-        Dim ChkK1 = Function(intArr As Integer()) As Boolean
+        Dim AnyIsOne = Function(intArr As Integer()) As Boolean
                         For lp As Integer = 1 To UBound(intArr, 1)
                             If intArr(lp) = 1 Then Return True
                         Next
@@ -109,7 +109,7 @@ Partial Public Class frmAnalysisProgram
 
                             ' The flag is set to 1 only when no other score in SpecialTreatmentFlags is
                             ' still 1.
-                            If Not ChkK1(.SpecialTreatmentFlags) Then SetK1(1)
+                            If Not AnyIsOne(.SpecialTreatmentFlags) Then SetK1(1)
 
                         End If
                     Case "E3_0002"
@@ -141,7 +141,7 @@ Partial Public Class frmAnalysisProgram
                         End If
                         ' 1 (none of the above) only when none of items 1 to 7 is set; item 8
                         ' itself is left out of the scan.
-                        .ContinenceAidFlags(8) = CInt(IIf(ChkK1(.ContinenceAidFlags.Take(8).ToArray()), 0, 1))
+                        .ContinenceAidFlags(8) = CInt(IIf(AnyIsOne(.ContinenceAidFlags.Take(8).ToArray()), 0, 1))
                     Case "C6a_0001"
                         If sView.GetCellFromTag(Nothing, "C6a_0001_단기기억력이상").Text = "예" Then
                             .ShortTermMemoryCode = CStr(1)
@@ -175,7 +175,7 @@ Partial Public Class frmAnalysisProgram
                             .ContinenceAidFlags(2) = 0
 
                             ' This only raises ContinenceAidFlags(8) to 1. It never clears it.
-                            If Not ChkK1(.ContinenceAidFlags) Then .ContinenceAidFlags(8) = 1
+                            If Not AnyIsOne(.ContinenceAidFlags) Then .ContinenceAidFlags(8) = 1
 
                         End If
 
@@ -184,7 +184,7 @@ Partial Public Class frmAnalysisProgram
                         If sView.GetCellFromTag(Nothing, "F1_0001_방광훈련프로그램").Text = "아니오" Then
                             .ContinenceAidFlags(2) = 0
 
-                            If Not ChkK1(.ContinenceAidFlags) Then .ContinenceAidFlags(8) = 1
+                            If Not AnyIsOne(.ContinenceAidFlags) Then .ContinenceAidFlags(8) = 1
 
                         End If
 

@@ -360,7 +360,7 @@ Partial Module modLtcDRG
         Dim sYmd As String = ""
         Dim eYmd As String = ""
 
-        Dim chooseDate As Boolean = True
+        Dim noDates As Boolean = True
 
         Dim InsymdArray = E3_g_1
         Dim RemovedymdArray = E3_g_2
@@ -377,7 +377,7 @@ Partial Module modLtcDRG
             If Trim(Insymd) = "" And Trim(Removedymd) = "" Then
                 'No OP
             Else
-                chooseDate = False
+                noDates = False
 
                 ' A blank insertion date means the stay began before this period, so prevYmd is
                 ' used. A blank removal date means it is still ongoing, so Ymd is used.
@@ -415,7 +415,7 @@ Partial Module modLtcDRG
         Next
 
         ' If no pair held any date, the whole span from prevYmd to Ymd is checked as one stay.
-        If chooseDate Then
+        If noDates Then
 
             sYmd = prevYmd
             eYmd = Ymd
