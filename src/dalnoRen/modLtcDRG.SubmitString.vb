@@ -83,7 +83,7 @@ Partial Module modLtcDRG
 
         LineStr = LineStr + hLeft(ldlR.ComaCode, 1)
 
-        ' The diet, complaint and skin items that follow are only filled when ComaCode is "0".
+        ' The delirium, memory and K-MMSE items that follow are only filled when ComaCode is "0".
         LineStr = LineStr + hLeft(IIf(ldlR.ComaCode = "0", ldlR.DeliriumCode, ""), 1)
 
         LineStr = LineStr + hLeft(IIf(ldlR.ComaCode = "0", ldlR.ShortTermMemoryCode, ""), 1)
@@ -177,7 +177,7 @@ Partial Module modLtcDRG
         LineStr = LineStr + hLeft(IIf(ldlR.ParenteralNutritionCode = "1" Or ldlR.TubeFeedingCode = "1", ldlR.FluidIntakeCode, ""), 1)
 
         For index = 1 To 4
-            ' Each needs value takes two digits, so 5 becomes "05".
+            ' Each pressure-ulcer count takes two digits, so 5 becomes "05".
             LineStr = LineStr + hLeft(Format(Val(ldlR.PressureUlcerCounts(index)), "00"), 2)
         Next
         For index = 1 To 4
@@ -190,7 +190,7 @@ Partial Module modLtcDRG
 
         For index = 1 To 5
             LineStr = LineStr + hLeft(ldlR.OtherSkinProblemFlags(index), 1)
-            ' Support item 2 is followed by its rate and note, or "0" for each when the item is
+            ' Skin problem 2 is followed by its foot and other-site codes, or "0" for each when the item is
             ' not "1".
             If index = 2 Then
                 LineStr = LineStr + hLeft(IIf(ldlR.OtherSkinProblemFlags(2) = "1", ldlR.OpenLesionFootCode, "0"), 1)
@@ -200,7 +200,7 @@ Partial Module modLtcDRG
 
         For index = 1 To 7
             LineStr = LineStr + hLeft(ldlR.SkinTreatmentFlags(index), 1)
-            ' Service items 4 and 5 are each followed by two extra fields, with "0" written when
+            ' Skin treatments 4 and 5 are each followed by two extra fields, with "0" written when
             ' the item is not "1".
             Select Case index
                 Case 4

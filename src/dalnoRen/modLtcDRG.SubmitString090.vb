@@ -41,8 +41,8 @@ Partial Module modLtcDRG
             LineStr += hLeft(ldlR.LtcGradeApplicationCode, 1) '[70]
             LineStr += hLeft(IIf(ldlR.LtcGradeCode = 0, "", ldlR.LtcGradeCode), 1) '[71]
         Else
-            ' Six blanks stand in for the four consciousness scores plus orientation and
-            ' respiration. This keeps later positions aligned.
+            ' Six blanks stand in for the four health-habit flags plus the care-grade application and
+            ' grade. This keeps later positions aligned.
             LineStr += Space(6)
         End If
 
@@ -74,7 +74,7 @@ Partial Module modLtcDRG
         End If
         '' B 영역
         LineStr += hLeft(ldlR.ComaCode, 1) '[91]
-        ' Diet code "0" gates all of sections B and C. Otherwise these slots get empty values or
+        ' ComaCode "0" gates all of sections B and C. Otherwise these slots get empty values or
         ' zero-filled placeholders.
         LineStr += hLeft(IIf(ldlR.ComaCode = "0", ldlR.DeliriumCode, ""), 1)  '[92]
         '' C 영역
@@ -114,8 +114,8 @@ Partial Module modLtcDRG
             End If
         Next lp
 
-        ' This is an exact match. Only "091" gets the two-digit mood frequency, and it is "00"
-        ' unless the mood score is 1.
+        ' This is an exact match. Only "091" gets the two-digit voiding-diary days, and it is "00"
+        ' unless VoidingDiaryCode is 1.
         If hVersion = "091" Then
             LineStr += hLeft(ldlR.VoidingDiaryCode, 1) '[189]
             LineStr += If(ldlR.VoidingDiaryCode = 1, hLeft(Format(ldlR.VoidingDiaryDays, "00"), 2), "00")  ' [190] ~ [191]
@@ -195,7 +195,7 @@ Partial Module modLtcDRG
         Else
             LineStr += hLeft(ldlR.TubeFeedingCode, 1)               ' [269]
         End If
-        ' The two safety notes are written if any of the three restraint flags is 1. Otherwise two
+        ' The calorie and fluid intake codes are written if any of the three feeding flags is 1. Otherwise two
         ' blanks hold their place.
         If ldlR.ParenteralNutritionCode = 1 OrElse ldlR.TubeFeedingCode = 1 OrElse ldlR.TubeFeedingDoneCode = 1 Then
             LineStr += hLeft(Val(ldlR.CalorieIntakeCode), 1)
@@ -217,10 +217,10 @@ Partial Module modLtcDRG
             LineStr += hLeft(ldlR.OtherSkinProblemFlags(iI), 1)
         Next
         For iI As Integer = 1 To 8
-            ' Version "090" writes seven service scores. All other versions write eight.
+            ' Version "090" writes seven skin-treatment flags. All other versions write eight.
             If (hVersion = "090") AndAlso (iI > 7) Then Exit For
             LineStr += hLeft(ldlR.SkinTreatmentFlags(iI), 1)
-            ' The day pair follows the 4th service score and the end pair follows the 5th.
+            ' The foot/other-site pair of treatment 4 follows it, and that of treatment 5 follows the 5th.
             If iI = 4 Then
                 LineStr += hLeft(ldlR.UlcerDressingFootCode, 1)
                 LineStr += hLeft(ldlR.UlcerDressingNonFootCode, 1)

@@ -48,10 +48,10 @@ Partial Module modLtcDRG
                 returnValue += hLeft(ldlR.HealthHabitFlags(index), 1)
             Next
             returnValue += hLeft(ldlR.LtcGradeApplicationCode, 1)
-            ' A respiration code of 0 is sent as a blank.
+            ' A care grade of 0 is sent as a blank.
             returnValue += hLeft(CType(IIf(ldlR.LtcGradeCode = 0, "", ldlR.LtcGradeCode), String), 1)
         Else
-            ' Six blanks stand for the four consciousness scores, orientation and respiration.
+            ' Six blanks stand for the four health-habit flags, the care-grade application and grade.
             returnValue += Space(6)
         End If
 
@@ -85,7 +85,7 @@ Partial Module modLtcDRG
             returnValue += Space(7)
         End If
 
-        ' Every field from here to the excretion aid note depends on diet code "0"; otherwise it
+        ' Every field from here to the GDS test date depends on ComaCode "0"; otherwise it
         ' is blank or zero-filled at its full width.
         returnValue += hLeft(ldlR.ComaCode, 1)
         returnValue += hLeft(CType(IIf(ldlR.ComaCode = "0", ldlR.DeliriumCode, ""), String), 1)
@@ -127,7 +127,7 @@ Partial Module modLtcDRG
             End If
         Next
         returnValue += hLeft(ldlR.VoidingDiaryCode, 1)
-        ' The frequency is sent only when the mood score is 1; otherwise "00".
+        ' The day count is sent only when VoidingDiaryCode is 1; otherwise "00".
         returnValue += If(ldlR.VoidingDiaryCode = 1, hLeft(Format(ldlR.VoidingDiaryDays, "00"), 2), "00")
 
         For index As Integer = 1 To 28
@@ -188,7 +188,7 @@ Partial Module modLtcDRG
         returnValue += hLeft(ldlR.ParenteralNutritionCode, 1)
         returnValue += hLeft(ldlR.TubeFeedingDoneCode, 1)
         returnValue += If(ldlR.TubeFeedingDoneCode = 1, hLeft(Format(ldlR.TubeFeedingDays, "00"), 2), "00")
-        ' The two safety notes are sent when any restraint flag is 1; otherwise two blanks keep
+        ' The calorie and fluid intake codes are sent when any feeding flag is 1; otherwise two blanks keep
         ' the width.
         If ldlR.ParenteralNutritionCode = 1 OrElse ldlR.TubeFeedingCode = 1 OrElse ldlR.TubeFeedingDoneCode = 1 Then
             returnValue += hLeft(Val(ldlR.CalorieIntakeCode), 1)
@@ -213,7 +213,7 @@ Partial Module modLtcDRG
 
         For index As Integer = 1 To 8
             returnValue += hLeft(ldlR.SkinTreatmentFlags(index), 1)
-            ' Day code and note go after service score 4; end code and note go after score 5.
+            ' Foot and other-site codes go after treatment 4, and after treatment 5.
             If index = 4 Then
                 returnValue += hLeft(ldlR.UlcerDressingFootCode, 1)
                 returnValue += hLeft(ldlR.UlcerDressingNonFootCode, 1)
