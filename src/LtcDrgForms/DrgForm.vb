@@ -300,7 +300,7 @@ Partial Public Class DrgForm
     End Sub
 
     Private Sub DRGDisplay(Optional nRepeat As Boolean = False)
-        Dim drCode As String = ""
+        Dim seekMsg As String = ""
         With DrgRecord
             dtpYmd.Text = Set_Date(.Ymd)
             txtNurse.Text = .Nurse
@@ -384,10 +384,10 @@ Partial Public Class DrgForm
             cmbExceptIndex.Text = .exceptIndex & " " & exceptNameSeek(.exceptIndex)
 
             ' The DRG code is recomputed on every display and overwrites the stored drgCode. A
-            ' non-blank drCode after the call is shown to the user.
-            .drgCode = drgCodeSeek(.Yoyangkiho, .Saup, .Chart, .Yuhyung, .Ibymd, .Startymd, .Teymd, .Jumin, drCode)
-            If Trim(drCode) <> "" Then
-                Msg(drCode, MessageBoxButtons.OK, MsgBoxStyle.OkCancel, "")
+            ' non-blank seekMsg after the call is shown to the user.
+            .drgCode = drgCodeSeek(.Yoyangkiho, .Saup, .Chart, .Yuhyung, .Ibymd, .Startymd, .Teymd, .Jumin, seekMsg)
+            If Trim(seekMsg) <> "" Then
+                Msg(seekMsg, MessageBoxButtons.OK, MsgBoxStyle.OkCancel, "")
             End If
             If Trim(.drgCode) <> "" Then
                 txtDRGCode.Text = .drgCode

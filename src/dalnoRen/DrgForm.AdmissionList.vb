@@ -168,7 +168,7 @@ Partial Public Class DrgForm
     ''' </summary>
     Private Sub IbwonList(ByVal Ym As String, ByVal stationSql As String)
         Dim n As Integer
-        Dim Yymm As String
+        Dim AgeYmd As String
         Dim sql As String
 
         Dim WardStat As Dictionary(Of String, String) = SetWardStation_Dictionary()
@@ -185,9 +185,9 @@ Partial Public Class DrgForm
 
 
         n = 0
-        ' Despite its name, Yymm holds the full date from dtpYmd, and ages are worked out as of
+        ' AgeYmd holds the full date from dtpYmd, and ages are worked out as of
         ' that date.
-        Yymm = Format(dtpYmd.Value, "yyyyMMdd")
+        AgeYmd = Format(dtpYmd.Value, "yyyyMMdd")
 
         sql = " SELECT ch_saup, it_chart, it_fymd, it_ibymd, ch_startymd, ch_endymd, ch_yuhyung, " &
               Decryptsql("it_jumin", "it_jumin") & ", it_suname, it_bscode, it_enctype "
@@ -228,7 +228,7 @@ Partial Public Class DrgForm
                 Dim endymd As String = Trim(dt_row.Item("ch_endymd") & "")
                 Dim startymd As String = Trim(dt_row.Item("ch_startymd") & "")
 
-                Dim Nai As String = Mid(NaiGaesan(Yymm, Jumin), 1, 3)
+                Dim Nai As String = Mid(NaiGaesan(AgeYmd, Jumin), 1, 3)
                 Dim Sex As String
 
                 ' The seventh character of Jumin sets the sex. Odd digits give M, and anything

@@ -203,9 +203,9 @@ Partial Public Class DrgForm
 
         ' Returns a ticked box only when the stored answer equals the option code. When the record
         ' has no chart number, every box prints empty, so a blank form can be printed.
-        Dim drgCheck = New IntPairFunc(Of Integer, Integer, String)(Function(intE As Integer, intSame As Integer) As String
+        Dim drgCheck = New IntPairFunc(Of Integer, Integer, String)(Function(answer As Integer, optionCode As Integer) As String
                                                                         If Trim(DrgRecord.Chart) = "" Then Return "□"
-                                                                        Return If(intE = intSame, "▣", "□")
+                                                                        Return If(answer = optionCode, "▣", "□")
                                                                     End Function)
 
         With DrgRecord

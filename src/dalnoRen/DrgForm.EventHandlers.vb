@@ -195,15 +195,15 @@ Partial Public Class DrgForm
     ''' blank entry.
     ''' </summary>
     Private Sub cmb23_2_Enter(sender As Object, e As EventArgs) Handles cmb23_2.Enter
-        Dim strTemp As String, Gubun As String
+        Dim oldText As String, Gubun As String
         Gubun = Mid(cmb23_1.Text, 1, 1)
         With cmb23_2
             ' The text is saved because Items.Clear can wipe the current selection. It is put back
             ' only when it is not blank.
-            strTemp = Trim(.Text)
+            oldText = Trim(.Text)
             .Items.Clear()
-            If Trim(strTemp) <> "" Then
-                .Text = strTemp
+            If Trim(oldText) <> "" Then
+                .Text = oldText
             End If
         End With
         With cmb23_2
@@ -244,12 +244,12 @@ Partial Public Class DrgForm
     ''' entry allows no selection.
     ''' </summary>
     Private Sub addCodeComboSet(cmbObj As DevComponents.DotNetBar.Controls.ComboBoxEx)
-        Dim strTemp As String
+        Dim oldText As String
         With cmbObj
-            strTemp = .Text
+            oldText = .Text
             .Items.Clear()
-            If Trim(strTemp) <> "" Then
-                .Text = strTemp
+            If Trim(oldText) <> "" Then
+                .Text = oldText
             End If
             .Items.Add("")
             .Items.Add("ADC03 복강경 수술")
@@ -282,21 +282,21 @@ Partial Public Class DrgForm
         combo(3) = AddCodeCombo3
         combo(4) = AddCodeCombo4
         combo(5) = AddCodeCombo5
-        Dim intTemp As Double
-        Dim strTemp As String
+        Dim comboNo As Double
+        Dim addCode As String
         ' Takes the combo number from the last character of the control name, for example
         ' AddCodeCombo4 gives 4. combo(0) is never used.
-        intTemp = Val(VB.Right(sender.Name, 1))
+        comboNo = Val(VB.Right(sender.Name, 1))
         ' The first five characters are the add-on code, for example "ADC04".
-        strTemp = Mid(combo(intTemp).Text, 1, 5)
-        If Trim(strTemp) <> "" Then
+        addCode = Mid(combo(comboNo).Text, 1, 5)
+        If Trim(addCode) <> "" Then
             For i = 1 To 5
-                If i <> intTemp Then
-                    If Mid(combo(i).Text, 1, 5) = strTemp Then
+                If i <> comboNo Then
+                    If Mid(combo(i).Text, 1, 5) = addCode Then
                         Msg("이미 등록된 부가코드입니다.!!", MessageBoxButtons.OK, 1, "")
                         ' Clearing the text empties the code, so a re-raised event finds nothing
                         ' to compare and stops.
-                        combo(intTemp).Text = Nothing
+                        combo(comboNo).Text = Nothing
                         Exit Sub
                     End If
                 End If

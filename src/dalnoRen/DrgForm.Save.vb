@@ -17,8 +17,8 @@ Partial Public Class DrgForm
     ''' True, even if the group code lookup reports a message.
     ''' </summary>
     Private Function DRGSave() As Boolean
-        Dim bc As String
-        Dim bz As String = ""
+        Dim insignCheckSql As String
+        Dim sql As String = ""
         Dim seekMsg As String = ""
         Dim r As New DRGReportRecord
 
@@ -282,9 +282,9 @@ Partial Public Class DrgForm
             ' The signature table name is emrsign followed by the year part of Ymd, so each year
             ' gets its own table. TableExist is called before the request that writes to it.
             If UCase(WSREC.Setup240) = "Y" And NOSIGN = False Then
-                Dim bb As String = "emrsign" & Mid(.Ymd, 1, 4)
-                Call TableExist(myCon, "emrsign", WSREC.DBDir, bb, True)
-                If EMRSignRequest(.signFile, bb, "DRG점검표", .Ymd, DusrR, "drg", Nothing) = False Then
+                Dim signTable As String = "emrsign" & Mid(.Ymd, 1, 4)
+                Call TableExist(myCon, "emrsign", WSREC.DBDir, signTable, True)
+                If EMRSignRequest(.signFile, signTable, "DRG점검표", .Ymd, DusrR, "drg", Nothing) = False Then
                     MsgBox("사인을 하셔야 저장할 수 있습니다.!!")
                     DRGSave = False
                     Exit Function
@@ -322,107 +322,107 @@ Partial Public Class DrgForm
                 ' The insert sends drr_auto as 0, which MySQL replaces with a new auto-increment
                 ' value. drr_dc starts as '0', and drr_indate uses the server clock as
                 ' yyyyMMddHHmmss.
-                bz = " REPLACE INTO drgreport "
-                bz = bz & " ( drr_auto, drr_ymd, drr_saup, drr_chart, drr_yuhyung, drr_fibymd, drr_ibymd, drr_teymd, drr_startymd, drr_yoyangkiho, drr_suname, drr_sex, drr_nai, drr_jumin, "
-                bz = bz & " drr_byungsil, drr_opymd, drr_optime, drr_skcode, drr_skcode1, drr_skcode2, drr_skcode3, drr_1_1, drr_1_1_1, drr_2_1_1, drr_2_1_2, drr_2_1_3, drr_2_1_4, drr_2_1_4_1, "
-                bz = bz & " drr_2_1_4_2, drr_2_2, drr_2_3, drr_2_3_1, drr_2_3_2, drr_2_4, drr_3_1, drr_3_1_1, drr_3_2_1, drr_3_2_2, drr_3_2_3, drr_3_2_4, drr_3_2_5, drr_3_2_6, drr_nurse, "
-                bz = bz & " drr_addcode1, drr_addcode2, drr_addcode3, drr_addcode4, drr_addcode5, drr_weight, drr_respiration, drr_dc, drr_indate, drr_update, drr_dcdate, drr_inuser, drr_upuser, "
-                bz = bz & " drr_dcuser, drr_insign, drr_upsign, drr_dcsign, drr_incert, drr_upcert, drr_dccert, drr_mt036, drr_etc1, drr_etc2, drr_etc3, drr_etc4, drr_etc5, drr_exceptindex, "
-                bz = bz & " drr_r_turbid, drr_r_reason, drr_l_turbid, drr_l_reason, drr_life_effect, drr_effect_reason ) "
-                bz = bz & " VALUES ( "
-                bz = bz & " " & .Auto & ", '" & SqlText(.Ymd) & "', '" & SqlText(.Saup) & "', '" & SqlText(.Chart) & "', '" & SqlText(.Yuhyung) & "', '" & SqlText(.Fibymd) & "', '" & SqlText(.Ibymd) & "', '" & SqlText(.Teymd) & "', '" & SqlText(.Startymd) & "', "
-                bz = bz & " '" & SqlText(.Yoyangkiho) & "', '" & SqlText(.Suname) & "', '" & SqlText(.Sex) & "', '" & SqlText(.Nai) & "', '', '" & SqlText(.Byungsil) & "', '" & SqlText(.Opymd) & "', '" & SqlText(.opTime) & "', "
-                bz = bz & " '" & SqlText(.skCode) & "', '" & SqlText(.skCode1) & "', '" & SqlText(.skCode2) & "', '" & SqlText(.skCode3) & "', " & .dr1_1 & ", " & .dr1_1_1 & ", " & .dr2_1_1 & ", " & .dr2_1_2 & ", " & .dr2_1_3 & ", "
-                bz = bz & " " & .dr2_1_4 & ", '" & SqlText(.dr2_1_4_1) & "', " & .dr2_1_4_2 & ", " & .dr2_2 & ", " & .dr2_3 & ", " & .dr2_3_1 & ", " & .dr2_3_2 & ", " & .dr2_4 & ", " & .dr3_1 & ", "
-                bz = bz & " " & .dr3_1_1 & ", " & .dr3_2_1 & ", " & .dr3_2_2 & ", " & .dr3_2_3 & ", " & .dr3_2_4 & ", " & .dr3_2_5 & ", " & .dr3_2_6 & ", '" & SqlText(.Nurse) & "', '" & SqlText(.addCode1) & "', "
-                bz = bz & " '" & SqlText(.addCode2) & "', '" & SqlText(.addCode3) & "', '" & SqlText(.addCode4) & "', '" & SqlText(.addCode5) & "', '" & SqlText(.Weight) & "', '" & SqlText(.Respiration) & "', '0', DATE_FORMAT(now(),'%Y%m%d%H%i%s'), "
+                sql = " REPLACE INTO drgreport "
+                sql = sql & " ( drr_auto, drr_ymd, drr_saup, drr_chart, drr_yuhyung, drr_fibymd, drr_ibymd, drr_teymd, drr_startymd, drr_yoyangkiho, drr_suname, drr_sex, drr_nai, drr_jumin, "
+                sql = sql & " drr_byungsil, drr_opymd, drr_optime, drr_skcode, drr_skcode1, drr_skcode2, drr_skcode3, drr_1_1, drr_1_1_1, drr_2_1_1, drr_2_1_2, drr_2_1_3, drr_2_1_4, drr_2_1_4_1, "
+                sql = sql & " drr_2_1_4_2, drr_2_2, drr_2_3, drr_2_3_1, drr_2_3_2, drr_2_4, drr_3_1, drr_3_1_1, drr_3_2_1, drr_3_2_2, drr_3_2_3, drr_3_2_4, drr_3_2_5, drr_3_2_6, drr_nurse, "
+                sql = sql & " drr_addcode1, drr_addcode2, drr_addcode3, drr_addcode4, drr_addcode5, drr_weight, drr_respiration, drr_dc, drr_indate, drr_update, drr_dcdate, drr_inuser, drr_upuser, "
+                sql = sql & " drr_dcuser, drr_insign, drr_upsign, drr_dcsign, drr_incert, drr_upcert, drr_dccert, drr_mt036, drr_etc1, drr_etc2, drr_etc3, drr_etc4, drr_etc5, drr_exceptindex, "
+                sql = sql & " drr_r_turbid, drr_r_reason, drr_l_turbid, drr_l_reason, drr_life_effect, drr_effect_reason ) "
+                sql = sql & " VALUES ( "
+                sql = sql & " " & .Auto & ", '" & SqlText(.Ymd) & "', '" & SqlText(.Saup) & "', '" & SqlText(.Chart) & "', '" & SqlText(.Yuhyung) & "', '" & SqlText(.Fibymd) & "', '" & SqlText(.Ibymd) & "', '" & SqlText(.Teymd) & "', '" & SqlText(.Startymd) & "', "
+                sql = sql & " '" & SqlText(.Yoyangkiho) & "', '" & SqlText(.Suname) & "', '" & SqlText(.Sex) & "', '" & SqlText(.Nai) & "', '', '" & SqlText(.Byungsil) & "', '" & SqlText(.Opymd) & "', '" & SqlText(.opTime) & "', "
+                sql = sql & " '" & SqlText(.skCode) & "', '" & SqlText(.skCode1) & "', '" & SqlText(.skCode2) & "', '" & SqlText(.skCode3) & "', " & .dr1_1 & ", " & .dr1_1_1 & ", " & .dr2_1_1 & ", " & .dr2_1_2 & ", " & .dr2_1_3 & ", "
+                sql = sql & " " & .dr2_1_4 & ", '" & SqlText(.dr2_1_4_1) & "', " & .dr2_1_4_2 & ", " & .dr2_2 & ", " & .dr2_3 & ", " & .dr2_3_1 & ", " & .dr2_3_2 & ", " & .dr2_4 & ", " & .dr3_1 & ", "
+                sql = sql & " " & .dr3_1_1 & ", " & .dr3_2_1 & ", " & .dr3_2_2 & ", " & .dr3_2_3 & ", " & .dr3_2_4 & ", " & .dr3_2_5 & ", " & .dr3_2_6 & ", '" & SqlText(.Nurse) & "', '" & SqlText(.addCode1) & "', "
+                sql = sql & " '" & SqlText(.addCode2) & "', '" & SqlText(.addCode3) & "', '" & SqlText(.addCode4) & "', '" & SqlText(.addCode5) & "', '" & SqlText(.Weight) & "', '" & SqlText(.Respiration) & "', '0', DATE_FORMAT(now(),'%Y%m%d%H%i%s'), "
                 ' drr_upsign and drr_dcsign start as NULL. The NULL check on drr_insign when
                 ' updating relies on that column's value from here.
-                bz = bz & " '', '', '" & SqlText(DusrR.ID) & "', '', '', '" & SqlText(EMRSignAuto) & "', NULL, NULL, '" & SqlText(.inCert) & "', '', '', '" & SqlText(.MT036) & "', '" & SqlText(.drgGasan1) & "', '" & SqlText(.drgGasan2) & "', '" & SqlText(.drgGasan3) & "', "
-                bz = bz & " '" & SqlText(.notGonghyu) & "', '" & SqlText(.notSimya) & "', '" & SqlText(.exceptIndex) & "', '" & SqlText(.R_Turbid) & "', '" & SqlText(.R_Reason) & "', '" & SqlText(.L_Turbid) & "', '" & SqlText(.L_Reason) & "', '" & SqlText(.Life_Effect) & "', "
-                bz = bz & " '" & SqlText(.Effect_Reason) & "' ) "
+                sql = sql & " '', '', '" & SqlText(DusrR.ID) & "', '', '', '" & SqlText(EMRSignAuto) & "', NULL, NULL, '" & SqlText(.inCert) & "', '', '', '" & SqlText(.MT036) & "', '" & SqlText(.drgGasan1) & "', '" & SqlText(.drgGasan2) & "', '" & SqlText(.drgGasan3) & "', "
+                sql = sql & " '" & SqlText(.notGonghyu) & "', '" & SqlText(.notSimya) & "', '" & SqlText(.exceptIndex) & "', '" & SqlText(.R_Turbid) & "', '" & SqlText(.R_Reason) & "', '" & SqlText(.L_Turbid) & "', '" & SqlText(.L_Reason) & "', '" & SqlText(.Life_Effect) & "', "
+                sql = sql & " '" & SqlText(.Effect_Reason) & "' ) "
                 ' .Auto is passed in with the statement. The final UPDATE matches on drr_auto, so
                 ' it depends on .Auto holding the inserted row's key after this call.
-                Call My_EXECUTE(myCon, bz, WSREC.DBDir, .Auto)
+                Call My_EXECUTE(myCon, sql, WSREC.DBDir, .Auto)
             Else
-                bz = " UPDATE drgreport SET "
-                bz = bz & " drr_r_turbid = '" & SqlText(.R_Turbid) & "', "
-                bz = bz & " drr_r_reason = '" & SqlText(.R_Reason) & "', "
-                bz = bz & " drr_l_turbid = '" & SqlText(.L_Turbid) & "', "
-                bz = bz & " drr_l_reason = '" & SqlText(.L_Reason) & "', "
-                bz = bz & " drr_life_effect = '" & SqlText(.Life_Effect) & "', "
-                bz = bz & " drr_effect_reason = '" & SqlText(.Effect_Reason) & "', "
-                bz = bz & " drr_ymd = '" & SqlText(.Ymd) & "', "
-                bz = bz & " drr_teymd = '" & SqlText(.Teymd) & "', "
-                bz = bz & " drr_startymd = '" & SqlText(.Startymd) & "', "
-                bz = bz & " drr_yoyangkiho = '" & SqlText(.Yoyangkiho) & "', "
-                bz = bz & " drr_suname = '" & SqlText(.Suname) & "', "
-                bz = bz & " drr_sex = '" & SqlText(.Sex) & "', "
-                bz = bz & " drr_nai = '" & SqlText(.Nai) & "', "
-                bz = bz & " drr_byungsil = '" & SqlText(.Byungsil) & "', "
-                bz = bz & " drr_opymd = '" & SqlText(.Opymd) & "', "
-                bz = bz & " drr_optime = '" & SqlText(.opTime) & "', "
-                bz = bz & " drr_skcode = '" & SqlText(.skCode) & "', "
-                bz = bz & " drr_skcode1 = '" & SqlText(.skCode1) & "', "
-                bz = bz & " drr_skcode2 = '" & SqlText(.skCode2) & "', "
-                bz = bz & " drr_skcode3 = '" & SqlText(.skCode3) & "', "
-                bz = bz & " drr_1_1 = " & .dr1_1 & ", "
-                bz = bz & " drr_1_1_1 = " & .dr1_1_1 & ", "
-                bz = bz & " drr_2_1_1 = " & .dr2_1_1 & ", "
-                bz = bz & " drr_2_1_2 = " & .dr2_1_2 & ", "
-                bz = bz & " drr_2_1_3 = " & .dr2_1_3 & ", "
-                bz = bz & " drr_2_1_4 = " & .dr2_1_4 & ", "
-                bz = bz & " drr_2_1_4_1 = '" & SqlText(.dr2_1_4_1) & "', "
-                bz = bz & " drr_2_1_4_2 = " & .dr2_1_4_2 & ", "
-                bz = bz & " drr_2_2 = " & .dr2_2 & ", "
-                bz = bz & " drr_2_3 = " & .dr2_3 & ", "
-                bz = bz & " drr_2_3_1 = " & .dr2_3_1 & ", "
-                bz = bz & " drr_2_3_2 = " & .dr2_3_2 & ", "
-                bz = bz & " drr_2_4 = " & .dr2_4 & ", "
-                bz = bz & " drr_3_1 = " & .dr3_1 & ", "
-                bz = bz & " drr_3_1_1 = " & .dr3_1_1 & ", "
-                bz = bz & " drr_3_2_1 = " & .dr3_2_1 & ", "
-                bz = bz & " drr_3_2_2 = " & .dr3_2_2 & ", "
-                bz = bz & " drr_3_2_3 = " & .dr3_2_3 & ", "
-                bz = bz & " drr_3_2_4 = " & .dr3_2_4 & ", "
-                bz = bz & " drr_3_2_5 = " & .dr3_2_5 & ", "
-                bz = bz & " drr_3_2_6 = " & .dr3_2_6 & ", "
-                bz = bz & " drr_nurse = '" & SqlText(.Nurse) & "', "
-                bz = bz & " drr_addcode1 = '" & SqlText(.addCode1) & "', "
-                bz = bz & " drr_addcode2 = '" & SqlText(.addCode2) & "', "
-                bz = bz & " drr_addcode3 = '" & SqlText(.addCode3) & "', "
-                bz = bz & " drr_addcode4 = '" & SqlText(.addCode4) & "', "
-                bz = bz & " drr_addcode5 = '" & SqlText(.addCode5) & "', "
-                bz = bz & " drr_weight = '" & SqlText(.Weight) & "', "
-                bz = bz & " drr_respiration = '" & SqlText(.Respiration) & "', "
-                bz = bz & " drr_etc1 = '" & SqlText(.drgGasan1) & "', "
-                bz = bz & " drr_etc2 = '" & SqlText(.drgGasan2) & "', "
-                bz = bz & " drr_etc3 = '" & SqlText(.drgGasan3) & "', "
-                bz = bz & " drr_etc4 = '" & SqlText(.notGonghyu) & "', "
-                bz = bz & " drr_etc5 = '" & SqlText(.notSimya) & "', "
-                bz = bz & " drr_exceptindex = '" & SqlText(.exceptIndex) & "', "
+                sql = " UPDATE drgreport SET "
+                sql = sql & " drr_r_turbid = '" & SqlText(.R_Turbid) & "', "
+                sql = sql & " drr_r_reason = '" & SqlText(.R_Reason) & "', "
+                sql = sql & " drr_l_turbid = '" & SqlText(.L_Turbid) & "', "
+                sql = sql & " drr_l_reason = '" & SqlText(.L_Reason) & "', "
+                sql = sql & " drr_life_effect = '" & SqlText(.Life_Effect) & "', "
+                sql = sql & " drr_effect_reason = '" & SqlText(.Effect_Reason) & "', "
+                sql = sql & " drr_ymd = '" & SqlText(.Ymd) & "', "
+                sql = sql & " drr_teymd = '" & SqlText(.Teymd) & "', "
+                sql = sql & " drr_startymd = '" & SqlText(.Startymd) & "', "
+                sql = sql & " drr_yoyangkiho = '" & SqlText(.Yoyangkiho) & "', "
+                sql = sql & " drr_suname = '" & SqlText(.Suname) & "', "
+                sql = sql & " drr_sex = '" & SqlText(.Sex) & "', "
+                sql = sql & " drr_nai = '" & SqlText(.Nai) & "', "
+                sql = sql & " drr_byungsil = '" & SqlText(.Byungsil) & "', "
+                sql = sql & " drr_opymd = '" & SqlText(.Opymd) & "', "
+                sql = sql & " drr_optime = '" & SqlText(.opTime) & "', "
+                sql = sql & " drr_skcode = '" & SqlText(.skCode) & "', "
+                sql = sql & " drr_skcode1 = '" & SqlText(.skCode1) & "', "
+                sql = sql & " drr_skcode2 = '" & SqlText(.skCode2) & "', "
+                sql = sql & " drr_skcode3 = '" & SqlText(.skCode3) & "', "
+                sql = sql & " drr_1_1 = " & .dr1_1 & ", "
+                sql = sql & " drr_1_1_1 = " & .dr1_1_1 & ", "
+                sql = sql & " drr_2_1_1 = " & .dr2_1_1 & ", "
+                sql = sql & " drr_2_1_2 = " & .dr2_1_2 & ", "
+                sql = sql & " drr_2_1_3 = " & .dr2_1_3 & ", "
+                sql = sql & " drr_2_1_4 = " & .dr2_1_4 & ", "
+                sql = sql & " drr_2_1_4_1 = '" & SqlText(.dr2_1_4_1) & "', "
+                sql = sql & " drr_2_1_4_2 = " & .dr2_1_4_2 & ", "
+                sql = sql & " drr_2_2 = " & .dr2_2 & ", "
+                sql = sql & " drr_2_3 = " & .dr2_3 & ", "
+                sql = sql & " drr_2_3_1 = " & .dr2_3_1 & ", "
+                sql = sql & " drr_2_3_2 = " & .dr2_3_2 & ", "
+                sql = sql & " drr_2_4 = " & .dr2_4 & ", "
+                sql = sql & " drr_3_1 = " & .dr3_1 & ", "
+                sql = sql & " drr_3_1_1 = " & .dr3_1_1 & ", "
+                sql = sql & " drr_3_2_1 = " & .dr3_2_1 & ", "
+                sql = sql & " drr_3_2_2 = " & .dr3_2_2 & ", "
+                sql = sql & " drr_3_2_3 = " & .dr3_2_3 & ", "
+                sql = sql & " drr_3_2_4 = " & .dr3_2_4 & ", "
+                sql = sql & " drr_3_2_5 = " & .dr3_2_5 & ", "
+                sql = sql & " drr_3_2_6 = " & .dr3_2_6 & ", "
+                sql = sql & " drr_nurse = '" & SqlText(.Nurse) & "', "
+                sql = sql & " drr_addcode1 = '" & SqlText(.addCode1) & "', "
+                sql = sql & " drr_addcode2 = '" & SqlText(.addCode2) & "', "
+                sql = sql & " drr_addcode3 = '" & SqlText(.addCode3) & "', "
+                sql = sql & " drr_addcode4 = '" & SqlText(.addCode4) & "', "
+                sql = sql & " drr_addcode5 = '" & SqlText(.addCode5) & "', "
+                sql = sql & " drr_weight = '" & SqlText(.Weight) & "', "
+                sql = sql & " drr_respiration = '" & SqlText(.Respiration) & "', "
+                sql = sql & " drr_etc1 = '" & SqlText(.drgGasan1) & "', "
+                sql = sql & " drr_etc2 = '" & SqlText(.drgGasan2) & "', "
+                sql = sql & " drr_etc3 = '" & SqlText(.drgGasan3) & "', "
+                sql = sql & " drr_etc4 = '" & SqlText(.notGonghyu) & "', "
+                sql = sql & " drr_etc5 = '" & SqlText(.notSimya) & "', "
+                sql = sql & " drr_exceptindex = '" & SqlText(.exceptIndex) & "', "
                 ' The insert signature is filled in only while drr_insign is still NULL. This
                 ' keeps the first signer, and every later save changes only drr_upsign.
                 If Val(EMRSignAuto) > 0 Then
                     Dim dt As DataTable
-                    bc = " SELECT 1 FROM drgreport "
-                    bc = bc & " WHERE drr_auto = " & .Auto
-                    bc = bc & " AND drr_insign IS NULL "
-                    dt = cspModCommon.modCommon.My_SELECT(myCon, bc, WSREC.DBDir)
+                    insignCheckSql = " SELECT 1 FROM drgreport "
+                    insignCheckSql = insignCheckSql & " WHERE drr_auto = " & .Auto
+                    insignCheckSql = insignCheckSql & " AND drr_insign IS NULL "
+                    dt = cspModCommon.modCommon.My_SELECT(myCon, insignCheckSql, WSREC.DBDir)
                     If dt.Rows.Count > 0 Then
-                        bz = bz & " drr_insign = '" & SqlText(EMRSignAuto) & "', "
+                        sql = sql & " drr_insign = '" & SqlText(EMRSignAuto) & "', "
                     End If
                     dt.Dispose()
                 End If
                 ' The update timestamp comes from the server clock, in the same format as
                 ' drr_indate.
-                bz = bz & " drr_update = DATE_FORMAT(now(),'%Y%m%d%H%i%s'), "
-                bz = bz & " drr_upuser = '" & SqlText(DusrR.ID) & "', "
-                bz = bz & " drr_upsign = '" & SqlText(EMRSignAuto) & "', "
-                bz = bz & " drr_upcert = '" & SqlText(.upCert) & "', "
-                bz = bz & " drr_mt036 = '" & SqlText(.MT036) & "' "
-                bz = bz & " WHERE drr_auto = " & .Auto & " "
-                Call My_EXECUTE(myCon, bz, WSREC.DBDir)
+                sql = sql & " drr_update = DATE_FORMAT(now(),'%Y%m%d%H%i%s'), "
+                sql = sql & " drr_upuser = '" & SqlText(DusrR.ID) & "', "
+                sql = sql & " drr_upsign = '" & SqlText(EMRSignAuto) & "', "
+                sql = sql & " drr_upcert = '" & SqlText(.upCert) & "', "
+                sql = sql & " drr_mt036 = '" & SqlText(.MT036) & "' "
+                sql = sql & " WHERE drr_auto = " & .Auto & " "
+                Call My_EXECUTE(myCon, sql, WSREC.DBDir)
             End If
 
             ' The lookup runs after the row is written. If it returns a message, the save still
@@ -433,11 +433,11 @@ Partial Public Class DrgForm
                 DRGSave = True
                 Exit Function
             End If
-            bz = " UPDATE drgreport SET "
-            bz = bz & " drr_drgcode = '" & SqlText(.drgCode) & "', "
-            bz = bz & " drr_drgname = '" & SqlText(.drgName) & "' "
-            bz = bz & " WHERE drr_auto = " & .Auto & " "
-            Call My_EXECUTE(myCon, bz, WSREC.DBDir)
+            sql = " UPDATE drgreport SET "
+            sql = sql & " drr_drgcode = '" & SqlText(.drgCode) & "', "
+            sql = sql & " drr_drgname = '" & SqlText(.drgName) & "' "
+            sql = sql & " WHERE drr_auto = " & .Auto & " "
+            Call My_EXECUTE(myCon, sql, WSREC.DBDir)
             DrgRecord = r
 
             DRGSave = True
