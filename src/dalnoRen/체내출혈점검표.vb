@@ -56,8 +56,8 @@ Public Class 체내출혈점검표
 
     End Sub
 
-    Friend Sub hemDisplay(ByVal lineText As String, ByVal Doctor As String, ByVal Tester As String, ByVal pneEnd As String, ByVal Ymd As String, ByVal signImg As Image, ByVal inSign As String, ByVal nRepeat As Boolean, Optional Compare As Boolean = False)
-        Dim Strings As String
+    Friend Sub hemDisplay(ByVal lineText As String, ByVal Doctor As String, ByVal Tester As String, ByVal hemEnd As String, ByVal Ymd As String, ByVal signImg As Image, ByVal inSign As String, ByVal nRepeat As Boolean, Optional Compare As Boolean = False)
+        Dim answer As String
         Dim arrData() As String
 
         If Trim(lineText) = "" Then Exit Sub
@@ -67,22 +67,22 @@ Public Class 체내출혈점검표
         ' shows as 무.
         If UBound(arrData) < 2 Then Exit Sub
 
-        Strings = arrData(0)        '1-1
-        If Strings = "Y" Then
+        answer = arrData(0)        '1-1
+        If answer = "Y" Then
             optE1_1.Checked = True
         Else
             optE1_0.Checked = True
         End If
 
-        Strings = arrData(1)        '1-2
-        If Strings = "Y" Then
+        answer = arrData(1)        '1-2
+        If answer = "Y" Then
             optE2_1.Checked = True
         Else
             optE2_0.Checked = True
         End If
 
-        Strings = arrData(2)        '1-3
-        If Strings = "Y" Then
+        answer = arrData(2)        '1-3
+        If answer = "Y" Then
             optE3_1.Checked = True
         Else
             optE3_0.Checked = True
@@ -100,7 +100,7 @@ Public Class 체내출혈점검표
 
         txtETester.Text = Trim(Tester)
 
-        If Trim(pneEnd) = "1" And nRepeat = False Then
+        If Trim(hemEnd) = "1" And nRepeat = False Then
             frmLtcDRG.chkEnd.Checked = True
         End If
 
@@ -117,11 +117,11 @@ Public Class 체내출혈점검표
     End Sub
 
     Friend Function hemToStructureSetting(ByRef ldlR As emrLtcDrgListRecord) As Boolean
-        Dim lineText() As String
+        Dim answers() As String
         Dim inSign As String
 
         ' Index 0 is never used; the three items sit at 1 to 3.
-        ReDim lineText(3)
+        ReDim answers(3)
 
         ldlR = Nothing
         ldlR.init()
@@ -165,12 +165,12 @@ Public Class 체내출혈점검표
             End If
 
             .lineText = ""
-            lineText(1) = "N"
-            If optE1_1.Checked Then lineText(1) = "Y"
-            lineText(2) = "N"
-            If optE2_1.Checked Then lineText(2) = "Y"
-            lineText(3) = "N"
-            If optE3_1.Checked Then lineText(3) = "Y"
+            answers(1) = "N"
+            If optE1_1.Checked Then answers(1) = "Y"
+            answers(2) = "N"
+            If optE2_1.Checked Then answers(2) = "Y"
+            answers(3) = "N"
+            If optE3_1.Checked Then answers(3) = "Y"
 
             ' Only 0 or 1 is stored, but hemDisplay treats any nonzero value as a doctor.
             .Doctor = 0
@@ -181,7 +181,7 @@ Public Class 체내출혈점검표
 
             ' Items are joined in order 1/2/3, e.g. only item 1 marked gives "Y/N/N". hemDisplay
             ' reads fields 0 to 2 in this same order.
-            .lineText = lineText(1) & "/" & lineText(2) & "/" & lineText(3)
+            .lineText = answers(1) & "/" & answers(2) & "/" & answers(3)
 
         End With
 

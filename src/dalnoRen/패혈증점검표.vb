@@ -95,9 +95,9 @@ Public Class 패혈증점검표
         Dim sepR As emrSepListRecord = Nothing
         Dim dt As DataTable
         Dim strSql As String
-        Dim Dcode As String
-        Dim inSign As Image = Nothing
-        Dim inSign2 As String = ""
+        Dim endFlag As String
+        Dim signImg As Image = Nothing
+        Dim signKey As String = ""
 
         strSql = " SELECT sep_ymd, sep_q1, sep_q21, sep_q22, sep_q23, sep_q24, sep_etc1, sep_doctor, sep_tester, sep_insign FROM seplist "
         strSql = strSql & " WHERE sep_chart = '" & SqlText(aKEY.Chart) & "' "
@@ -127,7 +127,7 @@ Public Class 패혈증점검표
             '패혈증 점검표 - QUESTION_24'
             sepR.Q24 = .Item("sep_q24")
             '등록유무(sep_etc1)
-            Dcode = Trim(.Item("sep_etc1") & "")
+            endFlag = Trim(.Item("sep_etc1") & "")
             '담당자(sep_doctor)
             sepR.Doctor = .Item("sep_doctor")
             '평가자(sep_tester)
@@ -135,7 +135,7 @@ Public Class 패혈증점검표
             ' The signature blob is read only when signing is enabled and the column is not null.
             If Not .IsNull("sep_insign") AndAlso UCase(WSREC.Setup240) = "Y" Then
                 Dim fileData = CType(.Item("sep_insign"), Byte())
-                EMRSignRead(fileData, inSign, inSign2)
+                EMRSignRead(fileData, signImg, signKey)
             End If
         End With
         dt = Nothing
@@ -177,52 +177,52 @@ Public Class 패혈증점검표
         End If
         txtDTester.Text = Trim(sepR.Tester)
         '등록유무(sep_etc1)
-        If Trim(Dcode) = "1" Then
+        If Trim(endFlag) = "1" Then
             SEPLoad = True
         Else
             SEPLoad = False
         End If
 
-        If UCase(WSREC.Setup240) = "Y" And inSign IsNot Nothing Then picSign2.Image = inSign : picSign2.Tag = inSign2
+        If UCase(WSREC.Setup240) = "Y" And signImg IsNot Nothing Then picSign2.Image = signImg : picSign2.Tag = signKey
 
     End Function
 
-    Friend Sub sepDisplay(ByVal lineText As String, ByVal Doctor As String, ByVal Tester As String, ByVal pneEnd As String, ByVal Ymd As String, ByVal signimg As Image, ByVal inSign As String, ByVal nRepeat As Boolean, Optional ByVal Compare As Boolean = False)
-        Dim temp As String()
+    Friend Sub sepDisplay(ByVal lineText As String, ByVal Doctor As String, ByVal Tester As String, ByVal sepEnd As String, ByVal Ymd As String, ByVal signimg As Image, ByVal inSign As String, ByVal nRepeat As Boolean, Optional ByVal Compare As Boolean = False)
+        Dim answers As String()
 
         If Trim(lineText) = "" Then Exit Sub
 
-        temp = Split(lineText, "/")
+        answers = Split(lineText, "/")
 
         ' Fewer than five parts leaves every control as it was. Any part other than exactly "Y"
         ' shows as no.
-        If UBound(temp) >= 4 Then
+        If UBound(answers) >= 4 Then
             '패혈증 점검표 - QUESTION_1'
-            If temp(0) = "Y" Then
+            If answers(0) = "Y" Then
                 _q1YesOption2.Checked = True
             Else
                 _q1NoOption2.Checked = True
             End If
             '패혈증 점검표 - QUESTION_21'
-            If temp(1) = "Y" Then
+            If answers(1) = "Y" Then
                 _q21YesOption2.Checked = True
             Else
                 _q21NoOption2.Checked = True
             End If
             '패혈증 점검표 - QUESTION_22'
-            If temp(2) = "Y" Then
+            If answers(2) = "Y" Then
                 _q22YesOption2.Checked = True
             Else
                 _q22NoOption2.Checked = True
             End If
             '패혈증 점검표 - QUESTION_23'
-            If temp(3) = "Y" Then
+            If answers(3) = "Y" Then
                 _q23YesOption2.Checked = True
             Else
                 _q23NoOption2.Checked = True
             End If
             '패혈증 점검표 - QUESTION_24'
-            If temp(4) = "Y" Then
+            If answers(4) = "Y" Then
                 _q24YesOption2.Checked = True
             Else
                 _q24NoOption2.Checked = True
@@ -237,7 +237,7 @@ Public Class 패혈증점검표
                 End If
             End If
             txtDTester.Text = Trim(Tester)
-            If Trim(pneEnd) = "1" And Not nRepeat Then
+            If Trim(sepEnd) = "1" And Not nRepeat Then
                 _mainForm.chkEnd.Checked = True
             End If
             ' Val drops non-digits and the "0000-00-00" mask turns an eight-digit yyyymmdd value
@@ -254,7 +254,7 @@ Public Class 패혈증점검표
 
     Friend Function sepToStructureSetting(ByRef ldlR As Structures.emrLtcDrgListRecord) As Boolean
         ' Index 0 is never used; the five answers sit in 1 to 5.
-        Dim tempText(5) As String
+        Dim answers(5) As String
 
         ' Resets every field first so nothing from a previous record carries over.
         ldlR = Nothing
@@ -293,20 +293,20 @@ Public Class 패혈증점검표
 
         ldlR.lineText = ""
         '패혈증 점검표 - QUESTION_1'
-        tempText(1) = "N"
-        If _q1YesOption2.Checked = True Then tempText(1) = "Y"
+        answers(1) = "N"
+        If _q1YesOption2.Checked = True Then answers(1) = "Y"
         '패혈증 점검표 - QUESTION_21'
-        tempText(2) = "N"
-        If _q21YesOption2.Checked = True Then tempText(2) = "Y"
+        answers(2) = "N"
+        If _q21YesOption2.Checked = True Then answers(2) = "Y"
         '패혈증 점검표 - QUESTION_22'
-        tempText(3) = "N"
-        If _q22YesOption2.Checked = True Then tempText(3) = "Y"
+        answers(3) = "N"
+        If _q22YesOption2.Checked = True Then answers(3) = "Y"
         '패혈증 점검표 - QUESTION_23'
-        tempText(4) = "N"
-        If _q23YesOption2.Checked = True Then tempText(4) = "Y"
+        answers(4) = "N"
+        If _q23YesOption2.Checked = True Then answers(4) = "Y"
         '패혈증 점검표 - QUESTION_24'
-        tempText(5) = "N"
-        If _q24YesOption2.Checked = True Then tempText(5) = "Y"
+        answers(5) = "N"
+        If _q24YesOption2.Checked = True Then answers(5) = "Y"
         '담당자(sep_doctor)
         ldlR.Doctor = CStr(0)
         ' The stored role is "1" for doctor and "0" for nurse.
@@ -317,19 +317,19 @@ Public Class 패혈증점검표
 
         ' Packs the answers as five Y/N flags joined by "/", in the order Q1, Q21, Q22, Q23, Q24,
         ' e.g. "Y/N/N/Y/N". sepDisplay reads the same order back, so both must change together.
-        ldlR.lineText = tempText(1) & "/" & tempText(2) & "/" & tempText(3) & "/" & tempText(4) & "/" & tempText(5)
+        ldlR.lineText = answers(1) & "/" & answers(2) & "/" & answers(3) & "/" & answers(4) & "/" & answers(5)
         sepToStructureSetting = True
     End Function
 
     Friend Function SEPDelete() As Boolean
         Dim strSql As String
-        Dim ret As Double
+        Dim auto As Double
 
         SEPDelete = False
         ' A result of 0 means no active row, so nothing is updated and False is returned.
-        ret = sepAutoSeek(ADKey.Chart, ADKey.Yuhyung, ADKey.Ibymd, ADKey.Startymd, "", "")
+        auto = sepAutoSeek(ADKey.Chart, ADKey.Yuhyung, ADKey.Ibymd, ADKey.Startymd, "", "")
 
-        If ret <> 0 Then
+        If auto <> 0 Then
             Dim inSign = ""
             ' A fresh signature is demanded only when signing is on, the form allows it and no
             ' automatic signature number is set. Refusing returns False with the row untouched.
@@ -351,7 +351,7 @@ Public Class 패혈증점검표
             strSql = strSql & " sep_dcuser = '" & SqlText(LusrR.ID) & "', "
             strSql = strSql & " sep_dcsign = '" & SqlText(EMRSignAuto) & "', "
             strSql = strSql & " sep_dcdate = DATE_FORMAT(now(),'%Y%m%d%H%i%s') "
-            strSql = strSql & " WHERE sep_auto = " & ret & " "
+            strSql = strSql & " WHERE sep_auto = " & auto & " "
             My_EXECUTE(myCon, strSql, WSREC.DBDir)
             SEPDelete = True
 

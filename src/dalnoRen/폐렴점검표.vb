@@ -94,20 +94,20 @@ Public Class 폐렴점검표
 	Friend Function PNELoad(ByRef aKEY As Structures.ADRGKey, IbYmd As String, StartYmd As String, Yuhyung As String) As Boolean
 
 		Dim crec As emrPneListRecord = Nothing
-		Dim lsm As String
+		Dim sql As String
 		Dim dt As DataTable
 		Dim dr As DataRow
-		Dim Nursing As String
+		Dim endFlag As String
 		Dim signImg As Image = Nothing
 		Dim signKey As String = ""
 
-		lsm = " SELECT pne_ymd, pne_q1, pne_q2, pne_q3, pne_q4, pne_q5, pne_q6, pne_etc1, pne_doctor, pne_tester, pne_insign FROM pnelist "
-		lsm = lsm & " WHERE pne_chart = '" & SqlText(aKEY.Chart) & "' "
-		lsm = lsm & " AND pne_yuhyung = '" & SqlText(Yuhyung) & "' "
-		lsm = lsm & " AND pne_ibymd = '" & SqlText(IbYmd) & "' "
-		lsm = lsm & " AND pne_startymd = '" & SqlText(StartYmd) & "' "
-		lsm = lsm & " AND pne_dc <> '1' "
-		dt = My_SELECT(myCon, lsm, WSREC.DBDir)
+		sql = " SELECT pne_ymd, pne_q1, pne_q2, pne_q3, pne_q4, pne_q5, pne_q6, pne_etc1, pne_doctor, pne_tester, pne_insign FROM pnelist "
+		sql = sql & " WHERE pne_chart = '" & SqlText(aKEY.Chart) & "' "
+		sql = sql & " AND pne_yuhyung = '" & SqlText(Yuhyung) & "' "
+		sql = sql & " AND pne_ibymd = '" & SqlText(IbYmd) & "' "
+		sql = sql & " AND pne_startymd = '" & SqlText(StartYmd) & "' "
+		sql = sql & " AND pne_dc <> '1' "
+		dt = My_SELECT(myCon, sql, WSREC.DBDir)
 
 		If dt.Rows.Count = 0 Then
 			dt = Nothing
@@ -123,7 +123,7 @@ Public Class 폐렴점검표
 		crec.Q4 = dr.Item("pne_q4")
 		crec.Q5 = dr.Item("pne_q5")
 		crec.Q6 = dr.Item("pne_q6")
-		Nursing = Trim(dr.Item("pne_etc1") & "")
+		endFlag = Trim(dr.Item("pne_etc1") & "")
 		crec.Doctor = dr.Item("pne_doctor")
 		crec.Tester = Trim(dr.Item("pne_tester") & "")
 
@@ -161,7 +161,7 @@ Public Class 폐렴점검표
 		txtCTester.Text = Trim(crec.Tester)
 		' The return value follows pne_etc1 = "1", not whether a row was found, so False also
 		' covers no row and Q1 not set.
-		If Trim(Nursing) = "1" Then
+		If Trim(endFlag) = "1" Then
 			PNELoad = True
 		Else
 			PNELoad = False
@@ -215,7 +215,7 @@ Public Class 폐렴점검표
 	End Sub
 	Friend Function pneToStructureSetting(ByRef ldlR As Structures.emrLtcDrgListRecord) As Boolean
 		' Slots 1 to 6 hold questions 1 to 6; slot 0 is not used.
-		Dim Nursing(6) As String
+		Dim answers(6) As String
 
 		ldlR = Nothing
 		With ldlR
@@ -252,18 +252,18 @@ Public Class 폐렴점검표
 
 			.lineText = ""
 
-			Nursing(1) = "N"
-			If optCQ1_1.Checked = True Then Nursing(1) = "Y"
-			Nursing(2) = "N"
-			If optCQ2_1.Checked = True Then Nursing(2) = "Y"
-			Nursing(3) = "N"
-			If optCQ3_1.Checked = True Then Nursing(3) = "Y"
-			Nursing(4) = "N"
-			If optCQ4_1.Checked = True Then Nursing(4) = "Y"
-			Nursing(5) = "N"
-			If optCQ5_1.Checked = True Then Nursing(5) = "Y"
-			Nursing(6) = "N"
-			If optCQ6_1.Checked = True Then Nursing(6) = "Y"
+			answers(1) = "N"
+			If optCQ1_1.Checked = True Then answers(1) = "Y"
+			answers(2) = "N"
+			If optCQ2_1.Checked = True Then answers(2) = "Y"
+			answers(3) = "N"
+			If optCQ3_1.Checked = True Then answers(3) = "Y"
+			answers(4) = "N"
+			If optCQ4_1.Checked = True Then answers(4) = "Y"
+			answers(5) = "N"
+			If optCQ5_1.Checked = True Then answers(5) = "Y"
+			answers(6) = "N"
+			If optCQ6_1.Checked = True Then answers(6) = "Y"
 
 			ldlR.Doctor = 0
 			If optCDoctor.Checked Then ldlR.Doctor = 1
@@ -274,7 +274,7 @@ Public Class 폐렴점검표
 
 			' The answers are stored as six Y/N flags in question order, e.g. "Y/N/N/Y/N/N", which
 			' pneDisplay splits back.
-			.lineText = Nursing(1) & "/" & Nursing(2) & "/" & Nursing(3) & "/" & Nursing(4) & "/" & Nursing(5) & "/" & Nursing(6)
+			.lineText = answers(1) & "/" & answers(2) & "/" & answers(3) & "/" & answers(4) & "/" & answers(5) & "/" & answers(6)
 
 			Return True
 		End With
@@ -285,7 +285,7 @@ Public Class 폐렴점검표
 		PNEDelete = False
 
 		Dim auto As Double
-		Dim lsm As String
+		Dim sql As String
 		Dim chart As String
 		Dim yuhyung As String
 		Dim ibYmd As String
@@ -322,13 +322,13 @@ Public Class 폐렴점검표
 
 		' The row is kept and only flagged cancelled, with who cancelled it and when; PNELoad
 		' skips rows with pne_dc = '1'.
-		lsm = " UPDATE pnelist SET "
-		lsm = lsm & " pne_dc = '1', "
-		lsm = lsm & " pne_dcuser = '" & SqlText(LusrR.ID) & "', "
-		lsm = lsm & " pne_dcsign = '" & SqlText(EMRSignAuto) & "', "
-		lsm = lsm & " pne_dcdate = DATE_FORMAT(now(),'%Y%m%d%H%i%s') "
-		lsm = lsm & " WHERE pne_auto = " & auto & " "
-		My_EXECUTE(myCon, lsm, WSREC.DBDir)
+		sql = " UPDATE pnelist SET "
+		sql = sql & " pne_dc = '1', "
+		sql = sql & " pne_dcuser = '" & SqlText(LusrR.ID) & "', "
+		sql = sql & " pne_dcsign = '" & SqlText(EMRSignAuto) & "', "
+		sql = sql & " pne_dcdate = DATE_FORMAT(now(),'%Y%m%d%H%i%s') "
+		sql = sql & " WHERE pne_auto = " & auto & " "
+		My_EXECUTE(myCon, sql, WSREC.DBDir)
 
 		PNEDelete = True
 		frmLtcDRG.dtpYmd.Value = Date.Now()
