@@ -311,35 +311,35 @@ Partial Public Class 환자평가표
             End If
         Next
 
-        Dim tmpForm As New FrmLtcDRGResultSeek
-        tmpForm.lGubun = lGubun
-        tmpForm.Saup = ADKey.Saup
-        tmpForm.Chart = ADKey.Chart
-        tmpForm.Yuhyung = ADKey.Yuhyung
-        tmpForm.Ibymd = ADKey.Ibymd
+        Dim seekForm As New FrmLtcDRGResultSeek
+        seekForm.lGubun = lGubun
+        seekForm.Saup = ADKey.Saup
+        seekForm.Chart = ADKey.Chart
+        seekForm.Yuhyung = ADKey.Yuhyung
+        seekForm.Ibymd = ADKey.Ibymd
 
         ' If firstSetting fails, the dialog is never shown and the caller's values stay as they
         ' were.
-        If tmpForm.firstSetting(ADKey.Startymd, PrevMonth) = False Then
-            tmpForm.Close()
+        If seekForm.firstSetting(ADKey.Startymd, PrevMonth) = False Then
+            seekForm.Close()
             ltcDRGResultSeek = False
             Exit Function
         End If
 
-        tmpForm.ShowDialog()
+        seekForm.ShowDialog()
 
         ' When both values are blank the lookup counts as cancelled, and the caller's arguments
         ' are left unchanged. If only Value2 comes back, both values are still copied out but the
         ' result is False. So ByRef text boxes can change even when the call returns False.
-        If Trim(tmpForm.Value1) = "" And Trim(tmpForm.Value2) = "" Then   ''취소선택
-            tmpForm.Dispose()
+        If Trim(seekForm.Value1) = "" And Trim(seekForm.Value2) = "" Then   ''취소선택
+            seekForm.Dispose()
             ltcDRGResultSeek = False
             Exit Function
         Else
-            Value1 = tmpForm.Value1
-            Value2 = tmpForm.Value2
-            tmpForm.Dispose()
-            tmpForm = Nothing
+            Value1 = seekForm.Value1
+            Value2 = seekForm.Value2
+            seekForm.Dispose()
+            seekForm = Nothing
 
             If Trim(Value1) = "" Then
                 ltcDRGResultSeek = False

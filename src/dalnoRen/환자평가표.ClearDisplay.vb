@@ -239,7 +239,7 @@ Partial Public Class 환자평가표
 
     Public Function LtcDRGDisplay(ldlR As Structures.emrLtcDrgListRecord, Optional nRepeat As Boolean = False, Optional CompareLoad As Boolean = False) As Boolean Implements ILtcDrgFuns.LtcDRGDisplay
         Dim rtn As Boolean
-        Dim dd As Integer
+        Dim col As Integer
 
         ' Array element 0 is skipped, so element n drives box n-1. Only a value of 1 checks a box;
         ' any other value unchecks it. Extra elements are ignored. If the array is shorter than
@@ -312,12 +312,12 @@ Partial Public Class 환자평가표
             ' row 2, column 3.
             For jj = 1 To UBound(ldlR.BehaviorSymptomFrequencies)
                 Select Case ldlR.BehaviorSymptomFrequencies(jj)
-                    Case 1 : dd = 2
-                    Case 2 : dd = 3
-                    Case 3 : dd = 4
-                    Case Else : dd = 1
+                    Case 1 : col = 2
+                    Case 2 : col = 3
+                    Case 3 : col = 4
+                    Case Else : col = 1
                 End Select
-                sprC5.Sheets(0).Cells(jj - 1, dd).Value = True
+                sprC5.Sheets(0).Cells(jj - 1, col).Value = True
             Next
             Opt("C6a")(ldlR.KmmseTestedCode).Checked = True
             If ldlR.KmmseTestedCode = 1 Then
@@ -329,14 +329,14 @@ Partial Public Class 환자평가표
         '청결상태
         For kk As Integer = 1 To UBound(ldlR.ActivityScores)
             Select Case ldlR.ActivityScores(kk)
-                Case 1 : dd = 2 '세수
-                Case 2 : dd = 3 '양치
-                Case 3 : dd = 4 '빗질
-                Case 4 : dd = 5 '목욕
-                Case 8 : dd = 6 '생리대관리
-                Case Else : dd = 1
+                Case 1 : col = 2 '세수
+                Case 2 : col = 3 '양치
+                Case 3 : col = 4 '빗질
+                Case 4 : col = 5 '목욕
+                Case 8 : col = 6 '생리대관리
+                Case Else : col = 1
             End Select
-            sprD.Sheets(0).Cells(kk - 1, dd).Value = True
+            sprD.Sheets(0).Cells(kk - 1, col).Value = True
         Next
         Opt("D11")(ldlR.ActivityCode).Checked = True
         Opt("D12a")(ldlR.AdlImprovableCode).Checked = True
@@ -364,11 +364,11 @@ Partial Public Class 환자평가표
         ChkDisplay(GetCheckBoxesByGroup("G1"), ldlR.HealthProblemFlags)
         For kk As Integer = 1 To UBound(ldlR.PainScores)
             Select Case ldlR.PainScores(kk)
-                Case 1 : dd = 2
-                Case 2 : dd = 3
-                Case Else : dd = 1
+                Case 1 : col = 2
+                Case 2 : col = 3
+                Case Else : col = 1
             End Select
-            sprG2.Sheets(0).Cells(kk - 1, dd).Value = True
+            sprG2.Sheets(0).Cells(kk - 1, col).Value = True
         Next
         Opt("G3a")(ldlR.FallPast30DaysCode).Checked = True
         Opt("G3b")(ldlR.Fall31To180DaysCode).Checked = True
@@ -393,8 +393,8 @@ Partial Public Class 환자평가표
         ' element 0 is never shown.
         For kk As Integer = 0 To 1
             Dim arrI1 As Integer()() = {ldlR.PressureUlcerCounts, ldlR.VascularUlcerCounts}
-            For dd = 1 To 4
-                Item1Spread.Sheets(0).Cells(kk, dd).Value = arrI1(kk)(dd)
+            For col = 1 To 4
+                Item1Spread.Sheets(0).Cells(kk, col).Value = arrI1(kk)(col)
             Next
         Next
         Opt("I2a")(ldlR.NewPressureUlcerCode).Checked = True
