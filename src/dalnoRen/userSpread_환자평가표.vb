@@ -50,7 +50,7 @@ Partial Public Class userSpread_환자평가표
                 oSet("환자성명", .Suname)
                 ' Only the first seven characters are passed, so the rest of the number never
                 ' reaches the form.
-                oSet("주민등록번호", CStr(modCommon.sFormat(Strings.Left(.Jumin, 7), "000000-0******")))
+                oSet("주민등록번호", modCommon.sFormat(Strings.Left(.Jumin, 7), "000000-0******"))
                 ' Val turns an eight-digit yyyymmdd string into a number, and the placeholders
                 ' split it 4-2-2. An empty value gives 0 and prints as all zeros.
                 oSet("입원일", Format(Val(.Ibymd), "0000년 00월 00일"))
@@ -100,7 +100,7 @@ Partial Public Class userSpread_환자평가표
                     oSet("C3_" & CStr(Val(.MakeUnderstoodCode)), "▣")
                     oSet("C4_" & CStr(Val(.VerbalExpressionCode)), "▣")
                     For iCnt = 1 To 14
-                        oSet("C5" & listTag(iCnt) & "_" & CStr(.BehaviorSymptomFrequencies(iCnt)), "√")
+                        oSet("C5" & listTag(iCnt) & "_" & .BehaviorSymptomFrequencies(iCnt), "√")
                     Next
                     oSet("C6a_" & CStr(Val(.KmmseTestedCode)), "▣")
                     oSet("C6b_1", CStr(.KmmseScore))
@@ -211,8 +211,8 @@ Partial Public Class userSpread_환자평가표
                 Else
                     oSet("H3b_" & CStr(.TubeFeedingCode), "▣")
                 End If
-                oSet("H4a_" & CStr(.CalorieIntakeCode), "▣")
-                oSet("H4b_" & CStr(.FluidIntakeCode), "▣")
+                oSet("H4a_" & .CalorieIntakeCode, "▣")
+                oSet("H4b_" & .FluidIntakeCode, "▣")
                 For iCnt = 1 To 4
                     ' Scores and details are written as text rather than as ticks.
                     oSet("I1a_" & CStr(iCnt), CStr(.PressureUlcerCounts(iCnt)))

@@ -333,7 +333,7 @@ Public Class 패혈증점검표
             Dim inSign = ""
             ' A fresh signature is demanded only when signing is on, the form allows it and no
             ' automatic signature number is set. Refusing returns False with the row untouched.
-            If UCase(WSREC.Setup240) = "Y" And Not CBool(_mainForm.NOSIGN) And Val(EMRSignAuto) <= 0 Then
+            If UCase(WSREC.Setup240) = "Y" And Not _mainForm.NOSIGN And Val(EMRSignAuto) <= 0 Then
                 ' Signatures go to a per-year table named from the first four characters of Ymd.
                 Dim tableName As String = "emrsign" & Strings.Left(ADKey.Ymd, 4)
                 TableExist(myCon, "emrsign", WSREC.DBDir, tableName, True)

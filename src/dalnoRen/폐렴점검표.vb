@@ -308,7 +308,7 @@ Public Class 폐렴점검표
 
 		' A signature is asked for only when signing is enabled, the form allows it and no
 		' automatic signature is already held.
-		If UCase(WSREC.Setup240) = "Y" And Not CBool(frmLtcDRG.NOSIGN) And Val(EMRSignAuto) <= 0 Then
+		If UCase(WSREC.Setup240) = "Y" And Not frmLtcDRG.NOSIGN And Val(EMRSignAuto) <= 0 Then
 			' Signatures go in a table per year, named "emrsign" plus the first four characters of
 			' ADKey.Ymd.
 			dbName = "emrsign" & Strings.Left(ADKey.Ymd, 4)
