@@ -118,7 +118,6 @@ Public Class 체내출혈점검표
 
     Friend Function hemToStructureSetting(ByRef ldlR As emrLtcDrgListRecord) As Boolean
         Dim answers() As String
-        Dim inSign As String
 
         ' Index 0 is never used; the three items sit at 1 to 3.
         ReDim answers(3)
@@ -176,8 +175,7 @@ Public Class 체내출혈점검표
             .Doctor = 0
             If optEDoctor.Checked Then .Doctor = 1
 
-            inSign = Trim(picSign.Tag)
-            .inSign = inSign
+            .inSign = Trim(picSign.Tag)
 
             ' Items are joined in order 1/2/3, e.g. only item 1 marked gives "Y/N/N". hemDisplay
             ' reads fields 0 to 2 in this same order.

@@ -353,16 +353,15 @@ Partial Public Class 환자평가표
         If Trim(ADKey.Chart) = "" Then Exit Sub
         ' Text is a property, so VB passes it to a ByRef parameter by copy-in and copy-out.
         ' Whatever the lookup writes to Value1 and Value2 lands back in txtA9H and txtA9L.
-        Dim Ret As Boolean = ltcDRGResultSeek("A9", txtA9H.Text, txtA9L.Text, 1)
+        ltcDRGResultSeek("A9", txtA9H.Text, txtA9L.Text, 1)
     End Sub
 
     Private Sub btnC6b_Click(sender As Object, e As EventArgs) Handles btnC6b.Click
         If Trim(ADKey.Chart) = "" Then Exit Sub
         If optC6a_1.Checked = False Then Exit Sub   ''수정요양비 있음일때만 가능
         Dim ErDate As String = ""
-        Dim Ret As Boolean = ltcDRGResultSeek("C6_b", txtC6b_1.Text, ErDate, 6)
         ' ErDate is written to the date field through Set_Date only when the lookup returned True.
-        If Ret = True Then dtiC6b_2.Text = Set_Date(ErDate)
+        If ltcDRGResultSeek("C6_b", txtC6b_1.Text, ErDate, 6) = True Then dtiC6b_2.Text = Set_Date(ErDate)
     End Sub
 
     Private Sub btnF1a1b_Click(sender As Object, e As EventArgs) Handles btnF1a1b_1.Click, btnF1a1b_2.Click
@@ -372,8 +371,7 @@ Partial Public Class 환자평가표
         Dim sTime As String = ""
         ' Both buttons share one lookup. The second returned value is discarded, and erVal goes to
         ' the box that matches the clicked button.
-        Dim Ret As Boolean = ltcDRGResultSeek("F1a1b", erVal, sTime, 1)
-        If Ret = True Then
+        If ltcDRGResultSeek("F1a1b", erVal, sTime, 1) = True Then
             Select Case sender.Name
                 Case btnF1a1b_1.Name
                     txtF1a1b_1.Text = erVal
