@@ -37,7 +37,7 @@ Partial Public Class DrgForm
         For i = 0 To 1
             ' This assumes sprIbList has at least two sheets with at least ten columns each. Only
             ' sheets 0 and 1 are touched.
-            sprIbList.Sheets(i).Columns(9).Visible = False
+            sprIbList.Sheets(i).Columns(cSprIbType.Jumin).Visible = False
         Next
 
         'Combo에 코드 SET(마취방법)

@@ -23,28 +23,28 @@ Partial Public Class DrgForm
         If e.Row >= 0 Then
             Call Clear()
             With sprIbList.ActiveSheet
-                DrgRecord.Chart = VB.Trim(.Cells(.ActiveRowIndex, 0).Value)
+                DrgRecord.Chart = VB.Trim(.Cells(.ActiveRowIndex, cSprIbType.Chart).Value)
                 ' A row with no chart number leaves the screen cleared, and DataLoad is not
                 ' called.
                 If DrgRecord.Chart = "" Then Exit Sub
                 ' The type and room columns are read from the cell Tag, not the displayed Value.
-                DrgRecord.Yuhyung = VB.Trim(.Cells(.ActiveRowIndex, 1).Tag)
-                DrgRecord.Suname = VB.Trim(.Cells(.ActiveRowIndex, 2).Value)
-                DrgRecord.Sex = VB.Trim(.Cells(.ActiveRowIndex, 3).Value)
-                DrgRecord.Nai = VB.Trim(.Cells(.ActiveRowIndex, 4).Value)
-                DrgRecord.Byungsil = VB.Trim(.Cells(.ActiveRowIndex, 5).Tag)
+                DrgRecord.Yuhyung = VB.Trim(.Cells(.ActiveRowIndex, cSprIbType.Yuhyung).Tag)
+                DrgRecord.Suname = VB.Trim(.Cells(.ActiveRowIndex, cSprIbType.Name).Value)
+                DrgRecord.Sex = VB.Trim(.Cells(.ActiveRowIndex, cSprIbType.Sex).Value)
+                DrgRecord.Nai = VB.Trim(.Cells(.ActiveRowIndex, cSprIbType.Nai).Value)
+                DrgRecord.Byungsil = VB.Trim(.Cells(.ActiveRowIndex, cSprIbType.Station).Tag)
                 ' Hyphens are stripped, so a "yyyy-MM-dd" cell is stored as "yyyyMMdd".
-                DrgRecord.Ibymd = VB.Replace(VB.Trim(.Cells(.ActiveRowIndex, 6).Value), "-", "")
-                DrgRecord.Startymd = VB.Replace(VB.Trim(.Cells(.ActiveRowIndex, 7).Value), "-", "")
-                DrgRecord.Teymd = VB.Replace(VB.Trim(.Cells(.ActiveRowIndex, 8).Value), "-", "")
-                DrgRecord.Jumin = VB.Replace(VB.Trim(.Cells(.ActiveRowIndex, 9).Value), "-", "")
-                DrgRecord.Saup = VB.Trim(.Cells(.ActiveRowIndex, 10).Value)
-                DrgRecord.Yoyangkiho = VB.Trim(.Cells(.ActiveRowIndex, 11).Value)
-                DrgRecord.Fibymd = VB.Replace(VB.Trim(.Cells(.ActiveRowIndex, 12).Value), "-", "")
+                DrgRecord.Ibymd = VB.Replace(VB.Trim(.Cells(.ActiveRowIndex, cSprIbType.Ibymd).Value), "-", "")
+                DrgRecord.Startymd = VB.Replace(VB.Trim(.Cells(.ActiveRowIndex, cSprIbType.Startymd).Value), "-", "")
+                DrgRecord.Teymd = VB.Replace(VB.Trim(.Cells(.ActiveRowIndex, cSprIbType.EndYmd).Value), "-", "")
+                DrgRecord.Jumin = VB.Replace(VB.Trim(.Cells(.ActiveRowIndex, cSprIbType.Jumin).Value), "-", "")
+                DrgRecord.Saup = VB.Trim(.Cells(.ActiveRowIndex, cSprIbType.Saup).Value)
+                DrgRecord.Yoyangkiho = VB.Trim(.Cells(.ActiveRowIndex, cSprIbType.Yoyangkiho).Value)
+                DrgRecord.Fibymd = VB.Replace(VB.Trim(.Cells(.ActiveRowIndex, cSprIbType.fibyumd).Value), "-", "")
                 ' Auto is only assigned from a numeric cell; otherwise it keeps the value of the
                 ' fresh record made in InjukClear.
-                If IsNumeric(.Cells(.ActiveRowIndex, 13).Value) = True Then
-                    DrgRecord.Auto = .Cells(.ActiveRowIndex, 13).Value
+                If IsNumeric(.Cells(.ActiveRowIndex, cSprIbType.drrAuto).Value) = True Then
+                    DrgRecord.Auto = .Cells(.ActiveRowIndex, cSprIbType.drrAuto).Value
                 End If
             End With
             Call DataLoad()
@@ -317,8 +317,8 @@ Partial Public Class DrgForm
                 Select Case e.Column
                     ' A right-click on the chart or name column header opens the matching search
                     ' box over the list.
-                    Case 0 : Call SprHeader_Ctrl(sprIbList, 0, txtChart, 0, -1) : txtChart.Visible = True : txtChart.Focus()
-                    Case 2 : Call SprHeader_Ctrl(sprIbList, 2, txtSuname, 0, -1) : txtSuname.Visible = True : txtSuname.Focus()
+                    Case cSprIbType.Chart : Call SprHeader_Ctrl(sprIbList, cSprIbType.Chart, txtChart, 0, -1) : txtChart.Visible = True : txtChart.Focus()
+                    Case cSprIbType.Name : Call SprHeader_Ctrl(sprIbList, cSprIbType.Name, txtSuname, 0, -1) : txtSuname.Visible = True : txtSuname.Focus()
                 End Select
             Else
                 ' A right-click on a body row moves the active cell to its first column.
@@ -338,12 +338,12 @@ Partial Public Class DrgForm
         If e.KeyCode = Keys.Enter Then
             ' The chart number is zero-padded to eight digits, so "123" becomes "00000123". Text
             ' that is not numeric becomes "00000000".
-            Call SpreadSeek(sprIbList, 0, Format(Val(txtChart.Text), "00000000"), False, False)
+            Call SpreadSeek(sprIbList, cSprIbType.Chart, Format(Val(txtChart.Text), "00000000"), False, False)
         End If
     End Sub
     Private Sub txtSuname_KeyDown(sender As Object, e As KeyEventArgs) Handles txtSuname.KeyDown
         If e.KeyCode = Keys.Enter Then
-            Call SpreadSeek(sprIbList, 2, Trim(txtSuname.Text), False, False)
+            Call SpreadSeek(sprIbList, cSprIbType.Name, Trim(txtSuname.Text), False, False)
         End If
     End Sub
     Private Sub btnNS_Click(sender As Object, e As EventArgs) Handles btnNS.Click

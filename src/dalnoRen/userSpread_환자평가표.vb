@@ -24,7 +24,7 @@ Partial Public Class userSpread_환자평가표
                                                                End Sub)
             ' Applied only to the signature cells by ImgSet.
             Dim TcType As New FarPoint.Win.Spread.CellType.ImageCellType With {
-                .Style = 2
+                .Style = FarPoint.Win.RenderStyle.Tile
             }
             Dim iCnt, jCnt As Integer
             ' Index 0 is Nothing, so item numbers map straight to letters: listTag(1) is "a",
