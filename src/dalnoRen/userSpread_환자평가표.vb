@@ -82,7 +82,7 @@ Partial Public Class userSpread_환자평가표
                     If (.LtcGradeApplicationCode = 2) Or (.LtcGradeApplicationCode = 4) Then oSet("A13_" & (.LtcServiceIntentCode), "▣")
 
                     oSet("A14a_" & CStr(.SocialScreeningFlags(1)), "▣")
-                    ' The item details show only when the first score is 0. Item 1 rewrites A14a
+                    ' The item details show only when the first flag is 0. Item 1 rewrites A14a
                     ' with the same value.
                     If .SocialScreeningFlags(1) = 0 Then
                         For iCnt = 1 To 7
@@ -104,7 +104,7 @@ Partial Public Class userSpread_환자평가표
                     Next
                     oSet("C6a_" & CStr(Val(.KmmseTestedCode)), "▣")
                     oSet("C6b_1", CStr(.KmmseScore))
-                    ' Empty notes are skipped so no all-zero date is printed. The same applies to
+                    ' Empty dates are skipped so no all-zero date is printed. The same applies to
                     ' every later "<> """ check before Format.
                     If .KmmseTestDate <> "" Then oSet("C6b_2", Format(Val(.KmmseTestDate), "0000년 00월 00일"))
                     oSet("C7a_" & CStr(Val(.CdrTestedCode)), "▣")
@@ -125,15 +125,15 @@ Partial Public Class userSpread_환자평가표
                     If .ContinenceAidFlags(iCnt) = 1 Then
                         oSet("E3_" & listTag(iCnt), "▣")
                         If iCnt = 7 Then
-                            ' Versions from "092" on store up to ten date pairs plus a group code
+                            ' Versions from "092" on store up to ten date pairs plus a day count
                             ' for item 7. Older ones store one date.
                             If Trim(.Version) >= "092" Then
                                 For jCnt = 1 To 10
                                     If Trim(.CatheterInsertDates(jCnt)) <> "" Then oSet("E3_g_" & jCnt & "_1", Format(Val(.CatheterInsertDates(jCnt)), "0000-00-00"))
                                     If Trim(.CatheterRemoveDates(jCnt)) <> "" Then oSet("E3_g_" & jCnt & "_2", Format(Val(.CatheterRemoveDates(jCnt)), "0000-00-00"))
                                 Next
-                                ' Format pads the code to two digits, so 5 prints "05". Zero or
-                                ' negative codes leave the cell blank.
+                                ' Format pads the count to two digits, so 5 prints "05". Zero or
+                                ' negative counts leave the cell blank.
                                 If .CatheterOtherDays > 0 Then oSet("E3_g_11", Format(.CatheterOtherDays, "00"))
                             Else
                                 If .CatheterInsertDate <> "" Then oSet("E3g_1", Format(Val(.CatheterInsertDate), "0000년 00월 00일"))
@@ -214,7 +214,7 @@ Partial Public Class userSpread_환자평가표
                 oSet("H4a_" & .CalorieIntakeCode, "▣")
                 oSet("H4b_" & .FluidIntakeCode, "▣")
                 For iCnt = 1 To 4
-                    ' Scores and details are written as text rather than as ticks.
+                    ' The ulcer counts are written as text rather than as ticks.
                     oSet("I1a_" & CStr(iCnt), CStr(.PressureUlcerCounts(iCnt)))
                     oSet("I1b_" & CStr(iCnt), CStr(.VascularUlcerCounts(iCnt)))
                 Next

@@ -375,7 +375,7 @@ Partial Public Class 환자평가표
         Opt("G4")(ldlR.TerminalIllnessCode).Checked = True
         Opt("H1")(ldlR.SwallowingDifficultyCode).Checked = True
         Opt("H21a")(ldlR.WeightMeasuredCode).Checked = True
-        ' The fall count and date are read only when WeightMeasuredCode is 1.
+        ' The weight and its date are read only when WeightMeasuredCode is 1.
         If ldlR.WeightMeasuredCode = 1 Then
             txtH21b_1.Text = ldlR.BodyWeight
             dtiH21b_2.Text = Set_Date(ldlR.WeightMeasureDate)
@@ -383,7 +383,7 @@ Partial Public Class 환자평가표
         Opt("H22")(ldlR.WeightLossCode).Checked = True
         Opt("H3a")(ldlR.ParenteralNutritionCode).Checked = True
         Opt("H3b")(ldlR.TubeFeedingCode).Checked = True
-        ' H4a and H4b are filled when either restraint value is 1. Otherwise they keep their
+        ' H4a and H4b are filled when either feeding code is 1. Otherwise they keep their
         ' cleared defaults.
         If ldlR.ParenteralNutritionCode = 1 Or ldlR.TubeFeedingCode = 1 Then
             Opt("H4a")(ldlR.CalorieIntakeCode).Checked = True
@@ -403,14 +403,14 @@ Partial Public Class 환자평가표
         End If
         Opt("I3")(ldlR.PressureUlcerHistoryCode).Checked = True
         ChkDisplay(GetCheckBoxesByGroup("I4"), ldlR.OtherSkinProblemFlags)
-        ' The I4b boxes are set only when support item 2 is checked.
+        ' The I4b boxes are set only when other-skin-problem item 2 is checked.
         If ldlR.OtherSkinProblemFlags(2) = 1 Then
             If ldlR.OpenLesionFootCode = 1 Then Item4bCheck1.Checked = True Else Item4bCheck1.Checked = False
             If ldlR.OpenLesionNonFootCode = 1 Then Item4bCheck2.Checked = True Else Item4bCheck2.Checked = False
         End If
         ChkDisplay(GetCheckBoxesByGroup("I5"), ldlR.SkinTreatmentFlags)
 
-        ' The I5d boxes follow service item 4, and the I5e boxes follow service item 5.
+        ' The I5d boxes follow skin-treatment item 4, and the I5e boxes follow skin-treatment item 5.
         If ldlR.SkinTreatmentFlags(4) = 1 Then
             If ldlR.UlcerDressingFootCode = 1 Then Item5dCheck1.Checked = True Else Item5dCheck1.Checked = False
             If ldlR.UlcerDressingNonFootCode = 1 Then chkI5d_2.Checked = True Else chkI5d_2.Checked = False
