@@ -13,7 +13,7 @@ Partial Public Class DrgForm
 
     '================================================================
     Private Sub FormMenuAdd()
-        Dim chartDT As DataTable = Nothing
+        Dim formDT As DataTable = Nothing
         Dim strSQL As String = ""
         Dim nCnt As Integer
 
@@ -38,15 +38,15 @@ Partial Public Class DrgForm
                 End If
                 strSQL = strSQL & " AND NOT( mrf_kind IN ( 'SCAN', '차트서식' )) "
                 strSQL = strSQL & " ORDER BY euf_seq ASC "
-                chartDT = My_SELECT(myCon, strSQL, WSREC.DBDir)
-                If chartDT.Rows.Count = 0 Then
-                    chartDT = Nothing
+                formDT = My_SELECT(myCon, strSQL, WSREC.DBDir)
+                If formDT.Rows.Count = 0 Then
+                    formDT = Nothing
                     Exit Sub
                 End If
 
-                If chartDT.Rows.Count > 0 Then
+                If formDT.Rows.Count > 0 Then
                     nCnt = 1
-                    For Each row As DataRow In chartDT.Rows
+                    For Each row As DataRow In formDT.Rows
                         strForm = Trim(row("euf_mrfcode") & "")
                         strName = Trim(row("euf_mrfname") & "")
                         nCnt = nCnt + 1
@@ -64,10 +64,10 @@ Partial Public Class DrgForm
                 End If
             Catch ex As Exception
                 ErrLog2(strSQL, True)
-                chartDT = Nothing
+                formDT = Nothing
                 Exit Sub
             End Try
-            chartDT = Nothing
+            formDT = Nothing
         End If
 
     End Sub
