@@ -4,6 +4,14 @@ Public Class ResultSeekTests
         Return MainForm("00000101", "04", "20190510", "20190510", "0").pnl환자평가표.Controls.OfType(Of 환자평가표)().Single()
     End Function
 
+    ' 103's row of this month's list, double-clicked: its 092 form.
+    Private Shared Function Form092Of103() As 환자평가표092
+        Dim f = MainForm()
+        Dim list = f.sprIbList.ActiveSheet
+        GridClicks.Click(f.sprIbList, Enumerable.Range(0, list.RowCount).First(Function(i) list.Cells(i, 0).Text = "00000103"), 0)
+        Return UiActs.Form092(f)
+    End Function
+
     ' The old form's A9 button opens the lookup on the stay's vital signs; a double-click brings the pressures back.
     <Fact>
     Public Sub OldFormTakesBloodPressureFromTheLookup()
@@ -26,10 +34,7 @@ Public Class ResultSeekTests
     ' In the 092 form the A9 button shows the data panel over the page; a double-click fills A9 and hides it.
     <Fact>
     Public Sub PanelOf092FillsBloodPressure()
-        Dim f = MainForm()
-        Dim list = f.sprIbList.ActiveSheet
-        GridClicks.Click(f.sprIbList, Enumerable.Range(0, list.RowCount).First(Function(i) list.Cells(i, 0).Text = "00000103"), 0)
-        Dim form = UiActs.Form092(f)
+        Dim form = Form092Of103()
         form.btnA9.PerformClick()
         Dim info = UiActs.Descendants(form).OfType(Of user평가표정보조회)().Single()
         Assert.True(info.Visible)
@@ -44,10 +49,7 @@ Public Class ResultSeekTests
     ' double-click answers G3a 예.
     <Fact>
     Public Sub FallPanelListsFallsOfTheLast30Days()
-        Dim f = MainForm()
-        Dim list = f.sprIbList.ActiveSheet
-        GridClicks.Click(f.sprIbList, Enumerable.Range(0, list.RowCount).First(Function(i) list.Cells(i, 0).Text = "00000103"), 0)
-        Dim form = UiActs.Form092(f)
+        Dim form = Form092Of103()
         form.tabPatient.SelectedTab = form.tabiFG
         form.btnG3a.PerformClick()
         Dim info = UiActs.Descendants(form).OfType(Of user평가표정보조회)().Single()
