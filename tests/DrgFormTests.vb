@@ -43,6 +43,25 @@ Public Class DrgFormTests
         End Try
     End Sub
 
+    ' 106 still in hospital (no discharge date yet, as the EMR opens a running stay): the checklist saves with an
+    ' empty discharge date.
+    <Fact>
+    Public Sub SavesAStayNotYetDischarged()
+        Open()
+        CloseForms()
+        My_EXECUTE(myCon, "UPDATE it SET it_teymd = '' WHERE it_chart = '00000106'", WSREC.DBDir)
+        Try
+            Call New ClsDRG().DRGReportLoad(myCon, WSREC, WKSREC, "", LusrR, "1", "00000106", "04", P15, P15)
+            Dim f = Application.OpenForms.OfType(Of DrgForm)().First()
+            f.txtNurse.Text = "이간호" : f.dtpOpYmd.Value = CDate(Format(Val(P15), "0000-00-00")) : f.opt111_1.Checked = True
+            f.btnSave.PerformClick()
+            Assert.Equal("K35.8/", Scalar("SELECT CONCAT_WS('/', drr_skcode, drr_teymd)" & Stay))
+        Finally
+            My_EXECUTE(myCon, "UPDATE it SET it_teymd = DATE_FORMAT(CURDATE(), '%Y%m%d') WHERE it_chart = '00000106'", WSREC.DBDir)
+            My_EXECUTE(myCon, "DELETE" & Stay, WSREC.DBDir)
+        End Try
+    End Sub
+
     ' The payer's checklist line (MT036) by admission date: 20 fields before 2013-07 (3.2.4 at 17), 19 from then
     ' (3.2.4 dropped, as the 2023 print sheet drops it), 25 from 2023-03 with 4.1 and 4.2 at the end.
     <Fact>

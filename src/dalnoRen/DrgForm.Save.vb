@@ -28,9 +28,10 @@ Partial Public Class DrgForm
             DRGSave = True
 
             ' .Teymd here is the value already in the record, because the label is read only
-            ' further down. The day count is inclusive, so start day 1 to end day 30 gives 29 + 1
-            ' = 30 and passes, while day 31 warns. Answering Yes continues the save.
-            If CInt(DateDiff("d", vbFormat(.Startymd, "0000-00-00"), vbFormat(.Teymd, "0000-00-00")) + 1) > 30 Then
+            ' further down; a stay with no discharge date yet is not checked. The day count is
+            ' inclusive, so start day 1 to end day 30 gives 29 + 1 = 30 and passes, while day 31
+            ' warns. Answering Yes continues the save.
+            If Trim(.Teymd) <> "" AndAlso CInt(DateDiff("d", vbFormat(.Startymd, "0000-00-00"), vbFormat(.Teymd, "0000-00-00")) + 1) > 30 Then
                 If cspModCommon.modCommon.Msg("DRG입원기간은 최대 30일입니다.!! 그래도 계속하시겠습니까?" & vbCrLf & vbCrLf & _
                                               "입퇴원등록에서 분리등록하세요.!!", MessageBoxButtons.YesNo, 1, "") = Windows.Forms.DialogResult.No Then
                     DRGSave = False
