@@ -712,8 +712,9 @@ Module modDRG
         SW.Close()
         SW.Dispose()
 
-        ' Shell starts the grouper without waiting, so the output file is polled below.
-        Shell("kdrg33.exe", AppWinStyle.NormalFocus)
+        ' Shell waits up to ten seconds for the grouper to finish writing, so the output file is
+        ' only read whole; it is then polled below.
+        Shell("kdrg33.exe", AppWinStyle.NormalFocus, True, 10000)
 
         FileNameOut = DRGappPath & "\KDRG\kdrg33.out"
 
