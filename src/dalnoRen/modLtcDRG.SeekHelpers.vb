@@ -113,8 +113,10 @@ Partial Module modLtcDRG
 
             Catch ex As Exception
 
-                ' A failed REPLACE is logged and not rethrown, so the id lookup below still runs.
+                ' A failed REPLACE is logged and the request fails with EMRSignAuto at 0, as the id
+                ' lookup below would return an earlier insert's id.
                 ErrLog2(SQL, True)
+                Return False
 
             End Try
 
