@@ -9,10 +9,7 @@ Public Class DrgFormTests
     ' saves again.
     <Fact>
     Public Sub ListsSavesLoadsPrintsAndDeletes()
-        Open()
-        CloseForms()
-        Call New ClsDRG().DRGReportLoad(myCon, WSREC, WKSREC, "", LusrR, "1", "00000106", "04", P15, P15)
-        Dim f = Application.OpenForms.OfType(Of DrgForm)().First()
+        Dim f = OpenStay()
         Dim out = IO.Path.Combine(IO.Path.GetTempPath(), "ltc-drg-" & Guid.NewGuid().ToString("N"))
         Environment.SetEnvironmentVariable("LTCDRG_PRINT_DIR", out)
         Try
@@ -48,11 +45,9 @@ Public Class DrgFormTests
     <Fact>
     Public Sub SavesAStayNotYetDischarged()
         Open()
-        CloseForms()
         My_EXECUTE(myCon, "UPDATE it SET it_teymd = '' WHERE it_chart = '00000106'", WSREC.DBDir)
         Try
-            Call New ClsDRG().DRGReportLoad(myCon, WSREC, WKSREC, "", LusrR, "1", "00000106", "04", P15, P15)
-            Dim f = Application.OpenForms.OfType(Of DrgForm)().First()
+            Dim f = OpenStay()
             f.txtNurse.Text = "이간호" : f.dtpOpYmd.Value = CDate(Format(Val(P15), "0000-00-00")) : f.opt111_1.Checked = True
             f.btnSave.PerformClick()
             Assert.Equal("K35.8/", Scalar("SELECT CONCAT_WS('/', drr_skcode, drr_teymd)" & Stay))
@@ -61,6 +56,14 @@ Public Class DrgFormTests
             My_EXECUTE(myCon, "DELETE" & Stay, WSREC.DBDir)
         End Try
     End Sub
+
+    ' DrgForm on 106's first period, as the start's DRG argument opens it.
+    Private Function OpenStay() As DrgForm
+        Open()
+        CloseForms()
+        Call New ClsDRG().DRGReportLoad(myCon, WSREC, WKSREC, "", LusrR, "1", "00000106", "04", P15, P15)
+        Return Application.OpenForms.OfType(Of DrgForm)().First()
+    End Function
 
     ' The payer's checklist line (MT036) by admission date: 20 fields before 2013-07 (3.2.4 at 17), 19 from then
     ' (3.2.4 dropped, as the 2023 print sheet drops it), 25 from 2023-03 with 4.1 and 4.2 at the end.
